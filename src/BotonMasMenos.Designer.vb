@@ -1,0 +1,4 @@
+Partial Class BotonMasMenos
+    Inherits System.Windows.Forms.UserControl
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmGPS
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTitulo As Label
+    Friend WithEvents gboxGpsFunciones As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents chkGpsActivarMonitoreo As CheckBox
+    Friend WithEvents chkGpsActivarSincro As CheckBox
+    Friend WithEvents chkGpsConZonaVerano As CheckBox
+    Friend WithEvents pnlGPS_RelojAstroFechas As Panel
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents gboxGpsConfig As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxGpsInfoSincro As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents Label1 As Label
+    Friend WithEvents txtGpsFechaHoraLocal As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtGpsCalidadGPS As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label4 As Label
+    Friend WithEvents txtGpsSatelitesEnUso As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents RatingControlGPS As Syncfusion.Windows.Forms.Tools.RatingControl
+    Friend WithEvents txtGpsFechaHoraUTC As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtGpsSatelitesDetectados As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents txtGpsOrtoLocal As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtGpsOcasoLocal As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents gboxGpsMonitorizacion As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents txtGpsLatReal As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents txtGpsLonReal As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents nudGpsRadioBorneoMaximo As NumericUpDown
+    Friend WithEvents lblConfiguracionRadioBorneoMaximo As Label
+    Friend WithEvents lblGpsSincronismoOffset As Label
+    Friend WithEvents icoEditedForm As FontAwesome.Sharp.IconButton
+    Friend WithEvents nudGpsHorarioVeranoMesFin As NumericUpDown
+    Friend WithEvents nudGpsHorarioVeranoMesIni As NumericUpDown
+    Friend WithEvents lblGpsActualmenteEsHorarioVerano As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents btnGPSautoDeteccion As FontAwesome.Sharp.IconButton
+    Friend WithEvents txtGpsRadioBorneoCalculado As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents cmbGpsZonasHorarias As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblGpsActualmenteHayAlarmaRadioBorneo As Label
+    Friend WithEvents Label12 As Label
+End Class

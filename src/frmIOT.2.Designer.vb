@@ -1,0 +1,61 @@
+Partial Class frmIOT
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+
+    Friend WithEvents gboxGSM As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxGsmConf As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtGsmServ_Direccion As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtGsmPassGPRS As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents txtGsmUsuarioGPRS As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtGsmAPN As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtGsmPUK As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtGsmPIN As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents nudGsmServ_Puerto As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudGsmOFF As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudGsmON As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents nudGsmNumEstacion As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtGsmPass As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents nudGsmCantidadSmsDia As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents cmbGsmHardwardPeriferico As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents gboxGsmExt1 As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxGsmExt3 As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxGsmExt2 As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents nudGsmExt3_Temp As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbGsmExt3_Modo As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents cmbGsmExt3_Funcionalidad As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents nudGsmExt2_Temp As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbGsmExt2_Modo As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents cmbGsmExt2_Funcionalidad As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents nudGsmExt1_Temp As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbGsmExt1_Modo As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents cmbGsmExt1_Funcionalidad As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents cmbGsmExt3_Nombre As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents cmbGsmExt2_Nombre As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,64 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblBTEstadoConexion As Label
+    Friend WithEvents btnBTConectarMain As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pboxConBTEstadoConexion As PictureBox
+    Friend WithEvents txtLogBT As Label
+    Friend WithEvents pnlGridBluetooth As Panel
+    Friend WithEvents pnlTituloGrid As Panel
+    Friend WithEvents lblTituloGrid As Label
+    Friend WithEvents btnPanelBTcerrar As Button
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents pnlProgressbarFondo As Panel
+    Friend WithEvents pnlProgressbar As Panel
+    Friend WithEvents btnBTCancelar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pbarBluetooth As Syncfusion.Windows.Forms.Tools.ProgressBarAdv
+    Friend WithEvents btnBTConectar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnBTRefrescar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents dgvDispBT As DataGridView
+    Friend WithEvents tmrpbarBT As Timer
+    Friend WithEvents nudPINBT As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label15 As Label
+    Friend WithEvents txtLogBTPanel As TextBox
+    Friend WithEvents lblReintentosBT As Label
+    Friend WithEvents cProducto As DataGridViewTextBoxColumn
+    Friend WithEvents cMAC As DataGridViewTextBoxColumn
+    Friend WithEvents cInfo As DataGridViewTextBoxColumn
+    Friend WithEvents chkMainRadio As CheckBox
+    Friend WithEvents IconButton3 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton5 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton2 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton1 As FontAwesome.Sharp.IconButton
+    Friend WithEvents chkMainBluetooth As CheckBox
+    Friend WithEvents IconButton4 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton6 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton7 As FontAwesome.Sharp.IconButton
+    Friend WithEvents IconButton8 As FontAwesome.Sharp.IconButton
+    Friend WithEvents pnlMQTT As Panel
+    Friend WithEvents btnMQTTConfig As FontAwesome.Sharp.IconButton
+    Friend WithEvents lblMQTTEstadoConexion As Label
+    Friend WithEvents btnConMQTTConectar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pboxConMQTTEstadoConexion As PictureBox
+    Friend WithEvents pnlMQTTconf As Panel
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents lblTituloMqtt As Label
+    Friend WithEvents btnMQTTConfigCerrar As Button
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label23 As Label
+    Friend WithEvents cmbConMQTT_Ssl As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents txtConMQTT_Password As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtConMQTT_Usuario As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents txtConMQTT_Direccion As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label22 As Label
+    Friend WithEvents txtMqttTopic As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label19 As Label
+    Friend WithEvents btnMQTTGuardar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents nudConMQTT_Puerto As NumericUpDown
+    Friend WithEvents Label16 As Label
+
+End Class

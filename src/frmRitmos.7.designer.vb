@@ -1,0 +1,54 @@
+Partial Class frmRitmos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTitulo As Label
+    Friend WithEvents tabControl As Syncfusion.Windows.Forms.Tools.TabControlAdv
+    Friend WithEvents tabRitmosPrincipal As Syncfusion.Windows.Forms.Tools.TabPageAdv
+    Friend WithEvents btnRitmosEscribirRitimosEnDispositivo As FontAwesome.Sharp.IconButton
+    Friend WithEvents btnRitmosLeerRitmosDeDispositivo As FontAwesome.Sharp.IconButton
+    Friend WithEvents btnRitmosMostrarTodosRitmos As FontAwesome.Sharp.IconButton
+    Friend WithEvents dgvRitmos As DataGridView
+    Friend WithEvents tabRitmosPower As Syncfusion.Windows.Forms.Tools.TabPageAdv
+    Friend WithEvents nudRitmoAlcanceMillas As NumericUpDown
+    Friend WithEvents Label12 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lblColor As Label
+    Friend WithEvents btnRitmoAjusteAlcance As FontAwesome.Sharp.IconButton
+    Friend WithEvents nudPowerAlarmaTemperatura As NumericUpDown
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents nudRitmoSeleccionado As NumericUpDown
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents nudRitmoAlcanceCandelas As NumericUpDown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents icoEditedForm As FontAwesome.Sharp.IconButton
+    Friend WithEvents Label17 As Label
+    Friend WithEvents btnRitmosFiltrarDestellos As FontAwesome.Sharp.IconButton
+    Friend WithEvents lblAuxMN As Label
+    Friend WithEvents tabRitmosLog As Syncfusion.Windows.Forms.Tools.TabPageAdv
+    Friend WithEvents btnRitmosBorrarLog As FontAwesome.Sharp.IconButton
+    Friend WithEvents rtxtLogRitmos As RichTextBox
+    Friend WithEvents nudRitmosLatitud As NumericUpDown
+    Friend WithEvents Label3 As Label
+    Friend WithEvents picRitmoColor As PictureBox
+    Friend WithEvents pnlRitmosPowerBank As Panel
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents cmbLatitud As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents txtPowerBateriaAh As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPowerPWM As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents cmbRitmoVersionTabla As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents GradientPanelExt1 As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxPowerInformacion As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxAlarmaTemperatura As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxAlarmaBateria As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents Label15 As Label
+    Friend WithEvents chkPowerAlBat_Atenuacion As CheckBox
+    Friend WithEvents nudPowerAlBat_Atenuacion As NumericUpDown
+    Friend WithEvents cmbPowerTipoPowerBank As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents chkPowerAlBat_Display As CheckBox
+    Friend WithEvents chkPowerAlBat_GPS As CheckBox
+    Friend WithEvents chkPowerAlBat_BT As CheckBox
+End Class

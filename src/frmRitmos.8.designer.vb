@@ -1,0 +1,54 @@
+Partial Class frmRitmos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtRitmosVersionTabla As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents pnlPopUp As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlPopUpOpciones As System.Windows.Forms.Panel
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents rbtCalcularAlcance As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtCerrar As System.Windows.Forms.RadioButton
+    Friend WithEvents lblPopUpResultado As System.Windows.Forms.Label
+    Friend WithEvents lblPopUpCadenaConfiguracion As System.Windows.Forms.Label
+    Friend WithEvents lblTituloPanel As System.Windows.Forms.Label
+    Friend WithEvents nudPowerAlTemp_Atenuacion As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkPowerAlTemp_Atenuacion As System.Windows.Forms.CheckBox
+    Friend WithEvents txtRitmoInfoDivergencia As System.Windows.Forms.Label
+    Friend WithEvents nudRitmoHorasPico As System.Windows.Forms.NumericUpDown
+    Friend WithEvents pnlAvisoCargandoTabla As System.Windows.Forms.Panel
+    Friend WithEvents pnlIn As System.Windows.Forms.Panel
+    Friend WithEvents lblAvisoMensaje As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents pnlRitmosPRO As System.Windows.Forms.Panel
+    Friend WithEvents picGif As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlAuxiliarTabla As System.Windows.Forms.Panel
+    Friend WithEvents lblAvisoRecalcular As System.Windows.Forms.Label
+    Friend WithEvents lblMensajeExtra As System.Windows.Forms.Label
+    Friend WithEvents progressBar As Syncfusion.Windows.Forms.Tools.ProgressBarAdv
+    Friend WithEvents pnlFondoAzul As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents TabPageAdv3 As Syncfusion.Windows.Forms.Tools.TabPageAdv
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents IconButton14 As FontAwesome.Sharp.IconButton
+    Friend WithEvents pnlFondoBajo As System.Windows.Forms.Panel
+    Friend WithEvents btnRitmosVerificar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnRitmosPersonalesGuardarEnFichero As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnRitmosPersonalesEscribirEnDispositivo As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnRitmosPersonalesLeerDeDispositivo As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnPopUpCancelar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnPopUp_PasoSiguiente As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents txtRitmoInfoColor As System.Windows.Forms.Label
+    Friend WithEvents picRitmoInfo As System.Windows.Forms.PictureBox
+    Friend WithEvents nudPowerMinConsumoLeds As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudPowerMaxConsumoLeds As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkPowerAlBat_Comunicaciones As System.Windows.Forms.CheckBox
+    Friend WithEvents lblPotenciaPowerBank As System.Windows.Forms.Label
+    Friend WithEvents lblPowerPotenciaPowerBank As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents nudRitmoCeroActivado As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnCancelarDescargaRitmos As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pnlRitmosEdicion As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents lblTituloEdicionRitmos As System.Windows.Forms.Label
+End Class

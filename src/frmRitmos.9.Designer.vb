@@ -1,0 +1,56 @@
+Partial Class frmRitmos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnRitmosPersonalesAbrirDeFichero As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents dgvRitmosPersonalesEdicion As DataGridView
+    Friend WithEvents Label2 As Label
+    Friend WithEvents btnRitmosPersonalesEdicion As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnCerrar2 As FontAwesome.Sharp.IconButton
+    Friend WithEvents gboxAlarmaConsumos As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents picRitmoAviso As PictureBox
+    Friend WithEvents txtPowerMF20_LimTermico As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label40 As Label
+    Friend WithEvents txtPowerInfo_TensionTabla As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents cmbMF20_TipoBateria As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblTipoBateria As Label
+    Friend WithEvents pnlRitmosMF20_Diurno As Panel
+    Friend WithEvents lblDiurno As Label
+    Friend WithEvents nudRitmoAlcanceMillas_diurno As NumericUpDown
+    Friend WithEvents nudRitmoAlcanceCandelas_diurno As NumericUpDown
+    Friend WithEvents lblNocturno As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents cmbMF20_TipoAlimentacion As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents pnlMF20Tipos As Panel
+    Friend WithEvents gboxMf20_powerSupply As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents gboxMf20_info As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents lblTipoAlimentacion As Label
+    Friend WithEvents cmbMF20_NominalDCinput As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents txtPowerMF20_5 As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPowerMF20_4 As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPowerMF20_3 As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPowerMF20_2 As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPowerMF20_1 As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents txtLedPowerDiurno As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtLedPowerNocturno As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents nudPowerRitmoSecundario As NumericUpDown
+    Friend WithEvents chkPowerRitmoSecundario As CheckBox
+    Friend WithEvents btnRitmosNoche As FontAwesome.Sharp.IconButton
+    Friend WithEvents btnRitmosDia As FontAwesome.Sharp.IconButton
+    Friend WithEvents pnlMf20_Umbral_Alarma_dePotenciaNominal As Panel
+    Friend WithEvents nudPowerUmbralAlarma As NumericUpDown
+    Friend WithEvents Label39 As Label
+    Friend WithEvents tabSolar As Syncfusion.Windows.Forms.Tools.TabPageAdv
+    Friend WithEvents cmbMF20_Latitud As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblMF20Solar_RadiacionSolar As Label
+    Friend WithEvents nudMF20Solar_Latitud As NumericUpDown
+    Friend WithEvents Label26 As Label
+    Friend WithEvents nudMF20Solar_HorasPico As NumericUpDown
+    Friend WithEvents nudMF20Solar_BateriaAh As NumericUpDown
+    Friend WithEvents Label27 As Label
+    Friend WithEvents nudMF20Solar_Vmpp As NumericUpDown
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmSeleccion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnCerrar As Button
+    Friend WithEvents pnlTitulo As Panel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblInfoSeleccionar As Label
+    Friend WithEvents btnAbrirFichero As FontAwesome.Sharp.IconButton
+    Friend WithEvents btnSelecAuto As FontAwesome.Sharp.IconButton
+    Friend WithEvents comActivo As IO.Ports.SerialPort
+    Friend WithEvents pnlGridCOM As Panel
+    Friend WithEvents pnlTituloGrid As Panel
+    Friend WithEvents Button1 As Button
+    Friend WithEvents lblTituloGrid As Label
+    Friend WithEvents pnlBusquedaFondo As Panel
+    Friend WithEvents panel7 As Panel
+    Friend WithEvents lblScan As Label
+    Friend WithEvents pbarScan As Syncfusion.Windows.Forms.Tools.ProgressBarAdv
+    Friend WithEvents btnCancelar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents dgvDispositivos As DataGridView
+    Friend WithEvents cProducto As DataGridViewTextBoxColumn
+    Friend WithEvents cPuerto As DataGridViewTextBoxColumn
+    Friend WithEvents cVelocidad As DataGridViewTextBoxColumn
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents btnConectar As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnRefresh As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnAyuda As FontAwesome.Sharp.IconButton
+    Friend WithEvents cmbPuertos As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents cmbIdiomas As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblPuerto As Label
+    Friend WithEvents btnSelector_AbrirSoftware As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents cmbSelector_ProDispositivo As Syncfusion.WinForms.ListView.SfComboBox
+    Friend WithEvents lblCombo As Label
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents picPuertos As PictureBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents lblAvisoConInternet As Label
+    Friend WithEvents pnlAvisoConexionInternet As Panel
+    Friend WithEvents btnGPSautoDeteccion As FontAwesome.Sharp.IconButton
+    Friend WithEvents tmrInternet As Timer
+    Friend WithEvents chkOpcionesAvanzadas As CheckBox
+    Friend WithEvents pnlTipoComunicacion As Panel
+    Friend WithEvents rbtnTipoRADIO As RadioButton
+    Friend WithEvents rbtnTipoIP As RadioButton
+    Friend WithEvents rbtnTipoGPRS As RadioButton
+    Friend WithEvents rbtnTipoBT As RadioButton
+    Friend WithEvents rbtnTipoCOM As RadioButton
+    Friend WithEvents lblBarra As Label
+    Friend WithEvents lblBarraFondo As Label
+    Friend WithEvents pnlBarra As Panel
+End Class

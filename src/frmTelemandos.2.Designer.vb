@@ -1,0 +1,53 @@
+Partial Class frmTelemandos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblTitulo As Label
+    Friend WithEvents gboxTelemandos As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents icoEditedForm As FontAwesome.Sharp.IconButton
+    Friend WithEvents btnTeleTestOpticoConfig As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoFotocelula As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoForzarEncendido As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoForzarApagado As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoReset As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoActivarEmergencia As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoDesactivarEmergencia As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTeleTestOpticoPorcentaje As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents lblTelePWMtest As Label
+    Friend WithEvents nudTelePWMtest As NumericUpDown
+    Friend WithEvents btnPruebaRitmos As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoAutoposicion As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents gboxParametros As Syncfusion.Windows.Forms.Tools.GradientPanelExt
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents txtTestFotocelulaLux As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtPWMAplicadoLeds As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtTestCorrienteLeds As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtTestTemperatura As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtTestCorrientePanelSolar As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtTestCorrienteActualLeds As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents txtTestTensionBateria As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents btnTestLecturaParametros As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents Label13 As Label
+    Friend WithEvents txtTestCorrienteAcumuladaAh As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents btnTelemandoBorrarMemoriaDispositivo As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents lblTelemandoActualizando As Label
+    Friend WithEvents btnTelemandoRecuperarRespaldo As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoCrearRespaldo As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnTelemandoFechaMantenimiento As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents dtpTelemandoFechaMantenimiento As Syncfusion.WinForms.Input.SfDateTimeEdit
+    Friend WithEvents pnlBotonesTelemandos As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents btnCargarParametros As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents btnInicializarMemoriaSmsMensual As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents txtTelemandosAlarmas As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents picTeleInfo As PictureBox
+    Friend WithEvents txtTeleInfo As Syncfusion.Windows.Forms.Tools.TextBoxExt
+    Friend WithEvents chkPruebasFw As CheckBox
+    Friend WithEvents btnTelemandoMF20_ActivarModoDebug485 As Syncfusion.WinForms.Controls.SfButton
+    Friend WithEvents pnlMf20TelemandoFecha As Panel
+End Class

@@ -1,0 +1,56 @@
+Imports System.Net
+
+Module modDDNS
+
+    ''' <summary>
+    ''' Queries three services in turn, five seconds each, and returns the first reply that parses
+    ''' as an address, or "" if none does. On Error Resume Next lets a failed request fall through
+    ''' to the next service.
+    ''' </summary>
+    Public Function WhatsmyIP() As String
+        On Error Resume Next
+        Dim myip As String = ""
+
+        Dim strRequest As HttpWebRequest = DirectCast(WebRequest.Create("http://myip.dnsomatic.com"), HttpWebRequest)
+        strRequest.Timeout = 5000
+        Dim strResponse As HttpWebResponse
+        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
+        Dim srStreamR As New System.IO.StreamReader(strResponse.GetResponseStream)
+        myip = srStreamR.ReadToEnd
+        If ValidarIP(myip) Then Return myip
+
+
+        strRequest = DirectCast(WebRequest.Create("http://ifconfig.me/ip"), HttpWebRequest)
+        strRequest.Timeout = 5000
+        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
+        srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)
+        myip = srStreamR.ReadToEnd
+        If ValidarIP(myip) Then Return myip
+
+
+        strRequest = DirectCast(WebRequest.Create("http://icanhazip.com"), HttpWebRequest)
+        strRequest.Timeout = 5000
+        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
+        srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)
+        myip = srStreamR.ReadToEnd
+        If ValidarIP(myip) Then Return myip
+
+
+        Return ""
+
+    End Function
+
+    ''' <summary>
+    ''' Accepts whatever IPAddress.Parse accepts, IPv4 or IPv6. Nothing or unparsable text gives
+    ''' False.
+    ''' </summary>
+    Public Function ValidarIP(ByVal myip As String) As Boolean
+        Try
+            System.Net.IPAddress.Parse(myip)
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+End Module
