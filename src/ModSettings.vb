@@ -42,6 +42,8 @@ Module ModSettings
         Dim TimeOut As Integer
         Dim panelBTmaxi As Boolean
         Dim versionTablaRitmos As Integer
+        Dim DireccionPing As String
+        Dim RutaActualizaciones As String
 
         ''' <summary>
         ''' Writes the module-level MySettings, not the instance Save is called on. A key missing
@@ -73,6 +75,8 @@ Module ModSettings
                 sConfig.AppSettings.Settings("TimeOut").Value = MySettings.TimeOut
                 sConfig.AppSettings.Settings("panelBTmaxi").Value = MySettings.panelBTmaxi
                 sConfig.AppSettings.Settings("versionTablaRitmos").Value = MySettings.versionTablaRitmos
+                sConfig.AppSettings.Settings("DireccionPing").Value = MySettings.DireccionPing
+                sConfig.AppSettings.Settings("RutaActualizaciones").Value = MySettings.RutaActualizaciones
                 ' Full writes every setting, not only the changed ones.
                 sConfig.Save(ConfigurationSaveMode.Full)
             Catch ex As Exception
@@ -115,6 +119,8 @@ Module ModSettings
             MySettings.TimeOut = 1
             MySettings.panelBTmaxi = False
             MySettings.versionTablaRitmos = 1
+            MySettings.DireccionPing = "127.0.0.1"
+            MySettings.RutaActualizaciones = "http://127.0.0.1:8765/B360/ESTABLE/"
 
         Catch ex As Exception
 
@@ -149,6 +155,8 @@ Module ModSettings
             ElseIf vbleIn = "TimeOut" Then : Return MySettings.TimeOut : Exit Function
             ElseIf vbleIn = "panelBTmaxi" Then : Return MySettings.panelBTmaxi : Exit Function
             ElseIf vbleIn = "versionTablaRitmos" Then : Return MySettings.versionTablaRitmos : Exit Function
+            ElseIf vbleIn = "DireccionPing" Then : Return MySettings.DireccionPing : Exit Function
+            ElseIf vbleIn = "RutaActualizaciones" Then : Return MySettings.RutaActualizaciones : Exit Function
             End If
 
         Catch ex As Exception
@@ -187,6 +195,8 @@ Module ModSettings
             ElseIf vbleIn = "TimeOut" Then : MySettings.TimeOut = valueIn
             ElseIf vbleIn = "panelBTmaxi" Then : MySettings.panelBTmaxi = valueIn
             ElseIf vbleIn = "versionTablaRitmos" Then : MySettings.versionTablaRitmos = valueIn
+            ElseIf vbleIn = "DireccionPing" Then : MySettings.DireccionPing = valueIn
+            ElseIf vbleIn = "RutaActualizaciones" Then : MySettings.RutaActualizaciones = valueIn
             End If
 
         Catch ex As Exception

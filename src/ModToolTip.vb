@@ -1152,4 +1152,11 @@ Module ModToolTip
         ' Reached only after the Catch; the other paths return earlier.
         Return EscalaActual
     End Function
+
+    ''' <summary>
+    ''' The languages the program ships: the names of the files in lng/.
+    ''' </summary>
+    Function ListaIdiomas() As List(Of String)
+        Return IO.Directory.GetFiles(Application.StartupPath & "\lng", "*.lng").Select(Function(f) IO.Path.GetFileNameWithoutExtension(f)).OrderBy(Function(n) n).ToList()
+    End Function
 End Module

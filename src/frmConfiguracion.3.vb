@@ -2,8 +2,6 @@ Partial Public Class frmConfiguracion
     Inherits System.Windows.Forms.Form
 
     '/// Para el desplazamiento del Panel de Notas.
-    Private Declare Sub ReleaseCapture Lib "user32.DLL" ()
-    Private Declare Sub SendMessage Lib "user32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
 
     Protected Overrides ReadOnly Property CreateParams As CreateParams
         Get

@@ -368,9 +368,9 @@ Partial Public Class frmConfiguracion
                 If mvarTipoBaliza = 4 Then  'MF20
                     ' The minimum is rounded down to a whole number for display. For example, 12.7
                     ' shows as 12.
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
                 ElseIf mvarTipoBaliza = 1 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     ' The thermal-limit text is only updated for type 1. For type 4 it keeps its
                     ' previous value.
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)

@@ -168,9 +168,9 @@ Partial Public Class frmConfiguracion
                 If mvarTipoBaliza = 4 Then
                     ' Column 9 of the table is shown with its fraction cut off, e.g. 12.7 shows as
                     ' "12".
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
                 ElseIf mvarTipoBaliza = 1 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     ' For type 1, column 8 fills the thermal-limit label; it is not floored.
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                 End If
@@ -243,9 +243,9 @@ Partial Public Class frmConfiguracion
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
                 If mvarTipoBaliza = 4 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
                 ElseIf mvarTipoBaliza = 1 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                 End If
             End If
@@ -320,9 +320,9 @@ Partial Public Class frmConfiguracion
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
                 If mvarTipoBaliza = 4 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
                 ElseIf mvarTipoBaliza = 1 Then
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                 End If
             End If

@@ -49,11 +49,11 @@ Partial Public Class frmConfiguracion
                 ' limit. Other types keep the previous text.
                 If mvarTipoBaliza = 4 Then
 
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
 
                 ElseIf mvarTipoBaliza = 1 Then
 
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
 
                 End If
@@ -105,11 +105,11 @@ Partial Public Class frmConfiguracion
 
                 If mvarTipoBaliza = 4 Then
 
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_MF20(9, -1))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
 
                 ElseIf mvarTipoBaliza = 1 Then
 
-                    lblIoMinima.Text = Math.Floor(fRitmos.GetTabla_B360(9))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
 
                 End If

@@ -3,14 +3,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class frmIOT
     Inherits System.Windows.Forms.Form
 
-    <DllImport("user32.DLL", EntryPoint:="ReleaseCapture")>
-    Private Shared Sub ReleaseCapture()
-    End Sub
-
-    <DllImport("user32.DLL", EntryPoint:="SendMessage")>
-    Private Shared Sub SendMessage(ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
-    End Sub
-
 #Region "MANEJADORES DE EVENTOS DE OBJETOS DEL USUARIO"
 
     Private Sub lblTitulo_MouseDown(sender As Object, e As MouseEventArgs)

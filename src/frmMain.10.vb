@@ -237,7 +237,6 @@ Partial Public Class frmMain
 
     End Sub
 
-    Delegate Sub Delegado_MostrarTextoConsola_v2(texto As String)
     Public Sub MostrarTextoConsola_v2(texto As String)
 
         If Me.InvokeRequired Then
@@ -272,7 +271,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub frmMain_Shown(sender As Object, e As EventArgs)
+    Private Sub frmMain_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
 
             If MySettings.TipoUsuario = TIPO_USUARIO.Msmtsunami Then
@@ -480,7 +479,6 @@ Partial Public Class frmMain
             ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(695) & ": " & ex.Message, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         End Try
     End Sub
-    Delegate Sub Delegate_CerrarConexion()
     ''' <summary>
     ''' ConexionTerminada may come from the client's own thread, so the handler re-enters itself on
     ''' the UI thread before touching controls.
@@ -501,7 +499,6 @@ Partial Public Class frmMain
             Me.Refresh()
         End If
     End Sub
-    Delegate Sub Delegate_ConexionConPasarelaGPRS()
     Public Sub ConexionConPasarelaGPRS() Handles ClienteGPRS.ConexionConServidorEstablecida
 
         Try
@@ -652,7 +649,6 @@ Partial Public Class frmMain
         pbarBluetooth.Value = pbarBluetooth.Value + 1
     End Sub
 
-    Delegate Sub Delegado_EscribirLogBT(TextoIn As String)
 
     Public Sub EscribirLogBT(ByVal TextoIn As String)
 
@@ -683,7 +679,6 @@ Partial Public Class frmMain
 
     End Sub
 
-    Delegate Sub Delegado_EscribirLogBT_Panel(TextoIn As String)
 
     Public Sub EscribirLogBT_Panel(ByVal TextoIn As String)
 
@@ -700,7 +695,6 @@ Partial Public Class frmMain
 
     End Sub
 
-    Delegate Sub Delegado_EscribirReintentos(TextoIn As String)
 
     Public Sub EscribirReintentos(ByVal TextoIn As String)
 
@@ -718,7 +712,6 @@ Partial Public Class frmMain
     End Sub
 
 
-    Delegate Sub Delegado_InicializarBotonBT()
 
     ''' <summary>
     ''' This is called from the serial thread when the module reports a disconnect. It resets both

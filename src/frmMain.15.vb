@@ -10,7 +10,6 @@ Imports FontAwesome.Sharp
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private Const DBT_DEVICEARRIVAL As Int32 = &H8000
 
     Private Function Exportar_Trama_Ritmos() As Byte()
         Try

@@ -114,7 +114,7 @@ Partial Class frmMain
         pnlContenedorFormularios.Controls.Add(btnCerrar)
         pnlContenedorFormularios.Controls.Add(btnMaximizar)
         pnlContenedorFormularios.Controls.Add(btnMinimizar)
-        pnlContenedorFormularios.Controls.Add(picLogoMSMInv)
+        pnlContenedorFormularios.Controls.Add(picLogoTELSAREXInv)
         pnlContenedorFormularios.ForeColor = System.Drawing.SystemColors.ActiveCaption
         pnlContenedorFormularios.Location = New System.Drawing.Point(1, 1)
         pnlContenedorFormularios.Name = "pnlContenedorFormularios"

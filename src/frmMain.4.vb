@@ -10,20 +10,6 @@ Partial Public Class frmMain
     Public WithEvents ClienteIP As clsCliente
 
 
-    Const WM_DEVICECHANGE = &H219
-    Const DBT_DEVICEREMOVECOMPLETE = &H8004
-
-
-    <DllImport("user32.DLL", EntryPoint:="ReleaseCapture")>
-    Private Shared Sub ReleaseCapture()
-    End Sub
-
-    <DllImport("user32.DLL", EntryPoint:="SendMessage")>
-    Private Shared Sub SendMessage(ByVal hWnd As System.IntPtr,
-                                   ByVal wMsg As Integer,
-                                   ByVal wParam As Integer,
-                                   ByVal lParam As Integer)
-    End Sub
 
     Protected Overrides ReadOnly Property CreateParams As CreateParams
         Get

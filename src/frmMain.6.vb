@@ -537,7 +537,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_Closing(sender As System.Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub frmMain_Closing(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         Try
             ClienteGPRS.Desconectar()

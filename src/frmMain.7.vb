@@ -156,7 +156,7 @@ Partial Class frmMain
         End Try
     End Sub
 
-    Private Sub frmMain_Resize(sender As Object, e As EventArgs)
+    Private Sub frmMain_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If WindowState = FormWindowState.Maximized Then
             FormBorderStyle = FormBorderStyle.None
         Else

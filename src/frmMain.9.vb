@@ -460,8 +460,8 @@ Partial Public Class frmMain
                     ' Brings the cursor back onto the verify button, 60 px right and 40 px down
                     ' from its corner. It adds the offset of each container between the form and
                     ' the button.
-                    posicionOculta.X = Location.X + Me.pnlConfiguracion.Left + Me.fRitmos.tabControl.Left + Me.fRitmos.tabRitmosPrincipal.Left + Me.fRitmos.btnRitmosVerificar.Left + 60
-                    posicionOculta.Y = Location.Y + Me.pnlConfiguracion.Top + Me.fRitmos.tabControl.Top + Me.fRitmos.tabRitmosPrincipal.Top + Me.fRitmos.btnRitmosVerificar.Top + 40
+                    posicionOculta.X = Location.X + Me.pnlConfiguracion.Left + fRitmos.tabControl.Left + fRitmos.tabRitmosPrincipal.Left + fRitmos.btnRitmosVerificar.Left + 60
+                    posicionOculta.Y = Location.Y + Me.pnlConfiguracion.Top + fRitmos.tabControl.Top + fRitmos.tabRitmosPrincipal.Top + fRitmos.btnRitmosVerificar.Top + 40
                     Dim lResult As Integer = WinAPI.SetCursorPos(posicionOculta)
 
                     ' The warning panel is shown only when it is hidden, so repeated timer ticks

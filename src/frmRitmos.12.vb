@@ -10,7 +10,7 @@ Partial Public Class frmRitmos
     Private Sub BtnRitmosFiltrarDestellos_Click(sender As Object, e As EventArgs) Handles btnRitmosFiltrarDestellos.Click
         Try
             If cmbRitmoVersionTabla.Text = "" Then
-                MsgBoxOni(mvarCadenaTraduccion(492), , , , )
+                MsgBoxOni(mvarCadenaTraduccion(492), MsgBoxStyle.Information, , , )
                 Exit Sub
             End If
 
@@ -160,7 +160,7 @@ Partial Public Class frmRitmos
             End If
 
             If cmbRitmoVersionTabla.Text = "" Then
-                MsgBoxOni(mvarCadenaTraduccion(492), , , , )
+                MsgBoxOni(mvarCadenaTraduccion(492), MsgBoxStyle.Information, , , )
                 Exit Sub
             End If
 

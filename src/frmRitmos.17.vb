@@ -113,7 +113,7 @@ Partial Public Class frmRitmos
             '' **** Obtencion de las Intensidades de las tablas
             '' ****************************************
             mIeMaxima = CInt(GetTabla_MF20(TablasListaTablas_MF20.KTablaIeMaxima, -1))
-            mIeMinima = CInt(Math.Floor(GetTabla_MF20(TablasListaTablas_MF20.KTablaIeMinima, -1)))
+            mIeMinima = CInt(Math.Floor(CDbl(GetTabla_MF20(TablasListaTablas_MF20.KTablaIeMinima, -1))))
             If ConAjuste = False Then
                 AddLogRitmos("IoMaxima: " & mIeMaxima & "  Según tabla de Intensidades de Balizas." & ControlChars.NewLine & ControlChars.NewLine, True)
             End If

@@ -50,7 +50,7 @@ Partial Public Class frmRitmos
 
             Dim IoMaxima As Integer = GetTabla_MF20(Interfaz_Tabla_MF20._MAX_VALOR_INTENSIDAD, -1)
             ' La minimo solo lo uso para saber como apagar o no lo baliza en funcion de Iefectiva
-            Dim IoMinima As Integer = Math.Floor(GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1))
+            Dim IoMinima As Integer = Math.Floor(CDbl(GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
             AddLogRitmos("IoMaxima: " & IoMaxima & "  Según tabla de Intensidades de Balizas." & vbCrLf & vbCrLf, True)
 
             AddLogRitmos("IoMinima: " & IoMinima & "  Según tabla de Intensidades de Balizas." & vbCrLf & vbCrLf, True)

@@ -8,8 +8,6 @@ Partial Public Class frmRitmos
    Inherits System.Windows.Forms.Form
 
    'Para poder mover un formulario sin bordes
-   Private Declare Sub ReleaseCapture Lib "user32.DLL" ()
-   Private Declare Sub SendMessage Lib "user32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer)
 
    Protected Overrides ReadOnly Property CreateParams As CreateParams
       Get

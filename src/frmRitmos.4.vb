@@ -424,7 +424,6 @@ Partial Public Class frmRitmos
         End Try
     End Sub
 
-    Private Delegate Sub Delegate_RellenarGridRitmos_ConFormateo(VersionIn As String, RutaIn As String)
     Private Sub RellenarGridRitmos_ConFormateo_ConDelegado(Parametros() As String)
         Try
             Dim VersionIn As String = Parametros(0)

@@ -64,9 +64,8 @@ Public Class frmRitmosPanel
 
             Dim cadenaauxiliar As String = " - "
             Dim CandelaSegunTipoAjuste As Integer = fRitmos.GetCandelasxSector(CInt(mvarSubSectorPanel), TipoAjuste, True)
-            ' This tests mvarSubSectorActual, not mvarSubSectorPanel. When it is negative, " - "
-            ' is shown instead of the candelas.
-            If mvarSubSectorActual > -1 Then
+            ' With no sub-sector (negative), " - " is shown instead of the candelas.
+            If CDbl(mvarSubSectorPanel) > -1 Then
                 cadenaauxiliar = mvarCadenaTraduccion(35) & " " & CandelaSegunTipoAjuste
             End If
             lblPopUpCadenaConfiguracion.Text = mvarCadenaTraduccion(344) & ": " & cadenaauxiliar & mvarCadenaTraduccion(345) & fRitmos.nudRitmoSeleccionado.Value & ". "

@@ -132,6 +132,8 @@ Partial Public Class frmSeleccion
             cmbIdiomas.DropDownListView.ItemHeight = 25
             cmbIdiomas.Font = New Font("Roboto", 12, FontStyle.Regular)
             cmbIdiomas.MaxDropDownItems = 4
+            RemoveHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged
+            cmbIdiomas.DataSource = ListaIdiomas()
 
             'Busco en el combo el idioma actual:
             Try
@@ -139,6 +141,7 @@ Partial Public Class frmSeleccion
                 cmbIdiomas.Text = mvarIdiomaActual
             Catch ex As Exception
             End Try
+            AddHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged
 
 
             Dim mvarLista2 As New List(Of String)
@@ -231,7 +234,7 @@ Partial Public Class frmSeleccion
             If MySettings.ActualizacionAuto = True Then
 
                 'AUTOMATIC UPDATING INFO
-                Dim mvarRespuesta As String = BuscarActualizaciones("https://autoupdate.vendor.example/B360/ESTABLE/" & "smartcom_360" & ".log", CTE_VERSION, True)
+                Dim mvarRespuesta As String = BuscarActualizaciones(MySettings.RutaActualizaciones & "smartcom_360" & ".log", CTE_VERSION, True)
                 ' Any reply other than these two opens the download dialog.
                 If mvarRespuesta <> "VERSION_ACTUALIZADA_OK" And mvarRespuesta <> "ERROR_CHANGELOG" Then
                     frmDownload.ShowDialog()

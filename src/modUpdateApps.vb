@@ -219,7 +219,7 @@ Module modUpdateApps
             frmSeleccion.pnlAvisoConexionInternet.Enabled = False
             frmSeleccion.tmrInternet.Enabled = False
             Mi_Sleep(1000)
-            If My.Computer.Network.Ping(Trim("8.8.8.8")) = False Then
+            If My.Computer.Network.Ping(Trim(MySettings.DireccionPing)) = False Then
                 If frmSeleccion.Visible = True Then
                     frmSeleccion.lblAvisoConInternet.Text = "  " & mvarCadenaTraduccion(830)
                     frmSeleccion.pnlAvisoConexionInternet.Visible = True
@@ -236,7 +236,7 @@ Module modUpdateApps
             Dim file As String
 
             'Solicitamos el fichero de changelog
-            Ruta = "https://updates.example/B360/ESTABLE/"
+            Ruta = MySettings.RutaActualizaciones
             file = "smartcom_360.log"
             request = WebRequest.Create(Ruta & file)
             request.Credentials = CredentialCache.DefaultCredentials

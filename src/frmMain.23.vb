@@ -1,0 +1,66 @@
+Partial Public Class frmMain
+
+    ''' <summary>
+    ''' The pages held in ModConstantes exist before the designer's first events reach them. They
+    ''' are the forms' default instances, so code that names a page by its class
+    ''' (frmTelemandos.Test_Activar_Modo_PC, My.Forms.frmRitmos) reaches the one shown.
+    ''' </summary>
+    Public Sub New()
+        fInformacion = frmInformacion
+        fComunicacion = frmComunicacion
+        fTest = frmTest
+        fRitmos = frmRitmos
+        fTelemandos = frmTelemandos
+        fConfiguracion = frmConfiguracion
+        fFotocelula = frmFotocelula
+        fGPS = frmGPS
+        fIOT = frmIOT
+        fIridium = frmIridium
+        fRadio = frmRadio
+        fLAN = frmLAN
+        fModbus = frmModbus
+        fGSM = frmGSM
+        fGSMSb = frmGSMSb
+        fRadioSb = frmRadioSb
+
+        InitializeComponent()
+    End Sub
+
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Cargar_Baliza_360()
+        Modificar_Rutas_Ficheros()
+        SeleccionarMetodoDeComunicacion()
+        LeerConfiguracion_Puerto()
+        MostrarControles_SegunTipoBaliza()
+        Cargar_idioma_Formularios()
+        Cargar_ToolTips()
+
+        cmbIdiomas.DataSource = ListaIdiomas()
+        cmbIdiomas.Text = MySettings.Idioma
+    End Sub
+
+    ''' <summary>
+    ''' The twin of frmSeleccion's: loads lng/name.lng, keeps it in the settings and applies the
+    ''' texts to the pages at once.
+    ''' </summary>
+    Private Sub cmbIdiomas_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbIdiomas.SelectedIndexChanged
+        Try
+            Dim archivoIdioma As String = Application.StartupPath & "\lng\" & cmbIdiomas.Text & ".lng"
+            If cmbIdiomas.Text = MySettings.Idioma OrElse Not IO.File.Exists(archivoIdioma) Then Exit Sub
+
+            MySettings.Idioma = cmbIdiomas.Text
+            MySettings.Save()
+
+            Cargar_Lista_Idiomas_General(archivoIdioma)
+            Cargar_idioma_Formularios()
+            Cargar_ToolTips()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub lnkPuertos_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkPuertos.LinkClicked
+        RellenarComboComs(cmbListaPuertos2)
+        cmbListaPuertos2.Visible = True
+    End Sub
+
+End Class

@@ -1,0 +1,107 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Brings the program up the way My.MyApplication.OnCreateMainForm does, without the modal
+''' start-up selector, once for all the tests, on one UI thread where its forms live. Message
+''' boxes are answered there and their texts kept in Mensajes.
+''' </summary>
+Public Module Arranque
+
+    Private hilo As Threading.Thread
+    Private marshal As Control
+    Private ReadOnly listo As New Threading.ManualResetEvent(False)
+    Private WithEvents tmrMensajes As Timer
+    Private mvarMain As frmMain
+
+    ''' <summary>Texts of the message boxes shown so far.</summary>
+    Public ReadOnly Mensajes As New List(Of String)
+    ''' <summary>The answer given to the next YesNo boxes.</summary>
+    Public RespuestaSiNo As MsgBoxResult = MsgBoxResult.Yes
+
+    Public Function EnUI(Of T)(f As Func(Of T)) As T
+        Iniciar()
+        Return DirectCast(marshal.Invoke(f), T)
+    End Function
+
+    Public Sub EnUI(a As Action)
+        Iniciar()
+        marshal.Invoke(a)
+    End Sub
+
+    Public Function Programa() As frmMain
+        EnUI(Sub()
+                 If mvarMain IsNot Nothing Then Return
+                 Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+                 EnlazarCarpetasDelPrograma()
+                 ModSettings.Establecer_Fichero_Configuracion()
+                 Cargar_Lista_Idiomas_General(Application.StartupPath & "\lng\" & MySettings.Idioma & ".lng")
+                 mvarIdiomaActual = MySettings.Idioma
+                 mvarMain = Global.elnevo.My.MyProject.Forms.frmMain
+                 mvarMain.Show()
+                 Application.DoEvents()
+             End Sub)
+        Return mvarMain
+    End Function
+
+    Private Sub Iniciar()
+        SyncLock listo
+            If hilo Is Nothing Then
+                hilo = New Threading.Thread(Sub()
+                                                marshal = New Control()
+                                                marshal.CreateControl()
+                                                Dim h As IntPtr = marshal.Handle
+                                                tmrMensajes = New Timer With {.Interval = 50}
+                                                tmrMensajes.Start()
+                                                listo.Set()
+                                                Application.Run()
+                                            End Sub)
+                hilo.SetApartmentState(Threading.ApartmentState.STA)
+                hilo.IsBackground = True
+                hilo.Start()
+            End If
+        End SyncLock
+        listo.WaitOne()
+    End Sub
+
+    Private Sub tmrMensajes_Tick(sender As Object, e As EventArgs) Handles tmrMensajes.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            Dim caja As frmMsgbox = TryCast(f, frmMsgbox)
+            If caja IsNot Nothing AndAlso caja.Visible Then
+                Mensajes.Add(caja.mvarCuerpo)
+                If caja.btnDos.Visible AndAlso RespuestaSiNo = MsgBoxResult.No Then caja.btnDos.PerformClick() Else caja.btnUno.PerformClick()
+            ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Mensajes.Add(f.Text)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Under the test host, Application.StartupPath is the host's folder, not this one: the files
+    ''' the program looks for beside itself are linked there.
+    ''' </summary>
+    Private Sub EnlazarCarpetasDelPrograma()
+        For Each nombre As String In {"lng", "TablasDatos", "TablasDatos_MF20", "TablasRitmos", "TablasRitmos_MF20", "quasato.config.exe"}
+            Dim origen As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nombre)
+            If IO.File.Exists(origen) OrElse IO.Directory.Exists(origen) Then
+                Process.Start("ln", "-sfn """ & origen & """ """ & IO.Path.Combine(Application.StartupPath, nombre) & """").WaitForExit()
+            End If
+        Next
+    End Sub
+
+End Module
+
+Public Class ArranqueTests
+
+    <Fact>
+    Public Sub ElArranqueMuestraFrmMainConSusPaginas()
+        Dim main As frmMain = Programa()
+        EnUI(Sub()
+                 Assert.True(main.Visible)
+                 Assert.Contains(fInformacion, main.pnlContenedorFormularios.Controls.Cast(Of Control))
+                 Assert.Contains(fRitmos, main.pnlContenedorFormularios.Controls.Cast(Of Control))
+                 Assert.Same(Global.elnevo.My.MyProject.Forms.frmTelemandos, fTelemandos)
+             End Sub)
+    End Sub
+
+End Class
