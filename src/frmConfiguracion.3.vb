@@ -48,6 +48,17 @@ Partial Public Class frmConfiguracion
             cmbVersionFotodiodo.DataSource = ListaVersionFotodiofo
             cmbVersionFotodiodo.SelectedIndex = 0
 
+            ' The HW-LED versions are the sub-folders of the data-table folder, in name order (the
+            ' beacon's hardware byte indexes this list); choosing one points mvarRutaDatos at it.
+            lstHwLed = New List(Of String)
+            If IO.Directory.Exists(mvarRutaDatosContenedor) Then
+                For Each carpeta As String In IO.Directory.GetDirectories(mvarRutaDatosContenedor)
+                    lstHwLed.Add(IO.Path.GetFileName(carpeta.TrimEnd("\"c, "/"c)))
+                Next
+                lstHwLed.Sort()
+            End If
+            cmbConfProHwLed.DataSource = lstHwLed
+
             Dim Lista As New List(Of String)
             ' Only types 1 and 4 fill the body list. Any other type gets an empty list and no
             ' MaxDropDownItems change.

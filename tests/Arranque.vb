@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Brings the program up the way My.MyApplication.OnCreateMainForm does, without the modal
-''' start-up selector, once for all the tests, on one UI thread where its forms live. Message
+''' Brings the program up the way My.MyApplication.OnCreateMainForm does (the start-up selector
+''' opens the software for the 360 family), once for all the tests, on one UI thread where its forms live. Message
 ''' boxes are answered there and their texts kept in Mensajes.
 ''' </summary>
 Public Module Arranque
@@ -36,6 +36,10 @@ Public Module Arranque
                  ModSettings.Establecer_Fichero_Configuracion()
                  Cargar_Lista_Idiomas_General(Application.StartupPath & "\lng\" & MySettings.Idioma & ".lng")
                  mvarIdiomaActual = MySettings.Idioma
+                 Dim seleccion As frmSeleccion = Global.elnevo.My.MyProject.Forms.frmSeleccion
+                 seleccion.Show()
+                 seleccion.cmbSelector_ProDispositivo.SelectedItem = "SERIE - 360"
+                 seleccion.btnSelector_AbrirSoftware.PerformClick()
                  mvarMain = Global.elnevo.My.MyProject.Forms.frmMain
                  mvarMain.Show()
                  Application.DoEvents()
