@@ -258,6 +258,10 @@ Partial Module ModConstantes
 
     Public Enum TAM_POWER_BANK
         SIN_POWER_BANK = 0
+        ' Índices 1-3 de cmbPowerTipoPowerBank ("S+", "M", "L"); el nombre es la columna 0 de la tabla de power banks
+        S_PLUS = 1
+        M = 2
+        L = 3
         NO_DISPONIBLE = 255
     End Enum
 

@@ -44,6 +44,7 @@ Module ModSettings
         Dim versionTablaRitmos As Integer
         Dim DireccionPing As String
         Dim RutaActualizaciones As String
+        Dim DireccionIPPublica As String
 
         ''' <summary>
         ''' Writes the module-level MySettings, not the instance Save is called on. A key missing
@@ -77,6 +78,7 @@ Module ModSettings
                 sConfig.AppSettings.Settings("versionTablaRitmos").Value = MySettings.versionTablaRitmos
                 sConfig.AppSettings.Settings("DireccionPing").Value = MySettings.DireccionPing
                 sConfig.AppSettings.Settings("RutaActualizaciones").Value = MySettings.RutaActualizaciones
+                sConfig.AppSettings.Settings("DireccionIPPublica").Value = MySettings.DireccionIPPublica
                 ' Full writes every setting, not only the changed ones.
                 sConfig.Save(ConfigurationSaveMode.Full)
             Catch ex As Exception
@@ -121,6 +123,7 @@ Module ModSettings
             MySettings.versionTablaRitmos = 1
             MySettings.DireccionPing = "127.0.0.1"
             MySettings.RutaActualizaciones = "http://127.0.0.1:8765/B360/ESTABLE/"
+            MySettings.DireccionIPPublica = "http://127.0.0.1:8766/ip"
 
         Catch ex As Exception
 
@@ -157,6 +160,7 @@ Module ModSettings
             ElseIf vbleIn = "versionTablaRitmos" Then : Return MySettings.versionTablaRitmos : Exit Function
             ElseIf vbleIn = "DireccionPing" Then : Return MySettings.DireccionPing : Exit Function
             ElseIf vbleIn = "RutaActualizaciones" Then : Return MySettings.RutaActualizaciones : Exit Function
+            ElseIf vbleIn = "DireccionIPPublica" Then : Return MySettings.DireccionIPPublica : Exit Function
             End If
 
         Catch ex As Exception
@@ -197,6 +201,7 @@ Module ModSettings
             ElseIf vbleIn = "versionTablaRitmos" Then : MySettings.versionTablaRitmos = valueIn
             ElseIf vbleIn = "DireccionPing" Then : MySettings.DireccionPing = valueIn
             ElseIf vbleIn = "RutaActualizaciones" Then : MySettings.RutaActualizaciones = valueIn
+            ElseIf vbleIn = "DireccionIPPublica" Then : MySettings.DireccionIPPublica = valueIn
             End If
 
         Catch ex As Exception

@@ -277,6 +277,11 @@ Partial Public Class frmMain
             If MySettings.TipoUsuario = TIPO_USUARIO.Msmtsunami Then
                 mvarModoUsuario = MODO_USUARIO.TELSAREX
                 Habilitar_Configuracion_PRO()
+            Else
+                ' The basic mode starts as the logo's double-click leaves PRO mode: its controls
+                ' hidden behind the password.
+                mvarModoUsuario = MODO_USUARIO.TELSAREX
+                picLogoTELSAREX_Click(picLogoTelsarex, EventArgs.Empty)
             End If
 
 

@@ -27,8 +27,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Cargar_Baliza_360()
         Modificar_Rutas_Ficheros()
+        Cargar_Baliza_360()
         SeleccionarMetodoDeComunicacion()
         LeerConfiguracion_Puerto()
         MostrarControles_SegunTipoBaliza()

@@ -295,7 +295,8 @@ Partial Public Class frmMain
 
             If dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' FilterIndex holds the filter chosen in the dialog, 1-based. Index 1 imports one
-                ' configuration file; index 2 imports sbd files.
+                ' configuration file; the others (sbd, All files) import the chosen files by their
+                ' extension.
                 If dialog.FilterIndex = 1 Then
                     Dim FicheroAleer = dialog.FileName
 
@@ -306,7 +307,7 @@ Partial Public Class frmMain
                     fFotocelula.mvarActualizandoSlider = False
 
                     Inicializar_Checks_cmbSbd()
-                ElseIf dialog.FilterIndex = 2 Then
+                Else
                     Dim FicherosAleer = dialog.FileNames(0)
 
                     ' All selected files travel as one ';'-separated string; ImportarFichero

@@ -68,6 +68,8 @@ Partial Public Class frmRitmos
       Dim mlistado As List(Of String)
 
       Try
+         ' The tables are read first: the power-bank combo filled with the texts already looks one up.
+         Call Actualizar_Tablas_Calculos_Segun_HwLed()
          Call Inicializar_Textos_Formulario()
 
          tabControl.BorderVisible = True
@@ -187,8 +189,6 @@ Partial Public Class frmRitmos
 
          Call RellenarGridRitmos_ConFormateo("", "")
 
-         ' Habilitar o no las tablas segun el Hw sea correcto o no
-         Call Actualizar_Tablas_Calculos_Segun_HwLed()
 
          Call DetectarCambioDeContenido(Me)
 

@@ -429,11 +429,11 @@ Partial Public Class frmRitmos
             Dim VersionIn As String = Parametros(0)
             Dim RutaIn As String = Parametros(1)
 
-            ' When called from the worker thread this is normally True, so the fill is queued
-            ' rather than run on the worker.
-            If Me.InvokeRequired Then
+            ' This runs on the worker only, so the fill is queued on the UI thread through the main
+            ' window: this page, hidden until its button is pressed, may have no handle yet.
+            If Me.TopLevelControl.IsHandleCreated Then
                 Dim J As New Delegate_RellenarGridRitmos_ConFormateo(AddressOf RellenarGridRitmos_ConFormateo)
-                Me.BeginInvoke(J, VersionIn, RutaIn)
+                Me.TopLevelControl.BeginInvoke(J, VersionIn, RutaIn)
             Else
                 RellenarGridRitmos_ConFormateo(VersionIn, RutaIn)
             End If

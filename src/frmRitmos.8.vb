@@ -325,7 +325,8 @@ Partial Public Class frmRitmos
     Private Function GetPotenciaPowerBank(TipoPowarBankIn As Integer) As Double
         Try
             If EsBalizaTipoSolar() Then Return 0
-            If TipoPowarBankIn = TAM_POWER_BANK.SIN_POWER_BANK Then Return 0
+            ' No selection (-1, as while the combo is refilled) adds nothing either.
+            If TipoPowarBankIn <= TAM_POWER_BANK.SIN_POWER_BANK Then Return 0
             If TipoPowarBankIn = TAM_POWER_BANK.NO_DISPONIBLE Then Return 0
             If IsNothing(mvarTablaPowerBanks) OrElse mvarTablaPowerBanks.Length = 0 Then
                 If Not mvarModoLecturaBaliza Then

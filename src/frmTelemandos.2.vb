@@ -47,6 +47,8 @@ Partial Public Class frmTelemandos
             Call ModControles.DarFormato_BordeBotones(btnTelemandoMF20_ActivarModoDebug485)
             Call ModControles.DarFormato_BordeBotones(btnTelemandoMF20_ActivarModoDebugBT)
             Call ModControles.DarFormato_BordeBotones(btnMf20ActualizarFecha)
+            ' El selector de fecha del MF20 no se edita (Enabled=False): el temporizador lo lleva a la hora actual.
+            tmrActualizarFecha.Start()
         Catch ex As Exception
             Console.WriteLine("IniForm_Telemandos: " & ex.Message)
         End Try

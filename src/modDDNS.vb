@@ -3,15 +3,15 @@ Imports System.Net
 Module modDDNS
 
     ''' <summary>
-    ''' Queries three services in turn, five seconds each, and returns the first reply that parses
-    ''' as an address, or "" if none does. On Error Resume Next lets a failed request fall through
-    ''' to the next service.
+    ''' Queries the service of the setting DireccionIPPublica (127.0.0.1 as shipped) up to three
+    ''' times, five seconds each, and returns the first reply that parses as an address, or "" if
+    ''' none does. On Error Resume Next lets a failed request fall through to the next try.
     ''' </summary>
     Public Function WhatsmyIP() As String
         On Error Resume Next
         Dim myip As String = ""
 
-        Dim strRequest As HttpWebRequest = DirectCast(WebRequest.Create("http://myip.dnsomatic.com"), HttpWebRequest)
+        Dim strRequest As HttpWebRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
         strRequest.Timeout = 5000
         Dim strResponse As HttpWebResponse
         strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
@@ -20,7 +20,7 @@ Module modDDNS
         If ValidarIP(myip) Then Return myip
 
 
-        strRequest = DirectCast(WebRequest.Create("http://ifconfig.me/ip"), HttpWebRequest)
+        strRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
         strRequest.Timeout = 5000
         strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
         srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)
@@ -28,7 +28,7 @@ Module modDDNS
         If ValidarIP(myip) Then Return myip
 
 
-        strRequest = DirectCast(WebRequest.Create("http://icanhazip.com"), HttpWebRequest)
+        strRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
         strRequest.Timeout = 5000
         strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
         srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)

@@ -88,7 +88,9 @@ Public Module Arranque
         For Each nombre As String In {"lng", "TablasDatos", "TablasDatos_MF20", "TablasRitmos", "TablasRitmos_MF20", "quasato.config.exe"}
             Dim origen As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, nombre)
             If IO.File.Exists(origen) OrElse IO.Directory.Exists(origen) Then
-                Process.Start("ln", "-sfn """ & origen & """ """ & IO.Path.Combine(Application.StartupPath, nombre) & """").WaitForExit()
+                Dim destino As String = IO.Path.Combine(Application.StartupPath, nombre)
+                Process.Start("rm", "-rf """ & destino & """").WaitForExit()
+                Process.Start("ln", "-s """ & origen & """ """ & destino & """").WaitForExit()
             End If
         Next
     End Sub
@@ -106,6 +108,40 @@ Public Class ArranqueTests
                  Assert.Contains(fRitmos, main.pnlContenedorFormularios.Controls.Cast(Of Control))
                  Assert.Same(Global.elnevo.My.MyProject.Forms.frmTelemandos, fTelemandos)
              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ElMenuAbreLaPaginaElegidaYMarcaSuBoton()
+        EnUI(Sub()
+                 Dim main As frmMain = Programa()
+                 main.btnRitmos.PerformClick()
+                 Assert.True(fRitmos.Visible)
+                 Assert.False(fInformacion.Visible)
+                 Assert.Equal(COLOR_AZUL_TELSAREX, main.btnRitmos.Style.BackColor)
+                 main.btnInformacion.PerformClick()
+                 Assert.True(fInformacion.Visible)
+                 Assert.False(fRitmos.Visible)
+                 Assert.Equal(Color.White, main.btnRitmos.Style.BackColor)
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The program opened for the 360 family (Enumerados.TipoBaliza.B360 = 1) takes the WHO reply
+    ''' of an MF20 as another family's device.
+    ''' </summary>
+    <Fact>
+    Public Sub ElWhoDeUnaMF20SeTomaPorOtraFamilia()
+        Programa()
+        Dispositivo.Conectar("MF20", 17001)
+        Try
+            EnUI(Sub()
+                     Assert.Equal(1, mvarTipoBaliza)
+                     Programa().btnLeerBaliza.PerformClick()
+                     Assert.Equal("MF20", mvarTipoDispositivoSegunTramaWho)
+                 End Sub)
+        Finally
+            Dispositivo.Desconectar()
+        End Try
     End Sub
 
 End Class

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The beacon stand-in (stubs/Baliza) on a port of this machine, and the program joined to it over
-''' the IP link as a user joins it: IP in the port list, address and port in its panel, Conectar.
+''' the IP link as a user joins it: IP in the port list, address and port in the panel shown
+''' (v1, or v2 for the MF20 family), Conectar.
 ''' </summary>
 Public Module Dispositivo
 
@@ -14,15 +15,35 @@ Public Module Dispositivo
                  Dim main As frmMain = Programa()
                  RellenarComboComs_V2(main.cmbPuertos)
                  main.cmbPuertos.SelectedIndex = CType(main.cmbPuertos.DataSource, List(Of String)).IndexOf("IP")
-                 main.txtConIpIP.Text = "127.0.0.1"
-                 main.nudConIpPuerto.Value = puerto
-                 main.btnConIpConectar.PerformClick()
+                 If main.pnlIPv2.Visible Then
+                     main.txtConIpIP_v2.Text = "127.0.0.1"
+                     main.nudConIpPuerto_v2.Value = puerto
+                     main.btnConIpConectar_v2.PerformClick()
+                 Else
+                     main.txtConIpIP.Text = "127.0.0.1"
+                     main.nudConIpPuerto.Value = puerto
+                     main.btnConIpConectar.PerformClick()
+                 End If
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the program to the other beacon family as ModComun does when a reply reports it and
+    ''' the user agrees: the type, then frmMain's model set-up again.
+    ''' </summary>
+    Public Sub Familia(tipo As Integer)
+        EnUI(Sub()
+                 If mvarTipoBaliza = tipo Then Return
+                 mvarTipoBaliza = tipo
+                 Programa().Cargar_Parametros_Segun_TipoBaliza(True)
              End Sub)
     End Sub
 
     Public Sub Desconectar()
         EnUI(Sub()
-                 If mvarConectadoxIP Then Programa().btnConIpConectar.PerformClick()
+                 If mvarConectadoxIP Then
+                     If Programa().btnConIpConectar_v2.Tag = "STOP" Then Programa().btnConIpConectar_v2.PerformClick() Else Programa().btnConIpConectar.PerformClick()
+                 End If
              End Sub)
         If proceso IsNot Nothing AndAlso Not proceso.HasExited Then proceso.Kill()
         proceso = Nothing

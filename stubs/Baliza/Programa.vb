@@ -7,25 +7,38 @@ Module Programa
     ' Comandos (byte 5) y subcomandos de telemando (byte 6), como ModConstantes.COMANDO y SUBCOMANDO_TELEMANDO.
     Private Const LECTURA As Byte = 0, ESCRITURA As Byte = 1, TELEMANDO As Byte = 2
     Private Enum SUBCOMANDO_TELEMANDO
-        RESET = 1
-        EMERGENCIA = 2
-        FORZAR_DIA = 3
-        FORZAR_NOCHE = 4
-        FOTOCELULA = 5
+        RESET = 0
+        FORZAR_DIA = 1
+        FORZAR_NOCHE = 2
+        FOTOCELULA = 3
+        EMERGENCIA = 4
+        AUTO_POSICION = 5
         INICIALIZAR_EEPROM_BALIZA = 6
         CREAR_RESPALDO = 7
         RECUPERAR_RESPALDO = 8
-        ESCRITURA_HORA_LOCAL = 14
+        SUSTITUIR_RITMO_PERSONAL = 9
+        TEST_LUMINOSO_CONFIG = 10
+        TEST_LUMINOSO_PWM = 11
+        RECARGAR_CONFIG = 12
+        ESCRITURA_HORA_LOCAL = 13
+        ' Fecha de mantenimiento: lleva su dirección (380) y se guarda allí (MontarTramaEscrituraDispositivo_FechaMantenimiento).
+        FECHA_MANTENIMIENTO = 14
+        MODO_DEBUG_MF20 = 15
     End Enum
     ' Sufijos de tema de ModConstantes (el programa publica en <tema>CTE_MQTT_PUBLISH y escucha en <tema>CTE_MQTT_SUBSCRIBE);
     ' los argumentos 4 y 5 los sustituyen.
-    Private CTE_MQTT_PUBLISH As String = "/pc", CTE_MQTT_SUBSCRIBE As String = "/baliza"
+    Private CTE_MQTT_PUBLISH As String = "/pub", CTE_MQTT_SUBSCRIBE As String = "/sub"
     ' Contraseña LAN: 16 bytes tras la frecuencia de estado en el bloque que empieza en 19343 (Rellenar_Controles_CONF_LAN).
     Private Const DIR_PASS_LAN As Integer = 19344
 
     Private Memoria(65535) As Byte, Respaldo As Byte()
     Private Modelo As String = "B360", Cabecera As String = "360", Firmware As String = "19.01", Hardware As String = "5.80"
-    Private DesfaseReloj As TimeSpan, ModoPC As Boolean, Emergencia As Byte, ModoFotocelula As Byte
+    Private DesfaseReloj As TimeSpan, ModoPC As Boolean, Emergencia As Byte, ModoFotocelula As Byte = 1
+    ' Estado de telemando: test luminoso en curso y su PWM, modo debug del MF20 (modo, horas), posición del GPS propio
+    ' (grados, minutos, diezmilésimas de minuto en 16 bits, signo), que la autoposición guarda en la dirección 160.
+    Private TestLuminoso As Boolean, PwmTest As Byte, ModoDebug As Byte() = {0, 0}
+    Private ReadOnly PosicionGps As Byte() = {43, 22, 4, 210, Asc("N"), 8, 23, 17, 215, Asc("W")}
+    Private Const DIR_POSICION As Integer = 160
     Private Instalacion As String = "0", Remota As String = "0", VersionPrograma As String = ""
     Private ReadOnly Cerrojo As New Object
 
@@ -129,7 +142,7 @@ Module Programa
                 Case ESCRITURA
                     Array.Copy(carga, 0, Memoria, direccion Mod 65536, Math.Min(carga.Length, 65536 - direccion Mod 65536))
                 Case TELEMANDO
-                    EjecutarTelemando(t(6), carga)
+                    EjecutarTelemando(t(6), carga, direccion)
                 Case Else
                     ' MODO_PC: subcomando 1 entra, 0 sale.
                     ModoPC = (t(6) = 1)
@@ -172,8 +185,17 @@ Module Programa
             Fecha(e, 6, Date.Now + DesfaseReloj)
             Text.Encoding.ASCII.GetBytes(Firmware).CopyTo(e, 42)
             Text.Encoding.ASCII.GetBytes(Hardware).CopyTo(e, 48)
+            PosicionGps.CopyTo(e, 25)
             e(54) = Emergencia
-            e(55) = ModoFotocelula
+            e(55) = If(TestLuminoso, CByte(6), ModoFotocelula)
+        ElseIf subcomando = 2 Then
+            ' ESTADO_EXTRAS: emergencia y modo de fotocélula tras panel, color y divergencia.
+            e(3) = Emergencia
+            e(4) = If(TestLuminoso, CByte(6), ModoFotocelula)
+        ElseIf subcomando = 3 Then
+            ' PARAM_TEST: PWM aplicado en 34; en la 360, modo de fotocélula en 44 (6 = test luminoso, Rellenar_Controles_TEST).
+            If TestLuminoso Then e(34) = PwmTest
+            e(44) = If(TestLuminoso, CByte(6), ModoFotocelula)
         End If
         Return e
     End Function
@@ -182,14 +204,23 @@ Module Programa
         e(i) = f.Year - 2000 : e(i + 1) = f.Month : e(i + 2) = f.Day : e(i + 3) = f.Hour : e(i + 4) = f.Minute : e(i + 5) = f.Second
     End Sub
 
-    Private Sub EjecutarTelemando(subcomando As Byte, d As Byte())
+    Private Sub EjecutarTelemando(subcomando As Byte, d As Byte(), direccion As Integer)
         Console.WriteLine("Telemando " & CType(subcomando, SUBCOMANDO_TELEMANDO).ToString() & " (" & d.Length & " datos)")
         Select Case subcomando
-            Case SUBCOMANDO_TELEMANDO.RESET : ModoPC = False : Emergencia = 0
+            ' Modo de fotocélula como lo lee Estado_Actual_Fotocelula: 1 iniciando, 3 noche, 5 día.
+            Case SUBCOMANDO_TELEMANDO.RESET : ModoPC = False : Emergencia = 0 : TestLuminoso = False : ModoFotocelula = 1 : ModoDebug = {0, 0}
             Case SUBCOMANDO_TELEMANDO.EMERGENCIA : If d.Length > 0 Then Emergencia = d(0)
-            Case SUBCOMANDO_TELEMANDO.FORZAR_DIA : ModoFotocelula = 1
-            Case SUBCOMANDO_TELEMANDO.FORZAR_NOCHE : ModoFotocelula = 2
-            Case SUBCOMANDO_TELEMANDO.FOTOCELULA : ModoFotocelula = 0
+            Case SUBCOMANDO_TELEMANDO.FORZAR_DIA : ModoFotocelula = 5
+            Case SUBCOMANDO_TELEMANDO.FORZAR_NOCHE : ModoFotocelula = 3
+            Case SUBCOMANDO_TELEMANDO.FOTOCELULA : ModoFotocelula = 1
+            Case SUBCOMANDO_TELEMANDO.AUTO_POSICION : PosicionGps.CopyTo(Memoria, DIR_POSICION)
+            ' Cada test luminoso enciende o apaga el test (el programa alterna sus botones); el primer dato es el PWM.
+            Case SUBCOMANDO_TELEMANDO.TEST_LUMINOSO_CONFIG, SUBCOMANDO_TELEMANDO.TEST_LUMINOSO_PWM
+                TestLuminoso = Not TestLuminoso
+                If d.Length > 0 Then PwmTest = d(0)
+            Case SUBCOMANDO_TELEMANDO.MODO_DEBUG_MF20 : If d.Length >= 2 Then ModoDebug = {d(0), d(1)}
+            Case SUBCOMANDO_TELEMANDO.FECHA_MANTENIMIENTO
+                Array.Copy(d, 0, Memoria, direccion Mod 65536, Math.Min(d.Length, 65536 - direccion Mod 65536))
             Case SUBCOMANDO_TELEMANDO.INICIALIZAR_EEPROM_BALIZA : Array.Clear(Memoria, 0, Memoria.Length)
             Case SUBCOMANDO_TELEMANDO.CREAR_RESPALDO : Respaldo = CType(Memoria.Clone(), Byte())
             Case SUBCOMANDO_TELEMANDO.RECUPERAR_RESPALDO : If Respaldo IsNot Nothing Then Respaldo.CopyTo(Memoria, 0)
