@@ -550,6 +550,7 @@ Module ModComun
             If MsgBoxOni(mvarCadenaTraduccion(741) & " " & mvarCadenaTraduccion(742), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes Then
                 DesconectarCom()
                 mvarTipoBaliza = 1
+                mvarCabeceraTramaRespuesta = "#360"
                 If File.Exists(Application.StartupPath & "\smartcom360.exe") Then
                     ' The port is only remembered when the selected item is "COM" followed by a
                     ' number. Otherwise the previous PUERTO_COM_SELECCION_ACTUAL is passed on.
@@ -576,6 +577,8 @@ Module ModComun
             If MsgBoxOni(mvarCadenaTraduccion(741) & " " & mvarCadenaTraduccion(742), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes Then
                 DesconectarCom()
                 mvarTipoBaliza = 4
+                ' The MF20 answers frames with its own header (the "@MF2" probe in ModComunicaciones).
+                mvarCabeceraTramaRespuesta = "#MF2"
                 If File.Exists(Application.StartupPath & "\smartcom360.exe") Then
                     If IsNumeric(frmMain.cmbPuertos.SelectedItem.ToString().Replace("COM", "")) = True Then PUERTO_COM_SELECCION_ACTUAL = CStr(frmMain.cmbPuertos.SelectedItem)
                     frmMain.Hide()

@@ -81,7 +81,7 @@ Partial Module ModConstantes
     Public Const EPD_IRF0_IRIDIUM_INIT_MSG_MEDITERRANEO_HIGHLANDER As Integer = &H4BA1
     Public Const EPD2_CODE_TRACE_GPRS As Integer = &H4BA2
     Public Const EPD2_CODE_TRACE_UMTS As Integer = &H4BA3
-    Public Const EPD_LOST_MARK As Integer = &H4BA5            ' minutos de las entradas externas
+    Public Const EPD_LOST_MARK As Integer = &H8B              ' minutos de las entradas externas (se leen en &H8B, ModControles.11)
     Public Const EPD_IRF0_CODECHECK_MEDITERRANEO_HIGHLANDER As Integer = &H4BA8
     Public Const EPD2_IPPUERTO As Integer = &H4BAC            ' LAN: modo, servidor y puerto (19372)
     Public Const EPD2_CODE_TRACE_SAT As Integer = &H4BB4      ' configuración AIS/Iridium/radio (19380)

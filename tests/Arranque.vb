@@ -75,7 +75,8 @@ Public Module Arranque
                 If caja.btnDos.Visible AndAlso RespuestaSiNo = MsgBoxResult.No Then caja.btnDos.PerformClick() Else caja.btnUno.PerformClick()
             ElseIf f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Mensajes.Add(f.Text)
-                f.Close()
+                Dim si As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                If si IsNot Nothing AndAlso RespuestaSiNo = MsgBoxResult.Yes Then si.PerformClick() Else f.Close()
             End If
         Next
     End Sub

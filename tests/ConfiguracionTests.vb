@@ -1,105 +1,216 @@
 ''' <summary>
 ''' The PRO page (frmConfiguracion), the console (frmConsola) and frmInformacion's MQTT publish.
 ''' The PRO page is reached behind the logo password, as the password check does on success:
-''' TELSAREX mode, Habilitar_Configuracion_PRO, then the page's menu button.
+''' TELSAREX mode, Habilitar_Configuracion_PRO, then the page's menu button; the mode is given back
+''' afterwards. Each test starts from the 360 family, whatever an earlier test left.
 ''' </summary>
 Public Class ConfiguracionTests
 
-    Private Shared Function PaginaPro() As frmConfiguracion
+    Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion))
         Dim main As frmMain = Programa()
+        Dispositivo.Familia(1)
+        Dim modo As MODO_USUARIO = EnUI(Function() mvarModoUsuario)
+        ' A rhythm-table load queued by an earlier family switch or read (frmRitmos.5.vb
+        ' RellenarGridRitmos_ConFormateo) gives the buttons back the state it found, which may be
+        ' "off" while another action ran: let it end, then enable them as every finished action does.
+        Threading.Thread.Sleep(300)
         EnUI(Sub()
+                 Application.DoEvents()
+                 HabilitarBotones(True)
                  mvarModoUsuario = MODO_USUARIO.TELSAREX
                  GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
                  main.btnConfiguracion.PerformClick()
              End Sub)
-        Return fConfiguracion
-    End Function
+        Try
+            accion(fConfiguracion)
+        Finally
+            EnUI(Sub() mvarModoUsuario = modo)
+        End Try
+    End Sub
+
+    ''' <summary>Body M, red, divergence 10: a row of the shipped intensity table (75 cd).</summary>
+    Private Shared Sub CuerpoM(f As frmConfiguracion)
+        f.cmbConfProColor.SelectedIndex = 0
+        f.cmbConfProDivergencia.SelectedItem = "10"
+        f.cmbConfProPanelesSolares.SelectedIndex = 2
+    End Sub
 
     <Fact>
     Public Sub LaNotaInternaSeGrabaYSeLeeDeLaBaliza()
-        Dim f As frmConfiguracion = PaginaPro()
-        Dispositivo.Conectar("360", 17260)
-        Try
-            EnUI(Sub()
-                     f.btnConfNotaInfo.PerformClick()
-                     Assert.True(f.pnlConfNotaInterna.Visible)
-                     f.txtConfNota.Text = "Faro de la bocana, revisado"
-                     Mensajes.Clear()
-                     f.btnConfGrabarNota.PerformClick()
-                     Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
-                     f.txtConfNota.Text = ""
-                     f.btnConfLeerNota.PerformClick()
-                     Assert.Equal("Faro de la bocana, revisado", f.txtConfNota.Text.Trim())
-                     f.btnCerrar2.PerformClick()
-                 End Sub)
-        Finally
-            Dispositivo.Desconectar()
-        End Try
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Conectar("360", 18310)
+                        Try
+                            EnUI(Sub()
+                                     f.btnConfNotaInfo.PerformClick()
+                                     Assert.True(f.pnlConfNotaInterna.Visible)
+                                     f.txtConfNota.Text = "Faro de la bocana, revisado"
+                                     Mensajes.Clear()
+                                     f.btnConfGrabarNota.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+                                     f.txtConfNota.Text = ""
+                                     f.btnConfLeerNota.PerformClick()
+                                     Assert.Equal("Faro de la bocana, revisado", f.txtConfNota.Text.Trim())
+                                     f.btnCerrar2.PerformClick()
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                        End Try
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub ElTipoDeBateriaSeLeeDeLaBaliza()
-        Dim f As frmConfiguracion = PaginaPro()
-        Dispositivo.Conectar("360", 17261)
-        Try
-            EnUI(Sub()
-                     mvarTipoBateriaHw = -1
-                     f.btnTipoBateria.PerformClick()
-                     Assert.Equal(0, CInt(mvarTipoBateriaHw))
-                     Assert.Equal("BATERIA: Indeterminada", f.lblTipoBateria.Text)
-                 End Sub)
-        Finally
-            Dispositivo.Desconectar()
-        End Try
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Conectar("360", 18311)
+                        Try
+                            EnUI(Sub()
+                                     mvarTipoBateriaHw = -1
+                                     f.btnTipoBateria.PerformClick()
+                                     Assert.Equal(0, CInt(mvarTipoBateriaHw))
+                                     Assert.Equal("BATERIA: Indeterminada", f.lblTipoBateria.Text)
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                        End Try
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The PRO write goes to the stand-in's memory and the main read brings it back onto the page,
+    ''' and onto frmInformacion (the model name). The rhythms are not verified, so the program asks
+    ''' whether to go on (answered Yes).
+    ''' </summary>
+    <Fact>
+    Public Sub LaConfiguracionProSeEscribeYSeLeeDeVuelta()
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Conectar("360", 18312)
+                        Try
+                            EnUI(Sub()
+                                     CuerpoM(f)
+                                     Assert.Equal("75", f.lblIoMaxima.Text)
+                                     Mensajes.Clear()
+                                     f.btnConfigProEscribirBaliza.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(406), Mensajes)
+                                     f.cmbConfProPanelesSolares.SelectedIndex = 0
+                                     f.cmbConfProDivergencia.SelectedIndex = 0
+                                     Programa().btnLeerBaliza.PerformClick()
+                                     Assert.Equal("M/10/75", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProDivergencia.Text & "/" & f.lblIoMaxima.Text)
+                                     Assert.Equal("M", fInformacion.txtInfoRefModSolar.Text)
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                        End Try
+                    End Sub)
     End Sub
 
     <Fact>
-    Public Sub LaConsolaSeAbreUnaSolaVez()
-        Dim f As frmConfiguracion = PaginaPro()
-        EnUI(Sub()
-                 f.btnShowConsola.PerformClick()
-                 f.btnShowConsola.PerformClick()
-                 Assert.Equal(1, Application.OpenForms.OfType(Of frmConsola).Count())
-                 Application.OpenForms.OfType(Of frmConsola).First().Close()
-             End Sub)
+    Public Sub LasTablasDeCalculoSeEscribenEnLaBaliza()
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Conectar("360", 18313)
+                        Try
+                            EnUI(Sub()
+                                     Mensajes.Clear()
+                                     f.btnConfGrabarFicheros.PerformClick()
+                                     Assert.Equal({mvarCadenaTraduccion(407), mvarCadenaTraduccion(409)}, Mensajes)
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                        End Try
+                    End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The HW-LED list is the data folder's sub-folders; choosing one points the tables at it and
+    ''' recomputes the intensity limits from them.
+    ''' </summary>
+    <Fact>
+    Public Sub ElegirHwLedCargaLasTablasDeSuCarpeta()
+        EnPaginaPro(Sub(f)
+                        EnUI(Sub()
+                                 Assert.Equal({"HWLED_1"}, f.lstHwLed)
+                                 CuerpoM(f)
+                                 f.cmbConfProHwLed.SelectedIndex = -1
+                                 f.lblIoMaxima.Text = "0"
+                                 f.cmbConfProHwLed.SelectedIndex = 0
+                                 Assert.Equal(mvarRutaDatosContenedor & "HWLED_1\", mvarRutaDatos)
+                                 Assert.Equal("75", f.lblIoMaxima.Text)
+                                 Assert.Equal("2", f.lblIoMinima.Text)
+                             End Sub)
+                    End Sub)
+    End Sub
+
+    ''' <summary>The console shows the frames sent, pauses, clears and takes a log path.</summary>
+    <Fact>
+    Public Sub LaConsolaMuestraLasTramasSePausaSeBorraYGuardaElLog()
+        Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".log")
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Conectar("360", 18314)
+                        Try
+                            EnUI(Sub()
+                                     f.btnShowConsola.PerformClick()
+                                     f.btnShowConsola.PerformClick()
+                                     Dim c As frmConsola = Application.OpenForms.OfType(Of frmConsola).Single()
+                                     f.btnTipoBateria.PerformClick()
+                                     Assert.Contains("TX #", c.rtbConsola.Text)
+                                     c.btnpause.PerformClick()
+                                     Assert.Equal("Pause", c.lblTitulo.Text)
+                                     c.btnpause.PerformClick()
+                                     Assert.Equal("Console", c.lblTitulo.Text)
+                                     c.btnBorrarTexto.PerformClick()
+                                     Assert.Equal("", c.rtbConsola.Text)
+                                     Mensajes.Clear()
+                                     ResponderDialogo(fichero)
+                                     c.chkGuardarLog.Checked = True
+                                     Assert.True(SAVE_FILE_LOG)
+                                     Assert.Contains("El Log se guardará en: " & fichero, Mensajes)
+                                     c.chkGuardarLog.Checked = False
+                                     c.btnCerrar2.PerformClick()
+                                     Assert.Empty(Application.OpenForms.OfType(Of frmConsola))
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                        End Try
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub EscribirSinCuerpoDaSuMensaje()
-        Dim f As frmConfiguracion = PaginaPro()
-        EnUI(Sub()
-                 Dim cuerpo As Integer = f.cmbConfProPanelesSolares.SelectedIndex
-                 f.cmbConfProPanelesSolares.SelectedIndex = -1
-                 Mensajes.Clear()
-                 f.btnConfigProEscribirBaliza.PerformClick()
-                 Assert.Contains(mvarCadenaTraduccion(399), Mensajes)
-                 f.cmbConfProPanelesSolares.SelectedIndex = cuerpo
-             End Sub)
+        EnPaginaPro(Sub(f)
+                        EnUI(Sub()
+                                 Dim cuerpo As Integer = f.cmbConfProPanelesSolares.SelectedIndex
+                                 f.cmbConfProPanelesSolares.SelectedIndex = -1
+                                 Mensajes.Clear()
+                                 f.btnConfigProEscribirBaliza.PerformClick()
+                                 Assert.Contains(mvarCadenaTraduccion(399), Mensajes)
+                                 f.cmbConfProPanelesSolares.SelectedIndex = cuerpo
+                             End Sub)
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub ElPerfilProSeGuardaYSeCarga()
-        Dim f As frmConfiguracion = PaginaPro()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".msm_pro")
         Try
-            EnUI(Sub()
-                     f.cmbConfProPanelesSolares.SelectedIndex = 2
-                     f.cmbConfProColor.SelectedIndex = 1
-                     f.cmbConfProDivergencia.SelectedIndex = 3
-                     Dim esperado As String = f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.Text & "/" & f.cmbConfProDivergencia.Text
-                     Mensajes.Clear()
-                     ResponderDialogo(fichero)
-                     f.btnEscribirFicheroPro.PerformClick()
-                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
-                     f.cmbConfProPanelesSolares.SelectedIndex = 0
-                     f.cmbConfProColor.SelectedIndex = 0
-                     f.cmbConfProDivergencia.SelectedIndex = 0
-                     Mensajes.Clear()
-                     ResponderDialogo(fichero)
-                     f.btnLeerFicheroPro.PerformClick()
-                     Assert.Contains(mvarCadenaTraduccion(416), Mensajes)
-                     Assert.Equal(esperado, f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.Text & "/" & f.cmbConfProDivergencia.Text)
-                 End Sub)
+            EnPaginaPro(Sub(f)
+                            EnUI(Sub()
+                                     f.cmbConfProPanelesSolares.SelectedIndex = 2
+                                     f.cmbConfProColor.SelectedIndex = 1
+                                     f.cmbConfProDivergencia.SelectedIndex = 3
+                                     Dim esperado As String = f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.Text & "/" & f.cmbConfProDivergencia.Text
+                                     Mensajes.Clear()
+                                     ResponderDialogo(fichero)
+                                     f.btnEscribirFicheroPro.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                     f.cmbConfProPanelesSolares.SelectedIndex = 0
+                                     f.cmbConfProColor.SelectedIndex = 0
+                                     f.cmbConfProDivergencia.SelectedIndex = 0
+                                     Mensajes.Clear()
+                                     ResponderDialogo(fichero)
+                                     f.btnLeerFicheroPro.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(416), Mensajes)
+                                     Assert.Equal(esperado, f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.Text & "/" & f.cmbConfProDivergencia.Text)
+                                 End Sub)
+                        End Sub)
         Finally
             IO.File.Delete(fichero)
         End Try
@@ -107,41 +218,70 @@ Public Class ConfiguracionTests
 
     <Fact>
     Public Sub ExportarSbdDeLecturaEscribeElFicheroDeLosGruposMarcados()
-        Dim f As frmConfiguracion = PaginaPro()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".sbd")
         Try
-            EnUI(Sub()
-                     Dim grupos = CType(f.cmbConfProSbd.DataSource, List(Of String))
-                     f.rbtLeer.Checked = True
-                     f.cmbConfProSbd.CheckedItems.Clear()
-                     f.cmbConfProSbd.CheckedItems.Add(grupos(0))
-                     f.cmbConfProSbd.CheckedItems.Add(grupos(1))
-                     f.CalcularNumMngSbdNecesarios()
-                     Assert.Equal(mvarCadenaTraduccion(737) & " (1)", f.btnExportarSBD.Text)
-                     Mensajes.Clear()
-                     ResponderDialogo(fichero)
-                     f.btnExportarSBD.PerformClick()
-                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
-                     Assert.Equal(26, IO.File.ReadAllBytes(fichero).Length)
-                     f.cmbConfProSbd.CheckedItems.Clear()
-                     f.rbtEscribir.Checked = True
-                 End Sub)
+            EnPaginaPro(Sub(f)
+                            EnUI(Sub()
+                                     Dim grupos = CType(f.cmbConfProSbd.DataSource, List(Of String))
+                                     f.rbtLeer.Checked = True
+                                     f.cmbConfProSbd.CheckedItems.Clear()
+                                     f.cmbConfProSbd.CheckedItems.Add(grupos(0))
+                                     f.cmbConfProSbd.CheckedItems.Add(grupos(1))
+                                     f.CalcularNumMngSbdNecesarios()
+                                     Assert.Equal(mvarCadenaTraduccion(737) & " (1)", f.btnExportarSBD.Text)
+                                     Mensajes.Clear()
+                                     ResponderDialogo(fichero)
+                                     f.btnExportarSBD.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                     Assert.Equal(26, IO.File.ReadAllBytes(fichero).Length)
+                                     f.cmbConfProSbd.CheckedItems.Clear()
+                                     f.rbtEscribir.Checked = True
+                                 End Sub)
+                        End Sub)
         Finally
             IO.File.Delete(fichero)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The MF20 lists 17 SBD groups; the message count of write frames adds each checked group's
+    ''' size, the four MF20-only groups (13-16) included: 97 + 71 + 31 + 43 + 49 + 20 = 311 bytes
+    ''' for groups 11-16, two messages of up to 270 bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub LaCuentaDeMensajesSbdDeLaMF20IncluyeSusGruposPropios()
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Familia(4)
+                        Try
+                            EnUI(Sub()
+                                     Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
+                                     Assert.Equal(17, grupos.Count)
+                                     fConfiguracion.rbtEscribir.Checked = True
+                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                                     For Each i As Integer In {11, 12, 13, 14, 15, 16}
+                                         fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(i))
+                                     Next
+                                     fConfiguracion.CalcularNumMngSbdNecesarios()
+                                     Assert.Equal(mvarCadenaTraduccion(737) & " (2)", fConfiguracion.btnExportarSBD.Text)
+                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                                 End Sub)
+                        Finally
+                            Dispositivo.Familia(1)
+                        End Try
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub InformacionPublicaPorElEnlaceMqtt()
         Dim main As frmMain = Programa()
         Dim conf As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_mosquitto_" & Guid.NewGuid().ToString("N") & ".conf")
-        IO.File.WriteAllText(conf, "listener 17285 127.0.0.1" & vbLf & "allow_anonymous true" & vbLf)
+        IO.File.WriteAllText(conf, "listener 18315 127.0.0.1" & vbLf & "allow_anonymous true" & vbLf)
         Dim broker As Process = Process.Start(New ProcessStartInfo("mosquitto", "-c """ & conf & """") With {.UseShellExecute = False, .RedirectStandardError = True})
         Dim recibido As New Threading.ManualResetEvent(False)
         Dim texto As String = Nothing
         Try
             Threading.Thread.Sleep(500)
-            Dim oyente As New uPLibrary.Networking.M2Mqtt.MqttClient("127.0.0.1", 17285, False, Nothing, Nothing, uPLibrary.Networking.M2Mqtt.MqttSslProtocols.None)
+            Dim oyente As New uPLibrary.Networking.M2Mqtt.MqttClient("127.0.0.1", 18315, False, Nothing, Nothing, uPLibrary.Networking.M2Mqtt.MqttSslProtocols.None)
             oyente.Connect("oyente-conf", "", "")
             AddHandler oyente.MqttMsgPublishReceived, Sub(s, e)
                                                           texto = e.Topic & "=" & Text.Encoding.UTF8.GetString(e.Message)
@@ -154,7 +294,7 @@ Public Class ConfiguracionTests
                      main.txtMqttTopic.Text = "conf/prueba"
                      MontarCadenasMQTT()
                      main.txtConMQTT_Direccion.Text = "127.0.0.1"
-                     main.nudConMQTT_Puerto.Value = 17285
+                     main.nudConMQTT_Puerto.Value = 18315
                      Mensajes.Clear()
                      main.btnConMQTTConectar.PerformClick()
                      Assert.True(mvarConectadoxMQTT)
@@ -177,21 +317,22 @@ Public Class ConfiguracionTests
 
     <Fact>
     Public Sub ElegirCuerpoRenombraLaBalizaYLaPotenciaDeSectorSeSuma()
-        Dim f As frmConfiguracion = PaginaPro()
-        EnUI(Sub()
-                 f.cmbConfProColor.SelectedIndex = 0
-                 f.cmbConfProDivergencia.SelectedItem = "8"
-                 f.cmbConfProPanelesSolares.SelectedIndex = 2
-                 Assert.Equal("M", Programa().txtMainPaneles.Text)
-                 Assert.Equal("(MCL)", f.lblTipoBaliza.Text)
-                 f.cmbConfProPanelesSolares.SelectedIndex = 4
-                 Assert.Equal("MBL", Programa().txtMainPaneles.Text)
-                 Assert.Equal("(MBL)", f.lblTipoBaliza.Text)
-                 f.nudSecPotenciaLedBlanco.Value = 3
-                 Assert.Equal(3D, f.nudProPotenciaNominal.Value)
-                 f.nudSecPotenciaLedBlanco.Value = 0
-                 f.cmbConfProPanelesSolares.SelectedIndex = 0
-             End Sub)
+        EnPaginaPro(Sub(f)
+                        EnUI(Sub()
+                                 f.cmbConfProColor.SelectedIndex = 0
+                                 f.cmbConfProDivergencia.SelectedItem = "8"
+                                 f.cmbConfProPanelesSolares.SelectedIndex = 2
+                                 Assert.Equal("M", Programa().txtMainPaneles.Text)
+                                 Assert.Equal("(MCL)", f.lblTipoBaliza.Text)
+                                 f.cmbConfProPanelesSolares.SelectedIndex = 4
+                                 Assert.Equal("MBL", Programa().txtMainPaneles.Text)
+                                 Assert.Equal("(MBL)", f.lblTipoBaliza.Text)
+                                 f.nudSecPotenciaLedBlanco.Value = 3
+                                 Assert.Equal(3D, f.nudProPotenciaNominal.Value)
+                                 f.nudSecPotenciaLedBlanco.Value = 0
+                                 f.cmbConfProPanelesSolares.SelectedIndex = 0
+                             End Sub)
+                    End Sub)
     End Sub
 
 End Class

@@ -29,12 +29,13 @@ Public Module Dispositivo
 
     ''' <summary>
     ''' Takes the program to the other beacon family as ModComun does when a reply reports it and
-    ''' the user agrees: the type, then frmMain's model set-up again.
+    ''' the user agrees: the type and the frames' header, then frmMain's model set-up again.
     ''' </summary>
     Public Sub Familia(tipo As Integer)
         EnUI(Sub()
                  If mvarTipoBaliza = tipo Then Return
                  mvarTipoBaliza = tipo
+                 mvarCabeceraTramaRespuesta = If(tipo = 4, "#MF2", "#360")
                  Programa().Cargar_Parametros_Segun_TipoBaliza(True)
              End Sub)
     End Sub

@@ -1,8 +1,109 @@
 ''' <summary>
-''' frmFotocelula and frmGPS: their settings through the configuration file routines (the ones
-''' frmMain's file buttons call), and the message each page gives for a bad input.
+''' frmFotocelula and frmGPS: their settings written to the beacon stand-in with the configuration and read back,
+''' through the configuration file routines (the ones frmMain's file buttons call) and in the PRO page's SBD export,
+''' and the message each page gives for a bad input.
 ''' </summary>
 Public Class FotocelulaGpsTests
+
+    ''' <summary>
+    ''' The write button first checks the rhythm (txt 421): a table, a rhythm and a range the user picks, and the
+    ''' photocell thresholds apart by the gap.
+    ''' </summary>
+    Friend Shared Sub RitmoQueSePuedeEscribir()
+        EnUI(Sub()
+                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
+                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
+             End Sub)
+        For i = 1 To 100
+            If EnUI(Function() fRitmos.dgvRitmos.RowCount) >= 18 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        EnUI(Sub()
+                 fRitmos.nudRitmoSeleccionado.Value = 9
+                 fRitmos.nudRitmoAlcanceMillas.Value = 3
+                 fInformacion.txtInfoNombre.Text = "FARO17"
+                 fConfiguracion.nudConfProFpwm.Value = 1
+                 fRitmos.nudRitmoHorasPico.Value = 4
+                 fFotocelula.nudFotoUmbralDia.Value = 30
+                 fFotocelula.nudFotoUmbralNoche.Value = 10
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AjustesDeFotocelulaYGpsSeEscribenYSeLeenDeLaBaliza()
+        Dim main As frmMain = Programa()
+        Dispositivo.Conectar("360", 18410)
+        Try
+            EnUI(Sub() main.btnLeerBaliza.PerformClick())
+            RitmoQueSePuedeEscribir()
+            EnUI(Sub()
+                     fFotocelula.nudFotoRetardoFotocelula.Value = 7
+                     fFotocelula.chkFotoHibernacion.Checked = True
+                     fFotocelula.nudFotoOffsetSeguridad.Value = 12
+                     fGPS.nudGpsRadioBorneoMaximo.Value = 321
+                     fGPS.cmbGpsZonasHorarias.SelectedIndex = 3
+                     fGPS.mskGpsLatTeoricaMinutos.Value = 22.1234D
+                     RespuestaSiNo = MsgBoxResult.Yes
+                     Mensajes.Clear()
+                     main.btnEscribirBaliza.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+                     fFotocelula.nudFotoRetardoFotocelula.Value = 1
+                     fFotocelula.chkFotoHibernacion.Checked = False
+                     fFotocelula.nudFotoOffsetSeguridad.Value = 0
+                     fGPS.nudGpsRadioBorneoMaximo.Value = 100
+                     fGPS.cmbGpsZonasHorarias.SelectedIndex = 0
+                     fGPS.mskGpsLatTeoricaMinutos.Value = 0
+                     main.btnLeerBaliza.PerformClick()
+                     Assert.Equal(7D, fFotocelula.nudFotoRetardoFotocelula.Value)
+                     Assert.True(fFotocelula.chkFotoHibernacion.Checked)
+                     Assert.Equal(12D, fFotocelula.nudFotoOffsetSeguridad.Value)
+                     Assert.Equal(321D, fGPS.nudGpsRadioBorneoMaximo.Value)
+                     Assert.Equal(3, fGPS.cmbGpsZonasHorarias.SelectedIndex)
+                     Assert.Equal(22.1234D, fGPS.mskGpsLatTeoricaMinutos.Value)
+                 End Sub)
+        Finally
+            Dispositivo.Desconectar()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExportarSbdDeEscrituraLlevaLosValoresDeFotocelulaYGps()
+        Dim main As frmMain = Programa()
+        Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "tel2_" & Guid.NewGuid().ToString("N") & ".sbd")
+        Dim modo As MODO_USUARIO = EnUI(Function() mvarModoUsuario)
+        Try
+            EnUI(Sub()
+                     ' Behind the logo password, as its check does on success.
+                     mvarModoUsuario = MODO_USUARIO.TELSAREX
+                     TelemandosTests.Llamar(main, "Habilitar_Configuracion_PRO")
+                     main.btnConfiguracion.PerformClick()
+                     fFotocelula.nudFotoUmbralDia.Value = 30
+                     fFotocelula.nudFotoUmbralNoche.Value = 10
+                     fFotocelula.nudFotoRetardoFotocelula.Value = 7
+                     fGPS.nudGpsRadioBorneoMaximo.Value = 321
+                     fGPS.cmbGpsZonasHorarias.SelectedIndex = 3
+                     Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
+                     fConfiguracion.rbtEscribir.Checked = True
+                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                     fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(1))
+                     fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(3))
+                     Mensajes.Clear()
+                     ResponderDialogo(fichero)
+                     fConfiguracion.btnExportarSBD.PerformClick()
+                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                 End Sub)
+            Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+            ' Photocell frame (address 81): mode, night, day, delay; then the GPS frame (address 151) from byte 25:
+            ' zone hours + 12 and minutes (UTC -09:30), summer months, radius high byte first.
+            Dim b As Byte() = IO.File.ReadAllBytes(fichero)
+            Assert.Equal({10, 30, 7}, b.Skip(12).Take(3).Select(Function(x) CInt(x)))
+            Assert.Equal({3, 30}, b.Skip(25 + 14).Take(2).Select(Function(x) CInt(x)))
+            Assert.Equal({1, 65}, b.Skip(25 + 18).Take(2).Select(Function(x) CInt(x)))
+        Finally
+            EnUI(Sub() mvarModoUsuario = modo)
+            IO.File.Delete(fichero)
+        End Try
+    End Sub
 
     <Fact>
     Public Sub AjustesDeFotocelulaYGpsSobrevivenAlFichero()

@@ -81,7 +81,85 @@ Public Class MainTests
         Assert.Contains(mvarCadenaTraduccion(444), Mensajes)
     End Sub
 
+    ''' <summary>
+    ''' The write and its read-back over the link joined: the read fills the pages; the user changes the name, fills what
+    ''' the blank stand-in leaves at 0 and the rhythm check needs (FPWM on the PRO page, behind the logo check as it
+    ''' leaves it on success; the peak sun hours; photocell thresholds night below day), picks a table version, a rhythm
+    ''' and a range on the rhythms page, and writes (422); the name read back is the one written.
+    ''' </summary>
+    Private Shared Sub EscribirYReleer(main As frmMain)
+        Leer(main)
+        Dim modo As Integer = EnUI(Function() CInt(mvarModoUsuario))
+        Try
+            EnUI(Sub()
+                     mvarModoUsuario = MODO_USUARIO.TELSAREX
+                     GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
+                     fConfiguracion.nudConfProFpwm.Value = 1
+                     fRitmos.nudRitmoHorasPico.Value = 4
+                     fFotocelula.nudFotoUmbralDia.Value = 30
+                     fFotocelula.nudFotoUmbralNoche.Value = 10
+                     fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
+                     fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
+                 End Sub)
+            Assert.True(Esperar(Function() fRitmos.dgvRitmos.RowCount >= 18, 10))
+            EnUI(Sub()
+                     fRitmos.nudRitmoSeleccionado.Value = 9                     ' Fl 4s
+                     fRitmos.nudRitmoAlcanceMillas.Value = 3
+                     fInformacion.txtInfoNombre.Text = "FARO17"
+                 End Sub)
+            Mensajes.Clear()
+            RespuestaSiNo = MsgBoxResult.Yes
+            EnUI(Sub() main.btnEscribirBaliza.PerformClick())
+            Assert.Equal({mvarCadenaTraduccion(420), mvarCadenaTraduccion(422)}, Mensajes)
+            EnUI(Sub() fInformacion.txtInfoNombre.Text = "")
+            Leer(main)
+            Assert.Equal("FARO17", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
+        Finally
+            ' Back out of PRO as the logo's double-click does, when the test found the basic mode.
+            EnUI(Sub()
+                     If modo = MODO_USUARIO.BASICO Then GetType(frmMain).GetMethod("picLogoTELSAREX_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main.picLogoTelsarex, EventArgs.Empty})
+                     mvarModoUsuario = modo
+                 End Sub)
+        End Try
+    End Sub
+
     ' ---- the jobs ----
+
+    <Fact>
+    Public Sub LaEscrituraSeParaEnLaPrimeraComprobacionQueFalla()
+        Dim main As frmMain = Programa()
+        Mensajes.Clear()
+        EnUI(Sub()
+                 Elegir(main, "IP")
+                 main.btnEscribirBaliza.PerformClick()
+             End Sub)
+        Assert.Equal({mvarCadenaTraduccion(684)}, Mensajes)
+        Dispositivo.Conectar("360", 18202)
+        Try
+            Leer(main)
+            ' No colour chosen: plain users get 418, the PRO modes (as the logo check leaves them) 419.
+            Mensajes.Clear()
+            EnUI(Sub()
+                     Dim modo = mvarModoUsuario
+                     fConfiguracion.cmbConfProColor.SelectedIndex = -1
+                     mvarModoUsuario = MODO_USUARIO.BASICO
+                     main.btnEscribirBaliza.PerformClick()
+                     mvarModoUsuario = MODO_USUARIO.TELSAREX
+                     main.btnEscribirBaliza.PerformClick()
+                     mvarModoUsuario = modo
+                     fConfiguracion.cmbConfProColor.SelectedIndex = 0
+                 End Sub)
+            Assert.Equal({mvarCadenaTraduccion(418), mvarCadenaTraduccion(419)}, Mensajes)
+            ' The blank beacon brings a range of 0: the rhythm check asks for one (491), the write stops (421) and
+            ' the verify button turns red.
+            Mensajes.Clear()
+            EnUI(Sub() main.btnEscribirBaliza.PerformClick())
+            Assert.Equal({mvarCadenaTraduccion(491), mvarCadenaTraduccion(421)}, Mensajes)
+            Assert.Equal(Color.Red, EnUI(Function() fRitmos.btnRitmosVerificar.BackColor))
+        Finally
+            Dispositivo.Desconectar()
+        End Try
+    End Sub
 
     <Fact>
     Public Sub ElegirEnlaceGuardaLaEleccionYMuestraSuPanel()
@@ -103,12 +181,12 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub PorIPSeLee()
+    Public Sub PorIPSeLeeSeEscribeYSeReleeCambiado()
         Dim main As frmMain = Programa()
         Dispositivo.Conectar("360", 17501)
         Try
             Assert.True(EnUI(Function() mvarConectadoxIP))
-            Leer(main)
+            EscribirYReleer(main)
         Finally
             Dispositivo.Desconectar()
         End Try
@@ -162,7 +240,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub PorLaPasarelaGPRSSeLee()
+    Public Sub PorLaPasarelaGPRSSeLeeSeEscribeYSeReleeCambiado()
         Dim main As frmMain = Programa()
         Dim b As Process = Baliza("17504 360")
         Try
@@ -172,7 +250,7 @@ Public Class MainTests
             Assert.Matches("^\d{4}$", clave)
             Assert.Contains(Mensajes, Function(m) m.EndsWith("SUCLAVE!GPRS=" & clave))
             Assert.Equal("127.0.0.1", MySettings.ConexionGPRS_IP)
-            Leer(main)
+            EscribirYReleer(main)
             ' End of session: the button closes it.
             EnUI(Sub() main.btnConectarPasarelaGPRS.PerformClick())
             Assert.False(EnUI(Function() mvarConectadoxGPRS))
@@ -201,7 +279,7 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub PorMQTTSeLee()
+    Public Sub PorMQTTSeLeeSeEscribeYSeReleeCambiado()
         Dim main As frmMain = Programa()
         Dim broker As Process = Iniciar("mosquitto", "-p 17510", 17510)
         Dim b As Process = Baliza("17511 360 17510")
@@ -214,7 +292,7 @@ Public Class MainTests
                      Assert.Equal("elnevo/prueba/sub", mvarMQTT_Topic_Subscribe)
                      Assert.False(main.btnMQTTConfig.Enabled)
                  End Sub)
-            Leer(main)
+            EscribirYReleer(main)
         Finally
             EnUI(Sub() If mvarConectadoxMQTT Then main.btnConMQTTConectar.PerformClick())
             Parar(b, broker)

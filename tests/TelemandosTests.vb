@@ -16,8 +16,10 @@ Public Class TelemandosTests
     End Sub
 
     ''' <summary>
-    ''' Runs the Click handler of a page button. Over the IP link (the only one the tests have) the page keeps
-    ''' its command buttons disabled (frmMain.Habilitar_TestLuminoso(False)), so PerformClick would not reach it.
+    ''' Runs the Click handler of a button in pnlBotonesTelemandos. Over the IP link (the only one the tests have)
+    ''' the program disables that whole panel on purpose (frmMain.Habilitar_TestLuminoso(False), frmMain.11.vb:48,
+    ''' again on each status frame, ModControles.3.vb:370-372), so PerformClick would not reach it. Buttons outside
+    ''' it (btnTestLecturaParametros, the GPS page's) stay enabled and are clicked.
     ''' </summary>
     Friend Shared Sub Pulsar(pagina As Form, manejador As String)
         EnUI(Sub()
@@ -33,7 +35,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub ForzarDiaNocheYVolverAFotocelula()
-        Preparar("360", 17401)
+        Preparar("360", 18401)
         Try
             Pulsar(fTelemandos, "btnTelemandoForzarEncendido_Click")
             Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
@@ -49,7 +51,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub EmergenciaSeActivaYDesactivaEnModoFotocelula1()
-        Preparar("360", 17402, True)
+        Preparar("360", 18402, True)
         Try
             ' The photocell page enables the emergency buttons for the 360 in mode 1.
             EnUI(Sub() fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1)
@@ -65,12 +67,12 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub LecturaDeParametrosRellenaLosValoresDeTest()
-        Preparar("360", 17403)
+        Preparar("360", 18403)
         Try
             Pulsar(fTelemandos, "btnTelemandoForzarEncendido_Click")
-            EnUI(Sub() fTelemandos.txtTestTensionBateria.Text = "x")
-            Pulsar(fTelemandos, "btnTestLecturaParametros_Click")
             EnUI(Sub()
+                     fTelemandos.txtTestTensionBateria.Text = "x"
+                     fTelemandos.btnTestLecturaParametros.PerformClick()
                      Assert.False(fTelemandos.lblTelemandoActualizando.Visible)
                      Assert.Equal(FormatNumber(0, 2, TriState.True, TriState.False, TriState.False), fTelemandos.txtTestTensionBateria.Text)
                      Assert.Equal(mvarCadenaTraduccion(370), Programa().txtMainModoFotocelula.Text)
@@ -82,7 +84,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub TestOpticoAlternaYLaLecturaMuestraSuPwm()
-        Preparar("360", 17404, True)
+        Preparar("360", 18404, True)
         Try
             EnUI(Sub()
                      Llamar(Programa(), "Habilitar_Configuracion_PRO")
@@ -92,7 +94,7 @@ Public Class TelemandosTests
             Pulsar(fTelemandos, "btnTeleTestOpticoPorcentaje_Click")
             Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
             Assert.NotEqual(antes, EnUI(Function() fTelemandos.btnTeleTestOpticoPorcentaje.Text))
-            Pulsar(fTelemandos, "btnTestLecturaParametros_Click")
+            EnUI(Sub() fTelemandos.btnTestLecturaParametros.PerformClick())
             Assert.Equal("77", EnUI(Function() fTelemandos.txtPWMAplicadoLeds.Text))
             ' The configured-PWM test ends it again and swaps the labels back.
             Pulsar(fTelemandos, "btnTelemandoTestBateria_Click")
@@ -104,7 +106,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub ResetQuitaLaEmergencia()
-        Preparar("360", 17405, True)
+        Preparar("360", 18405, True)
         Try
             Pulsar(fTelemandos, "BtnTelemandoActivarEmergencia_Click")
             Pulsar(fTelemandos, "btnTelemandoReset_Click")
@@ -118,15 +120,17 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub AutoposicionDejaLaPosicionTeoricaEnLaPaginaGps()
-        Preparar("360", 17406)
+        Preparar("360", 18406)
         Try
-            EnUI(Sub() fGPS.chkGpsActivarMonitoreo.Checked = True)
-            Pulsar(fTelemandos, "BtnTelemandoAutoposicion_Click")
-            Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
-            ' The second press reads the result: the stand-in's own GPS position, 43º 22.1234 N.
-            Pulsar(fTelemandos, "BtnTelemandoAutoposicion_Click")
-            Assert.Contains(mvarCadenaTraduccion(823), Mensajes)
+            ' The GPS page's button (enabled over IP) starts the same process as the telecontrol page's.
             EnUI(Sub()
+                     Programa().btnGPS.PerformClick()
+                     fGPS.chkGpsActivarMonitoreo.Checked = True
+                     fGPS.btnGPSAutoposicion.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
+                     ' The second press reads the result: the stand-in's own GPS position, 43º 22.1234 N.
+                     fGPS.btnGPSAutoposicion.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(823), Mensajes)
                      Assert.Equal(43D, fGPS.mskGpsLatTeoricaGrados.Value)
                      Assert.Equal(22.1234D, fGPS.mskGpsLatTeoricaMinutos.Value)
                      Assert.Equal("N", fGPS.cmbGpsLatTeorica.Text)
@@ -139,7 +143,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub FechaDeMantenimientoSeEscribeYSeLee()
-        Preparar("360", 17407, True)
+        Preparar("360", 18407, True)
         Try
             EnUI(Sub()
                      Llamar(Programa(), "Habilitar_Configuracion_PRO")
@@ -170,7 +174,7 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub RespaldoBorradoYRecuperacionDeLaMemoria()
-        Preparar("360", 17408, True)
+        Preparar("360", 18408, True)
         Try
             EnUI(Sub()
                      Llamar(Programa(), "Habilitar_Configuracion_PRO")
@@ -196,12 +200,47 @@ Public Class TelemandosTests
 
     <Fact>
     Public Sub ContadoresSmsMensualesSeInicializan()
-        Preparar("360", 17409, True)
+        Preparar("360", 18409, True)
         Try
             Pulsar(fTelemandos, "BtnInicializarMemoriaSmsMensual_Click")
             Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
         Finally
             Dispositivo.Desconectar()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The MF20 debug mode (TELSAREX only): the program goes to the MF20 family as ModComun does when a reply
+    ''' reports one (type 4 and its frame header), then back to the 360.
+    ''' </summary>
+    <Fact>
+    Public Sub ModoDebugMf20SeActiva()
+        Dispositivo.Familia(4)
+        Try
+            Preparar("MF20", 18411)
+            EnUI(Sub() fTelemandos.nudMf20TempHoras.Value = 3)
+            Pulsar(fTelemandos, "BtnTelemandoMF20_ActivarModoDebug485_Click")
+            Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
+        Finally
+            Dispositivo.Desconectar()
+            Dispositivo.Familia(1)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RelojMf20SeEscribeYLaBalizaLoDevuelve()
+        Dispositivo.Familia(4)
+        Try
+            Preparar("MF20", 18412)
+            EnUI(Sub() fTelemandos.dtpMf20ActualizarFecha.Value = New Date(2031, 5, 17, 10, 20, 30))
+            RespuestaSiNo = MsgBoxResult.Yes
+            Pulsar(fTelemandos, "btnMf20ActualizarFecha_Click")
+            Assert.Contains(mvarCadenaTraduccion(520), Mensajes)
+            EnUI(Sub() Programa().btnLeerBaliza.PerformClick())
+            Assert.StartsWith(New Date(2031, 5, 17).ToString("MM/dd/yyyy"), EnUI(Function() fGPS.txtGpsFechaHoraLocal.Text))
+        Finally
+            Dispositivo.Desconectar()
+            Dispositivo.Familia(1)
         End Try
     End Sub
 
