@@ -170,7 +170,7 @@ Partial Public Class frmRitmos
     ''' Both ValueChanged and TextChanged are handled, so one edit can run this twice. The
     ''' inequality checks avoid writing a value that is already equal.
     ''' </summary>
-    Private Sub NudMF20Solar_RadiacionSolar_ValueChanged(sender As Object, e As EventArgs) Handles nudMF20Solar_BateriaAh.ValueChanged, nudMF20Solar_BateriaAh.TextChanged, nudMF20Solar_HorasPico.ValueChanged, nudMF20Solar_HorasPico.TextChanged, nudMF20Solar_PotenciaSolar.ValueChanged, nudMF20Solar_PotenciaSolar.TextChanged, nudMF20Solar_Latitud.TextChanged, nudMF20Solar_Latitud.ValueChanged, nudMF20Solar_Vmpp.ValueChanged, nudMF20Solar_Vmpp.TextChanged
+    Private Sub NudMF20Solar_RadiacionSolar_ValueChanged(sender As Object, e As EventArgs) Handles nudMF20Solar_BateriaAh.ValueChanged, nudMF20Solar_BateriaAh.TextChanged, nudMF20Solar_HorasPico.ValueChanged, nudMF20Solar_HorasPico.TextChanged, nudMF20Solar_PotenciaSolar.ValueChanged, nudMF20Solar_PotenciaSolar.TextChanged, nudMF20Solar_Latitud.TextChanged, nudMF20Solar_Latitud.ValueChanged, nudMF20Solar_Vmpp.ValueChanged, nudMF20Solar_Vmpp.TextChanged, cmbMF20_Latitud.SelectedIndexChanged
         Try
             If IsNothing(fRitmos) Then Exit Sub
 
