@@ -29,8 +29,8 @@ Public Module Arranque
     End Sub
 
     Public Function Programa() As frmMain
+        If mvarMain IsNot Nothing Then Return mvarMain
         EnUI(Sub()
-                 If mvarMain IsNot Nothing Then Return
                  Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
                  EnlazarCarpetasDelPrograma()
                  ModSettings.Establecer_Fichero_Configuracion()
@@ -42,10 +42,25 @@ Public Module Arranque
                  seleccion.btnSelector_AbrirSoftware.PerformClick()
                  mvarMain = Global.elnevo.My.MyProject.Forms.frmMain
                  mvarMain.Show()
-                 Application.DoEvents()
              End Sub)
+        EsperarTablaDeRitmos()
         Return mvarMain
     End Function
+
+    ''' <summary>
+    ''' The rhythm grid is filled from a worker thread after the pages are set up; a test starts
+    ''' once it is there, so that fill does not land in the middle of the test.
+    ''' </summary>
+    Public Sub EsperarTablaDeRitmos()
+        For i = 1 To 200
+            If EnUI(Function() fRitmos.dgvRitmos.RowCount) > 0 Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        For i = 1 To 5
+            Threading.Thread.Sleep(100)
+            EnUI(Sub() Application.DoEvents())
+        Next
+    End Sub
 
     Private Sub Iniciar()
         SyncLock listo

@@ -38,6 +38,7 @@ Public Module Dispositivo
                  mvarCabeceraTramaRespuesta = If(tipo = 4, "#MF2", "#360")
                  Programa().Cargar_Parametros_Segun_TipoBaliza(True)
              End Sub)
+        EsperarTablaDeRitmos()
     End Sub
 
     Public Sub Desconectar()

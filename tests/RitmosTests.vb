@@ -30,6 +30,7 @@ Public Class RitmosTests
     End Sub
 
     Private Shared Sub Lampara360()
+        fConfiguracion.nudConfProFpwm.Value = 1                               ' a read of the blank beacon leaves 0
         fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 0
         fConfiguracion.cmbConfProColor.SelectedIndex = 0
         fConfiguracion.cmbConfProDivergencia.SelectedItem = "10"               ' the page's handler shows the filter
@@ -126,7 +127,7 @@ Public Class RitmosTests
         End Try
     End Sub
 
-    <Fact(Skip:="Pasa sola y con su clase; tras las demas clases de la suite el boton queda rojo (entrada compartida sin fijar, por averiguar)")>
+    <Fact>
     Public Sub VerificarRitmo360PorFases()
         Programa()
         CargarVersion()
@@ -149,7 +150,7 @@ Public Class RitmosTests
                   End Sub)
     End Sub
 
-    <Fact(Skip:="Pasa sola y con su clase; tras las demas clases de la suite el boton queda rojo (entrada compartida sin fijar, por averiguar)")>
+    <Fact>
     Public Sub VerificarRitmoMF20()
         Programa()
         Dispositivo.Familia(4)
@@ -157,6 +158,7 @@ Public Class RitmosTests
             CargarVersion()
             EnModoPro(Sub()
                           EnUI(Sub()
+                                   fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
                                    fConfiguracion.cmbConfProColor.SelectedIndex = 0    ' red
                                    fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
@@ -215,7 +217,7 @@ Public Class RitmosTests
              End Sub)
     End Sub
 
-    <Fact(Skip:="Pasa sola y con su clase; tras las demas clases de la suite el boton queda rojo (entrada compartida sin fijar, por averiguar)")>
+    <Fact>
     Public Sub PestanaSolarMF20ConSuministroSolar()
         Programa()
         Dispositivo.Familia(4)
@@ -225,6 +227,7 @@ Public Class RitmosTests
                           EnUI(Sub()
                                    mvarCalculoSolar_PermitidoSegunFirmware = True     ' as a firmware 3.03+ reply leaves it
                                    mvarModificandoUsuario = True
+                                   fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MCL400P"
                                    fConfiguracion.cmbConfProColor.SelectedIndex = 0
                                    fConfiguracion.cmbConfProDivergencia.SelectedItem = "2"
@@ -250,6 +253,7 @@ Public Class RitmosTests
                                    Assert.Equal(CTE_COLOR_ROJO, CInt(fRitmos.btnRitmosVerificarSolar.Tag))
                                    fRitmos.cmbMF20_Latitud.SelectedIndex = 0
                                    fRitmos.cmbMF20_TipoAlimentacion.SelectedIndex = If(antes = 0, 1, antes)
+                                   fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
                                    fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
                                    fRitmos.tabControl.SelectedTab = fRitmos.tabRitmosPrincipal
