@@ -1,4 +1,18 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("elnevo.Tests.ClasesPorNombre", "elnevo.Tests")>
+
+''' <summary>
+''' The test classes run in name order, the same on every run and machine (xunit 2 orders them by a
+''' new Guid each run): one program is shared by all of them, so a run that passes here passes in CI.
+''' </summary>
+Public Class ClasesPorNombre
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(colecciones As IEnumerable(Of Xunit.Abstractions.ITestCollection)) As IEnumerable(Of Xunit.Abstractions.ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return colecciones.OrderBy(Function(c) c.DisplayName, StringComparer.Ordinal)
+    End Function
+
+End Class
 
 ''' <summary>
 ''' Brings the program up the way My.MyApplication.OnCreateMainForm does (the start-up selector

@@ -51,8 +51,15 @@ End Module
 Public Class SeleccionTests
     Implements IDisposable
 
-    Private ReadOnly tipoAntes As Integer = mvarTipoBaliza
-    Private ReadOnly modeloAntes As String = MySettings.frmSeleccion_Modelo
+    Private ReadOnly tipoAntes As Integer
+    Private ReadOnly modeloAntes As String
+
+    ''' <summary>Taken once the program is up: a class that runs first would otherwise put back the type before the start (-1).</summary>
+    Public Sub New()
+        Programa()
+        tipoAntes = mvarTipoBaliza
+        modeloAntes = MySettings.frmSeleccion_Modelo
+    End Sub
 
     ''' <summary>frmSeleccion sets the beacon type and saves the model: each test puts both back for the pages.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
