@@ -1104,7 +1104,7 @@ Partial Module ModControles
                     ' Each byte is at most 255, so the sum reaches 255 * 12 = 3060 only when bytes
                     ' 19-30 are all 0xFF. In that case the solar fields keep their previous
                     ' values.
-                    Dim datosSolar As Integer = tramaDatos(posicion + 1) + tramaDatos(posicion + 2) + tramaDatos(posicion + 3) + tramaDatos(posicion + 4) + tramaDatos(posicion + 5) + tramaDatos(posicion + 6) + tramaDatos(posicion + 7) + tramaDatos(posicion + 8) + tramaDatos(posicion + 9) + tramaDatos(posicion + 10) + tramaDatos(posicion + 11) + tramaDatos(posicion + 12)
+                    Dim datosSolar As Integer = CInt(tramaDatos(posicion + 1)) + tramaDatos(posicion + 2) + tramaDatos(posicion + 3) + tramaDatos(posicion + 4) + tramaDatos(posicion + 5) + tramaDatos(posicion + 6) + tramaDatos(posicion + 7) + tramaDatos(posicion + 8) + tramaDatos(posicion + 9) + tramaDatos(posicion + 10) + tramaDatos(posicion + 11) + tramaDatos(posicion + 12)
                     If datosSolar = 255 * 12 Then
                         leer_solar = False
                     End If

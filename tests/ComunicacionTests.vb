@@ -123,6 +123,54 @@ Public Class ComunicacionTests
     End Sub
 
     ''' <summary>
+    ''' The MF20's own settings (IR key and wake-up, an output's name, display and its language) go to the stand-in
+    ''' and come back; the read passes the MF20 solar block (21013), whose blank-check adds its bytes.
+    ''' </summary>
+    <Fact>
+    Public Sub LosAjustesPropiosDeLaMF20SeEscribenYSeLeen()
+        Programa()
+        Dispositivo.Conectar("MF20", 17330)
+        Dispositivo.Familia(4)
+        Try
+            EnUI(Sub()
+                     Programa().btnLeerBaliza.PerformClick()
+                     ElegirCanal(8)
+                 End Sub)
+            ConfiguracionEscribible()
+            Mensajes.Clear()
+            EnUI(Sub()
+                     fComunicacion.txtComIrPassMF20.Text = "4321"
+                     fComunicacion.nudComIrWakeUpMF20.Value = 7
+                     fComunicacion.txtMF20Out1_Nombre.Text = "SALIDA1"
+                     fComunicacion.chkComDisplayActivo.Checked = True
+                     fComunicacion.cmbComDisplayIdioma.SelectedIndex = 1
+                     Programa().btnEscribirBaliza.PerformClick()
+                 End Sub)
+            Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+            Mensajes.Clear()
+            EnUI(Sub()
+                     fComunicacion.txtComIrPassMF20.Text = "0"
+                     fComunicacion.nudComIrWakeUpMF20.Value = 1
+                     fComunicacion.txtMF20Out1_Nombre.Text = ""
+                     fComunicacion.chkComDisplayActivo.Checked = False
+                     fComunicacion.cmbComDisplayIdioma.SelectedIndex = 0
+                     Programa().btnLeerBaliza.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(444), Mensajes)
+                     Assert.Equal(8, fComunicacion.cmbComPuertoTelemando.SelectedIndex)
+                     Assert.Equal("4321", fComunicacion.txtComIrPassMF20.Text)
+                     Assert.Equal(7D, fComunicacion.nudComIrWakeUpMF20.Value)
+                     Assert.Equal("SALIDA1", fComunicacion.txtMF20Out1_Nombre.Text)
+                     Assert.True(fComunicacion.chkComDisplayActivo.Checked)
+                     Assert.Equal(1, fComunicacion.cmbComDisplayIdioma.SelectedIndex)
+                 End Sub)
+        Finally
+            Dispositivo.Desconectar()
+            EnUI(Sub() ElegirCanal(0))
+            Dispositivo.Familia(1)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The MF20 (beacon type 4) refuses a channel its firmware lacks: radio needs firmware 1000, the stand-in
     ''' reports 8.05 in its WHO reply. The program is put in the state its switch to the MF20 sets (ModComun.vb:578-583).
     ''' </summary>

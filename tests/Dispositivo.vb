@@ -42,11 +42,11 @@ Public Module Dispositivo
     End Sub
 
     Public Sub Desconectar()
-        EnUI(Sub()
-                 If mvarConectadoxIP Then
+        If mvarConectadoxIP Then
+            EnUI(Sub()
                      If Programa().btnConIpConectar_v2.Tag = "STOP" Then Programa().btnConIpConectar_v2.PerformClick() Else Programa().btnConIpConectar.PerformClick()
-                 End If
-             End Sub)
+                 End Sub)
+        End If
         If proceso IsNot Nothing AndAlso Not proceso.HasExited Then proceso.Kill()
         proceso = Nothing
     End Sub

@@ -340,3 +340,27 @@ Public Class MainTests
     End Sub
 
 End Class
+
+''' <summary>
+''' Closing the main window ends the program the tests share: its class is named to run last (ClasesPorNombre).
+''' </summary>
+Public Class VentanaTests
+
+    <Fact>
+    Public Sub CerrarLaVentanaCierraElEnlaceIPYTerminaElPrograma()
+        Dim main As frmMain = Programa()
+        Dispositivo.Conectar("360", 17002)
+        Try
+            EnUI(Sub()
+                     Assert.True(mvarConectadoxIP)
+                     main.btnCerrar2.PerformClick()
+                     Assert.False(mvarConectadoxIP)
+                     Assert.False(main.ClienteIP.EstoyConectadoServidoTCPIP)
+                     Assert.True(main.IsDisposed)
+                 End Sub)
+        Finally
+            Dispositivo.Desconectar()
+        End Try
+    End Sub
+
+End Class
