@@ -62,17 +62,18 @@ Public Module Arranque
     End Function
 
     ''' <summary>
-    ''' The rhythm grid is filled from a worker thread after the pages are set up; a test starts
-    ''' once it is there, so that fill does not land in the middle of the test.
+    ''' The rhythm grid is filled on this thread from a worker (RellenarGridRitmos_ConFormateo_ConHilo), and the
+    ''' fill pumps messages while it turns the buttons off, so a call of a test can land inside it and find them
+    ''' off, or have them put back off when it ends. A test goes on once the worker has queued its fill and a call
+    ''' no longer lands inside one.
     ''' </summary>
     Public Sub EsperarTablaDeRitmos()
-        For i = 1 To 200
-            If EnUI(Function() fRitmos.dgvRitmos.RowCount) > 0 Then Exit For
+        Dim campo = GetType(frmRitmos).GetField("Hilo1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For i = 1 To 300
+            Dim trabajador = CType(EnUI(Function() campo.GetValue(fRitmos)), Threading.Thread)
+            If (trabajador Is Nothing OrElse Not trabajador.IsAlive) AndAlso
+               EnUI(Function() fRitmos.dgvRitmos.RowCount > 0 AndAlso Not New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "RellenarGridRitmos_ConFormateo")) Then Exit For
             Threading.Thread.Sleep(50)
-        Next
-        For i = 1 To 5
-            Threading.Thread.Sleep(100)
-            EnUI(Sub() Application.DoEvents())
         Next
     End Sub
 

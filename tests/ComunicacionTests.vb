@@ -20,10 +20,7 @@ Public Class ComunicacionTests
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
              End Sub)
-        For i = 1 To 100
-            If EnUI(Function() fRitmos.dgvRitmos.RowCount) >= 18 Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        EsperarTablaDeRitmos()
         EnUI(Sub()
                  fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = If(mvarTipoBaliza = 4, 0, 4)
                  fConfiguracion.cmbConfProColor.SelectedIndex = 0

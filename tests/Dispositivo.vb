@@ -29,16 +29,19 @@ Public Module Dispositivo
 
     ''' <summary>
     ''' Takes the program to the other beacon family as ModComun does when a reply reports it and
-    ''' the user agrees: the type and the frames' header, then frmMain's model set-up again.
+    ''' the user agrees: the type and the frames' header, then frmMain's model set-up again. The
+    ''' rhythm grid it reloads may leave the buttons off; the read it happens in ends by turning
+    ''' them on (frmMain.9.vb), and so does this.
     ''' </summary>
     Public Sub Familia(tipo As Integer)
+        If EnUI(Function() mvarTipoBaliza) = tipo Then Return
         EnUI(Sub()
-                 If mvarTipoBaliza = tipo Then Return
                  mvarTipoBaliza = tipo
                  mvarCabeceraTramaRespuesta = If(tipo = 4, "#MF2", "#360")
                  Programa().Cargar_Parametros_Segun_TipoBaliza(True)
              End Sub)
         EsperarTablaDeRitmos()
+        EnUI(Sub() HabilitarBotones(True))
     End Sub
 
     Public Sub Desconectar()

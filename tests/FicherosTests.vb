@@ -105,6 +105,26 @@ Public Class FicherosTests
     End Sub
 
     <Fact>
+    Public Sub LaMF20GuardaSuFicheroMf20YLoAbre()
+        Dispositivo.Familia(4)
+        Try
+            EnUI(Sub()
+                     fInformacion.txtInfoNombre.Text = "FAROMF20"
+                     fFotocelula.nudFotoUmbralDia.Value = fFotocelula.nudFotoUmbralNoche.Value + 7
+                 End Sub)
+            Guardar(IO.Path.Combine(carpeta, "perfil.txt"))
+            Dim fichero As String = IO.Path.Combine(carpeta, "perfil.mf20")
+            Assert.True(IO.File.Exists(fichero))
+            EnUI(Sub() fInformacion.txtInfoNombre.Text = "OTRO")
+            Abrir(fichero)
+            Assert.Contains(mvarCadenaTraduccion(416), Mensajes)
+            Assert.Equal("FAROMF20", EnUI(Function() fInformacion.txtInfoNombre.Text))
+        Finally
+            Dispositivo.Familia(1)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AbrirFicheroCifrado_PasaPorDescifrarYRellena()
         ' The program's own encoding side makes the file; opening it must give the same values.
         Dim texto As String = "NomBaliza}#{txtInfoNombre;;CIFRADO@@txtInfoAton;;" & vbCrLf

@@ -14,10 +14,7 @@ Public Class FotocelulaGpsTests
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
              End Sub)
-        For i = 1 To 100
-            If EnUI(Function() fRitmos.dgvRitmos.RowCount) >= 18 Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        EsperarTablaDeRitmos()
         EnUI(Sub()
                  fRitmos.nudRitmoSeleccionado.Value = 9
                  fRitmos.nudRitmoAlcanceMillas.Value = 3

@@ -101,7 +101,8 @@ Public Class MainTests
                      fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
                      fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
                  End Sub)
-            Assert.True(Esperar(Function() fRitmos.dgvRitmos.RowCount >= 18, 10))
+            EsperarTablaDeRitmos()
+            Assert.True(EnUI(Function() fRitmos.dgvRitmos.RowCount >= 18))
             EnUI(Sub()
                      fRitmos.nudRitmoSeleccionado.Value = 9                     ' Fl 4s
                      fRitmos.nudRitmoAlcanceMillas.Value = 3

@@ -12,10 +12,7 @@ Public Class RitmosTests
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
                  fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
              End Sub)
-        For i = 1 To 100
-            If EnUI(Function() fRitmos.dgvRitmos.RowCount) >= 18 Then Exit For
-            Threading.Thread.Sleep(100)
-        Next
+        EsperarTablaDeRitmos()
     End Sub
 
     Private Shared Sub Llamar(metodo As String)

@@ -130,6 +130,33 @@ Public Class SeleccionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The advanced options as the logo's hidden check leaves them (shown): checked, they show the link types, and the
+    ''' one chosen is saved; a double-click on the logo hides them and goes back to the serial link.
+    ''' </summary>
+    <Fact>
+    Public Sub LasOpcionesAvanzadasGuardanElEnlaceYElDobleClicLasOculta()
+        Dim f As frmSeleccion = AbrirSeleccion()
+        Dim tipoUsuario As Integer = MySettings.TipoUsuario
+        EnUI(Sub()
+                 MySettings.TipoUsuario = 0
+                 f.chkOpcionesAvanzadas.Visible = True
+                 f.chkOpcionesAvanzadas.Checked = True
+                 Assert.True(f.pnlTipoComunicacion.Visible)
+                 Assert.True(Global.elnevo.My.MySettingsProperty.Settings.OpcionesAvanzadas)
+                 f.rbtnTipoIP.Checked = True
+                 Assert.Equal(CInt(TIPO_DE_COMUNICACION.IP), CInt(MySettings.TipoComunicacion))
+                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.PictureBox2, {EventArgs.Empty})
+                 Assert.False(f.chkOpcionesAvanzadas.Visible)
+                 Assert.True(f.rbtnTipoCOM.Checked)
+                 Assert.Equal(CInt(TIPO_DE_COMUNICACION.COM), CInt(MySettings.TipoComunicacion))
+                 Assert.False(Global.elnevo.My.MySettingsProperty.Settings.OpcionesAvanzadasVisible)
+                 MySettings.TipoUsuario = tipoUsuario
+                 MySettings.Save()
+                 f.Close()
+             End Sub)
+    End Sub
+
     <Fact>
     Public Sub ElComboDeIdiomasListaLosIdiomasQueSeEnvianYCambiaElIdioma()
         Dim f As frmSeleccion = AbrirSeleccion()
