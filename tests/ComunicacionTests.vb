@@ -12,24 +12,14 @@ Public Class ComunicacionTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>A rhythm and range the write's own checks accept, set on the rhythm page as a user sets them.</summary>
+    ''' <summary>The writable configuration, with the body, colour and divergence the range adjustment needs, and the range adjusted.</summary>
     Private Shared Sub ConfiguracionEscribible()
-        EnUI(Sub()
-                 Programa().btnRitmos.PerformClick()
-                 fRitmos.dgvRitmos.Rows.Clear()
-                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
-                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
-             End Sub)
-        EsperarTablaDeRitmos()
+        EnUI(Sub() Programa().btnRitmos.PerformClick())
+        Dispositivo.ConfiguracionEscribible()
         EnUI(Sub()
                  fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = If(mvarTipoBaliza = 4, 0, 4)
                  fConfiguracion.cmbConfProColor.SelectedIndex = 0
                  fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
-                 fConfiguracion.nudConfProFpwm.Value = 1
-                 fFotocelula.nudFotoUmbralDia.Value = 50
-                 fFotocelula.nudFotoUmbralNoche.Value = 20
-                 fRitmos.nudRitmoSeleccionado.Value = 9
-                 fRitmos.nudRitmoAlcanceMillas.Value = 3
                  fRitmos.btnRitmoAjusteAlcance.PerformClick()
              End Sub)
     End Sub

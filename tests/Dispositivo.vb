@@ -44,6 +44,28 @@ Public Module Dispositivo
         EnUI(Sub() HabilitarBotones(True))
     End Sub
 
+    ''' <summary>
+    ''' What the blank stand-in leaves at 0 and the write's own checks need (the rhythm check, txt 421, and
+    ''' RevisionPreviaDeDatos), set as a user sets it: a table version, a rhythm (Fl 4s) and its range, the FPWM,
+    ''' the peak sun hours, photocell thresholds night below day by the gap, and a name.
+    ''' </summary>
+    Public Sub ConfiguracionEscribible()
+        EnUI(Sub()
+                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
+                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
+             End Sub)
+        EsperarTablaDeRitmos()
+        EnUI(Sub()
+                 fRitmos.nudRitmoSeleccionado.Value = 9
+                 fRitmos.nudRitmoAlcanceMillas.Value = 3
+                 fInformacion.txtInfoNombre.Text = "FARO17"
+                 fConfiguracion.nudConfProFpwm.Value = 1
+                 fRitmos.nudRitmoHorasPico.Value = 4
+                 fFotocelula.nudFotoUmbralDia.Value = 30
+                 fFotocelula.nudFotoUmbralNoche.Value = 10
+             End Sub)
+    End Sub
+
     Public Sub Desconectar()
         If mvarConectadoxIP Then
             EnUI(Sub()

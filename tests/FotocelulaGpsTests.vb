@@ -5,34 +5,13 @@
 ''' </summary>
 Public Class FotocelulaGpsTests
 
-    ''' <summary>
-    ''' The write button first checks the rhythm (txt 421): a table, a rhythm and a range the user picks, and the
-    ''' photocell thresholds apart by the gap.
-    ''' </summary>
-    Friend Shared Sub RitmoQueSePuedeEscribir()
-        EnUI(Sub()
-                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
-                 fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
-             End Sub)
-        EsperarTablaDeRitmos()
-        EnUI(Sub()
-                 fRitmos.nudRitmoSeleccionado.Value = 9
-                 fRitmos.nudRitmoAlcanceMillas.Value = 3
-                 fInformacion.txtInfoNombre.Text = "FARO17"
-                 fConfiguracion.nudConfProFpwm.Value = 1
-                 fRitmos.nudRitmoHorasPico.Value = 4
-                 fFotocelula.nudFotoUmbralDia.Value = 30
-                 fFotocelula.nudFotoUmbralNoche.Value = 10
-             End Sub)
-    End Sub
-
     <Fact>
     Public Sub AjustesDeFotocelulaYGpsSeEscribenYSeLeenDeLaBaliza()
         Dim main As frmMain = Programa()
         Dispositivo.Conectar("360", 18410)
         Try
             EnUI(Sub() main.btnLeerBaliza.PerformClick())
-            RitmoQueSePuedeEscribir()
+            Dispositivo.ConfiguracionEscribible()
             EnUI(Sub()
                      fFotocelula.nudFotoRetardoFotocelula.Value = 7
                      fFotocelula.chkFotoHibernacion.Checked = True

@@ -82,10 +82,9 @@ Public Class MainTests
     End Sub
 
     ''' <summary>
-    ''' The write and its read-back over the link joined: the read fills the pages; the user changes the name, fills what
-    ''' the blank stand-in leaves at 0 and the rhythm check needs (FPWM on the PRO page, behind the logo check as it
-    ''' leaves it on success; the peak sun hours; photocell thresholds night below day), picks a table version, a rhythm
-    ''' and a range on the rhythms page, and writes (422); the name read back is the one written.
+    ''' The write and its read-back over the link joined: the read fills the pages; behind the logo check as it leaves
+    ''' it on success (the FPWM is on the PRO page), the user sets the writable configuration with its name, and writes
+    ''' (422); the name read back is the one written.
     ''' </summary>
     Private Shared Sub EscribirYReleer(main As frmMain)
         Leer(main)
@@ -94,20 +93,9 @@ Public Class MainTests
             EnUI(Sub()
                      mvarModoUsuario = MODO_USUARIO.TELSAREX
                      GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
-                     fConfiguracion.nudConfProFpwm.Value = 1
-                     fRitmos.nudRitmoHorasPico.Value = 4
-                     fFotocelula.nudFotoUmbralDia.Value = 30
-                     fFotocelula.nudFotoUmbralNoche.Value = 10
-                     fRitmos.cmbRitmoVersionTabla.SelectedIndex = -1
-                     fRitmos.cmbRitmoVersionTabla.SelectedIndex = 0
                  End Sub)
-            EsperarTablaDeRitmos()
+            Dispositivo.ConfiguracionEscribible()
             Assert.True(EnUI(Function() fRitmos.dgvRitmos.RowCount >= 18))
-            EnUI(Sub()
-                     fRitmos.nudRitmoSeleccionado.Value = 9                     ' Fl 4s
-                     fRitmos.nudRitmoAlcanceMillas.Value = 3
-                     fInformacion.txtInfoNombre.Text = "FARO17"
-                 End Sub)
             Mensajes.Clear()
             RespuestaSiNo = MsgBoxResult.Yes
             EnUI(Sub() main.btnEscribirBaliza.PerformClick())
