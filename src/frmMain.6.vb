@@ -275,6 +275,7 @@ Partial Public Class frmMain
                 mvarRutaRitmos = mvarRutaRitmosAux
                 mvarRutaRitmosBase = mvarRutaRitmosBaseAux
                 mvarRutaRitmosPersonales = mvarRutaRitmosPersonalesAux
+                mvarCabeceraTramaRespuesta = "#360"
 
             ElseIf mvarTipoBaliza = 4 Then
 
@@ -284,6 +285,7 @@ Partial Public Class frmMain
                 mvarRutaRitmos = mvarRutaRitmosAux.Replace("\TablasRitmos\", "\TablasRitmos_MF20\")
                 mvarRutaRitmosBase = mvarRutaRitmosBaseAux.Replace("\TablasRitmos\", "\TablasRitmos_MF20\")
                 mvarRutaRitmosPersonales = mvarRutaRitmosPersonalesAux.Replace("\TablasRitmos\", "\TablasRitmos_MF20\")
+                mvarCabeceraTramaRespuesta = "#MF2"
 
             End If
         Catch ex As Exception

@@ -159,17 +159,15 @@ Public Class ComunicacionTests
 
     ''' <summary>
     ''' The MF20 (beacon type 4) refuses a channel its firmware lacks: radio needs firmware 1000, the stand-in
-    ''' reports 8.05 in its WHO reply. The program is put in the state its switch to the MF20 sets (ModComun.vb:578-583).
+    ''' reports 8.05 in its WHO reply.
     ''' </summary>
     <Fact>
     Public Sub UnCanalQueElFirmwareNoAdmiteDaSuMensaje()
         Dim main As frmMain = Programa()
+        Dispositivo.Familia(4)
         Dispositivo.Conectar("MF20", 17320)
         Try
             EnUI(Sub()
-                     mvarTipoBaliza = 4
-                     mvarCabeceraTramaRespuesta = "#MF2"
-                     main.Cargar_Parametros_Segun_TipoBaliza(True)
                      Assert.True(main.EnviarTrama_WHO())
                      Mensajes.Clear()
                      ElegirCanal(4)
@@ -178,11 +176,7 @@ Public Class ComunicacionTests
                  End Sub)
         Finally
             Dispositivo.Desconectar()
-            EnUI(Sub()
-                     mvarTipoBaliza = 1
-                     mvarCabeceraTramaRespuesta = "#360"
-                     main.Cargar_Parametros_Segun_TipoBaliza(True)
-                 End Sub)
+            Dispositivo.Familia(1)
         End Try
     End Sub
 

@@ -28,16 +28,18 @@ Public Module Dispositivo
     End Sub
 
     ''' <summary>
-    ''' Takes the program to the other beacon family as ModComun does when a reply reports it and
-    ''' the user agrees: the type and the frames' header, then frmMain's model set-up again. The
-    ''' rhythm grid it reloads may leave the buttons off; the read it happens in ends by turning
-    ''' them on (frmMain.9.vb), and so does this.
+    ''' Takes the program to the other beacon family as a user does: the start-up selector's model (MBL for the
+    ''' MF20) and ABRIR SOFTWARE, then frmMain's model set-up again, which takes the type's paths and frame header.
+    ''' The rhythm grid it reloads may leave the buttons off; the read it happens in ends by turning them on
+    ''' (frmMain.9.vb), and so does this.
     ''' </summary>
     Public Sub Familia(tipo As Integer)
         If EnUI(Function() mvarTipoBaliza) = tipo Then Return
         EnUI(Sub()
-                 mvarTipoBaliza = tipo
-                 mvarCabeceraTramaRespuesta = If(tipo = 4, "#MF2", "#360")
+                 Dim seleccion As frmSeleccion = Global.elnevo.My.MyProject.Forms.frmSeleccion
+                 seleccion.Show()
+                 seleccion.cmbSelector_ProDispositivo.SelectedItem = If(tipo = 4, "MBL", "SERIE - 360")
+                 seleccion.btnSelector_AbrirSoftware.PerformClick()
                  Programa().Cargar_Parametros_Segun_TipoBaliza(True)
              End Sub)
         EsperarTablaDeRitmos()
