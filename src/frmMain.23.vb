@@ -35,8 +35,14 @@ Partial Public Class frmMain
         Cargar_idioma_Formularios()
         Cargar_ToolTips()
 
+        ' As frmSeleccion fills its own: binding the list would select its first entry and save it.
+        RemoveHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged
         cmbIdiomas.DataSource = ListaIdiomas()
         cmbIdiomas.Text = MySettings.Idioma
+        AddHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged
+
+        ' The saved configuration opened with the start-up selector's "Abrir fichero" (an empty path imports nothing).
+        ImportarFichero(mvarRutaFicheroImportadoDesdeFrmSeleccion)
     End Sub
 
     ''' <summary>

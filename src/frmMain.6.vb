@@ -299,6 +299,8 @@ Partial Public Class frmMain
         Try
 
             chkMainBluetooth.Visible = False
+            ' The port list is otherwise filled only when its drop-down opens: fill it before choosing in it.
+            RellenarComboComs_V2(cmbPuertos)
 
             ' Codes are 0 serial, 1 Bluetooth, 2 GPRS, 3 IP, 4 radio and 5 MQTT. The Bluetooth
             ' check box stays hidden except for code 1, or code 0 with a COM port selected.
