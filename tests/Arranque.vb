@@ -47,19 +47,35 @@ Public Module Arranque
         EnUI(Sub()
                  Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
                  EnlazarCarpetasDelPrograma()
+             End Sub)
+        Arrancar(AddressOf AbrirSoftware360)
+        Return mvarMain
+    End Function
+
+    ''' <summary>
+    ''' The start as My.MyApplication.OnCreateMainForm runs it: the settings file and the language texts, the start-up
+    ''' selector, where enSeleccion chooses as a user does and leaves it, then a new frmMain. A main window already up
+    ''' is closed first with its pages, as when the program is started again.
+    ''' </summary>
+    Public Sub Arrancar(enSeleccion As Action(Of frmSeleccion))
+        EnUI(Sub()
+                 If mvarMain IsNot Nothing Then Global.elnevo.My.MyProject.Forms.frmMain = Nothing
                  ModSettings.Establecer_Fichero_Configuracion()
                  Cargar_Lista_Idiomas_General(Application.StartupPath & "\lng\" & MySettings.Idioma & ".lng")
                  mvarIdiomaActual = MySettings.Idioma
                  Dim seleccion As frmSeleccion = Global.elnevo.My.MyProject.Forms.frmSeleccion
                  seleccion.Show()
-                 seleccion.cmbSelector_ProDispositivo.SelectedItem = "SERIE - 360"
-                 seleccion.btnSelector_AbrirSoftware.PerformClick()
+                 enSeleccion(seleccion)
                  mvarMain = Global.elnevo.My.MyProject.Forms.frmMain
                  mvarMain.Show()
              End Sub)
         EsperarTablaDeRitmos()
-        Return mvarMain
-    End Function
+    End Sub
+
+    Public Sub AbrirSoftware360(seleccion As frmSeleccion)
+        seleccion.cmbSelector_ProDispositivo.SelectedItem = "SERIE - 360"
+        seleccion.btnSelector_AbrirSoftware.PerformClick()
+    End Sub
 
     ''' <summary>
     ''' The rhythm grid is filled on this thread from a worker (RellenarGridRitmos_ConFormateo_ConHilo), and the
@@ -154,6 +170,73 @@ Public Class ArranqueTests
                  Assert.False(fRitmos.Visible)
                  Assert.Equal(Color.White, main.btnRitmos.Style.BackColor)
              End Sub)
+    End Sub
+
+    ''' <summary>The language chosen in the start-up selector stays, in the main window and at the next start.</summary>
+    <Fact>
+    Public Sub ElIdiomaElegidoSeQuedaTrasArrancar()
+        Programa()
+        Dim idioma As String = MySettings.Idioma
+        Try
+            Arrancar(Sub(seleccion)
+                         seleccion.cmbIdiomas.SelectedItem = "ESP"
+                         AbrirSoftware360(seleccion)
+                     End Sub)
+            Arrancar(AddressOf AbrirSoftware360)
+            EnUI(Sub()
+                     Assert.Equal("ESP", MySettings.Idioma)
+                     Assert.Equal("ESP", Programa().cmbIdiomas.Text)
+                 End Sub)
+        Finally
+            Arrancar(Sub(seleccion)
+                         seleccion.cmbIdiomas.SelectedItem = idioma
+                         AbrirSoftware360(seleccion)
+                     End Sub)
+        End Try
+    End Sub
+
+    ''' <summary>The IP link chosen in the selector's advanced options opens with its panel, which joins the beacon.</summary>
+    <Fact>
+    Public Sub ElEnlaceIPElegidoMuestraSuPanelYConecta()
+        Programa()
+        Try
+            Arrancar(Sub(seleccion)
+                         seleccion.chkOpcionesAvanzadas.Visible = True
+                         seleccion.chkOpcionesAvanzadas.Checked = True
+                         seleccion.rbtnTipoIP.Checked = True
+                         AbrirSoftware360(seleccion)
+                     End Sub)
+            EnUI(Sub()
+                     Assert.Equal("IP", Programa().cmbPuertos.Text)
+                     Assert.True(Programa().pnlIP.Visible)
+                 End Sub)
+            Dispositivo.Conectar("360", 19201)
+            Assert.True(mvarConectadoxIP)
+        Finally
+            Dispositivo.Desconectar()
+            Arrancar(Sub(seleccion)
+                         seleccion.chkOpcionesAvanzadas.Checked = False
+                         AbrirSoftware360(seleccion)
+                     End Sub)
+        End Try
+    End Sub
+
+    ''' <summary>A saved configuration opened with the selector's "Abrir fichero" fills the main window's pages.</summary>
+    <Fact>
+    Public Sub ElFicheroAbiertoEnLaSeleccionLlenaLasPaginas()
+        Programa()
+        Try
+            Arrancar(Sub(seleccion)
+                         Mensajes.Clear()
+                         ResponderDialogo(DatosConf("faro.telsarex"))
+                         seleccion.btnAbrirFichero.PerformClick()
+                     End Sub)
+            Assert.Contains(mvarCadenaTraduccion(416), Mensajes)
+            Assert.Equal("FAROSEL", EnUI(Function() fInformacion.txtInfoNombre.Text))
+        Finally
+            EnUI(Sub() mvarRutaFicheroImportadoDesdeFrmSeleccion = "")
+            Arrancar(AddressOf AbrirSoftware360)
+        End Try
     End Sub
 
     ''' <summary>

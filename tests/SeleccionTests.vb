@@ -175,10 +175,16 @@ Public Class SeleccionTests
              End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A newer version in the changelog: frmDownload shows its notes, and Descargar brings its installer to the
+    ''' temporary folder. Starting that installer is Windows' part (README): Process.Start refuses it here.
+    ''' </summary>
     <Fact>
-    Public Sub UnaVersionNuevaMuestraFrmDownloadConSusNotas()
+    Public Sub UnaVersionNuevaMuestraFrmDownloadConSusNotasYSeDescarga()
         Dim ruta As String = MySettings.RutaActualizaciones
         Dim notas As String = Nothing
+        Dim instalador As String = IO.Path.Combine(IO.Path.GetTempPath(), "smartcom_360_3.22.exe")
+        IO.File.Delete(instalador)
         ConServidor("nueva", 17210,
                     Sub()
                         EnUI(Sub()
@@ -191,6 +197,10 @@ Public Class SeleccionTests
                                                         If d IsNot Nothing AndAlso d.Visible Then
                                                             t.Stop()
                                                             notas = d.RichTextBox1.Text & "|" & d.lblVersion.Text
+                                                            Try
+                                                                d.btnDescargar.PerformClick()
+                                                            Catch ex As ComponentModel.Win32Exception
+                                                            End Try
                                                             d.Close()
                                                         End If
                                                     End Sub
@@ -206,6 +216,8 @@ Public Class SeleccionTests
         Assert.Contains("Lectura de la nota interna PRO", notas)
         Assert.Contains("Version: 3.22", notas)
         Assert.Contains(mvarCadenaTraduccion(585) & ": 3.22" & vbCrLf, Mensajes)
+        Assert.Equal(IO.File.ReadAllText(DatosConf("nueva", "B360", "ESTABLE", "smartcom_360_3.22.exe")), IO.File.ReadAllText(instalador))
+        IO.File.Delete(instalador)
     End Sub
 
     <Fact>
