@@ -154,6 +154,37 @@ Public Class FicherosTests
         Assert.Equal("SBDFARO", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
     End Sub
 
+    ''' <summary>
+    ''' An MF20 message of two "#MF2" replies, the name (IES 230) and the photocell block (address 81, night 10 lx
+    ''' and day 30 lx at bytes 16-19), opened in the MF20 family: the splitter finds each frame by its header.
+    ''' </summary>
+    <Fact>
+    Public Sub AbrirFicheroSbdMF20DeVariasTramas_DaElInformeDeCadaUna()
+        Dim trama = Function(direccion As Byte, datos As Byte()) As Byte()
+                        Dim t(12 + datos.Length) As Byte
+                        Text.Encoding.ASCII.GetBytes("#MF2").CopyTo(t, 0)
+                        t(4) = t.Length
+                        t(9) = direccion
+                        datos.CopyTo(t, 11)
+                        ModComun.CalcularCRC16(t, t.Length - 3, True)
+                        Return t
+                    End Function
+        Dim fotocelula(19) As Byte
+        fotocelula(17) = ModControles.vLuxToDato(10) Mod 256 : fotocelula(16) = ModControles.vLuxToDato(10) \ 256
+        fotocelula(19) = ModControles.vLuxToDato(30) Mod 256 : fotocelula(18) = ModControles.vLuxToDato(30) \ 256
+        Dim fichero As String = IO.Path.Combine(carpeta, "mf20.sbd")
+        IO.File.WriteAllBytes(fichero, trama(230, Text.Encoding.ASCII.GetBytes("SBDMF20        ")).Concat(trama(81, fotocelula)).ToArray())
+        Dispositivo.Familia(4)
+        Try
+            Abrir(fichero, 1)
+            Assert.Contains(Mensajes, Function(m) m.StartsWith("Resultado del procesado del fichero SBD") AndAlso m.Contains(mvarCadenaTraduccion(0) & ": OK") AndAlso m.Contains(mvarCadenaTraduccion(144) & ": OK"))
+            Assert.Equal("SBDMF20", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
+            Assert.Equal(10D, EnUI(Function() fFotocelula.nudFotoUmbralNoche.Value))
+        Finally
+            Dispositivo.Familia(1)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FicherosMalos_DanSuMensaje()
         ' A text that is no configuration, and an SBD frame whose checksum fails (answered No).

@@ -215,16 +215,22 @@ Public Class MainTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub RefrescarEstadoPorIP()
+    ''' <summary>The status refresh fills the summary, in each family the selector opens (the MF20's frames carry its own header).</summary>
+    <Theory>
+    <InlineData(1, "360", 17503)>
+    <InlineData(4, "MF20", 19103)>
+    Public Sub RefrescarEstadoPorIP(tipo As Integer, modelo As String, puerto As Integer)
         Dim main As frmMain = Programa()
-        Dispositivo.Conectar("360", 17503)
+        Dispositivo.Familia(tipo)
+        Dispositivo.Conectar(modelo, puerto)
         Try
             Mensajes.Clear()
             EnUI(Sub() main.btnRefrescarEstado.PerformClick())
             Assert.Contains(mvarCadenaTraduccion(446), Mensajes)
+            Assert.NotEqual("", EnUI(Function() main.txtMainVbat.Text))
         Finally
             Dispositivo.Desconectar()
+            Dispositivo.Familia(1)
         End Try
     End Sub
 

@@ -270,12 +270,16 @@ Public Class RitmosTests
         Return False
     End Function
 
-    <Fact>
-    Public Sub RitmosEscritosEnLaBalizaSeLeenIguales()
+    ''' <summary>The standard and personal tables, in each family the selector opens (the MF20's frames carry its own header).</summary>
+    <Theory>
+    <InlineData(1, "360", 18110)>
+    <InlineData(4, "MF20", 19110)>
+    Public Sub RitmosEscritosEnLaBalizaSeLeenIguales(tipo As Integer, modelo As String, puerto As Integer)
         Programa()
+        Dispositivo.Familia(tipo)
         CargarVersion()
         EnModoPro(Sub()
-                      Dispositivo.Conectar("360", 18110)
+                      Dispositivo.Conectar(modelo, puerto)
                       Try
                           Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
                           Dim escrita As String = EnUI(tabla)
@@ -311,6 +315,7 @@ Public Class RitmosTests
                           EnUI(Sub() fRitmos.btnCerrar2.PerformClick())
                       Finally
                           Dispositivo.Desconectar()
+                          If tipo <> 1 Then VolverA360()
                       End Try
                   End Sub)
     End Sub
