@@ -239,10 +239,12 @@ Partial Module ModConstantes
         MQTT = 5
     End Enum
 
-    ' mvarTipoGsmSegunFirmware: 0 con controles (B360 fw 10 a 18.11), 1 sin ellos
+    ' mvarTipoGsmSegunFirmware: 0 con controles (B360 fw 10 a 18.11), 1 sin ellos. Sin ellos la escritura manda un
+    ' solo estado (1 a 12) en lugar de la máscara, y la lectura lo toma así con TipoGsm.IM10: son el mismo modo.
     Public Enum TIPO_GSM
-        IM10 = 0
+        CON_CONTROLES = 0
         SX_SIN_GSM = 1
+        IM10 = SX_SIN_GSM
     End Enum
 
     Public Enum TipoGsm

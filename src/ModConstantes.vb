@@ -74,19 +74,19 @@ Partial Module ModConstantes
     Public Const EPD2_VMF20Solar_SetUI As Integer = &H5215 + 18 ' balance solar MF20
     Public Const EPD_ANT_MESSAGE As Integer = &H52AD          ' Bluetooth de la MF20 (21165)
     Public Const EPD_INIT_MSG_COM As Integer = &H52B6         ' texto del puerto de telemando (20)
-    ' Periféricos
-    Public Const EPD2_CODE_TRACE_VHF As Integer = &H4B8D      ' configuración del periférico (19341)
-    Public Const EPD2_IPMach As Integer = &H4B8F              ' LAN: IP/máscara/puerta/DNS (19343)
-    Public Const EPD2_CODE_TRACE_IR As Integer = &H4BA0       ' AIS activo y mensaje 6 (19360)
-    Public Const EPD_IRF0_IRIDIUM_INIT_MSG_MEDITERRANEO_HIGHLANDER As Integer = &H4BA1
-    Public Const EPD2_CODE_TRACE_GPRS As Integer = &H4BA2
-    Public Const EPD2_CODE_TRACE_UMTS As Integer = &H4BA3
+    ' Periféricos: donde toman cada campo las lecturas (ModControles.11 y sus rellenos en ModControles, .5, .6 y .7)
+    Public Const EPD2_CODE_TRACE_VHF As Integer = &H4BB4      ' nombres de las entradas (48) y lo que les sigue: PIN, PUK, bloque GSM (19380)
+    Public Const EPD2_IPMach As Integer = &H4BB6              ' LAN: IP/máscara/puerta/DNS del módulo, tras los 10 de &H4BAC (19382)
+    Public Const EPD2_CODE_TRACE_IR As Integer = &H4B80       ' AIS activo, mensaje 6 y tipo de AIS (19328)
+    Public Const EPD_IRF0_IRIDIUM_INIT_MSG_MEDITERRANEO_HIGHLANDER As Integer = &H4B8F ' SBD al día; en la LAN frecuencia, clave y keep-alive (19343)
+    Public Const EPD2_CODE_TRACE_GPRS As Integer = &H4B83     ' AIS: zona de balizaje (19331)
+    Public Const EPD2_CODE_TRACE_UMTS As Integer = &H4B84     ' AIS: número de estación de la MF20 (19332)
     Public Const EPD_LOST_MARK As Integer = &H8B              ' minutos de las entradas externas (se leen en &H8B, ModControles.11)
-    Public Const EPD_IRF0_CODECHECK_MEDITERRANEO_HIGHLANDER As Integer = &H4BA8
+    Public Const EPD_IRF0_CODECHECK_MEDITERRANEO_HIGHLANDER As Integer = &H4B8E ' Iridium: monitoreo/telecontrol (19342)
     Public Const EPD2_IPPUERTO As Integer = &H4BAC            ' LAN: modo, servidor y puerto (19372)
-    Public Const EPD2_CODE_TRACE_SAT As Integer = &H4BB4      ' configuración AIS/Iridium/radio (19380)
-    Public Const EPD_IRF0_MAX_HORAS_POWEROFF_MEDITERRANEO_HIGHLANDER As Integer = &H4BE4
-    Public Const EPD_IRF0_STANDBY_MEDITERRANEO_HIGHLANDER As Integer = &H4B8D + 875
+    Public Const EPD2_CODE_TRACE_SAT As Integer = &H4BA0      ' entradas externas (3 x 4) y número de estación (19360)
+    Public Const EPD_IRF0_MAX_HORAS_POWEROFF_MEDITERRANEO_HIGHLANDER As Integer = &H4B90 ' Iridium: clave de telemando (19344)
+    Public Const EPD_IRF0_STANDBY_MEDITERRANEO_HIGHLANDER As Integer = &H4B8D ' hardware del periférico; GSM/IoT: bloque de 39 (19341)
     Public Const EPD2_BALIZA_RADIO_EXTENSOR As Integer = &H4F40
     Public Const EPD2_CODE_TRACE2F_ANGLO As Integer = &H4F45  ' Modbus: id, baudios, paridad, stop
     Public Const EPD2_CODE_TRACE_FOLLA As Integer = &H4FA9    ' IoT (subcomando 23)

@@ -41,46 +41,158 @@ Public Class ComunicacionTests
              End Sub)
     End Sub
 
-    ''' <summary>The external-input minutes on each sub-screen (channel) go to the beacon and come back into the same control.</summary>
-    <Theory>
-    <InlineData(1)>
-    <InlineData(2)>
-    <InlineData(3)>
-    <InlineData(4)>
-    <InlineData(6)>
-    <InlineData(7)>
-    Public Sub UnValorDeLaSubpantallaSeEscribeYSeLee(canal As Integer)
-        Programa()
-        Dispositivo.Conectar("360", 17300 + canal)
-        Try
-            ' Read first, as a user does (the write needs values a read puts in, and the channel read from the empty beacon is none), then choose the channel.
-            Dim control As NumericUpDown = EnUI(Function()
-                                                    Programa().btnLeerBaliza.PerformClick()
-                                                    ElegirCanal(canal)
-                                                    Return {fComunicacion.nudAisExt1_TempMinutos, fComunicacion.nudAisExt1_TempMinutos, fGSM.nudAisExt1_TempMinutos, fIridium.nudAisExt1_TempMinutos, fRadio.nudAisExt1_TempMinutos, Nothing, fIOT.nudAisExt1_TempMinutos, fModbus.nudAisExt1_TempMinutos}(canal)
-                                                End Function)
-            ConfiguracionEscribible()
-            Mensajes.Clear()
-            EnUI(Sub()
-                     control.Value = 37
-                     ' The SIM PIN a user types on the GSM and IoT screens (the empty beacon gave none).
-                     fGSM.txtGsmPIN.Text = "1234"
-                     fIOT.txtGsmPIN.Text = "1234"
-                     fGSM.txtGsmPUK.Text = "12345678"
-                     fIOT.txtGsmPUK.Text = "12345678"
-                     Programa().btnEscribirBaliza.PerformClick()
-                 End Sub)
-            Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
-            Mensajes.Clear()
-            EnUI(Sub()
-                     control.Value = 5
-                     Programa().btnLeerBaliza.PerformClick()
-                 End Sub)
-            EnUI(Sub() Assert.Equal(37D, control.Value))
-        Finally
-            Dispositivo.Desconectar()
-            EnUI(Sub() ElegirCanal(0))
-        End Try
+    ''' <summary>
+    ''' A channel's round trip in each family given (port puerto + family), as a user makes it: the blank stand-in read,
+    ''' the channel chosen and the settings of its sub-screen made, the configuration written, the settings put back to
+    ''' what the page held before (a freshly started program's), then read: the channel and every setting come back,
+    ''' and the read shows only its own message. Settings go as control and value: a String is its text, a Boolean its
+    ''' tick, an Integer its item and a Decimal or Date its value. The page is given back what it held. With pro, in the
+    ''' PRO mode: what the logo's password check sets on success, left with the logo's double-click.
+    ''' </summary>
+    Private Shared Sub IdaYVuelta(familias As Integer(), puerto As Integer, canal As Integer, ajustes As Func(Of Integer, Object()), Optional pro As Boolean = False)
+        Dim main As frmMain = Programa()
+        For Each tipo In familias
+            Dispositivo.Familia(tipo)
+            Dispositivo.Conectar(If(tipo = 4, "MF20", "360"), puerto + tipo)
+            Dim tipoUsuario As Integer = MySettings.TipoUsuario
+            If pro Then
+                EnUI(Sub()
+                         mvarModoUsuario = MODO_USUARIO.TELSAREX
+                         GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, Nothing)
+                     End Sub)
+            End If
+            Dim pares As Object() = EnUI(Function() ajustes(tipo))
+            Dim controles = Enumerable.Range(0, pares.Length \ 2).Select(Function(i) CType(pares(2 * i), Control)).ToArray()
+            Dim propiedad = Function(i As Integer) If(TypeOf pares(2 * i + 1) Is String, "Text", If(TypeOf pares(2 * i + 1) Is Boolean, "Checked", If(TypeOf pares(2 * i + 1) Is Integer, "SelectedIndex", "Value")))
+            Dim valores = Function() EnUI(Function() controles.Select(Function(c, i) c.Name & "=" & CStr(CallByName(c, propiedad(i), CallType.Get))).ToArray())
+            Dim poner = Sub(v As Object()) EnUI(Sub()
+                                                    For i = 0 To controles.Length - 1
+                                                        CallByName(controles(i), propiedad(i), CallType.Let, v(i))
+                                                    Next
+                                                End Sub)
+            Dim antes As Object() = Nothing
+            Try
+                EnUI(Sub()
+                         main.btnLeerBaliza.PerformClick()
+                         ElegirCanal(canal)
+                     End Sub)
+                ConfiguracionEscribible()
+                antes = EnUI(Function() controles.Select(Function(c, i) CallByName(c, propiedad(i), CallType.Get)).ToArray())
+                poner(Enumerable.Range(0, controles.Length).Select(Function(i) pares(2 * i + 1)).ToArray())
+                Dim esperado = valores()
+                Mensajes.Clear()
+                EnUI(Sub() main.btnEscribirBaliza.PerformClick())
+                Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+                poner(antes)
+                Mensajes.Clear()
+                EnUI(Sub() main.btnLeerBaliza.PerformClick())
+                ' Apart from the rhythm page's own checks: the personal rhythm rows the blank stand-in never held (452), and
+                ' on the MF20 the intensity table looked up before the level is read (485).
+                Assert.Equal({mvarCadenaTraduccion(444)}, Mensajes.Where(Function(m) Not m.StartsWith(mvarCadenaTraduccion(452)) AndAlso m <> mvarCadenaTraduccion(485)))
+                Assert.Equal(canal, EnUI(Function() fComunicacion.cmbComPuertoTelemando.SelectedIndex))
+                Assert.Equal(esperado, valores())
+            Finally
+                If antes IsNot Nothing Then poner(antes)
+                If pro Then
+                    EnUI(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main.picLogoTelsarex, {EventArgs.Empty}))
+                    MySettings.TipoUsuario = tipoUsuario
+                    MySettings.Save()
+                End If
+                Dispositivo.Desconectar()
+                EnUI(Sub() ElegirCanal(0))
+                Dispositivo.Familia(1)
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The channel's password, set on the 360 only: on the MF20 the same bytes (19344) are the password its IP link asks
+    ''' for, so the read after it would need it typed in the connection panel.
+    ''' </summary>
+    Private Shared Function Clave(tipo As Integer, control As Control, texto As String) As Object()
+        Return If(tipo = 1, {control, texto}, {})
+    End Function
+
+    ''' <summary>AIS, in both families: on, message 6 and its type, the lighting zone, the inputs and, on the MF20, the station.</summary>
+    <Fact>
+    Public Sub ElAisSeEscribeYSeLee()
+        IdaYVuelta({1, 4}, 19310, 1, Function(tipo) New Object() {
+            fComunicacion.chkAISactivado, True, fComunicacion.chkComMsg6, True, fComunicacion.cmbComAisTipoMsg6s, 1,
+            fComunicacion.chkComZonaBalizaje, True,
+            fComunicacion.cmbAisExt1_Funcionalidad, 1, fComunicacion.cmbAisExt1_Modo, 1, fComunicacion.nudAisExt1_Temp, 25.5D,
+            fComunicacion.nudAisExt1_TempMinutos, 37D, fComunicacion.txtAisExt1_Nombre, "PUERTA",
+            fComunicacion.cmbAisExt3_Funcionalidad, 2, fComunicacion.nudAisExt3_Temp, 3.2D, fComunicacion.txtAisExt3_Nombre, "TAPA"}.
+            Concat(If(tipo = 4, {fComunicacion.nudAisNumEstacion, 1234D}, {})).ToArray())
+    End Sub
+
+    ''' <summary>GSM, on the 360 (the MF20's firmware lacks it): module, inputs, station, SMS, ON/OFF, SIM, GPRS, a recipient and a state.</summary>
+    <Fact>
+    Public Sub ElGsmSeEscribeYSeLee()
+        IdaYVuelta({1}, 19320, 2, Function(tipo) {
+            fGSM.cmbGsmHardwardPeriferico, 1, fGSM.nudGsmCantidadSmsDia, 12D, fGSM.txtGsmPass, "CLAVE7", fGSM.cmbGsmFrecuenciaSmsDia, 3,
+            fGSM.cmbGsmExt1_Funcionalidad, 1, fGSM.cmbGsmExt1_Modo, 1, fGSM.nudGsmExt1_Temp, 41.5D, fGSM.nudAisExt1_TempMinutos, 9D,
+            fGSM.cmbGsmExt1_Nombre, "PUERTA", fGSM.cmbGsmExt2_Funcionalidad, 2, fGSM.cmbGsmExt2_Nombre, "BOMBA",
+            fGSM.nudGsmNumEstacion, 321D, fGSM.nudGsmON, 15D, fGSM.nudGsmOFF, 45D, fGSM.txtGsmPIN, "1234", fGSM.txtGsmPUK, "12345678",
+            fGSM.txtGsmAPN, "internet", fGSM.txtGsmUsuarioGPRS, "usuario", fGSM.txtGsmPassGPRS, "secreto",
+            fGSM.txtGsmDestNombre1, "PATRON", fGSM.txtGsmDestDesc1, "Capitania", fGSM.txtGsmDestNum1, "600123456",
+            fGSM.chkGsmDest1, True, fGSM.txtGsmDestNombre3, "GUARDIA", fGSM.txtGsmDestNum3, "600654321", fGSM.chkGsmDest3, True,
+            fGSM.chkGsmEstado4, True})
+    End Sub
+
+    ''' <summary>
+    ''' Iridium, in both families and in the PRO mode, which writes the telecontrol's password, ON/OFF, SBD frequency and
+    ''' end of service too: module, SBD a day, the inputs and their names, the station.
+    ''' </summary>
+    <Fact>
+    Public Sub ElIridiumSeEscribeYSeLee()
+        IdaYVuelta({1, 4}, 19330, 3, Function(tipo) New Object() {
+            fIridium.cmbIridiumHardwardPeriferico, 1, fIridium.nudIridiumCantidadSbdDia, 6D, fIridium.nudIridiumNumEstacion, 4321D,
+            fIridium.cmbIridiumExt1_Funcionalidad, 1, fIridium.cmbIridiumExt1_Modo, 1, fIridium.nudIridiumExt1_Temp, 12.5D,
+            fIridium.nudAisExt1_TempMinutos, 20D, fIridium.txtAisExt1_Nombre, "PUERTA",
+            fIridium.cmbIridiumExt2_Funcionalidad, 2, fIridium.nudIridiumExt2_Temp, 60D, fIridium.txtAisExt2_Nombre, "TEMPERATURA",
+            fIridium.cmbIridiumMonitoreoTelecontrol, 1, fIridium.nudIridiumON, 12D, fIridium.nudIridiumOFF, 34D,
+            fIridium.cmbIridiumFrecuenciaSbdDia, 2, fIridium.dtpIridium_FechaFinServicio, #5/17/2031#}.
+            Concat(Clave(tipo, fIridium.txtIridiumPassTelemando, "IRIDIO")).ToArray(), True)
+    End Sub
+
+    ''' <summary>Radio, on the 360 (the MF20 refuses it): module, inputs and names, station, PIN and the coordinator's settings.</summary>
+    <Fact>
+    Public Sub LaRadioSeEscribeYSeLee()
+        IdaYVuelta({1}, 19340, 4, Function(tipo) {
+            fRadio.cmbRadioHardwardPeriferico, 1, fRadio.cmbRadioExt1_Funcionalidad, 1, fRadio.cmbRadioExt1_Modo, 1,
+            fRadio.nudRadioExt1_Temp, 7.5D, fRadio.nudAisExt1_TempMinutos, 15D, fRadio.cmbRadioExt1_Nombre, "PUERTA",
+            fRadio.nudRadioNumEstacion, 77D, fRadio.txtRadioPIN, "4321", fRadio.cmbRadioPotencia, 3, fRadio.nudRadioIdRadio, 12D,
+            fRadio.nudRadioIdRed, 200D, fRadio.nudRadioMinutosSinConexionCoord, 30D, fRadio.nudRadioTiempoReset, 6D})
+    End Sub
+
+    ''' <summary>4G, in both families: the GSM sub-screen's module, an input and its name, station, ON/OFF, SIM, APN and a recipient.</summary>
+    <Fact>
+    Public Sub El4GSeEscribeYSeLee()
+        IdaYVuelta({1, 4}, 19350, 5, Function(tipo) Clave(tipo, fGSM.txtGsmPass, "CLAVE4G").Concat({
+            fGSM.cmbGsmHardwardPeriferico, 1, fGSM.cmbGsmExt3_Funcionalidad, 1, fGSM.cmbGsmExt3_Modo, 1, fGSM.nudGsmExt3_Temp, 18D,
+            fGSM.nudAisExt3_TempMinutos, 5D, fGSM.cmbGsmExt3_Nombre, "ALARMA", fGSM.nudGsmNumEstacion, 654D, fGSM.nudGsmON, 10D,
+            fGSM.nudGsmOFF, 50D, fGSM.txtGsmPIN, "4321", fGSM.txtGsmPUK, "87654321", fGSM.txtGsmAPN, "lte.apn", fGSM.chkGsmDest2, True,
+            fGSM.txtGsmDestNum2, "611222333"}).ToArray())
+    End Sub
+
+    ''' <summary>IoT, in both families: module, inputs and names, station, status frequency, ON/OFF, SIM and the APN's settings.</summary>
+    <Fact>
+    Public Sub ElIotSeEscribeYSeLee()
+        IdaYVuelta({1, 4}, 19360, 6, Function(tipo) New Object() {
+            fIOT.cmbGsmHardwardPeriferico, 2, fIOT.cmbGsmExt2_Funcionalidad, 1, fIOT.cmbGsmExt2_Modo, 1,
+            fIOT.nudGsmExt2_Temp, 33.3D, fIOT.nudAisExt2_TempMinutos, 8D, fIOT.cmbGsmExt2_Nombre, "NIVEL", fIOT.nudGsmNumEstacion, 999D,
+            fIOT.nudGsmFrecuenciaTXstatus, 24D, fIOT.nudGsmON, 20D, fIOT.nudGsmOFF, 40D, fIOT.txtGsmPIN, "1234", fIOT.txtGsmPUK, "12345678",
+            fIOT.txtGsmAPN, "iot.apn", fIOT.txtGsmUsuarioGPRS, "usuario", fIOT.txtGsmPassGPRS, "secreto", fIOT.cmbGsmAutenticarAPN, 2}.Concat(Clave(tipo, fIOT.txtGsmPass, "CLAVEIOT")).ToArray())
+    End Sub
+
+    ''' <summary>Modbus, on the 360 (the MF20's channel 7 is its LAN): the two inputs and their names, the id and the serial line.</summary>
+    <Fact>
+    Public Sub ElModbusSeEscribeYSeLee()
+        IdaYVuelta({1}, 19370, 7, Function(tipo) {
+            fModbus.cmbModbusExt1_Funcionalidad, 1, fModbus.cmbModbusExt1_Modo, 1, fModbus.nudModbusExt1_Temp, 9.5D,
+            fModbus.nudAisExt1_TempMinutos, 25D, fModbus.txtModbusExt1_Nombre, "PUERTA", fModbus.cmbModbusExt2_Funcionalidad, 2,
+            fModbus.txtModbusExt2_Nombre, "CAUDAL", fModbus.nudIdModbus, 17D, fModbus.cmbModBus_Baudios, 2, fModbus.cmbModBus_Paridad, 1,
+            fModbus.cmbModbus_StopBits, 1})
     End Sub
 
     <Fact>
