@@ -103,6 +103,38 @@ Public Class ConfiguracionTests
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The MF20's PRO write (MBL160, green, level 2): the Control-LED value the intensity table gives passes
+    ''' the page's check, goes to the MF20 stand-in and the main read brings the body, colour and level back.
+    ''' </summary>
+    <Fact>
+    Public Sub LaConfiguracionProMF20SeEscribeYSeLeeDeVuelta()
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Familia(4)
+                        Dispositivo.Conectar("MF20", 19401)
+                        Try
+                            Dispositivo.ConfiguracionEscribible()
+                            EnUI(Sub()
+                                     f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
+                                     f.cmbConfProColor.SelectedIndex = 1
+                                     f.cmbConfProDivergencia.SelectedItem = "5"
+                                     f.nudConfNivel.Value = 2
+                                     Mensajes.Clear()
+                                     f.btnConfigProEscribirBaliza.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(406), Mensajes)
+                                     f.cmbConfProPanelesSolares.SelectedItem = "MBL400C"
+                                     f.cmbConfProColor.SelectedIndex = 0
+                                     f.txtProMF20ControlLED.Text = ""
+                                     Programa().btnLeerBaliza.PerformClick()
+                                     Assert.Equal("MBL160/1/2/In", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.nudConfNivel.Value & "/" & f.txtProMF20ControlLED.Text)
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                            Dispositivo.Familia(1)
+                        End Try
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub LasTablasDeCalculoSeEscribenEnLaBaliza()
         EnPaginaPro(Sub(f)

@@ -179,6 +179,57 @@ Public Class RitmosTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' An MF20 sector body (MBL400S, white sector 5 W, level 1, 5 degrees) checked night by night: the sector's 2300 cd
+    ''' need 2760 cd of the 2400 its intensity-table row gives, frmRitmosPanel offers the adjustment (answered Next as a
+    ''' user does) and the sector gets 2400 * 0.5 / 0.6 = 2000 cd, which then verifies.
+    ''' </summary>
+    <Fact>
+    Public Sub VerificarSectoresMF20PorElPanelDeRitmos()
+        Programa()
+        Dispositivo.Familia(4)
+        Dim paneles As Integer = 0
+        Dim t As Timer = Nothing
+        Try
+            CargarVersion()
+            EnModoPro(Sub()
+                          EnUI(Sub()
+                                   t = New Timer With {.Interval = 100}
+                                   AddHandler t.Tick, Sub()
+                                                          Dim p As frmRitmosPanel = Application.OpenForms.OfType(Of frmRitmosPanel).FirstOrDefault(Function(x) x.Visible)
+                                                          If p Is Nothing Then Return
+                                                          paneles += 1
+                                                          p.btnPopUp_PasoSiguiente.PerformClick()
+                                                      End Sub
+                                   t.Start()
+                                   fConfiguracion.nudConfProFpwm.Value = 1
+                                   fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL400S"   ' takes the sector colour
+                                   fConfiguracion.nudSecPotenciaLedBlanco.Value = 5
+                                   fRitmos.nudRitmoSeleccionado.Value = 9                              ' Fl 4s: flash 0.5 s
+                                   fRitmos.nudRitmoHorasPico.Value = 4
+                                   fRitmos.nudSecCd1_Nocturno.Value = 2300
+                                   fRitmos.rtxtLogRitmos.Text = ""
+                                   Mensajes.Clear()
+                                   fRitmos.btnRitmosVerificar.PerformClick()
+                                   Assert.Equal(1, paneles)
+                                   Assert.Equal("2400", fConfiguracion.lblSecIoMaxBlanco.Text)
+                                   Assert.Equal(2000D, fRitmos.nudSecCd1_Nocturno.Value)
+                                   Assert.Contains("IoMaxima = 2400 >= 2400 = IoNecesaria => OK!!", fRitmos.rtxtLogRitmos.Text)
+                                   Assert.Equal(Color.Green, fRitmos.btnRitmosVerificar.Style.BackColor)
+                                   Assert.Contains(mvarCadenaTraduccion(346), Mensajes)
+                                   fRitmos.nudSecCd1_Nocturno.Value = 0
+                                   fConfiguracion.nudSecPotenciaLedBlanco.Value = 0
+                                   fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
+                                   fConfiguracion.cmbConfProColor.SelectedIndex = 0
+                                   fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
+                               End Sub)
+                      End Sub)
+        Finally
+            EnUI(Sub() t?.Dispose())
+            VolverA360()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FiltrarLosRitmosQueDaLaLamparaYMostrarTodos()
         Programa()
