@@ -73,8 +73,9 @@ Partial Module ModConstantes
         IR = 8
     End Enum
 
+    ' The SBD group index frmMain passes to Exportar_Trama_Periferico ("Case 7 ... IRIDIUM")
     Public Enum PERIFERICOS
-        IRIDIUM = CTE_TELEMANDO.IRIDIUM
+        IRIDIUM = 7
     End Enum
 
     Public Enum MODO_TRANSMISION

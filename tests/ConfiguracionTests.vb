@@ -248,9 +248,14 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The read frames of two groups, then the write frame of the Iridium group (7, address 19341) built from the
+    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32.
+    ''' </summary>
     <Fact>
-    Public Sub ExportarSbdDeLecturaEscribeElFicheroDeLosGruposMarcados()
+    Public Sub ExportarSbdEscribeElFicheroDeLosGruposMarcados()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".sbd")
+        Dim escritura As String = fichero.Replace(".sbd", "_w.sbd")
         Try
             EnPaginaPro(Sub(f)
                             EnUI(Sub()
@@ -266,12 +271,25 @@ Public Class ConfiguracionTests
                                      f.btnExportarSBD.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
                                      Assert.Equal(26, IO.File.ReadAllBytes(fichero).Length)
-                                     f.cmbConfProSbd.CheckedItems.Clear()
+
+                                     fIridium.nudIridiumCantidadSbdDia.Value = 5
+                                     fIridium.nudIridiumNumEstacion.Value = 300
                                      f.rbtEscribir.Checked = True
+                                     f.cmbConfProSbd.CheckedItems.Clear()
+                                     f.cmbConfProSbd.CheckedItems.Add(grupos(7))
+                                     Mensajes.Clear()
+                                     ResponderDialogo(escritura)
+                                     f.btnExportarSBD.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                     Dim b As Byte() = IO.File.ReadAllBytes(escritura)
+                                     Assert.Equal(46, b.Length)
+                                     Assert.Equal({5, 1, 44}, {b(11 + 2), b(11 + 31), b(11 + 32)}.Select(Function(x) CInt(x)))
+                                     f.cmbConfProSbd.CheckedItems.Clear()
                                  End Sub)
                         End Sub)
         Finally
             IO.File.Delete(fichero)
+            IO.File.Delete(escritura)
         End Try
     End Sub
 
