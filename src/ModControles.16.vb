@@ -338,23 +338,15 @@ Partial Module ModControles
     ''' <summary>
     ''' Comprobaciones antes de escribir en la baliza (o guardar, EsFichero) de lo que las tramas no
     ''' pueden llevar. Al guardar un fichero el usuario puede seguir de todos modos.
+    ''' Only the photocell rule is checked here, with its own text (410, the gap put for its "5" as
+    ''' frmFotocelula does): names are cut to their field by the frame builders and the Bluetooth
+    ''' password has its own checks (1047/1038) on its page.
     ''' </summary>
     Public Function RevisionPreviaDeDatos(EsFichero As Boolean, Pestana As CTE_TAB) As Boolean
-        Dim Errores As New List(Of String)
-        Dim Todos As Boolean = (Pestana = CTE_TAB.TODOS)
-        If Todos Or Pestana = CTE_TAB.INFO Then
-            If fInformacion.txtInfoNombre.Text.Any(Function(c) AscW(c) < 32 Or AscW(c) > 126) Then Errores.Add("Nombre de la baliza: solo caracteres ASCII")
-        End If
-        If Todos Or Pestana = CTE_TAB.COMUNICACION Then
-            If fComunicacion.txtComBluetoothPass.Text.Length > 6 OrElse fComunicacion.txtComBluetoothPass.Text.Any(Function(c) AscW(c) > 126) Then Errores.Add("Contraseña Bluetooth: hasta 6 caracteres ASCII")
-        End If
-        If Todos Or Pestana = CTE_TAB.FOTOCELULA Then
-            If fFotocelula.nudFotoUmbralNoche.Value >= fFotocelula.nudFotoUmbralDia.Value Then Errores.Add("Fotocélula: el umbral de noche debe ser menor que el de día")
-            If fFotocelula.dtpFotoHibernacion_FechaIni.Value Is Nothing Or fFotocelula.dtpFotoHibernacion_FechaFin.Value Is Nothing Then Errores.Add("Fotocélula: fechas de hibernación")
-        End If
-        If Errores.Count = 0 Then Return True
-        Dim Mensaje As String = String.Join(vbCrLf, Errores)
-        If EsFichero Then Return MsgBoxOni(Mensaje & vbCrLf & vbCrLf & "¿Guardar de todos modos?", MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes
+        If Pestana <> CTE_TAB.TODOS And Pestana <> CTE_TAB.FOTOCELULA Then Return True
+        If fFotocelula.nudFotoUmbralNoche.Value + mvarSaltoUmbralesNocheDia <= fFotocelula.nudFotoUmbralDia.Value Then Return True
+        Dim Mensaje As String = mvarCadenaTraduccion(410).Replace("5", mvarSaltoUmbralesNocheDia)
+        If EsFichero Then Return MsgBoxOni(Mensaje & vbCrLf & vbCrLf & mvarCadenaTraduccion(621), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes
         MsgBoxOni(Mensaje, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         Return False
     End Function
