@@ -103,6 +103,38 @@ Public Class ConfiguracionTests
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The MF20's PRO write (MBL160, green, level 2): the Control-LED value the intensity table gives passes
+    ''' the page's check, goes to the MF20 stand-in and the main read brings the body, colour and level back.
+    ''' </summary>
+    <Fact>
+    Public Sub LaConfiguracionProMF20SeEscribeYSeLeeDeVuelta()
+        EnPaginaPro(Sub(f)
+                        Dispositivo.Familia(4)
+                        Dispositivo.Conectar("MF20", 19401)
+                        Try
+                            Dispositivo.ConfiguracionEscribible()
+                            EnUI(Sub()
+                                     f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
+                                     f.cmbConfProColor.SelectedIndex = 1
+                                     f.cmbConfProDivergencia.SelectedItem = "5"
+                                     f.nudConfNivel.Value = 2
+                                     Mensajes.Clear()
+                                     f.btnConfigProEscribirBaliza.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(406), Mensajes)
+                                     f.cmbConfProPanelesSolares.SelectedItem = "MBL400C"
+                                     f.cmbConfProColor.SelectedIndex = 0
+                                     f.txtProMF20ControlLED.Text = ""
+                                     Programa().btnLeerBaliza.PerformClick()
+                                     Assert.Equal("MBL160/1/2/In", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.nudConfNivel.Value & "/" & f.txtProMF20ControlLED.Text)
+                                 End Sub)
+                        Finally
+                            Dispositivo.Desconectar()
+                            Dispositivo.Familia(1)
+                        End Try
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub LasTablasDeCalculoSeEscribenEnLaBaliza()
         EnPaginaPro(Sub(f)
@@ -216,9 +248,14 @@ Public Class ConfiguracionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The read frames of two groups, then the write frame of the Iridium group (7, address 19341) built from the
+    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32.
+    ''' </summary>
     <Fact>
-    Public Sub ExportarSbdDeLecturaEscribeElFicheroDeLosGruposMarcados()
+    Public Sub ExportarSbdEscribeElFicheroDeLosGruposMarcados()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".sbd")
+        Dim escritura As String = fichero.Replace(".sbd", "_w.sbd")
         Try
             EnPaginaPro(Sub(f)
                             EnUI(Sub()
@@ -234,12 +271,25 @@ Public Class ConfiguracionTests
                                      f.btnExportarSBD.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
                                      Assert.Equal(26, IO.File.ReadAllBytes(fichero).Length)
-                                     f.cmbConfProSbd.CheckedItems.Clear()
+
+                                     fIridium.nudIridiumCantidadSbdDia.Value = 5
+                                     fIridium.nudIridiumNumEstacion.Value = 300
                                      f.rbtEscribir.Checked = True
+                                     f.cmbConfProSbd.CheckedItems.Clear()
+                                     f.cmbConfProSbd.CheckedItems.Add(grupos(7))
+                                     Mensajes.Clear()
+                                     ResponderDialogo(escritura)
+                                     f.btnExportarSBD.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                     Dim b As Byte() = IO.File.ReadAllBytes(escritura)
+                                     Assert.Equal(46, b.Length)
+                                     Assert.Equal({5, 1, 44}, {b(11 + 2), b(11 + 31), b(11 + 32)}.Select(Function(x) CInt(x)))
+                                     f.cmbConfProSbd.CheckedItems.Clear()
                                  End Sub)
                         End Sub)
         Finally
             IO.File.Delete(fichero)
+            IO.File.Delete(escritura)
         End Try
     End Sub
 
