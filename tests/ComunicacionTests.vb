@@ -47,62 +47,58 @@ Public Class ComunicacionTests
     ''' what the page held before (a freshly started program's), then read: the channel and every setting come back,
     ''' and the read shows only its own message. Settings go as control and value: a String is its text, a Boolean its
     ''' tick, an Integer its item and a Decimal or Date its value. The page is given back what it held. With pro, in the
-    ''' PRO mode: what the logo's password check sets on success, left with the logo's double-click.
+    ''' PRO mode (RitmosTests.EnModoPro).
     ''' </summary>
     Private Shared Sub IdaYVuelta(familias As Integer(), puerto As Integer, canal As Integer, ajustes As Func(Of Integer, Object()), Optional pro As Boolean = False)
         Dim main As frmMain = Programa()
         For Each tipo In familias
             Dispositivo.Familia(tipo)
             Dispositivo.Conectar(If(tipo = 4, "MF20", "360"), puerto + tipo)
-            Dim tipoUsuario As Integer = MySettings.TipoUsuario
-            If pro Then
-                EnUI(Sub()
-                         mvarModoUsuario = MODO_USUARIO.TELSAREX
-                         GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, Nothing)
-                     End Sub)
-            End If
-            Dim pares As Object() = EnUI(Function() ajustes(tipo))
-            Dim controles = Enumerable.Range(0, pares.Length \ 2).Select(Function(i) CType(pares(2 * i), Control)).ToArray()
-            Dim propiedad = Function(i As Integer) If(TypeOf pares(2 * i + 1) Is String, "Text", If(TypeOf pares(2 * i + 1) Is Boolean, "Checked", If(TypeOf pares(2 * i + 1) Is Integer, "SelectedIndex", "Value")))
-            Dim valores = Function() EnUI(Function() controles.Select(Function(c, i) c.Name & "=" & CStr(CallByName(c, propiedad(i), CallType.Get))).ToArray())
-            Dim poner = Sub(v As Object()) EnUI(Sub()
-                                                    For i = 0 To controles.Length - 1
-                                                        CallByName(controles(i), propiedad(i), CallType.Let, v(i))
-                                                    Next
-                                                End Sub)
-            Dim antes As Object() = Nothing
             Try
-                EnUI(Sub()
-                         main.btnLeerBaliza.PerformClick()
-                         ElegirCanal(canal)
-                     End Sub)
-                ConfiguracionEscribible()
-                antes = EnUI(Function() controles.Select(Function(c, i) CallByName(c, propiedad(i), CallType.Get)).ToArray())
-                poner(Enumerable.Range(0, controles.Length).Select(Function(i) pares(2 * i + 1)).ToArray())
-                Dim esperado = valores()
-                Mensajes.Clear()
-                EnUI(Sub() main.btnEscribirBaliza.PerformClick())
-                Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
-                poner(antes)
-                Mensajes.Clear()
-                EnUI(Sub() main.btnLeerBaliza.PerformClick())
-                ' Apart from the rhythm page's own checks: the personal rhythm rows the blank stand-in never held (452), and
-                ' on the MF20 the intensity table looked up before the level is read (485).
-                Assert.Equal({mvarCadenaTraduccion(444)}, Mensajes.Where(Function(m) Not m.StartsWith(mvarCadenaTraduccion(452)) AndAlso m <> mvarCadenaTraduccion(485)))
-                Assert.Equal(canal, EnUI(Function() fComunicacion.cmbComPuertoTelemando.SelectedIndex))
-                Assert.Equal(esperado, valores())
+                If pro Then RitmosTests.EnModoPro(Sub() UnaVuelta(main, tipo, canal, ajustes)) Else UnaVuelta(main, tipo, canal, ajustes)
             Finally
-                If antes IsNot Nothing Then poner(antes)
-                If pro Then
-                    EnUI(Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main.picLogoTelsarex, {EventArgs.Empty}))
-                    MySettings.TipoUsuario = tipoUsuario
-                    MySettings.Save()
-                End If
                 Dispositivo.Desconectar()
                 EnUI(Sub() ElegirCanal(0))
                 Dispositivo.Familia(1)
             End Try
         Next
+    End Sub
+
+    ''' <summary>The round trip of IdaYVuelta in one family, the beacon joined.</summary>
+    Private Shared Sub UnaVuelta(main As frmMain, tipo As Integer, canal As Integer, ajustes As Func(Of Integer, Object()))
+        Dim pares As Object() = EnUI(Function() ajustes(tipo))
+        Dim controles = Enumerable.Range(0, pares.Length \ 2).Select(Function(i) CType(pares(2 * i), Control)).ToArray()
+        Dim propiedad = Function(i As Integer) If(TypeOf pares(2 * i + 1) Is String, "Text", If(TypeOf pares(2 * i + 1) Is Boolean, "Checked", If(TypeOf pares(2 * i + 1) Is Integer, "SelectedIndex", "Value")))
+        Dim valores = Function() EnUI(Function() controles.Select(Function(c, i) c.Name & "=" & CStr(CallByName(c, propiedad(i), CallType.Get))).ToArray())
+        Dim poner = Sub(v As Object()) EnUI(Sub()
+                                                For i = 0 To controles.Length - 1
+                                                    CallByName(controles(i), propiedad(i), CallType.Let, v(i))
+                                                Next
+                                            End Sub)
+        Dim antes As Object() = Nothing
+        Try
+            EnUI(Sub()
+                     main.btnLeerBaliza.PerformClick()
+                     ElegirCanal(canal)
+                 End Sub)
+            ConfiguracionEscribible()
+            antes = EnUI(Function() controles.Select(Function(c, i) CallByName(c, propiedad(i), CallType.Get)).ToArray())
+            poner(Enumerable.Range(0, controles.Length).Select(Function(i) pares(2 * i + 1)).ToArray())
+            Dim esperado = valores()
+            Mensajes.Clear()
+            EnUI(Sub() main.btnEscribirBaliza.PerformClick())
+            Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+            poner(antes)
+            Mensajes.Clear()
+            EnUI(Sub() main.btnLeerBaliza.PerformClick())
+            ' Apart from the rhythm page's own checks: the personal rhythm rows the blank stand-in never held (452), and
+            ' on the MF20 the intensity table looked up before the level is read (485).
+            Assert.Equal({mvarCadenaTraduccion(444)}, Mensajes.Where(Function(m) Not m.StartsWith(mvarCadenaTraduccion(452)) AndAlso m <> mvarCadenaTraduccion(485)))
+            Assert.Equal(canal, EnUI(Function() fComunicacion.cmbComPuertoTelemando.SelectedIndex))
+            Assert.Equal(esperado, valores())
+        Finally
+            If antes IsNot Nothing Then poner(antes)
+        End Try
     End Sub
 
     ''' <summary>

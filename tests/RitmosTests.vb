@@ -107,7 +107,7 @@ Public Class RitmosTests
     End Sub
 
     ''' <summary>Runs a job behind the logo password as the check leaves it on success, and leaves PRO mode again as the logo's double-click does.</summary>
-    Private Shared Sub EnModoPro(a As Action)
+    Friend Shared Sub EnModoPro(a As Action)
         Dim main As frmMain = Programa()
         Dim estaba As Boolean = EnUI(Function() mvarModoUsuario = MODO_USUARIO.BASICO)
         Try
@@ -328,47 +328,51 @@ Public Class RitmosTests
     Public Sub RitmosEscritosEnLaBalizaSeLeenIguales(tipo As Integer, modelo As String, puerto As Integer)
         Programa()
         Dispositivo.Familia(tipo)
-        CargarVersion()
-        EnModoPro(Sub()
-                      Dispositivo.Conectar(modelo, puerto)
-                      Try
-                          Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
-                          Dim escrita As String = EnUI(tabla)
-                          ' The standard table (PRO panel) written, then read back: the rows the beacon returns are the file's.
-                          EnUI(Sub()
-                                   Mensajes.Clear()
-                                   fRitmos.btnRitmosEscribirRitimosEnDispositivo.PerformClick()
-                               End Sub)
-                          Assert.True(Esperar(Function() Mensajes.Contains(mvarCadenaTraduccion(462))))
-                          EnUI(Sub()
-                                   fRitmos.dgvRitmos("cNombre", 8).Value = "Otro"
-                                   Mensajes.Clear()
-                                   fRitmos.btnRitmosLeerRitmosDeDispositivo.PerformClick()
-                               End Sub)
-                          ' The read ends with message 452 for the stand-in's rows past the 12 written (read as row 0).
-                          Assert.True(Esperar(Function() Mensajes.Count > 0))
-                          Assert.DoesNotContain(mvarCadenaTraduccion(480), Mensajes)
-                          Assert.Equal(escrita, EnUI(tabla))
-                          ' The personal rhythms (edit panel) written, changed here, and read back as written.
-                          EnUI(Sub()
-                                   fRitmos.btnRitmosPersonalesEdicion.PerformClick()
-                                   Mensajes.Clear()
-                                   fRitmos.btnRitmosPersonalesEscribirEnDispositivo.PerformClick()
-                               End Sub)
-                          Assert.True(Esperar(Function() Mensajes.Contains(mvarCadenaTraduccion(461))))
-                          EnUI(Sub()
-                                   fRitmos.dgvRitmos("cNombre", 1).Value = "Otro"
-                                   Mensajes.Clear()
-                                   fRitmos.btnRitmosPersonalesLeerDeDispositivo.PerformClick()
-                               End Sub)
-                          Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro"))
-                          Assert.Equal(escrita, EnUI(tabla))
-                          EnUI(Sub() fRitmos.btnCerrar2.PerformClick())
-                      Finally
-                          Dispositivo.Desconectar()
-                          If tipo <> 1 Then VolverA360()
-                      End Try
-                  End Sub)
+        Try
+            CargarVersion()
+            EnModoPro(Sub()
+                          Dispositivo.Conectar(modelo, puerto)
+                          Try
+                              Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
+                              Dim escrita As String = EnUI(tabla)
+                              ' The standard table (PRO panel) written, then read back: the rows the beacon returns are the file's.
+                              EnUI(Sub()
+                                       Mensajes.Clear()
+                                       fRitmos.btnRitmosEscribirRitimosEnDispositivo.PerformClick()
+                                   End Sub)
+                              Assert.True(Esperar(Function() Mensajes.Contains(mvarCadenaTraduccion(462))))
+                              EnUI(Sub()
+                                       fRitmos.dgvRitmos("cNombre", 8).Value = "Otro"
+                                       Mensajes.Clear()
+                                       fRitmos.btnRitmosLeerRitmosDeDispositivo.PerformClick()
+                                   End Sub)
+                              ' The read ends with message 452 for the stand-in's rows past the 12 written (read as row 0).
+                              Assert.True(Esperar(Function() Mensajes.Count > 0))
+                              Assert.DoesNotContain(mvarCadenaTraduccion(480), Mensajes)
+                              Assert.Equal(escrita, EnUI(tabla))
+                              ' The personal rhythms (edit panel) written, changed here, and read back as written.
+                              EnUI(Sub()
+                                       fRitmos.btnRitmosPersonalesEdicion.PerformClick()
+                                       Mensajes.Clear()
+                                       fRitmos.btnRitmosPersonalesEscribirEnDispositivo.PerformClick()
+                                   End Sub)
+                              Assert.True(Esperar(Function() Mensajes.Contains(mvarCadenaTraduccion(461))))
+                              EnUI(Sub()
+                                       fRitmos.dgvRitmos("cNombre", 1).Value = "Otro"
+                                       Mensajes.Clear()
+                                       fRitmos.btnRitmosPersonalesLeerDeDispositivo.PerformClick()
+                                   End Sub)
+                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro"))
+                              Assert.Equal(escrita, EnUI(tabla))
+                              EnUI(Sub() fRitmos.btnCerrar2.PerformClick())
+                          Finally
+                              Dispositivo.Desconectar()
+                          End Try
+                      End Sub)
+        Finally
+            ' After the PRO mode is left: the selector it goes through takes the saved user type again.
+            If tipo <> 1 Then VolverA360()
+        End Try
     End Sub
 
 End Class
