@@ -335,6 +335,9 @@ Public Class RitmosTests
                           Try
                               Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
                               Dim escrita As String = EnUI(tabla)
+                              ' A read pumps messages while it waits for the beacon, so a test call can land inside it: the
+                              ' test goes on once it has ended, or its frames go out after the link is closed.
+                              Dim leyendo As Func(Of Boolean) = Function() New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "Lectura_Ritmos_DesdeDispositivo")
                               ' The standard table (PRO panel) written, then read back: the rows the beacon returns are the file's.
                               EnUI(Sub()
                                        Mensajes.Clear()
@@ -347,7 +350,7 @@ Public Class RitmosTests
                                        fRitmos.btnRitmosLeerRitmosDeDispositivo.PerformClick()
                                    End Sub)
                               ' The read ends with message 452 for the stand-in's rows past the 12 written (read as row 0).
-                              Assert.True(Esperar(Function() Mensajes.Count > 0))
+                              Assert.True(Esperar(Function() Mensajes.Count > 0 AndAlso Not leyendo()))
                               Assert.DoesNotContain(mvarCadenaTraduccion(480), Mensajes)
                               Assert.Equal(escrita, EnUI(tabla))
                               ' The personal rhythms (edit panel) written, changed here, and read back as written.
@@ -362,7 +365,7 @@ Public Class RitmosTests
                                        Mensajes.Clear()
                                        fRitmos.btnRitmosPersonalesLeerDeDispositivo.PerformClick()
                                    End Sub)
-                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro"))
+                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro" AndAlso Not leyendo()))
                               Assert.Equal(escrita, EnUI(tabla))
                               EnUI(Sub() fRitmos.btnCerrar2.PerformClick())
                           Finally

@@ -194,7 +194,8 @@ Public Class SeleccionTests
                                  Dim t As New Timer With {.Interval = 100}
                                  AddHandler t.Tick, Sub()
                                                         Dim d As frmDownload = Application.OpenForms.OfType(Of frmDownload).FirstOrDefault()
-                                                        If d IsNot Nothing AndAlso d.Visible Then
+                                                        ' Its Load is still on the stack while the box it shows (585) waits for its answer.
+                                                        If d IsNot Nothing AndAlso d.Visible AndAlso Not New StackTrace().GetFrames().Any(Function(m) m.GetMethod().Name = "frmDownload_Load") Then
                                                             t.Stop()
                                                             notas = d.RichTextBox1.Text & "|" & d.lblVersion.Text
                                                             Try
