@@ -109,16 +109,20 @@ Public Class ComunicacionTests
         Return If(tipo = 1, {control, texto}, {})
     End Function
 
-    ''' <summary>AIS, in both families: on, message 6 and its type, the lighting zone, the inputs and, on the MF20, the station.</summary>
+    ''' <summary>
+    ''' AIS, in both families and in the PRO mode, which writes the AIS type too: on, message 6 and its type, the lighting
+    ''' zone, the inputs and, on the MF20, the station.
+    ''' </summary>
     <Fact>
     Public Sub ElAisSeEscribeYSeLee()
         IdaYVuelta({1, 4}, 19310, 1, Function(tipo) New Object() {
             fComunicacion.chkAISactivado, True, fComunicacion.chkComMsg6, True, fComunicacion.cmbComAisTipoMsg6s, 1,
+            fComunicacion.cmbComAisTipoAIS_ReadOnly, 2,
             fComunicacion.chkComZonaBalizaje, True,
             fComunicacion.cmbAisExt1_Funcionalidad, 1, fComunicacion.cmbAisExt1_Modo, 1, fComunicacion.nudAisExt1_Temp, 25.5D,
             fComunicacion.nudAisExt1_TempMinutos, 37D, fComunicacion.txtAisExt1_Nombre, "PUERTA",
             fComunicacion.cmbAisExt3_Funcionalidad, 2, fComunicacion.nudAisExt3_Temp, 3.2D, fComunicacion.txtAisExt3_Nombre, "TAPA"}.
-            Concat(If(tipo = 4, {fComunicacion.nudAisNumEstacion, 1234D}, {})).ToArray())
+            Concat(If(tipo = 4, {fComunicacion.nudAisNumEstacion, 1234D}, {})).ToArray(), True)
     End Sub
 
     ''' <summary>GSM, on the 360 (the MF20's firmware lacks it): module, inputs, station, SMS, ON/OFF, SIM, GPRS, a recipient and a state.</summary>

@@ -105,7 +105,8 @@ Public Class ConfiguracionTests
 
     ''' <summary>
     ''' The MF20's PRO write (MBL160, green, level 2): the Control-LED value the intensity table gives passes
-    ''' the page's check, goes to the MF20 stand-in and the main read brings the body, colour and level back.
+    ''' the page's check, goes to the MF20 stand-in and the main read brings the body, colour and level back,
+    ''' and the status refresh keeps them.
     ''' </summary>
     <Fact>
     Public Sub LaConfiguracionProMF20SeEscribeYSeLeeDeVuelta()
@@ -127,6 +128,11 @@ Public Class ConfiguracionTests
                                      f.txtProMF20ControlLED.Text = ""
                                      Programa().btnLeerBaliza.PerformClick()
                                      Assert.Equal("MBL160/1/2/In", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.nudConfNivel.Value & "/" & f.txtProMF20ControlLED.Text)
+                                     ' The status refresh repeats the body, colour, divergence and level the beacon holds.
+                                     Mensajes.Clear()
+                                     Programa().btnRefrescarEstado.PerformClick()
+                                     Assert.Equal({mvarCadenaTraduccion(446)}, Mensajes)
+                                     Assert.Equal("MBL160/1/5/2", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.cmbConfProDivergencia.Text & "/" & f.nudConfNivel.Value)
                                  End Sub)
                         Finally
                             Dispositivo.Desconectar()

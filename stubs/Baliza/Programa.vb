@@ -177,7 +177,8 @@ Module Programa
     End Function
 
     ' Estado (lectura con longitud 0). El 15 lleva fecha UTC y local, firmware en 53 y hardware en 59 (como los busca
-    ' EnviarTrama_WHO), emergencia y fotocélula; el 2 tiene 14 datos (trama de 27 bytes, ESTADO_EXTRAS del MF20).
+    ' EnviarTrama_WHO), emergencia, fotocélula y la versión de la tabla de ritmos; el 2 tiene 14 datos (trama de 27 bytes,
+    ' ESTADO_EXTRAS del MF20). Lo configurable sale de la memoria, de donde lo deja la escritura del programa.
     Private Function Estado(subcomando As Byte) As Byte()
         Dim e(If(subcomando = 2, 13, 100)) As Byte
         If subcomando = 15 Then
@@ -188,10 +189,17 @@ Module Programa
             PosicionGps.CopyTo(e, 25)
             e(54) = Emergencia
             e(55) = If(TestLuminoso, CByte(6), ModoFotocelula)
+            e(92) = Memoria(&H17F)
         ElseIf subcomando = 2 Then
-            ' ESTADO_EXTRAS: emergencia y modo de fotocélula tras panel, color y divergencia.
+            ' ESTADO_EXTRAS: panel, color y divergencia (bytes 0 a 2 del bloque PRO), emergencia, modo de fotocélula y, en
+            ' la MF20, el nivel (byte 7 del bloque).
+            Array.Copy(Memoria, 0, e, 0, 3)
             e(3) = Emergencia
             e(4) = If(TestLuminoso, CByte(6), ModoFotocelula)
+            If Modelo = "MF20" Then e(13) = Memoria(7)
+        ElseIf subcomando = 10 Then
+            ' ESTADO_AIS: tras ROE, firmware y número de serie, el tipo de AIS, que la escritura deja en 19330.
+            e(38) = Memoria(19330)
         ElseIf subcomando = 3 Then
             ' PARAM_TEST: PWM aplicado en 34; en la 360, modo de fotocélula en 44 (6 = test luminoso, Rellenar_Controles_TEST).
             If TestLuminoso Then e(34) = PwmTest
