@@ -346,8 +346,10 @@ Public Class RitmosTests
                                        Mensajes.Clear()
                                        fRitmos.btnRitmosLeerRitmosDeDispositivo.PerformClick()
                                    End Sub)
-                              ' The read ends with message 452 for the stand-in's rows past the 12 written (read as row 0).
-                              Assert.True(Esperar(Function() Mensajes.Count > 0))
+                              ' The shipped table is of version 2: the read fetches its 12 rows in use, none in error (452).
+                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 8).Value) <> "Otro" AndAlso
+                                                      Not New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "Lectura_Ritmos_DesdeDispositivo")))
+                              Assert.DoesNotContain(Mensajes, Function(m) m.StartsWith(mvarCadenaTraduccion(452)))
                               Assert.DoesNotContain(mvarCadenaTraduccion(480), Mensajes)
                               Assert.Equal(escrita, EnUI(tabla))
                               ' The personal rhythms (edit panel) written, changed here, and read back as written.
