@@ -303,19 +303,21 @@ Partial Module ModConstantes
     End Enum
 
     ' Índice de cmbConfProColor; el nombre es la columna 0 de la tabla de intensidades
+    ' (el orden de Actualizar_ImagenColor); el 5 del 360 es el blanco del modo naufragio
     Public Enum COLOR_DESTELLADOR
-        ROJO
-        VERDE
-        AZUL
         BLANCO
+        VERDE
+        ROJO
         AMARILLO
+        AZUL
+        BLANCO_NAUFRAGIO
     End Enum
 
     Public Enum COLOR_DESTELLADOR_MF20
-        ROJO
-        VERDE
-        AZUL
         BLANCO
+        VERDE
+        ROJO
+        AMARILLO
         SECTORES
         PEL
     End Enum

@@ -30,7 +30,7 @@ Public Class ConfiguracionTests
 
     ''' <summary>Body M, red, divergence 10: a row of the shipped intensity table (75 cd).</summary>
     Private Shared Sub CuerpoM(f As frmConfiguracion)
-        f.cmbConfProColor.SelectedIndex = 0
+        f.cmbConfProColor.SelectedIndex = 2
         f.cmbConfProDivergencia.SelectedItem = "10"
         f.cmbConfProPanelesSolares.SelectedIndex = 2
     End Sub
@@ -243,6 +243,44 @@ Public Class ConfiguracionTests
                                      Assert.Equal(esperado, f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.Text & "/" & f.cmbConfProDivergencia.Text)
                                  End Sub)
                         End Sub)
+        Finally
+            IO.File.Delete(fichero)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The colours in the order Actualizar_ImagenColor gives their icons: each shows its own name and takes its Io from
+    ''' its own rows of the intensity table (body S, 5 degrees; blue and the shipwreck white have none). The main
+    ''' window's file keeps the colour by its name (frmMain.8.vb:73), so one saved with blue reopens with blue.
+    ''' </summary>
+    <Fact>
+    Public Sub CadaColorMuestraSuNombreTomaSusFilasYVuelveDelFichero()
+        Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".telsarex")
+        Dispositivo.Familia(1)
+        Try
+            RitmosTests.EnModoPro(Sub()
+                                      EnUI(Sub()
+                                               Dim main As frmMain = Programa()
+                                               main.btnConfiguracion.PerformClick()
+                                               Dim nombres = If(mvarIdiomaActual = "ESP", {"Blanco", "Verde", "Rojo", "Amarillo", "Azul", "Blanco (naufragio)"}, {"White", "Green", "Red", "Yellow", "Blue", "White (shipwreck)"})
+                                               fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 0
+                                               fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
+                                               For c = 0 To 5
+                                                   fConfiguracion.cmbConfProColor.SelectedIndex = c
+                                                   Assert.Equal(nombres(c) & "/" & {150, 90, 75, 60, 0, 0}(c), main.txtMainColor.Text & "/" & fConfiguracion.lblIoMaxima.Text)
+                                               Next
+                                               fConfiguracion.cmbConfProColor.SelectedIndex = 4
+                                               fFotocelula.nudFotoUmbralDia.Value = fFotocelula.nudFotoUmbralNoche.Value + 7
+                                               Mensajes.Clear()
+                                               ResponderDialogo(fichero)
+                                               main.btnEscribirFichero.PerformClick()
+                                               Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                               fConfiguracion.cmbConfProColor.SelectedIndex = 2
+                                               ResponderDialogo(fichero)
+                                               main.btnLeerFichero.PerformClick()
+                                               Assert.Equal(4, fConfiguracion.cmbConfProColor.SelectedIndex)
+                                           End Sub)
+                                  End Sub)
         Finally
             IO.File.Delete(fichero)
         End Try

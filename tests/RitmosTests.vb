@@ -29,7 +29,7 @@ Public Class RitmosTests
     Private Shared Sub Lampara360()
         fConfiguracion.nudConfProFpwm.Value = 1                               ' a read of the blank beacon leaves 0
         fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 0
-        fConfiguracion.cmbConfProColor.SelectedIndex = 0
+        fConfiguracion.cmbConfProColor.SelectedIndex = 2
         fConfiguracion.cmbConfProDivergencia.SelectedItem = "10"               ' the page's handler shows the filter
         fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
     End Sub
@@ -41,7 +41,7 @@ Public Class RitmosTests
                  Assert.True(fRitmos.ComprobarExistenciaTablasCalculosRitmos())
                  Assert.Equal({1, 5, 15, 37, 77, 150, 277, 488, 835, 1393}, vCandelasEfectivasMin)
                  Assert.Equal(2300, vCandelasEfectivasMax.Last)
-                 Assert.Equal(75, fRitmos.GetIoMaxBaliza(0, 0, "5"))          ' S, ROJO, 5 degrees
+                 Assert.Equal(75, fRitmos.GetIoMaxBaliza(0, 2, "5"))          ' S, ROJO, 5 degrees
                  Assert.Equal(0, fRitmos.GetIoMaxBaliza(0, 0, "8"))           ' a combination the table lacks
              End Sub)
     End Sub
@@ -157,7 +157,7 @@ Public Class RitmosTests
                           EnUI(Sub()
                                    fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
-                                   fConfiguracion.cmbConfProColor.SelectedIndex = 0    ' red
+                                   fConfiguracion.cmbConfProColor.SelectedIndex = 2    ' red
                                    fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
                                    fRitmos.nudRitmoSeleccionado.Value = 9
                                    fRitmos.nudRitmoAlcanceMillas.Value = 5              ' 77 cd
@@ -277,7 +277,7 @@ Public Class RitmosTests
                                    mvarModificandoUsuario = True
                                    fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MCL400P"
-                                   fConfiguracion.cmbConfProColor.SelectedIndex = 0
+                                   fConfiguracion.cmbConfProColor.SelectedIndex = 2
                                    fConfiguracion.cmbConfProDivergencia.SelectedItem = "2"
                                    fRitmos.nudRitmoSeleccionado.Value = 9
                                    fRitmos.nudRitmoAlcanceMillas.Value = 5
