@@ -262,7 +262,7 @@ Public Class ConfiguracionTests
                                       EnUI(Sub()
                                                Dim main As frmMain = Programa()
                                                main.btnConfiguracion.PerformClick()
-                                               Dim nombres = If(mvarIdiomaActual = "ESP", {"Blanco", "Verde", "Rojo", "Amarillo", "Azul", "Blanco (naufragio)"}, {"White", "Green", "Red", "Yellow", "Blue", "White (shipwreck)"})
+                                               Dim nombres = If(mvarIdiomaActual = "ESP", {"Blanco", "Verde", "Rojo", "Amarillo", "Azul", "Naufragio"}, {"White", "Green", "Red", "Yellow", "Blue", "Shipwreck"})
                                                fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 0
                                                fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
                                                For c = 0 To 5
