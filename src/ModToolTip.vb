@@ -781,7 +781,7 @@ Module ModToolTip
             .Label25.Text = mvarCadenaTraduccion(598)
             ' "MONITOREO"
             .Label20.Text = mvarCadenaTraduccion(600)
-            ' "Sincronización"
+            ' "Contraseña"
             .Label23.Text = mvarCadenaTraduccion(643)
             ' "Monitoreo"
             .Label21.Text = mvarCadenaTraduccion(644)
@@ -949,7 +949,7 @@ Module ModToolTip
             .Label25.Text = mvarCadenaTraduccion(598)
             ' "MONITOREO"
             .Label20.Text = mvarCadenaTraduccion(600)
-            ' "Sincronización"
+            ' "Contraseña"
             .Label23.Text = mvarCadenaTraduccion(643)
             ' "Tiempo de reset Iot"
             .Label21.Text = mvarCadenaTraduccion(834) & "(min)"
