@@ -1,5 +1,10 @@
 Partial Public Class frmConfiguracion
 
+    ' Rótulos que el código no traduce ni mueve (Label5, Label19 y Label29 llevan los textos 46, 33 y 36).
+    Friend WithEvents lblTituloIoMaxima As Label
+    Friend WithEvents lblTituloRitmo23 As Label
+    Friend WithEvents lblTituloRitmo23Activo As Label
+
     'NOTA: crea y coloca los controles declarados en frmConfiguracion.vb, frmConfiguracion.Designer.vb y
     'frmConfiguracionPropiedades.Designer.vb. Textos por defecto; Inicializar_Textos_Formulario y ModToolTip los traducen.
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -22,6 +27,9 @@ Partial Public Class frmConfiguracion
         Me.Label32 = New System.Windows.Forms.Label()
         Me.cmbConfProHwLed = New Syncfusion.WinForms.ListView.SfComboBox()
         Me.Label5 = New System.Windows.Forms.Label()
+        Me.lblTituloIoMaxima = New System.Windows.Forms.Label()
+        Me.lblTituloRitmo23 = New System.Windows.Forms.Label()
+        Me.lblTituloRitmo23Activo = New System.Windows.Forms.Label()
         Me.lblIoMaxima = New System.Windows.Forms.Label()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.lblIoMinima = New System.Windows.Forms.Label()
@@ -175,6 +183,7 @@ Partial Public Class frmConfiguracion
         'gboxConfiguracion: modelo, Io, batería, panel solar, cálculos, ritmo 2/3 y opciones
         '
         Situar(Me.gboxConfiguracion, "gboxConfiguracion", Me, 6, 36, 590, 560)
+        Situar(Me.Label19, "Label19", Me.gboxConfiguracion, 15, 12, 175, 18, "ILUMINACIÓN")
         Fila(Me.Label7, "Label7", Me.cmbConfProPanelesSolares, "cmbConfProPanelesSolares", Me.gboxConfiguracion, 30, "Cuerpo / modelo", 165)
         Situar(Me.lblTipoBaliza, "lblTipoBaliza", Me.gboxConfiguracion, 365, 33, 60, 20, "")
         Me.lblTipoBaliza.Visible = False
@@ -183,7 +192,7 @@ Partial Public Class frmConfiguracion
         Fila(Me.Label33, "Label33", Me.nudConfNivel, "nudConfNivel", Me.gboxConfiguracion, 120, "Nivel")
         Rango(Me.nudConfNivel, 1, 4, 0)
         Fila(Me.Label32, "Label32", Me.cmbConfProHwLed, "cmbConfProHwLed", Me.gboxConfiguracion, 150, "Tablas HW LED", 165)
-        Fila(Me.Label5, "Label5", Me.lblIoMaxima, "lblIoMaxima", Me.gboxConfiguracion, 180, "Io máxima (cd)", 110, "0")
+        Fila(Me.lblTituloIoMaxima, "lblTituloIoMaxima", Me.lblIoMaxima, "lblIoMaxima", Me.gboxConfiguracion, 180, "Io máxima (cd)", 110, "0")
         Fila(Me.Label38, "Label38", Me.lblIoMinima, "lblIoMinima", Me.gboxConfiguracion, 203, "Io mínima (cd)", 110, "0")
         Fila(Me.Label37, "Label37", Me.nudConfProFpwm, "nudConfProFpwm", Me.gboxConfiguracion, 226, "FPWM")
         Rango(Me.nudConfProFpwm, 0, 655.35D, 2, 0.1D, 1)
@@ -192,15 +201,18 @@ Partial Public Class frmConfiguracion
         Fila(Me.Label3, "Label3", Me.txtProNsBaliza, "txtProNsBaliza", Me.gboxConfiguracion, 286, "Nº serie", 165)
         Me.txtProNsBaliza.MaxLength = 8
         Fila(Me.Label22, "Label22", Me.txtProPartNumber, "txtProPartNumber", Me.gboxConfiguracion, 316, "Part number", 165)
-        Fila(Me.Label23, "Label23", Me.nudProAlarmaBateriaOFF, "nudProAlarmaBateriaOFF", Me.gboxConfiguracion, 346, "Alarma batería OFF (V)")
+        Situar(Me.Label5, "Label5", Me.gboxConfiguracion, 15, 341, 345, 20, "UMBRALES BATERÍA")
+        Fila(Me.Label23, "Label23", Me.nudProAlarmaBateriaOFF, "nudProAlarmaBateriaOFF", Me.gboxConfiguracion, 361, "Alarma batería OFF (V)")
         Rango(Me.nudProAlarmaBateriaOFF, 0, 30, 2, 0.1D)
-        Fila(Me.Label24, "Label24", Me.nudProAlarmaBateriaON, "nudProAlarmaBateriaON", Me.gboxConfiguracion, 376, "Alarma batería ON (V)")
+        Fila(Me.Label24, "Label24", Me.nudProAlarmaBateriaON, "nudProAlarmaBateriaON", Me.gboxConfiguracion, 388, "Alarma batería ON (V)")
         Rango(Me.nudProAlarmaBateriaON, 0, 30, 2, 0.1D)
-        Fila(Me.Label21, "Label21", Me.nudProTiempoAutoSleep, "nudProTiempoAutoSleep", Me.gboxConfiguracion, 406, "Tiempo auto sleep")
+        Situar(Me.Label29, "Label29", Me.gboxConfiguracion, 280, 364, 90, 45, "Nivel de tensión de alarma")
+        Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Fila(Me.Label21, "Label21", Me.nudProTiempoAutoSleep, "nudProTiempoAutoSleep", Me.gboxConfiguracion, 415, "Tiempo auto sleep")
         Rango(Me.nudProTiempoAutoSleep, 0, 65535, 0)
-        Fila(Me.Label28, "Label28", Me.nudProPanelSolarActivado, "nudProPanelSolarActivado", Me.gboxConfiguracion, 436, "Panel solar activado (V)")
+        Fila(Me.Label28, "Label28", Me.nudProPanelSolarActivado, "nudProPanelSolarActivado", Me.gboxConfiguracion, 442, "Panel solar activado (V)")
         Rango(Me.nudProPanelSolarActivado, 0, 30, 2, 0.1D)
-        Fila(Me.Label30, "Label30", Me.nudProPanelSolarDesactivado, "nudProPanelSolarDesactivado", Me.gboxConfiguracion, 466, "Panel solar desactivado (V)")
+        Fila(Me.Label30, "Label30", Me.nudProPanelSolarDesactivado, "nudProPanelSolarDesactivado", Me.gboxConfiguracion, 469, "Panel solar desactivado (V)")
         Rango(Me.nudProPanelSolarDesactivado, 0, 30, 2, 0.1D)
         Fila(Me.Label31, "Label31", Me.nudProAlPanelSolar, "nudProAlPanelSolar", Me.gboxConfiguracion, 496, "Nivel de fotocélula (lx)")
         Rango(Me.nudProAlPanelSolar, 0, 65535, 0)
@@ -228,13 +240,13 @@ Partial Public Class frmConfiguracion
         Me.lblAvisoRevisionPuente.ForeColor = System.Drawing.Color.Red
         Me.lblAvisoRevisionPuente.Visible = False
         Situar(Me.Panel1, "Panel1", Me.gboxConfiguracion, 375, 195, 205, 105)
-        Situar(Me.Label19, "Label19", Me.Panel1, 0, 0, 175, 20, "RITMO 2/3")
+        Situar(Me.lblTituloRitmo23, "lblTituloRitmo23", Me.Panel1, 0, 0, 175, 20, "RITMO 2/3")
         Situar(Me.picRitmo23Info, "picRitmo23Info", Me.Panel1, 180, 0, 20, 20)
         Me.picRitmo23Info.Image = My.Resources.icoAweInfo
         Me.picRitmo23Info.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Dato(Me.Label29, "Label29", Me.lblProRitmo23Activo, "lblProRitmo23Activo", Me.Panel1, 25, "Activo", "0")
-        Dato(Me.Label25, "Label25", Me.lblProRitmo23Alcance, "lblProRitmo23Alcance", Me.Panel1, 50, "Alcance (MN)", "0")
-        Dato(Me.Label26, "Label26", Me.lblProRitmo23Iefectiva, "lblProRitmo23Iefectiva", Me.Panel1, 75, "I. efectiva (cd)", "0")
+        Dato(Me.lblTituloRitmo23Activo, "lblTituloRitmo23Activo", Me.lblProRitmo23Activo, "lblProRitmo23Activo", Me.Panel1, 25, "Activo", "0")
+        Dato(Me.Label26, "Label26", Me.lblProRitmo23Alcance, "lblProRitmo23Alcance", Me.Panel1, 50, "Alcance (MN)", "0")
+        Dato(Me.Label25, "Label25", Me.lblProRitmo23Iefectiva, "lblProRitmo23Iefectiva", Me.Panel1, 75, "I. efectiva (cd)", "0")
         Situar(Me.btnInfoRitmoAuxMf20, "btnInfoRitmoAuxMf20", Me.gboxConfiguracion, 550, 305, 30, 26, "i")
         Me.btnInfoRitmoAuxMf20.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Situar(Me.Panel2, "Panel2", Me.gboxConfiguracion, 375, 335, 170, 26)
