@@ -13,6 +13,9 @@ Public Class frmMsgbox
         Me.Text = mvarTitulo
         If Me.Width < Me.MinimumSize.Width Then Me.Width = Me.MinimumSize.Width
         lblCuerpo.Text = mvarCuerpo
+        ' MsgBoxOni sólo fija el ancho de los textos cortos: el alto crece hasta que caben todas sus líneas.
+        Dim alto As Integer = TextRenderer.MeasureText(mvarCuerpo, lblCuerpo.Font, New Size(lblCuerpo.Width, 0), TextFormatFlags.WordBreak).Height
+        If alto > lblCuerpo.Height Then Me.Height += alto - lblCuerpo.Height
 
         ' Critical, Question, Exclamation e Information ocupan los bits &H70 del estilo.
         Select Case mvarIcono And &H70
