@@ -1,15 +1,13 @@
 ''' <summary>
 ''' The PRO page (frmConfiguracion), the console (frmConsola) and frmInformacion's MQTT publish.
-''' The PRO page is reached behind the logo password, as the password check does on success:
-''' TELSAREX mode, Habilitar_Configuracion_PRO, then the page's menu button; the mode is given back
-''' afterwards. Each test starts from the 360 family, whatever an earlier test left.
+''' The PRO page is reached behind the logo password (RitmosTests.EnModoPro), in the family the test
+''' asks for (the 360 by default), then the page's menu button; the 360 is given back afterwards.
 ''' </summary>
 Public Class ConfiguracionTests
 
-    Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion))
+    Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion), Optional familia As Integer = 1)
         Dim main As frmMain = Programa()
-        Dispositivo.Familia(1)
-        Dim modo As MODO_USUARIO = EnUI(Function() mvarModoUsuario)
+        Dispositivo.Familia(familia)
         ' A rhythm-table load queued by an earlier family switch or read (frmRitmos.5.vb
         ' RellenarGridRitmos_ConFormateo) gives the buttons back the state it found, which may be
         ' "off" while another action ran: let it end, then enable them as every finished action does.
@@ -17,14 +15,14 @@ Public Class ConfiguracionTests
         EnUI(Sub()
                  Application.DoEvents()
                  HabilitarBotones(True)
-                 mvarModoUsuario = MODO_USUARIO.TELSAREX
-                 GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
-                 main.btnConfiguracion.PerformClick()
              End Sub)
         Try
-            accion(fConfiguracion)
+            RitmosTests.EnModoPro(Sub()
+                                      EnUI(Sub() main.btnConfiguracion.PerformClick())
+                                      accion(fConfiguracion)
+                                  End Sub)
         Finally
-            EnUI(Sub() mvarModoUsuario = modo)
+            Dispositivo.Familia(1)
         End Try
     End Sub
 
@@ -110,7 +108,6 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub LaConfiguracionProMF20SeEscribeYSeLeeDeVuelta()
         EnPaginaPro(Sub(f)
-                        Dispositivo.Familia(4)
                         Dispositivo.Conectar("MF20", 19401)
                         Try
                             Dispositivo.ConfiguracionEscribible()
@@ -130,9 +127,8 @@ Public Class ConfiguracionTests
                                  End Sub)
                         Finally
                             Dispositivo.Desconectar()
-                            Dispositivo.Familia(1)
                         End Try
-                    End Sub)
+                    End Sub, 4)
     End Sub
 
     <Fact>
@@ -301,24 +297,19 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub LaCuentaDeMensajesSbdDeLaMF20IncluyeSusGruposPropios()
         EnPaginaPro(Sub(f)
-                        Dispositivo.Familia(4)
-                        Try
-                            EnUI(Sub()
-                                     Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
-                                     Assert.Equal(17, grupos.Count)
-                                     fConfiguracion.rbtEscribir.Checked = True
-                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
-                                     For Each i As Integer In {11, 12, 13, 14, 15, 16}
-                                         fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(i))
-                                     Next
-                                     fConfiguracion.CalcularNumMngSbdNecesarios()
-                                     Assert.Equal(mvarCadenaTraduccion(737) & " (2)", fConfiguracion.btnExportarSBD.Text)
-                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
-                                 End Sub)
-                        Finally
-                            Dispositivo.Familia(1)
-                        End Try
-                    End Sub)
+                        EnUI(Sub()
+                                 Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
+                                 Assert.Equal(17, grupos.Count)
+                                 fConfiguracion.rbtEscribir.Checked = True
+                                 fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                                 For Each i As Integer In {11, 12, 13, 14, 15, 16}
+                                     fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(i))
+                                 Next
+                                 fConfiguracion.CalcularNumMngSbdNecesarios()
+                                 Assert.Equal(mvarCadenaTraduccion(737) & " (2)", fConfiguracion.btnExportarSBD.Text)
+                                 fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                             End Sub)
+                    End Sub, 4)
     End Sub
 
     <Fact>

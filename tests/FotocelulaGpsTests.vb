@@ -46,12 +46,9 @@ Public Class FotocelulaGpsTests
     Public Sub ExportarSbdDeEscrituraLlevaLosValoresDeFotocelulaYGps()
         Dim main As frmMain = Programa()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "tel2_" & Guid.NewGuid().ToString("N") & ".sbd")
-        Dim modo As MODO_USUARIO = EnUI(Function() mvarModoUsuario)
         Try
-            EnUI(Sub()
-                     ' Behind the logo password, as its check does on success.
-                     mvarModoUsuario = MODO_USUARIO.TELSAREX
-                     TelemandosTests.Llamar(main, "Habilitar_Configuracion_PRO")
+            ' Behind the logo password, as its check does on success.
+            RitmosTests.EnModoPro(Sub() EnUI(Sub()
                      main.btnConfiguracion.PerformClick()
                      fFotocelula.nudFotoUmbralDia.Value = 30
                      fFotocelula.nudFotoUmbralNoche.Value = 10
@@ -67,7 +64,7 @@ Public Class FotocelulaGpsTests
                      ResponderDialogo(fichero)
                      fConfiguracion.btnExportarSBD.PerformClick()
                      fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
-                 End Sub)
+                 End Sub))
             Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
             ' Photocell frame (address 81): mode, night, day, delay; then the GPS frame (address 151) from byte 25:
             ' zone hours + 12 and minutes (UTC -09:30), summer months, radius high byte first.
@@ -76,7 +73,6 @@ Public Class FotocelulaGpsTests
             Assert.Equal({3, 30}, b.Skip(25 + 14).Take(2).Select(Function(x) CInt(x)))
             Assert.Equal({1, 65}, b.Skip(25 + 18).Take(2).Select(Function(x) CInt(x)))
         Finally
-            EnUI(Sub() mvarModoUsuario = modo)
             IO.File.Delete(fichero)
         End Try
     End Sub

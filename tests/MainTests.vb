@@ -88,28 +88,17 @@ Public Class MainTests
     ''' </summary>
     Private Shared Sub EscribirYReleer(main As frmMain)
         Leer(main)
-        Dim modo As Integer = EnUI(Function() CInt(mvarModoUsuario))
-        Try
-            EnUI(Sub()
-                     mvarModoUsuario = MODO_USUARIO.TELSAREX
-                     GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
-                 End Sub)
-            Dispositivo.ConfiguracionEscribible()
-            Assert.True(EnUI(Function() fRitmos.dgvRitmos.RowCount >= 18))
-            Mensajes.Clear()
-            RespuestaSiNo = MsgBoxResult.Yes
-            EnUI(Sub() main.btnEscribirBaliza.PerformClick())
-            Assert.Equal({mvarCadenaTraduccion(420), mvarCadenaTraduccion(422)}, Mensajes)
-            EnUI(Sub() fInformacion.txtInfoNombre.Text = "")
-            Leer(main)
-            Assert.Equal("FARO17", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
-        Finally
-            ' Back out of PRO as the logo's double-click does, when the test found the basic mode.
-            EnUI(Sub()
-                     If modo = MODO_USUARIO.BASICO Then GetType(frmMain).GetMethod("picLogoTELSAREX_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main.picLogoTelsarex, EventArgs.Empty})
-                     mvarModoUsuario = modo
-                 End Sub)
-        End Try
+        RitmosTests.EnModoPro(Sub()
+                                  Dispositivo.ConfiguracionEscribible()
+                                  Assert.True(EnUI(Function() fRitmos.dgvRitmos.RowCount >= 18))
+                                  Mensajes.Clear()
+                                  RespuestaSiNo = MsgBoxResult.Yes
+                                  EnUI(Sub() main.btnEscribirBaliza.PerformClick())
+                                  Assert.Equal({mvarCadenaTraduccion(420), mvarCadenaTraduccion(422)}, Mensajes)
+                                  EnUI(Sub() fInformacion.txtInfoNombre.Text = "")
+                                  Leer(main)
+                                  Assert.Equal("FARO17", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
+                              End Sub)
     End Sub
 
     ' ---- the jobs ----

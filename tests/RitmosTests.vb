@@ -106,18 +106,22 @@ Public Class RitmosTests
              End Sub)
     End Sub
 
-    ''' <summary>Runs a job behind the logo password as the check leaves it on success, and leaves PRO mode again as the logo's double-click does.</summary>
+    ''' <summary>
+    ''' Runs a job behind the logo password as its check leaves things on success (frmMain.7.vb:229-233: the mode, the
+    ''' saved user type, Habilitar_Configuracion_PRO), entered after any family switch: the selector a switch goes
+    ''' through takes the mode back from the saved type. PRO mode is left again as the logo's double-click does, which
+    ''' saves the plain user type back.
+    ''' </summary>
     Friend Shared Sub EnModoPro(a As Action)
         Dim main As frmMain = Programa()
         Dim estaba As Boolean = EnUI(Function() mvarModoUsuario = MODO_USUARIO.BASICO)
         Try
-            EnUI(Sub()
-                     If estaba Then
-                         mvarModoUsuario = MODO_USUARIO.TELSAREX
-                         GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
-                     End If
-                     main.btnRitmos.PerformClick()
-                 End Sub)
+            If estaba Then EnUI(Sub()
+                                    mvarModoUsuario = MODO_USUARIO.TELSAREX
+                                    MySettings.TipoUsuario = CInt(mvarModoUsuario)
+                                    MySettings.Save()
+                                    TelemandosTests.Llamar(main, "Habilitar_Configuracion_PRO")
+                                End Sub)
             a()
         Finally
             If estaba Then EnUI(Sub() GetType(frmMain).GetMethod("picLogoTELSAREX_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {main.picLogoTelsarex, EventArgs.Empty}))
@@ -130,6 +134,7 @@ Public Class RitmosTests
         CargarVersion()
         EnModoPro(Sub()
                       EnUI(Sub()
+                               Programa().btnRitmos.PerformClick()
                                Lampara360()
                                fRitmos.nudRitmoSeleccionado.Value = 9                 ' Fl 4s: flash 0.5 s, duty 12 %
                                fRitmos.nudRitmoAlcanceMillas.Value = 3
@@ -155,6 +160,7 @@ Public Class RitmosTests
             CargarVersion()
             EnModoPro(Sub()
                           EnUI(Sub()
+                                   Programa().btnRitmos.PerformClick()
                                    fConfiguracion.nudConfProFpwm.Value = 1
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
                                    fConfiguracion.cmbConfProColor.SelectedIndex = 0    ' red
@@ -194,6 +200,7 @@ Public Class RitmosTests
             CargarVersion()
             EnModoPro(Sub()
                           EnUI(Sub()
+                                   Programa().btnRitmos.PerformClick()
                                    t = New Timer With {.Interval = 100}
                                    AddHandler t.Tick, Sub()
                                                           Dim p As frmRitmosPanel = Application.OpenForms.OfType(Of frmRitmosPanel).FirstOrDefault(Function(x) x.Visible)
@@ -273,6 +280,7 @@ Public Class RitmosTests
             CargarVersion()
             EnModoPro(Sub()
                           EnUI(Sub()
+                                   Programa().btnRitmos.PerformClick()
                                    mvarCalculoSolar_PermitidoSegunFirmware = True     ' as a firmware 3.03+ reply leaves it
                                    mvarModificandoUsuario = True
                                    fConfiguracion.nudConfProFpwm.Value = 1
@@ -331,6 +339,7 @@ Public Class RitmosTests
         Try
             CargarVersion()
             EnModoPro(Sub()
+                          EnUI(Sub() Programa().btnRitmos.PerformClick())
                           Dispositivo.Conectar(modelo, puerto)
                           Try
                               Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
