@@ -148,7 +148,8 @@ Partial Module ModConstantes
         INSTALACION = 0
         TELSAREX = 1
         TECNICO = 1
-        MSM = 2
+        ' Los campos técnicos de GSM e IoT se muestran con MSM y se escriben con TELSAREX: un solo modo PRO
+        MSM = 1
         TELLELIO = 3
     End Enum
 

@@ -66,6 +66,11 @@ Public Class ComunicacionTests
 
     ''' <summary>The round trip of IdaYVuelta in one family, the beacon joined.</summary>
     Private Shared Sub UnaVuelta(main As frmMain, tipo As Integer, canal As Integer, ajustes As Func(Of Integer, Object()))
+        EnUI(Sub()
+                 main.btnLeerBaliza.PerformClick()
+                 ElegirCanal(canal)
+             End Sub)
+        ' Taken with the channel's sub-screen shown, where the user makes them.
         Dim pares As Object() = EnUI(Function() ajustes(tipo))
         Dim controles = Enumerable.Range(0, pares.Length \ 2).Select(Function(i) CType(pares(2 * i), Control)).ToArray()
         Dim propiedad = Function(i As Integer) If(TypeOf pares(2 * i + 1) Is String, "Text", If(TypeOf pares(2 * i + 1) Is Boolean, "Checked", If(TypeOf pares(2 * i + 1) Is Integer, "SelectedIndex", "Value")))
@@ -77,10 +82,6 @@ Public Class ComunicacionTests
                                             End Sub)
         Dim antes As Object() = Nothing
         Try
-            EnUI(Sub()
-                     main.btnLeerBaliza.PerformClick()
-                     ElegirCanal(canal)
-                 End Sub)
             ConfiguracionEscribible()
             antes = EnUI(Function() controles.Select(Function(c, i) CallByName(c, propiedad(i), CallType.Get)).ToArray())
             poner(Enumerable.Range(0, controles.Length).Select(Function(i) pares(2 * i + 1)).ToArray())
@@ -151,6 +152,20 @@ Public Class ComunicacionTests
             Concat(Clave(tipo, fIridium.txtIridiumPassTelemando, "IRIDIO")).ToArray(), True)
     End Sub
 
+    ''' <summary>
+    ''' The GSM sub-screen's GPRS server, in the PRO mode that shows its box: the GSM channel on the 360 and the 4G one on
+    ''' the MF20 (which lacks GSM).
+    ''' </summary>
+    <Fact>
+    Public Sub ElServidorGprsSeEscribeYSeLee()
+        Dim servidor = Function(tipo As Integer)
+                           Assert.True(fGSM.gboxGsmPRO.Visible)
+                           Return New Object() {fGSM.txtGsmPIN, "1234", fGSM.txtGsmPUK, "12345678", fGSM.txtGsmIPservidorGPRS, "10.20.30.40", fGSM.nudGsmPuertoGprs, 5050D}
+                       End Function
+        IdaYVuelta({1}, 19390, 2, servidor, True)
+        IdaYVuelta({4}, 19390, 5, servidor, True)
+    End Sub
+
     ''' <summary>Radio, on the 360 (the MF20 refuses it): module, inputs and names, station, PIN and the coordinator's settings.</summary>
     <Fact>
     Public Sub LaRadioSeEscribeYSeLee()
@@ -179,6 +194,21 @@ Public Class ComunicacionTests
             fIOT.nudGsmExt2_Temp, 33.3D, fIOT.nudAisExt2_TempMinutos, 8D, fIOT.cmbGsmExt2_Nombre, "NIVEL", fIOT.nudGsmNumEstacion, 999D,
             fIOT.nudGsmFrecuenciaTXstatus, 24D, fIOT.nudGsmON, 20D, fIOT.nudGsmOFF, 40D, fIOT.txtGsmPIN, "1234", fIOT.txtGsmPUK, "12345678",
             fIOT.txtGsmAPN, "iot.apn", fIOT.txtGsmUsuarioGPRS, "usuario", fIOT.txtGsmPassGPRS, "secreto", fIOT.cmbGsmAutenticarAPN, 2}.Concat(Clave(tipo, fIOT.txtGsmPass, "CLAVEIOT")).ToArray())
+    End Sub
+
+    ''' <summary>
+    ''' IoT's technician tab, in both families and in the PRO mode that shows it: the server, its port, user and password,
+    ''' the MQTT path and id, SSL, the power saving and its paging times.
+    ''' </summary>
+    <Fact>
+    Public Sub LosCamposTecnicosDelIotSeEscribenYSeLeen()
+        IdaYVuelta({1, 4}, 19380, 6, Function(tipo)
+                                         Assert.True(fIOT.tabIOT_PRO.Visible)
+                                         Return New Object() {fIOT.txtGsmPIN, "1234", fIOT.txtGsmPUK, "12345678",
+            fIOT.txtGsmServ_Direccion, "mqtt.puerto.example", fIOT.nudGsmServ_Puerto, 8883D, fIOT.txtGsmServ_Usuario, "tecnico",
+            fIOT.txtGsmServ_Password, "secreto", fIOT.txtGsmServ_RutaMQTT, "faros/bocana", fIOT.txtIdMQTT, "FARO17", fIOT.chkIotSSL, True,
+            fIOT.rbtnIoT_Off, False, fIOT.rbtnIoT_Auto, True, fIOT.cmbIOTtiempoPag_eMTC, 3, fIOT.cmbIOTtiempoPag_IOT, 4, fIOT.cmbIOTtiempoDRX, 5}
+                                     End Function, True)
     End Sub
 
     ''' <summary>Modbus, on the 360 (the MF20's channel 7 is its LAN): the two inputs and their names, the id and the serial line.</summary>

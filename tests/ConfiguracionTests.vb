@@ -246,7 +246,8 @@ Public Class ConfiguracionTests
 
     ''' <summary>
     ''' The read frames of two groups, then the write frame of the Iridium group (7, address 19341) built from the
-    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32.
+    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32 and, in the PRO mode,
+    ''' the SBD frequency and the end of service (year from 2000, month, day) at 33-36.
     ''' </summary>
     <Fact>
     Public Sub ExportarSbdEscribeElFicheroDeLosGruposMarcados()
@@ -270,6 +271,8 @@ Public Class ConfiguracionTests
 
                                      fIridium.nudIridiumCantidadSbdDia.Value = 5
                                      fIridium.nudIridiumNumEstacion.Value = 300
+                                     fIridium.cmbIridiumFrecuenciaSbdDia.SelectedIndex = 2
+                                     fIridium.dtpIridium_FechaFinServicio.Value = #5/17/2031#
                                      f.rbtEscribir.Checked = True
                                      f.cmbConfProSbd.CheckedItems.Clear()
                                      f.cmbConfProSbd.CheckedItems.Add(grupos(7))
@@ -278,8 +281,8 @@ Public Class ConfiguracionTests
                                      f.btnExportarSBD.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
                                      Dim b As Byte() = IO.File.ReadAllBytes(escritura)
-                                     Assert.Equal(46, b.Length)
-                                     Assert.Equal({5, 1, 44}, {b(11 + 2), b(11 + 31), b(11 + 32)}.Select(Function(x) CInt(x)))
+                                     Assert.Equal(50, b.Length)
+                                     Assert.Equal({5, 1, 44, 2, 31, 5, 17}, {b(11 + 2), b(11 + 31), b(11 + 32), b(11 + 33), b(11 + 34), b(11 + 35), b(11 + 36)}.Select(Function(x) CInt(x)))
                                      f.cmbConfProSbd.CheckedItems.Clear()
                                  End Sub)
                         End Sub)
