@@ -1,15 +1,13 @@
 ''' <summary>
 ''' The PRO page (frmConfiguracion), the console (frmConsola) and frmInformacion's MQTT publish.
-''' The PRO page is reached behind the logo password, as the password check does on success:
-''' TELSAREX mode, Habilitar_Configuracion_PRO, then the page's menu button; the mode is given back
-''' afterwards. Each test starts from the 360 family, whatever an earlier test left.
+''' The PRO page is reached behind the logo password (RitmosTests.EnModoPro), in the family the test
+''' asks for (the 360 by default), then the page's menu button; the 360 is given back afterwards.
 ''' </summary>
 Public Class ConfiguracionTests
 
-    Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion))
+    Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion), Optional familia As Integer = 1)
         Dim main As frmMain = Programa()
-        Dispositivo.Familia(1)
-        Dim modo As MODO_USUARIO = EnUI(Function() mvarModoUsuario)
+        Dispositivo.Familia(familia)
         ' A rhythm-table load queued by an earlier family switch or read (frmRitmos.5.vb
         ' RellenarGridRitmos_ConFormateo) gives the buttons back the state it found, which may be
         ' "off" while another action ran: let it end, then enable them as every finished action does.
@@ -17,14 +15,14 @@ Public Class ConfiguracionTests
         EnUI(Sub()
                  Application.DoEvents()
                  HabilitarBotones(True)
-                 mvarModoUsuario = MODO_USUARIO.TELSAREX
-                 GetType(frmMain).GetMethod("Habilitar_Configuracion_PRO", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, Nothing)
-                 main.btnConfiguracion.PerformClick()
              End Sub)
         Try
-            accion(fConfiguracion)
+            RitmosTests.EnModoPro(Sub()
+                                      EnUI(Sub() main.btnConfiguracion.PerformClick())
+                                      accion(fConfiguracion)
+                                  End Sub)
         Finally
-            EnUI(Sub() mvarModoUsuario = modo)
+            Dispositivo.Familia(1)
         End Try
     End Sub
 
@@ -111,7 +109,6 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub LaConfiguracionProMF20SeEscribeYSeLeeDeVuelta()
         EnPaginaPro(Sub(f)
-                        Dispositivo.Familia(4)
                         Dispositivo.Conectar("MF20", 19401)
                         Try
                             Dispositivo.ConfiguracionEscribible()
@@ -136,9 +133,8 @@ Public Class ConfiguracionTests
                                  End Sub)
                         Finally
                             Dispositivo.Desconectar()
-                            Dispositivo.Familia(1)
                         End Try
-                    End Sub)
+                    End Sub, 4)
     End Sub
 
     <Fact>
@@ -294,7 +290,8 @@ Public Class ConfiguracionTests
 
     ''' <summary>
     ''' The read frames of two groups, then the write frame of the Iridium group (7, address 19341) built from the
-    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32.
+    ''' Iridium page: SBDs a day at data byte 2, the station number high byte first at 31-32 and, in the PRO mode,
+    ''' the SBD frequency and the end of service (year from 2000, month, day) at 33-36.
     ''' </summary>
     <Fact>
     Public Sub ExportarSbdEscribeElFicheroDeLosGruposMarcados()
@@ -318,6 +315,8 @@ Public Class ConfiguracionTests
 
                                      fIridium.nudIridiumCantidadSbdDia.Value = 5
                                      fIridium.nudIridiumNumEstacion.Value = 300
+                                     fIridium.cmbIridiumFrecuenciaSbdDia.SelectedIndex = 2
+                                     fIridium.dtpIridium_FechaFinServicio.Value = #5/17/2031#
                                      f.rbtEscribir.Checked = True
                                      f.cmbConfProSbd.CheckedItems.Clear()
                                      f.cmbConfProSbd.CheckedItems.Add(grupos(7))
@@ -326,8 +325,8 @@ Public Class ConfiguracionTests
                                      f.btnExportarSBD.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
                                      Dim b As Byte() = IO.File.ReadAllBytes(escritura)
-                                     Assert.Equal(46, b.Length)
-                                     Assert.Equal({5, 1, 44}, {b(11 + 2), b(11 + 31), b(11 + 32)}.Select(Function(x) CInt(x)))
+                                     Assert.Equal(50, b.Length)
+                                     Assert.Equal({5, 1, 44, 2, 31, 5, 17}, {b(11 + 2), b(11 + 31), b(11 + 32), b(11 + 33), b(11 + 34), b(11 + 35), b(11 + 36)}.Select(Function(x) CInt(x)))
                                      f.cmbConfProSbd.CheckedItems.Clear()
                                  End Sub)
                         End Sub)
@@ -345,24 +344,19 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub LaCuentaDeMensajesSbdDeLaMF20IncluyeSusGruposPropios()
         EnPaginaPro(Sub(f)
-                        Dispositivo.Familia(4)
-                        Try
-                            EnUI(Sub()
-                                     Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
-                                     Assert.Equal(17, grupos.Count)
-                                     fConfiguracion.rbtEscribir.Checked = True
-                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
-                                     For Each i As Integer In {11, 12, 13, 14, 15, 16}
-                                         fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(i))
-                                     Next
-                                     fConfiguracion.CalcularNumMngSbdNecesarios()
-                                     Assert.Equal(mvarCadenaTraduccion(737) & " (2)", fConfiguracion.btnExportarSBD.Text)
-                                     fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
-                                 End Sub)
-                        Finally
-                            Dispositivo.Familia(1)
-                        End Try
-                    End Sub)
+                        EnUI(Sub()
+                                 Dim grupos = CType(fConfiguracion.cmbConfProSbd.DataSource, List(Of String))
+                                 Assert.Equal(17, grupos.Count)
+                                 fConfiguracion.rbtEscribir.Checked = True
+                                 fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                                 For Each i As Integer In {11, 12, 13, 14, 15, 16}
+                                     fConfiguracion.cmbConfProSbd.CheckedItems.Add(grupos(i))
+                                 Next
+                                 fConfiguracion.CalcularNumMngSbdNecesarios()
+                                 Assert.Equal(mvarCadenaTraduccion(737) & " (2)", fConfiguracion.btnExportarSBD.Text)
+                                 fConfiguracion.cmbConfProSbd.CheckedItems.Clear()
+                             End Sub)
+                    End Sub, 4)
     End Sub
 
     <Fact>
