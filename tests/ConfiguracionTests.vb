@@ -258,31 +258,29 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub CadaColorMuestraSuNombreTomaSusFilasYVuelveDelFichero()
         Dim fichero As String = IO.Path.Combine(IO.Path.GetTempPath(), "conf_" & Guid.NewGuid().ToString("N") & ".telsarex")
-        Dispositivo.Familia(1)
         Try
-            RitmosTests.EnModoPro(Sub()
-                                      EnUI(Sub()
-                                               Dim main As frmMain = Programa()
-                                               main.btnConfiguracion.PerformClick()
-                                               Dim nombres = If(mvarIdiomaActual = "ESP", {"Blanco", "Verde", "Rojo", "Amarillo", "Azul", "Naufragio"}, {"White", "Green", "Red", "Yellow", "Blue", "Shipwreck"})
-                                               fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 0
-                                               fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
-                                               For c = 0 To 5
-                                                   fConfiguracion.cmbConfProColor.SelectedIndex = c
-                                                   Assert.Equal(nombres(c) & "/" & {150, 90, 75, 60, 0, 0}(c), main.txtMainColor.Text & "/" & fConfiguracion.lblIoMaxima.Text)
-                                               Next
-                                               fConfiguracion.cmbConfProColor.SelectedIndex = 4
-                                               fFotocelula.nudFotoUmbralDia.Value = fFotocelula.nudFotoUmbralNoche.Value + 7
-                                               Mensajes.Clear()
-                                               ResponderDialogo(fichero)
-                                               main.btnEscribirFichero.PerformClick()
-                                               Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
-                                               fConfiguracion.cmbConfProColor.SelectedIndex = 2
-                                               ResponderDialogo(fichero)
-                                               main.btnLeerFichero.PerformClick()
-                                               Assert.Equal(4, fConfiguracion.cmbConfProColor.SelectedIndex)
-                                           End Sub)
-                                  End Sub)
+            EnPaginaPro(Sub(f)
+                            EnUI(Sub()
+                                     Dim main As frmMain = Programa()
+                                     Dim nombres = If(mvarIdiomaActual = "ESP", {"Blanco", "Verde", "Rojo", "Amarillo", "Azul", "Naufragio"}, {"White", "Green", "Red", "Yellow", "Blue", "Shipwreck"})
+                                     f.cmbConfProPanelesSolares.SelectedIndex = 0
+                                     f.cmbConfProDivergencia.SelectedItem = "5"
+                                     For c = 0 To 5
+                                         f.cmbConfProColor.SelectedIndex = c
+                                         Assert.Equal(nombres(c) & "/" & {150, 90, 75, 60, 0, 0}(c), main.txtMainColor.Text & "/" & f.lblIoMaxima.Text)
+                                     Next
+                                     f.cmbConfProColor.SelectedIndex = 4
+                                     fFotocelula.nudFotoUmbralDia.Value = fFotocelula.nudFotoUmbralNoche.Value + 7
+                                     Mensajes.Clear()
+                                     ResponderDialogo(fichero)
+                                     main.btnEscribirFichero.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
+                                     f.cmbConfProColor.SelectedIndex = 2
+                                     ResponderDialogo(fichero)
+                                     main.btnLeerFichero.PerformClick()
+                                     Assert.Equal(4, f.cmbConfProColor.SelectedIndex)
+                                 End Sub)
+                        End Sub)
         Finally
             IO.File.Delete(fichero)
         End Try

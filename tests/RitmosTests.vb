@@ -344,8 +344,8 @@ Public Class RitmosTests
                           Try
                               Dim tabla As Func(Of String) = Function() String.Join(";", Enumerable.Range(0, 18).Select(Function(r) String.Join(",", Enumerable.Range(1, 28).Select(Function(c) CStr(fRitmos.dgvRitmos(c, r).Value)))))
                               Dim escrita As String = EnUI(tabla)
-                              ' A read pumps messages while it waits for the beacon, so a test call can land inside it: the
-                              ' test goes on once it has ended, or its frames go out after the link is closed.
+                              ' A read pumps messages while it waits for the beacon, so a test call can land inside it, with the
+                              ' grid half filled: the test looks at the grid once the read has ended.
                               Dim leyendo As Func(Of Boolean) = Function() New StackTrace().GetFrames().Any(Function(f) f.GetMethod().Name = "Lectura_Ritmos_DesdeDispositivo")
                               ' The standard table (PRO panel) written, then read back: the rows the beacon returns are the file's.
                               EnUI(Sub()
@@ -359,7 +359,7 @@ Public Class RitmosTests
                                        fRitmos.btnRitmosLeerRitmosDeDispositivo.PerformClick()
                                    End Sub)
                               ' The shipped table is of version 2: the read fetches its 12 rows in use, none in error (452).
-                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 8).Value) <> "Otro" AndAlso Not leyendo()))
+                              Assert.True(Esperar(Function() Not leyendo() AndAlso CStr(fRitmos.dgvRitmos("cNombre", 8).Value) <> "Otro"))
                               Assert.DoesNotContain(Mensajes, Function(m) m.StartsWith(mvarCadenaTraduccion(452)))
                               Assert.DoesNotContain(mvarCadenaTraduccion(480), Mensajes)
                               Assert.Equal(escrita, EnUI(tabla))
@@ -375,7 +375,7 @@ Public Class RitmosTests
                                        Mensajes.Clear()
                                        fRitmos.btnRitmosPersonalesLeerDeDispositivo.PerformClick()
                                    End Sub)
-                              Assert.True(Esperar(Function() CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro" AndAlso Not leyendo()))
+                              Assert.True(Esperar(Function() Not leyendo() AndAlso CStr(fRitmos.dgvRitmos("cNombre", 1).Value) <> "Otro"))
                               Assert.Equal(escrita, EnUI(tabla))
                               EnUI(Sub() fRitmos.btnCerrar2.PerformClick())
                           Finally
