@@ -20,19 +20,13 @@ Friend Module RespuestasDeDialogos
              End Sub)
     End Sub
 
-    Private Function Campo(o As Object, tipo As Type, nombre As String) As Object
-        Return tipo.GetField(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(o)
-    End Function
-
     Private Sub Responder(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible Then Continue For
             If f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso Ruta IsNot Nothing Then
-                Dim dialogo As Object = Campo(f, f.GetType(), "owner")
-                If TipoFichero >= 0 Then DirectCast(Campo(dialogo, GetType(FileDialog), "fileTypeComboBox"), ComboBox).SelectedIndex = TipoFichero
-                DirectCast(Campo(dialogo, GetType(FileDialog), "fileNameComboBox"), ComboBox).Text = Ruta
+                Dim r As String = Ruta
                 Ruta = Nothing
-                DirectCast(Campo(dialogo, GetType(FileDialog), "openSaveButton"), Button).PerformClick()
+                Contestar(f, r, TipoFichero)
             ElseIf TypeOf f Is frmAcercaDe Then
                 AcercaDe = DirectCast(f, frmAcercaDe).lblVersion.Text
                 DirectCast(f, frmAcercaDe).btnCerrar.PerformClick()

@@ -14,16 +14,28 @@ Public Module DialogosConf
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                    If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
                                        t.Stop()
-                                       Dim banderas = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-                                       Dim dueno = GetType(CommonDialog).GetNestedType("DialogForm", banderas).GetField("owner", banderas).GetValue(f)
-                                       CType(GetType(FileDialog).GetField("fileNameComboBox", banderas).GetValue(dueno), ComboBox).Text = ruta
-                                       CType(GetType(FileDialog).GetField("openSaveButton", banderas).GetValue(dueno), Button).PerformClick()
+                                       Contestar(f, ruta)
                                        t.Dispose()
                                        Return
                                    End If
                                Next
                            End Sub
         t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Types the path in a file dialog's form (and chooses the file type tipo, if given) and presses Open/Save. The
+    ''' dialog opens in the last folder used (Mono keeps it in ~/.mono/mwf_config) and refuses every path while that
+    ''' folder is gone, as the tests' temporary folders and old clones are, so it is first taken to the path's folder.
+    ''' </summary>
+    Public Sub Contestar(f As Form, ruta As String, Optional tipo As Integer = -1)
+        Dim banderas = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim dueno = GetType(CommonDialog).GetNestedType("DialogForm", banderas).GetField("owner", banderas).GetValue(f)
+        If tipo >= 0 Then CType(GetType(FileDialog).GetField("fileTypeComboBox", banderas).GetValue(dueno), ComboBox).SelectedIndex = tipo
+        Dim vista = GetType(FileDialog).GetField("mwfFileView", banderas).GetValue(dueno)
+        vista.GetType().GetMethod("ChangeDirectory", {GetType(Object), GetType(String)}).Invoke(vista, {Nothing, IO.Path.GetDirectoryName(ruta)})
+        CType(GetType(FileDialog).GetField("fileNameComboBox", banderas).GetValue(dueno), ComboBox).Text = ruta
+        CType(GetType(FileDialog).GetField("openSaveButton", banderas).GetValue(dueno), Button).PerformClick()
     End Sub
 
     ''' <summary>Serves a folder of tests/data/conf over HTTP on 127.0.0.1 while the action runs.</summary>
