@@ -789,11 +789,11 @@ Module ModToolTip
             .Label22.Text = mvarCadenaTraduccion(645)
             ' "BORNERO"
             .Label12.Text = mvarCadenaTraduccion(624)
-            ' "APN"
+            ' "PIN"
             .Label3.Text = mvarCadenaTraduccion(646)
-            ' "Nombre usuario"
+            ' "PUK"
             .Label4.Text = mvarCadenaTraduccion(647)
-            ' "Contraseña"
+            ' "APN"
             .Label5.Text = mvarCadenaTraduccion(648)
             ' "Recarga GPRS"
             .Label6.Text = mvarCadenaTraduccion(649)
@@ -803,7 +803,7 @@ Module ModToolTip
             .Label9.Text = mvarCadenaTraduccion(651)
             ' "APN"
             .Label11.Text = mvarCadenaTraduccion(652)
-            ' "Tel."
+            ' "IP servidor GPRS"
             .Label7.Text = mvarCadenaTraduccion(653)
             ' "Gestor"
             .Label10.Text = mvarCadenaTraduccion(654)
@@ -957,11 +957,11 @@ Module ModToolTip
             .Label22.Text = mvarCadenaTraduccion(645)
             ' "BORNERO"
             .Label12.Text = mvarCadenaTraduccion(624)
-            ' "APN"
+            ' "PIN"
             .Label3.Text = mvarCadenaTraduccion(646)
-            ' "Nombre usuario"
+            ' "PUK"
             .Label4.Text = mvarCadenaTraduccion(647)
-            ' "Contraseña"
+            ' "APN"
             .Label5.Text = mvarCadenaTraduccion(648)
             ' "Recarga GPRS"
             .Label6.Text = mvarCadenaTraduccion(649).Replace("GPRS", "APN")
