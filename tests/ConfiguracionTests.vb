@@ -75,8 +75,8 @@ Public Class ConfiguracionTests
 
     ''' <summary>
     ''' The PRO write goes to the stand-in's memory and the main read brings it back onto the page,
-    ''' and onto frmInformacion (the model name). The rhythms are not verified, so the program asks
-    ''' whether to go on (answered Yes).
+    ''' and onto frmInformacion (the model name), in blue, whose Io the table's own rows give. The rhythms are not
+    ''' verified, so the program asks whether to go on (answered Yes).
     ''' </summary>
     <Fact>
     Public Sub LaConfiguracionProSeEscribeYSeLeeDeVuelta()
@@ -85,14 +85,16 @@ Public Class ConfiguracionTests
                         Try
                             EnUI(Sub()
                                      CuerpoM(f)
-                                     Assert.Equal("75", f.lblIoMaxima.Text)
+                                     f.cmbConfProColor.SelectedIndex = 4
+                                     Assert.Equal("50", f.lblIoMaxima.Text)
                                      Mensajes.Clear()
                                      f.btnConfigProEscribirBaliza.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(406), Mensajes)
                                      f.cmbConfProPanelesSolares.SelectedIndex = 0
                                      f.cmbConfProDivergencia.SelectedIndex = 0
+                                     f.cmbConfProColor.SelectedIndex = 0
                                      Programa().btnLeerBaliza.PerformClick()
-                                     Assert.Equal("M/10/75", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProDivergencia.Text & "/" & f.lblIoMaxima.Text)
+                                     Assert.Equal("M/10/4/50", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProDivergencia.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.lblIoMaxima.Text)
                                      Assert.Equal("M", fInformacion.txtInfoRefModSolar.Text)
                                  End Sub)
                         Finally
@@ -102,7 +104,7 @@ Public Class ConfiguracionTests
     End Sub
 
     ''' <summary>
-    ''' The MF20's PRO write (MBL160, green, level 2): the Control-LED value the intensity table gives passes
+    ''' The MF20's PRO write (MBL160, yellow, level 2): the Control-LED value the intensity table gives passes
     ''' the page's check, goes to the MF20 stand-in and the main read brings the body, colour and level back,
     ''' and the status refresh keeps them.
     ''' </summary>
@@ -114,7 +116,7 @@ Public Class ConfiguracionTests
                             Dispositivo.ConfiguracionEscribible()
                             EnUI(Sub()
                                      f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
-                                     f.cmbConfProColor.SelectedIndex = 1
+                                     f.cmbConfProColor.SelectedIndex = 3
                                      f.cmbConfProDivergencia.SelectedItem = "5"
                                      f.nudConfNivel.Value = 2
                                      Mensajes.Clear()
@@ -124,12 +126,12 @@ Public Class ConfiguracionTests
                                      f.cmbConfProColor.SelectedIndex = 0
                                      f.txtProMF20ControlLED.Text = ""
                                      Programa().btnLeerBaliza.PerformClick()
-                                     Assert.Equal("MBL160/1/2/In", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.nudConfNivel.Value & "/" & f.txtProMF20ControlLED.Text)
+                                     Assert.Equal("MBL160/3/2/In", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.nudConfNivel.Value & "/" & f.txtProMF20ControlLED.Text)
                                      ' The status refresh repeats the body, colour, divergence and level the beacon holds.
                                      Mensajes.Clear()
                                      Programa().btnRefrescarEstado.PerformClick()
                                      Assert.Equal({mvarCadenaTraduccion(446)}, Mensajes)
-                                     Assert.Equal("MBL160/1/5/2", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.cmbConfProDivergencia.Text & "/" & f.nudConfNivel.Value)
+                                     Assert.Equal("MBL160/3/5/2", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.cmbConfProDivergencia.Text & "/" & f.nudConfNivel.Value)
                                  End Sub)
                         Finally
                             Dispositivo.Desconectar()
@@ -252,7 +254,7 @@ Public Class ConfiguracionTests
 
     ''' <summary>
     ''' The colours in the order Actualizar_ImagenColor gives their icons: each shows its own name and takes its Io from
-    ''' its own rows of the intensity table (body S, 5 degrees; blue and the shipwreck white have none). The main
+    ''' its own rows of the intensity table (body S, 5 degrees), Io max and min. The main
     ''' window's file keeps the colour by its name (frmMain.8.vb:73), so one saved with blue reopens with blue.
     ''' </summary>
     <Fact>
@@ -267,7 +269,7 @@ Public Class ConfiguracionTests
                                      f.cmbConfProDivergencia.SelectedItem = "5"
                                      For c = 0 To 5
                                          f.cmbConfProColor.SelectedIndex = c
-                                         Assert.Equal(nombres(c) & "/" & {150, 90, 75, 60, 0, 0}(c), main.txtMainColor.Text & "/" & f.lblIoMaxima.Text)
+                                         Assert.Equal(nombres(c) & "/" & {150, 90, 75, 60, 50, 120}(c) & "/" & {3, 2, 2, 2, 1, 3}(c), main.txtMainColor.Text & "/" & f.lblIoMaxima.Text & "/" & f.lblIoMinima.Text)
                                      Next
                                      f.cmbConfProColor.SelectedIndex = 4
                                      fFotocelula.nudFotoUmbralDia.Value = fFotocelula.nudFotoUmbralNoche.Value + 7
