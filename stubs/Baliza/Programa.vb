@@ -2,7 +2,7 @@
 ' 127.0.0.1:<port> for the program's IP link (v2 panel greeting "$instalación,remota$") and GPRS gateway link (session
 ' key first, given back as the gateway's confirmation), and optionally joins an MQTT broker on 127.0.0.1. It answers the
 ' frames of ModComunicaciones/ModControles (WHO, read, write, telecontrol, MODO_PC) from a 64 KiB memory image.
-' Start: mono Baliza.exe <port> [360|MF20] [broker-port [publish-suffix subscribe-suffix]]
+' Start: mono Baliza.exe <port> [360|360N|MF20] [broker-port [publish-suffix subscribe-suffix]]
 Module Programa
     ' Comandos (byte 5) y subcomandos de telemando (byte 6), como ModConstantes.COMANDO y SUBCOMANDO_TELEMANDO.
     Private Const LECTURA As Byte = 0, ESCRITURA As Byte = 1, TELEMANDO As Byte = 2
@@ -43,8 +43,10 @@ Module Programa
     Private ReadOnly Cerrojo As New Object
 
     Sub Main(args As String())
-        If args.Length = 0 Then Console.WriteLine("Baliza.exe <puerto> [360|MF20] [puerto-broker [sufijo-publish sufijo-subscribe]]") : Return
+        If args.Length = 0 Then Console.WriteLine("Baliza.exe <puerto> [360|360N|MF20] [puerto-broker [sufijo-publish sufijo-subscribe]]") : Return
         If args.Length > 1 AndAlso args(1).ToUpper = "MF20" Then Modelo = "MF20" : Cabecera = "MF2" : Firmware = "8.05" : Hardware = "3.00"
+        ' 360N: a 360 of hardware 5.70, the one the program writes the shipwreck white to (and only that colour).
+        If args.Length > 1 AndAlso args(1).ToUpper = "360N" Then Hardware = "5.70"
         If args.Length > 4 Then CTE_MQTT_PUBLISH = args(3) : CTE_MQTT_SUBSCRIBE = args(4)
         If args.Length > 2 Then
             Dim hiloMqtt As New Threading.Thread(Sub() ClienteMqtt(CInt(args(2)))) With {.IsBackground = True}
