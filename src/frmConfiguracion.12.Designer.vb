@@ -210,10 +210,10 @@ Partial Public Class frmConfiguracion
         Me.Label29.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Fila(Me.Label21, "Label21", Me.nudProTiempoAutoSleep, "nudProTiempoAutoSleep", Me.gboxConfiguracion, 415, "Tiempo auto sleep")
         Rango(Me.nudProTiempoAutoSleep, 0, 65535, 0)
-        Fila(Me.Label28, "Label28", Me.nudProPanelSolarActivado, "nudProPanelSolarActivado", Me.gboxConfiguracion, 442, "Panel solar activado (V)")
-        Rango(Me.nudProPanelSolarActivado, 0, 30, 2, 0.1D)
-        Fila(Me.Label30, "Label30", Me.nudProPanelSolarDesactivado, "nudProPanelSolarDesactivado", Me.gboxConfiguracion, 469, "Panel solar desactivado (V)")
+        Fila(Me.Label30, "Label30", Me.nudProPanelSolarDesactivado, "nudProPanelSolarDesactivado", Me.gboxConfiguracion, 442, "Panel solar desactivado (V)")
         Rango(Me.nudProPanelSolarDesactivado, 0, 30, 2, 0.1D)
+        Fila(Me.Label28, "Label28", Me.nudProPanelSolarActivado, "nudProPanelSolarActivado", Me.gboxConfiguracion, 469, "Panel solar activado (V)")
+        Rango(Me.nudProPanelSolarActivado, 0, 30, 2, 0.1D)
         Fila(Me.Label31, "Label31", Me.nudProAlPanelSolar, "nudProAlPanelSolar", Me.gboxConfiguracion, 496, "Nivel de fotocélula (lx)")
         Rango(Me.nudProAlPanelSolar, 0, 65535, 0)
         Situar(Me.pnlProNumInstalacion, "pnlProNumInstalacion", Me.gboxConfiguracion, 15, 496, 290, 28)

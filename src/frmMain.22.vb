@@ -2,7 +2,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Muestra en pnlContenedorFormularios la página elegida (el orden de Opciones_Controles) y
-    ''' oculta las demás.
+    ''' oculta las demás; el panel de ajustes MQTT, que vive en el mismo contenedor, queda encima.
     ''' </summary>
     Private Sub OpenChildForm(Opcion As Opciones_Controles)
         Dim Paginas() As Form = {fInformacion, fComunicacion, fTest, fRitmos, fTelemandos, fConfiguracion, fFotocelula, fGPS}
@@ -12,6 +12,7 @@ Partial Public Class frmMain
         Next
         currentChildForm.Visible = True
         currentChildForm.BringToFront()
+        pnlMQTTconf.BringToFront()
         ActualizarAutoScroll_EscalaDPI()
     End Sub
 

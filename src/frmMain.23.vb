@@ -41,6 +41,9 @@ Partial Public Class frmMain
         cmbIdiomas.Text = MySettings.Idioma
         AddHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged
 
+        ' As Cargar_Parametros_Segun_TipoBaliza: the last page (INFORMACIÓN at first) is shown, and has loaded, before any read.
+        VolverAlUltimo_FormularioSeleccionado()
+
         ' The saved configuration opened with the start-up selector's "Abrir fichero" (an empty path imports nothing).
         ImportarFichero(mvarRutaFicheroImportadoDesdeFrmSeleccion)
     End Sub

@@ -292,6 +292,46 @@ Public Class MainTests
              End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The MQTT settings panel shares the pages' container: opened over the page shown, and kept over the page the
+    ''' menu opens next, a click on it lands on it, not on the page.
+    ''' </summary>
+    <Fact>
+    Public Sub ElPanelDeAjustesMQTTQuedaSobreLaPagina()
+        Dim main As frmMain = Programa()
+        EnUI(Sub()
+                 Elegir(main, "MQTT")
+                 main.btnRitmos.PerformClick()
+                 main.btnMQTTConfig.PerformClick()
+                 Dim punto As Point = main.pnlMQTTconf.Location + New Size(20, 20)
+                 Assert.Same(main.pnlMQTTconf, main.pnlContenedorFormularios.GetChildAtPoint(punto))
+                 main.btnInformacion.PerformClick()
+                 Assert.Same(main.pnlMQTTconf, main.pnlContenedorFormularios.GetChildAtPoint(punto))
+                 main.btnMQTTConfigCerrar.PerformClick()
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A read made right after the start, before the user has opened INFORMACIÓN, leaves the hardware, firmware and
+    ''' serial number line that the page then shows.
+    ''' </summary>
+    <Fact>
+    Public Sub LaLecturaTrasArrancarDejaLaLineaDeVersion()
+        Programa()
+        Arrancar(AddressOf AbrirSoftware360)
+        Dim main As frmMain = Programa()
+        Dispositivo.Conectar("360", 17512)
+        Try
+            Leer(main)
+            EnUI(Sub()
+                     main.btnInformacion.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(307) & ": 19.01", fInformacion.lblInfoVersion.Text)
+                 End Sub)
+        Finally
+            Dispositivo.Desconectar()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub LaCuentaAtrasMQTTBajaCadaSegundo()
         Dim main As frmMain = Programa()
