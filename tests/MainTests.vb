@@ -317,7 +317,8 @@ Public Class MainTests
     ''' </summary>
     <Fact>
     Public Sub LaLecturaTrasArrancarDejaLaLineaDeVersion()
-        Programa()
+        ' The last page a new process knows is INFORMACIÓN (0); here the shared program has opened others since.
+        EnUI(Sub() Programa().btnInformacion.PerformClick())
         Arrancar(AddressOf AbrirSoftware360)
         Dim main As frmMain = Programa()
         Dispositivo.Conectar("360", 17512)
