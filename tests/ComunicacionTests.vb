@@ -92,9 +92,8 @@ Public Class ComunicacionTests
             poner(antes)
             Mensajes.Clear()
             EnUI(Sub() main.btnLeerBaliza.PerformClick())
-            ' Apart from the rhythm page's own checks: the personal rhythm rows the blank stand-in never held (452), and
-            ' on the MF20 the intensity table looked up before the level is read (485).
-            Assert.Equal({mvarCadenaTraduccion(444)}, Mensajes.Where(Function(m) Not m.StartsWith(mvarCadenaTraduccion(452)) AndAlso m <> mvarCadenaTraduccion(485)))
+            ' Apart from the rhythm page's own checks: the personal rhythm rows the blank stand-in never held (452).
+            Assert.Equal({mvarCadenaTraduccion(444)}, Mensajes.Where(Function(m) Not m.StartsWith(mvarCadenaTraduccion(452))))
             Assert.Equal(canal, EnUI(Function() fComunicacion.cmbComPuertoTelemando.SelectedIndex))
             Assert.Equal(esperado, valores())
         Finally

@@ -115,6 +115,20 @@ Public Class ConfiguracionTests
                         Try
                             Dispositivo.ConfiguracionEscribible()
                             EnUI(Sub()
+                                     ' Every body of the list, at the divergence and level its choice lands on (MBL160 keeps 12, which
+                                     ' the list draws black), in yellow until a body turns it white: its own Io max, no 485. The sector
+                                     ' bodies show theirs per sector; their choice sets the colour before the divergence (frmConfiguracion.8.vb),
+                                     ' so MBL400S, chosen from MCL400P at 2 degrees, first looks 2 degrees up (485), then its own 5.
+                                     f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
+                                     f.cmbConfProColor.SelectedIndex = 3
+                                     Mensajes.Clear()
+                                     f.cmbConfProDivergencia.SelectedItem = "12"
+                                     For Each cuerpo As String In CType(f.cmbConfProPanelesSolares.DataSource, List(Of String))
+                                         f.cmbConfProPanelesSolares.SelectedItem = cuerpo
+                                         Dim io As String = If(f.cmbConfProColor.SelectedIndex < 4, f.lblIoMaxima.Text, f.lblSecIoMaxBlanco.Text)
+                                         Assert.True(io <> "0" AndAlso (f.cmbConfProColor.SelectedIndex >= 4 OrElse Not Mensajes.Contains(mvarCadenaTraduccion(485))), cuerpo & " " & f.cmbConfProDivergencia.Text & " " & f.nudConfNivel.Value & ": " & io)
+                                         Mensajes.Clear()
+                                     Next
                                      f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
                                      f.cmbConfProColor.SelectedIndex = 3
                                      f.cmbConfProDivergencia.SelectedItem = "5"
@@ -418,6 +432,13 @@ Public Class ConfiguracionTests
                                  f.nudSecPotenciaLedBlanco.Value = 3
                                  Assert.Equal(3D, f.nudProPotenciaNominal.Value)
                                  f.nudSecPotenciaLedBlanco.Value = 0
+                                 ' Every body of the list at 8 degrees, which the list draws black: its own Io max and min, no 485.
+                                 Mensajes.Clear()
+                                 For Each cuerpo As String In CType(f.cmbConfProPanelesSolares.DataSource, List(Of String))
+                                     f.cmbConfProPanelesSolares.SelectedItem = cuerpo
+                                     Assert.True(f.lblIoMaxima.Text <> "0" AndAlso f.lblIoMinima.Text <> "-1", cuerpo & ": " & f.lblIoMaxima.Text & "/" & f.lblIoMinima.Text)
+                                 Next
+                                 Assert.DoesNotContain(mvarCadenaTraduccion(485), Mensajes)
                                  f.cmbConfProPanelesSolares.SelectedIndex = 0
                              End Sub)
                     End Sub)

@@ -49,7 +49,8 @@ Public Module Dispositivo
     ''' <summary>
     ''' What the blank stand-in leaves at 0 and the write's own checks need (the rhythm check, txt 421, and
     ''' RevisionPreviaDeDatos), set as a user sets it: a table version, a rhythm (Fl 4s) and its range, the FPWM,
-    ''' the peak sun hours, photocell thresholds night below day by the gap, and a name.
+    ''' the peak sun hours, photocell thresholds night below day by the gap, a name and, on the MF20's solar tab,
+    ''' the battery voltage (12 V).
     ''' </summary>
     Public Sub ConfiguracionEscribible()
         EnUI(Sub()
@@ -65,6 +66,7 @@ Public Module Dispositivo
                  fRitmos.nudRitmoHorasPico.Value = 4
                  fFotocelula.nudFotoUmbralDia.Value = 30
                  fFotocelula.nudFotoUmbralNoche.Value = 10
+                 If mvarTipoBaliza = 4 Then fRitmos.cmbMF20Solar_TensionBateria.SelectedIndex = 1
              End Sub)
     End Sub
 

@@ -42,7 +42,7 @@ Public Class RitmosTests
                  Assert.Equal({1, 5, 15, 37, 77, 150, 277, 488, 835, 1393}, vCandelasEfectivasMin)
                  Assert.Equal(2300, vCandelasEfectivasMax.Last)
                  Assert.Equal(75, fRitmos.GetIoMaxBaliza(0, 2, "5"))          ' S, ROJO, 5 degrees
-                 Assert.Equal(0, fRitmos.GetIoMaxBaliza(0, 0, "8"))           ' a combination the table lacks
+                 Assert.Equal(0, fRitmos.GetIoMaxBaliza(0, 0, "6"))           ' a combination the table lacks
              End Sub)
     End Sub
 
