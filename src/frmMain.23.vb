@@ -34,6 +34,9 @@ Partial Public Class frmMain
         MostrarControles_SegunTipoBaliza()
         Cargar_idioma_Formularios()
         Cargar_ToolTips()
+        lnkVersionSw.Text = mvarCadenaTraduccion(120) & " " & CTE_VERSION
+        ' The MQTT settings panel's SSL list, in the order the connection reads it by position.
+        AddItems_To_Combo_Sin_Translate_List(cmbConMQTT_Ssl, New List(Of String) From {"None", "SSLv3", "TLSv1.0", "TLSv1.1", "TLSv1.2"})
 
         ' As frmSeleccion fills its own: binding the list would select its first entry and save it.
         RemoveHandler cmbIdiomas.SelectedIndexChanged, AddressOf cmbIdiomas_SelectedIndexChanged

@@ -172,7 +172,7 @@ Public Class ArranqueTests
              End Sub)
     End Sub
 
-    ''' <summary>The language chosen in the start-up selector stays, in the main window and at the next start.</summary>
+    ''' <summary>The language chosen in the start-up selector stays, in the main window (its version link too) and at the next start.</summary>
     <Fact>
     Public Sub ElIdiomaElegidoSeQuedaTrasArrancar()
         Programa()
@@ -186,6 +186,7 @@ Public Class ArranqueTests
             EnUI(Sub()
                      Assert.Equal("ESP", MySettings.Idioma)
                      Assert.Equal("ESP", Programa().cmbIdiomas.Text)
+                     Assert.Equal("Versión " & CTE_VERSION, Programa().lnkVersionSw.Text)
                  End Sub)
         Finally
             Arrancar(Sub(seleccion)

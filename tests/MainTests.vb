@@ -66,9 +66,11 @@ Public Class MainTests
                  main.txtMqttTopic.Text = "elnevo/prueba"
                  main.txtConMQTT_Direccion.Text = "127.0.0.1"
                  main.nudConMQTT_Puerto.Value = puerto
-                 main.cmbConMQTT_Ssl.SelectedIndex = 0
+                 main.cmbConMQTT_Ssl.SelectedItem = "None"
                  main.nudConMQTT_TimeOut.Value = 1
                  main.btnMQTTGuardar.PerformClick()
+                 ' None, the SSL list's first entry, is saved as 0.
+                 Assert.Equal(0, MySettings.ConexionMQTT_Ssl)
                  main.btnConMQTTConectar.PerformClick()
              End Sub)
     End Sub
