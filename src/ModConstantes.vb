@@ -64,7 +64,7 @@ Partial Module ModConstantes
 
 #Region "Direcciones de escritura en la memoria del dispositivo"
     ' Memoria principal (las mismas direcciones que leen los bloques 0, 101, 160, 221, 20309, 21013...)
-    Public Const EPD_IR As Integer = 45                       ' batería AIS + sensor de impacto
+    Public Const EPD_IR As Integer = 42                       ' batería AIS + sensor de impacto
     Public Const EPD_ANT_CONFPANTALLA As Integer = 81         ' fotocélula, comunicación y GPS (79)
     Public Const EPD2_EVENT_MSGINIRIT1 As Integer = 160       ' posición, alcances, ritmo, power (68)
     Public Const EPD2_VMF_SetUI As Integer = 230              ' nombre de la baliza

@@ -76,25 +76,41 @@ Public Class ConfiguracionTests
     ''' <summary>
     ''' The PRO write goes to the stand-in's memory and the main read brings it back onto the page,
     ''' and onto frmInformacion (the model name), in blue, whose Io the table's own rows give. The rhythms are not
-    ''' verified, so the program asks whether to go on (answered Yes).
+    ''' verified, so the program asks whether to go on (answered Yes). The main window's write that follows, in the
+    ''' PRO mode, puts the AIS battery limit and the impact sensor where the read takes them, beside the Io min.
     ''' </summary>
     <Fact>
     Public Sub LaConfiguracionProSeEscribeYSeLeeDeVuelta()
         EnPaginaPro(Sub(f)
                         Dispositivo.Conectar("360", 18312)
                         Try
+                            Dim ioMinima As String = Nothing
                             EnUI(Sub()
+                                     Programa().btnLeerBaliza.PerformClick()
                                      CuerpoM(f)
                                      f.cmbConfProColor.SelectedIndex = 4
                                      Assert.Equal("50", f.lblIoMaxima.Text)
+                                     ioMinima = f.lblIoMinima.Text
                                      Mensajes.Clear()
                                      f.btnConfigProEscribirBaliza.PerformClick()
                                      Assert.Contains(mvarCadenaTraduccion(406), Mensajes)
+                                 End Sub)
+                            Dispositivo.ConfiguracionEscribible()
+                            EnUI(Sub()
+                                     fComunicacion.nudProBateriaAIS.Value = 11.5D
+                                     fComunicacion.chkComSensores_Impacto.Checked = True
+                                     Mensajes.Clear()
+                                     Programa().btnEscribirBaliza.PerformClick()
+                                     Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+                                     fComunicacion.nudProBateriaAIS.Value = fComunicacion.nudProBateriaAIS.Minimum
+                                     fComunicacion.chkComSensores_Impacto.Checked = False
+                                     f.lblIoMinima.Text = ""
                                      f.cmbConfProPanelesSolares.SelectedIndex = 0
                                      f.cmbConfProDivergencia.SelectedIndex = 0
                                      f.cmbConfProColor.SelectedIndex = 0
                                      Programa().btnLeerBaliza.PerformClick()
                                      Assert.Equal("M/10/4/50", f.cmbConfProPanelesSolares.Text & "/" & f.cmbConfProDivergencia.Text & "/" & f.cmbConfProColor.SelectedIndex & "/" & f.lblIoMaxima.Text)
+                                     Assert.Equal(ioMinima & "/11.5/True", f.lblIoMinima.Text & "/" & fComunicacion.nudProBateriaAIS.Value & "/" & fComunicacion.chkComSensores_Impacto.Checked)
                                      Assert.Equal("M", fInformacion.txtInfoRefModSolar.Text)
                                  End Sub)
                         Finally
