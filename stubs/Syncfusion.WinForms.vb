@@ -758,10 +758,8 @@ Namespace Syncfusion.WinForms.Input
                 Value = Nothing
             ElseIf Not valido Then
                 Value = If(Double.TryParse(Text, Globalization.NumberStyles.Number, _nfi, d), d, If(_ultimo, If(AllowNull, CType(Nothing, Double?), Math.Max(MinValue, 0))))
-            ElseIf LostFocusValidation = Enums.ValidationResetOption.Always Then
-                Value = d
             Else
-                _ultimo = d
+                Value = d
             End If
         End Sub
 

@@ -18,7 +18,13 @@ Public Class FotocelulaGpsTests
                      fFotocelula.nudFotoOffsetSeguridad.Value = 12
                      fGPS.nudGpsRadioBorneoMaximo.Value = 321
                      fGPS.cmbGpsZonasHorarias.SelectedIndex = 3
-                     fGPS.mskGpsLatTeoricaMinutos.Value = 22.1234D
+                     ' Minutes typed on the GPS page (its position boxes take input with monitoring on), then the focus moves on.
+                     main.btnGPS.PerformClick()
+                     fGPS.chkGpsActivarSincro.Checked = True
+                     fGPS.chkGpsActivarMonitoreo.Checked = True
+                     Assert.True(fGPS.mskGpsLatTeoricaMinutos.Focus())
+                     fGPS.mskGpsLatTeoricaMinutos.Text = "10" & mvarNumberDecimalSeparator & "5"
+                     Assert.True(fGPS.mskGpsLonTeoricaMinutos.Focus())
                      RespuestaSiNo = MsgBoxResult.Yes
                      Mensajes.Clear()
                      main.btnEscribirBaliza.PerformClick()
@@ -35,7 +41,7 @@ Public Class FotocelulaGpsTests
                      Assert.Equal(12D, fFotocelula.nudFotoOffsetSeguridad.Value)
                      Assert.Equal(321D, fGPS.nudGpsRadioBorneoMaximo.Value)
                      Assert.Equal(3, fGPS.cmbGpsZonasHorarias.SelectedIndex)
-                     Assert.Equal(22.1234D, fGPS.mskGpsLatTeoricaMinutos.Value)
+                     Assert.Equal(10.5D, fGPS.mskGpsLatTeoricaMinutos.Value)
                  End Sub)
         Finally
             Dispositivo.Desconectar()
