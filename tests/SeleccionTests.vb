@@ -27,15 +27,32 @@ Public Module DialogosConf
     ''' Types the path in a file dialog's form (and chooses the file type tipo, if given) and presses Open/Save. The
     ''' dialog opens in the last folder used (Mono keeps it in ~/.mono/mwf_config) and refuses every path while that
     ''' folder is gone, as the tests' temporary folders and old clones are, so it is first taken to the path's folder.
+    ''' In a folder with images, Mono's MWFFileView makes their thumbnails on a thread that holds a lock while it waits
+    ''' for this thread, and a change of folder takes that lock: the thread is stopped first, its calls served until
+    ''' the lock is free, and a call it has still to make does nothing.
     ''' </summary>
     Public Sub Contestar(f As Form, ruta As String, Optional tipo As Integer = -1)
         Dim banderas = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Dim dueno = GetType(CommonDialog).GetNestedType("DialogForm", banderas).GetField("owner", banderas).GetValue(f)
         If tipo >= 0 Then CType(GetType(FileDialog).GetField("fileTypeComboBox", banderas).GetValue(dueno), ComboBox).SelectedIndex = tipo
         Dim vista = GetType(FileDialog).GetField("mwfFileView", banderas).GetValue(dueno)
+        Dim miniaturas = vista.GetType().GetField("thumbCreator", banderas).GetValue(vista)
+        If miniaturas IsNot Nothing Then
+            Dim cerrojo = miniaturas.GetType().GetField("lockobject", banderas).GetValue(miniaturas)
+            Do Until Threading.Monitor.TryEnter(cerrojo, 20)
+                Application.DoEvents()
+            Loop
+            Dim llamada = miniaturas.GetType().GetField("thumbnailDelegate", banderas)
+            llamada.SetValue(miniaturas, [Delegate].CreateDelegate(llamada.FieldType, GetType(DialogosConf).GetMethod("SinMiniatura", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)))
+            miniaturas.GetType().GetField("stopped", banderas).SetValue(miniaturas, True)
+            Threading.Monitor.Exit(cerrojo)
+        End If
         vista.GetType().GetMethod("ChangeDirectory", {GetType(Object), GetType(String)}).Invoke(vista, {Nothing, IO.Path.GetDirectoryName(ruta)})
         CType(GetType(FileDialog).GetField("fileNameComboBox", banderas).GetValue(dueno), ComboBox).Text = ruta
         CType(GetType(FileDialog).GetField("openSaveButton", banderas).GetValue(dueno), Button).PerformClick()
+    End Sub
+
+    Private Sub SinMiniatura(elemento As Object)
     End Sub
 
     ''' <summary>Serves a folder of tests/data/conf over HTTP on 127.0.0.1 while the action runs.</summary>
