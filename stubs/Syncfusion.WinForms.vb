@@ -753,13 +753,10 @@ Namespace Syncfusion.WinForms.Input
         Protected Overrides Sub OnLostFocus(e As EventArgs)
             MyBase.OnLostFocus(e)
             Dim d As Double
-            Dim valido = Double.TryParse(Text, Globalization.NumberStyles.Number, _nfi, d) AndAlso d >= MinValue AndAlso d <= MaxValue
             If Text.Trim() = "" AndAlso AllowNull Then
                 Value = Nothing
-            ElseIf Not valido Then
-                Value = If(Double.TryParse(Text, Globalization.NumberStyles.Number, _nfi, d), d, If(_ultimo, If(AllowNull, CType(Nothing, Double?), Math.Max(MinValue, 0))))
             Else
-                Value = d
+                Value = If(Double.TryParse(Text, Globalization.NumberStyles.Number, _nfi, d), d, If(_ultimo, If(AllowNull, CType(Nothing, Double?), Math.Max(MinValue, 0))))
             End If
         End Sub
 
