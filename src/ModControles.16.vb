@@ -338,14 +338,23 @@ Partial Module ModControles
     ''' <summary>
     ''' Comprobaciones antes de escribir en la baliza (o guardar, EsFichero) de lo que las tramas no
     ''' pueden llevar. Al guardar un fichero el usuario puede seguir de todos modos.
-    ''' Only the photocell rule is checked here, with its own text (410, the gap put for its "5" as
-    ''' frmFotocelula does): names are cut to their field by the frame builders and the Bluetooth
-    ''' password has its own checks (1047/1038) on its page.
+    ''' Two rules are checked here: the GPS page's theoretical position (VerificarFormato_CoordenadasGeograficas,
+    ''' text 823, latitude first, as each call turns the four boxes black again) and the photocell rule, with its
+    ''' own text (410, the gap put for its "5" as frmFotocelula does): names are cut to their field by the frame
+    ''' builders and the Bluetooth password has its own checks (1047/1038) on its page.
     ''' </summary>
     Public Function RevisionPreviaDeDatos(EsFichero As Boolean, Pestana As CTE_TAB) As Boolean
+        If (Pestana = CTE_TAB.TODOS Or Pestana = CTE_TAB.GPS) AndAlso Not (VerificarFormato_CoordenadasGeograficas(fGPS.mskGpsLatTeoricaGrados.Text, fGPS.mskGpsLatTeoricaMinutos.Text, 0) AndAlso
+                VerificarFormato_CoordenadasGeograficas(fGPS.mskGpsLonTeoricaGrados.Text, fGPS.mskGpsLonTeoricaMinutos.Text, 1)) Then
+            If Not SeguirTrasAviso(EsFichero, mvarCadenaTraduccion(823)) Then Return False
+        End If
         If Pestana <> CTE_TAB.TODOS And Pestana <> CTE_TAB.FOTOCELULA Then Return True
         If fFotocelula.nudFotoUmbralNoche.Value + mvarSaltoUmbralesNocheDia <= fFotocelula.nudFotoUmbralDia.Value Then Return True
-        Dim Mensaje As String = mvarCadenaTraduccion(410).Replace("5", mvarSaltoUmbralesNocheDia)
+        Return SeguirTrasAviso(EsFichero, mvarCadenaTraduccion(410).Replace("5", mvarSaltoUmbralesNocheDia))
+    End Function
+
+    ' On a write the warning stops it; on a file save the user is asked (621) whether to go on.
+    Private Function SeguirTrasAviso(EsFichero As Boolean, Mensaje As String) As Boolean
         If EsFichero Then Return MsgBoxOni(Mensaje & vbCrLf & vbCrLf & mvarCadenaTraduccion(621), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes
         MsgBoxOni(Mensaje, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         Return False

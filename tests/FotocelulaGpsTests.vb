@@ -18,22 +18,36 @@ Public Class FotocelulaGpsTests
                      fFotocelula.nudFotoOffsetSeguridad.Value = 12
                      fGPS.nudGpsRadioBorneoMaximo.Value = 321
                      fGPS.cmbGpsZonasHorarias.SelectedIndex = 3
-                     ' Minutes typed on the GPS page (its position boxes take input with monitoring on), then the focus moves on.
+                     ' Position typed on the GPS page (its boxes take input with monitoring on), the focus moving on after each box.
+                     ' First a latitude at the pole with minutes: the write is refused with text 823 and the boxes turn orange.
                      main.btnGPS.PerformClick()
                      fGPS.chkGpsActivarSincro.Checked = True
                      fGPS.chkGpsActivarMonitoreo.Checked = True
-                     Assert.True(fGPS.mskGpsLatTeoricaMinutos.Focus())
-                     fGPS.mskGpsLatTeoricaMinutos.Text = "10" & mvarNumberDecimalSeparator & "5"
-                     Assert.True(fGPS.mskGpsLonTeoricaMinutos.Focus())
+                     Dim Teclear = Sub(Grados As String, Minutos As String)
+                                       Assert.True(fGPS.mskGpsLatTeoricaGrados.Focus())
+                                       fGPS.mskGpsLatTeoricaGrados.Text = Grados
+                                       Assert.True(fGPS.mskGpsLatTeoricaMinutos.Focus())
+                                       fGPS.mskGpsLatTeoricaMinutos.Text = Minutos
+                                       Assert.True(fGPS.mskGpsLonTeoricaMinutos.Focus())
+                                   End Sub
+                     Teclear("90", "30")
                      RespuestaSiNo = MsgBoxResult.Yes
                      Mensajes.Clear()
                      main.btnEscribirBaliza.PerformClick()
+                     Assert.Contains(mvarCadenaTraduccion(823), Mensajes)
+                     Assert.DoesNotContain(mvarCadenaTraduccion(422), Mensajes)
+                     Assert.Equal(COLOR_TELSAREX_NARANJA, fGPS.mskGpsLatTeoricaMinutos.ForeColor)
+                     Teclear("42", "10" & mvarNumberDecimalSeparator & "5")
+                     Mensajes.Clear()
+                     main.btnEscribirBaliza.PerformClick()
                      Assert.Contains(mvarCadenaTraduccion(422), Mensajes)
+                     Assert.Equal(Color.Black, fGPS.mskGpsLatTeoricaMinutos.ForeColor)
                      fFotocelula.nudFotoRetardoFotocelula.Value = 1
                      fFotocelula.chkFotoHibernacion.Checked = False
                      fFotocelula.nudFotoOffsetSeguridad.Value = 0
                      fGPS.nudGpsRadioBorneoMaximo.Value = 100
                      fGPS.cmbGpsZonasHorarias.SelectedIndex = 0
+                     fGPS.mskGpsLatTeoricaGrados.Value = 0
                      fGPS.mskGpsLatTeoricaMinutos.Value = 0
                      main.btnLeerBaliza.PerformClick()
                      Assert.Equal(7D, fFotocelula.nudFotoRetardoFotocelula.Value)
@@ -41,6 +55,7 @@ Public Class FotocelulaGpsTests
                      Assert.Equal(12D, fFotocelula.nudFotoOffsetSeguridad.Value)
                      Assert.Equal(321D, fGPS.nudGpsRadioBorneoMaximo.Value)
                      Assert.Equal(3, fGPS.cmbGpsZonasHorarias.SelectedIndex)
+                     Assert.Equal(42D, fGPS.mskGpsLatTeoricaGrados.Value)
                      Assert.Equal(10.5D, fGPS.mskGpsLatTeoricaMinutos.Value)
                  End Sub)
         Finally
