@@ -148,9 +148,16 @@ Module ModBluetooth
                     NombreDispositivoBt = mvarNombreBalizaBluetooth
                     MacDispositivoBt = mvarMacBalizaBluetooth
                 Else
-                    Dim SelectedRow As Integer = form.dgvDispBT.CurrentRow.Index
+                    Dim SelectedRow As Integer = -1
+                    If form.dgvDispBT.CurrentRow IsNot Nothing Then SelectedRow = form.dgvDispBT.CurrentRow.Index
                     If SelectedRow = -1 Then
                         MsgBoxOni(mvarCadenaTraduccion(640), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel)
+                        mvarEstableciendoConexionBT = False
+                        form.Cursor = Cursors.Default
+                        form.btnBTConectar.Enabled = True
+                        form.btnBTRefrescar.Enabled = True
+                        DesconectarCom()
+                        Exit Sub
                     End If
                     NombreDispositivoBt = form.dgvDispBT(0, SelectedRow).Value
                     MacDispositivoBt = form.dgvDispBT(1, SelectedRow).Value
@@ -814,7 +821,7 @@ error01:
 
             ' The text after the first "=" is split on commas: field 0 MAC, 1 signal value, 2
             ' name. "X=AB12,-70,Dev" gives the row Dev | AB12 | -70. A line with fewer than three
-            ' fields ends parsing in the empty Catch and skips the sort.
+            ' fields is skipped.
             locTexto = Split(RespuestaIn, vbCrLf)
             For locNumRows = 0 To locTexto.Length - 1
                 If InStr(locTexto(locNumRows), "=") > 0 Then
@@ -824,7 +831,7 @@ error01:
 
                     ' The MACs are stored as ";MAC;" so that one MAC never matches part of
                     ' another.
-                    If InStr(mvarStrMacs, ";" & locTextoDispositivo(0) & ";") = 0 Then
+                    If locTextoDispositivo.Length >= 3 AndAlso InStr(mvarStrMacs, ";" & locTextoDispositivo(0) & ";") = 0 Then
                         ' The name filter is a case-insensitive substring test. A filter of only
                         ' spaces accepts every device.
                         If UCase(locTextoDispositivo(2)).IndexOf(UCase(CType(frmMain.txtMainBTFiltro, TextBox).Text)) >= 0 Or (CType(frmMain.txtMainBTFiltro, TextBox).Text.Replace(" ", "") = "") Then
