@@ -84,9 +84,9 @@ Module ModComunicaciones
             combcoms.DropDownListView.ItemHeight = 23
             combcoms.DataSource = list
             combcoms.Refresh()
-            ' When the previous text is found past the first entry it is selected again; otherwise
+            ' When the previous text is found in the list it is selected again; otherwise
             ' the box shows text 142 with nothing selected.
-            If list.IndexOf(PuertoSeleccionado) > 0 Then
+            If list.IndexOf(PuertoSeleccionado) >= 0 Then
                 combcoms.SelectedIndex = list.IndexOf(PuertoSeleccionado)
             Else
                 combcoms.Text = mvarCadenaTraduccion(142)
@@ -226,7 +226,7 @@ Module ModComunicaciones
                     End If
                 End With
             Else
-                Call frmSeleccion.ConectarCom_Seleccion(BaudrateIn, ModoRTS)
+                ConectarCom = frmSeleccion.ConectarCom_Seleccion(BaudrateIn, ModoRTS)
             End If
         Catch ex As Exception
             If frmSeleccion.Visible = False Then
@@ -627,7 +627,7 @@ ERROR_COM_OCUPADO:
                             VerficacionOk = True
                             Return tramaRespuesta_Filtrada
                         Else
-                            tramaRespuesta_Filtrada = New Byte(tramaRespuesta.Length - long_trama) {}
+                            tramaRespuesta_Filtrada = New Byte(tramaRespuesta.Length - long_trama - 1) {}
                             Array.Copy(tramaRespuesta, long_trama, tramaRespuesta_Filtrada, 0, tramaRespuesta.Length - long_trama)
                         End If
                     Else
@@ -902,6 +902,9 @@ ERROR_COM_OCUPADO:
                         Dim Respuesta_Otros_MF08_TipoWho As Boolean = EnviarTrama_OtrosDispositivos(TramaOtrosDispositivos_MF08_TipoWho, RespuestaOtros_MF08_TipoWho, 4000, 3)
                         DesconectarCom()
                         If Respuesta_Otros_MF08_TipoWho = True Then Return "DISPOSITIVO_MF08"
+
+                    Case Else
+                        DesconectarCom()
 
                 End Select
             End If

@@ -157,6 +157,12 @@ Public Class MainTests
                      Assert.True(par.Item2.Visible)
                      Assert.Equal(1, {main.pnlGPRS, main.pnlIP, main.pnlIPv2, main.pnlMQTT}.Count(Function(p) p.Visible))
                  Next
+                 ' The first of the list stays chosen when the list is opened again.
+                 main.cmbPuertos.SelectedIndex = 0
+                 desplegable.DroppedDown = True
+                 desplegable.DroppedDown = False
+                 Assert.Equal(lista(0), main.cmbPuertos.Text)
+                 main.cmbPuertos.SelectedIndex = lista.IndexOf("MQTT")
              End Sub)
     End Sub
 
