@@ -265,7 +265,7 @@ Partial Module ModControles
             fIOT.nudGsmOFF.ForeColor = Color.Black
             fIOT.nudGsmON.ForeColor = Color.Black
             fIOT.nudGsmServ_Puerto.ForeColor = Color.Black
-            fIOT.chkIotSSL.ForeColor = Color.Black
+            fIOT.chkIotSSL.ForeColor = COLOR_AZUL_TELSAREX
             fIOT.txtGsmAPN.ForeColor = Color.Black
             fIOT.txtGsmServ_Direccion.ForeColor = Color.Black
             fIOT.txtGsmPass.ForeColor = Color.Black
