@@ -285,7 +285,7 @@ ERR_Controles:
                     mvarLecturaInformacionRitmoCasoSobreconsumo = mvarLecturaInformacionRitmoCasoSobreconsumo & "   NO => No ha habido reducción de alcance." & vbNewLine & vbNewLine
                 End If
                 mvarLecturaInformacionRitmoCasoSobreconsumo = mvarLecturaInformacionRitmoCasoSobreconsumo & "Habilitado por sobreconsumo: " & IIf(masAlcance_ausente = 1, "SI", "NO") & vbNewLine
-                mvarLecturaInformacionRitmoCasoSobreconsumo = mvarLecturaInformacionRitmoCasoSobreconsumo & "Ritmo aplicado: " & CStr(ritmo_aplicado) & IIf(ritmo_aplicado = 0, " (Sin cambio de ritmo)" & vbNewLine & "(Sólo reducción de Cd y PWM)" & vbNewLine & vbNewLine, "")
+                mvarLecturaInformacionRitmoCasoSobreconsumo = mvarLecturaInformacionRitmoCasoSobreconsumo & "Ritmo aplicado: " & CStr(ritmo_aplicado) & IIf(ritmo_aplicado = 0, " (Sin cambio de ritmo)" & vbNewLine & "(Sólo reducción de Cd y PWM)" & vbNewLine & vbNewLine, vbNewLine & vbNewLine)
 
                 If Not (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or
                         fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
