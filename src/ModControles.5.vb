@@ -425,6 +425,8 @@ Error_Rellenando_Controles:
 
             End If
 
+            Return True
+
         Catch ex As Exception
             Call MsgBoxOni(mvarCadenaTraduccion(711), vbExclamation, vbOKCancel, "", Nothing)
         End Try
