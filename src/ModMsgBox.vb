@@ -29,56 +29,57 @@ Module ModMsgBox
                 Titulo = "Quasato 360"
             End Try
 
-            Dim frmMSGB As New frmMsgbox
+            Using frmMSGB As New frmMsgbox
 
-            frmMSGB.mvarCuerpo = Cuerpo
-            frmMSGB.mvarIcono = Icono
-            frmMSGB.mvarBtn = Btn
-            frmMSGB.mvarTitulo = Titulo
-
-            frmMSGB.TopLevel = True
-
-            ' Keeps the first 100 and the last 101 characters. A 50000-character body shows
-            ' characters 1–100 and 49900–50000.
-            If Cuerpo.Length >= 43679 Then ' Error ajustando de alto el texto. MaxEscala = 43679
-                Dim strIni As String = Mid(Cuerpo, 1, 100)
-                Dim strFin As String = Mid(Cuerpo, Cuerpo.Length - 100, Cuerpo.Length)
-                Cuerpo = strIni & " [...] " & strFin
                 frmMSGB.mvarCuerpo = Cuerpo
+                frmMSGB.mvarIcono = Icono
+                frmMSGB.mvarBtn = Btn
+                frmMSGB.mvarTitulo = Titulo
 
-            End If
+                frmMSGB.TopLevel = True
 
-            Dim sizeTexto As Size = TextRenderer.MeasureText(Cuerpo, frmMSGB.lblCuerpo.Font)
-            Dim Scri As Integer = sizeTexto.Width
-            Dim Scrh As Integer = sizeTexto.Height
-            Dim cont As Integer = 0
-            If Scri > 900 Then
-                ' Trades width for lines until the halved width is at most 1.3 times the doubled
-                ' height. For example, 2400×20 px becomes 300×160, so the form is 385×260.
-                Do While (Scri / 2) / (Scrh * 2) > 1.3
-                    Scri = CInt(Scri / 2)
-                    Scrh = Scrh * 2
-                    cont += 1
+                ' Keeps the first 100 and the last 101 characters. A 50000-character body shows
+                ' characters 1–100 and 49900–50000.
+                If Cuerpo.Length >= 43679 Then ' Error ajustando de alto el texto. MaxEscala = 43679
+                    Dim strIni As String = Mid(Cuerpo, 1, 100)
+                    Dim strFin As String = Mid(Cuerpo, Cuerpo.Length - 100, Cuerpo.Length)
+                    Cuerpo = strIni & " [...] " & strFin
+                    frmMSGB.mvarCuerpo = Cuerpo
 
-                Loop
-                frmMSGB.Width = Scri + 85
-                frmMSGB.Height = Scrh + 100
-            Else
-                frmMSGB.Width = CInt(sizeTexto.Width / 3) + 85
-            End If
+                End If
 
-            mvarRespuestaMsgBoxOni = MsgBoxResult.No
-            If Not IsNothing(frmPropietario) Then
-                If frmPropietario.Visible Then
-                    frmMSGB.ShowDialog(frmPropietario)
+                Dim sizeTexto As Size = TextRenderer.MeasureText(Cuerpo, frmMSGB.lblCuerpo.Font)
+                Dim Scri As Integer = sizeTexto.Width
+                Dim Scrh As Integer = sizeTexto.Height
+                Dim cont As Integer = 0
+                If Scri > 900 Then
+                    ' Trades width for lines until the halved width is at most 1.3 times the doubled
+                    ' height. For example, 2400×20 px becomes 300×160, so the form is 385×260.
+                    Do While (Scri / 2) / (Scrh * 2) > 1.3
+                        Scri = CInt(Scri / 2)
+                        Scrh = Scrh * 2
+                        cont += 1
+
+                    Loop
+                    frmMSGB.Width = Scri + 85
+                    frmMSGB.Height = Scrh + 100
+                Else
+                    frmMSGB.Width = CInt(sizeTexto.Width / 3) + 85
+                End If
+
+                mvarRespuestaMsgBoxOni = MsgBoxResult.No
+                If Not IsNothing(frmPropietario) Then
+                    If frmPropietario.Visible Then
+                        frmMSGB.ShowDialog(frmPropietario)
+                    Else
+                        frmMSGB.ShowDialog()
+                    End If
                 Else
                     frmMSGB.ShowDialog()
                 End If
-            Else
-                frmMSGB.ShowDialog()
-            End If
 
-            Return mvarRespuestaMsgBoxOni
+                Return mvarRespuestaMsgBoxOni
+            End Using
 
         Catch ex As Exception
             Return Nothing
