@@ -166,7 +166,7 @@ Module ModToolTip
             ' Reads the visibility of cmbPowerTipoPowerBank when the tooltips are built. A later
             ' visibility change does not alter these texts until Cargar_ToolTips runs again.
             If fRitmos.cmbPowerTipoPowerBank.Visible Then
-                Cadena01 = ", " & mvarCadenaTraduccion(385)
+                Cadena01 = Cadena01 & ", " & mvarCadenaTraduccion(385)
             End If
 
             ' The write and read buttons share the same text, built from 386, a line break, 387,
@@ -200,14 +200,14 @@ Module ModToolTip
             ListaCadenasIn.Add(mvarCadenaTraduccion(582)) 'Id Baliza
             ListaCadenasIn.Add(mvarCadenaTraduccion(843)) 'Fecha Actual PC
 
-            ' Types 1 and 4 add one entry here and other types add none. With type 1 or 4 the list
-            ' ends with 33 entries, one per control in Lista_Controles. With any other type it has
-            ' 32, so the strings from here on pair with controls by position and the loop in
-            ' Cargar_ToolTips stops at index 32.
+            ' Types 1 and 4 add their own entry here and other types add an empty one, so the list
+            ' always ends with 33 entries, one per control in Lista_Controles.
             If mvarTipoBaliza = 1 Then
                 ListaCadenasIn.Add(mvarCadenaTraduccion(718) & mvarCadenaTraduccion(719))      'ASIGNACIÓN DE PERFILES DE INTENSIDAD
             ElseIf mvarTipoBaliza = 4 Then
                 ListaCadenasIn.Add(mvarCadenaTraduccion(962))                                  'NO ARRIBA BALIZA DE 7 ENTRADAS
+            Else
+                ListaCadenasIn.Add("")
             End If
 
             ' mvarCadenaAlarmasInformativa is read as it is at this moment; a later change to it
