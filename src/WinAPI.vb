@@ -36,5 +36,9 @@ Module WinAPI
     ''' </summary>
     ''' <param name="lpPoint">Position point of new state of mouse pointer.</param>
     ''' <returns>result of function execution.</returns>
-    Public Declare Function SetCursorPos Lib "user32.dll" (lpPoint As POINT_API) As Boolean
+    Public Function SetCursorPos(lpPoint As POINT_API) As Boolean
+        Return NativeSetCursorPos(lpPoint.X, lpPoint.Y)
+    End Function
+
+    Private Declare Function NativeSetCursorPos Lib "user32.dll" Alias "SetCursorPos" (ByVal x As Integer, ByVal y As Integer) As Boolean
 End Module
