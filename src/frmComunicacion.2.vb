@@ -108,7 +108,7 @@ Partial Public Class frmComunicacion
 
             gboxIR.Visible = True
             fComunicacion.pnlComIR.Controls.Add(gboxIR)
-            gboxIR.Size = New Point(pnlComIR.Height - 50, pnlComIR.Width)
+            gboxIR.Size = New Point(pnlComIR.Width, pnlComIR.Height - 50)
             gboxIR.Anchor = Not AnchorStyles.None
             AddTitleGbox(gboxIR, "IR", 200)
 
