@@ -12,6 +12,7 @@ Partial Public Class frmComunicacion
             ' red.
             fRitmos.Color_Boton_btnVerificar(CTE_COLOR_ROJO, True, True, False)
             pnlComAIS.Visible = False
+            pnlComLAN.Visible = False
             pnlComGSM.Visible = False
             pnlComIRIDIUM.Visible = False
             pnlComRADIO.Visible = False
@@ -329,10 +330,11 @@ Partial Public Class frmComunicacion
                             sender.text = 65535
                         Else
                             ' With any other pattern, the message appears only when the rejected
-                            ' text is exactly 6 characters. Shorter text is left as typed.
+                            ' text is exactly 6 characters, and the characters other than letters
+                            ' and digits are then taken out. Shorter text is left as typed.
                             If strIn.Length = 6 Then
                                 MsgBoxOni(mvarCadenaTraduccion(1038), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "Bluetooth", Nothing)
-                                sender.text = txtComBluetoothPass.Text.Substring(0, Math.Min(txtComBluetoothPass.Text.Length, 6))
+                                sender.text = Regex.Replace(strIn, "[^a-zA-Z0-9]", "")
                             End If
                         End If
                     End If
