@@ -168,9 +168,12 @@ Partial Public Class frmConfiguracion
 
                                 ' Answering No stops the whole export, and files already written
                                 ' in this loop stay on disk.
-                                If Me.FileInUse(NombreFich) AndAlso MsgBoxOni(mvarCadenaTraduccion(759) & vbCrLf & vbCrLf & NombreFich & vbCrLf & vbCrLf & "¿Continuar?", MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.No Then
-                                    Me.Cursor = Cursors.Default
-                                    Exit Sub
+                                If Me.FileInUse(NombreFich) Then
+                                    If MsgBoxOni(mvarCadenaTraduccion(759) & vbCrLf & vbCrLf & NombreFich & vbCrLf & vbCrLf & "¿Continuar?", MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.No Then
+                                        Me.Cursor = Cursors.Default
+                                        Exit Sub
+                                    End If
+                                    Continue For
                                 End If
                                 ' The name is added before the write. If the write throws, the
                                 ' catch shows the error and this list is never shown.
@@ -396,6 +399,8 @@ Partial Public Class frmConfiguracion
                     If fGPS.cmbMF20_SincroIn.SelectedIndex = 1 Then
                         fGPS.cmbMF20_SincroIn.SelectedIndex = 0
                     End If
+                    fRitmos.chkPowerAlBat_GPS.Checked = False
+                    fRitmos.chkPowerAlBat_GPS.Enabled = False
                     ' Without GPS the date update button is enabled. With GPS it is disabled.
                     fTelemandos.btnMf20ActualizarFecha.Enabled = True
                 Else
