@@ -11,7 +11,7 @@ Partial Public Class frmConfiguracion
         Try
 
             ' Cambiar la informacion a mostrar de la pestaña de Ritmos:
-            If ((Not IsNothing(cmbConfProDivergencia)) AndAlso (Not IsNothing(cmbConfProDivergencia.SelectedItem) AndAlso IsNumeric(cmbConfProColor.SelectedItem))) Then
+            If ((Not IsNothing(cmbConfProDivergencia)) AndAlso (Not IsNothing(cmbConfProDivergencia.SelectedItem) AndAlso IsNumeric(cmbConfProDivergencia.SelectedItem))) Then
                 fRitmos.txtRitmoInfoDivergencia.Text = cmbConfProDivergencia.SelectedItem.ToString & "º"
                 frmMain.txtMainDivergencia.Text = cmbConfProDivergencia.Text & "º"
                 fInformacion.txtInfoDivergencia.Text = cmbConfProDivergencia.SelectedItem & "º"
@@ -583,7 +583,9 @@ Partial Public Class frmConfiguracion
 
                 End If
 
-            ElseIf mvarTipoBaliza = 1 Then
+            End If
+
+            If mvarTipoBaliza = 1 OrElse mvarTipoBaliza = 4 Then
 
                 If IsNothing(mvarTablaLatitudHorasNoche) OrElse mvarTablaLatitudHorasNoche.Length = 0 Then
 
