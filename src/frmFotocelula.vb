@@ -423,6 +423,7 @@ Public Class frmFotocelula
                     fRitmos.btnRitmosNoche.Visible = False
 
                     fRitmos.lblNocturno.Visible = False
+                    fRitmos.lblNocturno2.Visible = False
 
                     fRitmos.pnlRitmosMF20_Diurno.Visible = False
                     fRitmos.pnlSolarDiurnoCd.Visible = False
