@@ -215,13 +215,13 @@ Partial Public Class frmMain
                 Dim cadena = System.Text.Encoding.ASCII.GetString(mArrData)
                 If InStr(cadena, "+DISCONNECT") Then
                     Inicializar_BotonBlueTooth()
-                    ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                    Me.BeginInvoke(New MethodInvoker(Sub() ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                 ElseIf InStr(cadena, "+JDY-25M-START") > 0 Then
 
                     ' A restart triggered by the program itself suppresses the warning once. The
                     ' flag is cleared on every restart notice.
                     If mvarResetRealizadoPorCodigo = False Then
-                        ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                        Me.BeginInvoke(New MethodInvoker(Sub() ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                     End If
 
                     mvarResetRealizadoPorCodigo = False
