@@ -201,7 +201,7 @@ Partial Public Class frmMain
         End Try
     End Sub
 
-    Private Sub lblTituloMqtt_MouseDown(sender As Object, e As MouseEventArgs) Handles lblTituloMqtt.MouseMove
+    Private Sub lblTituloMqtt_MouseDown(sender As Object, e As MouseEventArgs) Handles lblTituloMqtt.MouseDown
         ReleaseCapture()
         SendMessage(pnlMQTTconf.Handle, &H112, 61458, 0)
     End Sub
