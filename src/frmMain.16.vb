@@ -341,6 +341,7 @@ Partial Public Class frmMain
 
             For i As Integer = 0 To lstFichero.Count - 1
                 arrOrigen = lstFichero(i)
+                Estado_Procesar_Trama = ""
                 If arrOrigen(1) = &H33 And arrOrigen(2) = &H36 And arrOrigen(3) = &H30 Then
                     Estado_Procesar_Trama = Procesar_Trama_RecibidaSBD(arrOrigen)
                 ElseIf arrOrigen(1) = &H4D And arrOrigen(2) = &H46 And arrOrigen(3) = &H32 Then
@@ -365,8 +366,8 @@ Partial Public Class frmMain
                     ' ------------------------------'
                 End If
 
-                ' A numeric status selects a report label. Anything else is shown as returned, as
-                ' error text.
+                ' A numeric status selects a report label. Any other non-empty text is shown as
+                ' returned, as error text.
                 If (IsNumeric(Estado_Procesar_Trama) AndAlso Estado_Procesar_Trama >= 0) Then
                     ' Status 13 reports both label 13 and label 12 on one line.
                     If (Estado_Procesar_Trama = 13) Then
@@ -374,7 +375,7 @@ Partial Public Class frmMain
                     Else
                         FileName &= "   - " & Reporte_SBD(Estado_Procesar_Trama) & ": OK" & vbCrLf
                     End If
-                Else
+                ElseIf Estado_Procesar_Trama <> "" Then
                     FileName &= "   - " & Estado_Procesar_Trama & vbCrLf
                 End If
 

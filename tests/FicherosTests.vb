@@ -200,6 +200,12 @@ Public Class FicherosTests
         End Try
         Assert.Contains(Mensajes, Function(m) m.StartsWith("Checksum error!"))
         Assert.Contains(Mensajes, Function(m) m.Contains("- Checksum error!"))
+
+        ' An SBD file with no frame the program knows: none found (677).
+        Dim ajeno As String = IO.Path.Combine(carpeta, "ajeno.sbd")
+        IO.File.WriteAllBytes(ajeno, Text.Encoding.ASCII.GetBytes(New String("X"c, 20)))
+        Abrir(ajeno, 1)
+        Assert.Equal({mvarCadenaTraduccion(677)}, Mensajes)
     End Sub
 
     <Fact>
