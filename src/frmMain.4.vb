@@ -44,7 +44,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub lblTituloGrid_MouseDown(sender As Object, e As MouseEventArgs) Handles lblTituloGrid.MouseDown, pnlTituloGrid.MouseMove
+    Private Sub lblTituloGrid_MouseDown(sender As Object, e As MouseEventArgs) Handles lblTituloGrid.MouseDown, pnlTituloGrid.MouseDown
         ' Para mover el grid puesto que es un formulario sin borders bajo el form princial.
 
         ReleaseCapture()
