@@ -91,6 +91,7 @@ Partial Public Class frmMain
                     End If
                 Else
                     ' La respuesta no es valida, no seguimos enviando
+                    frmTelemandos.Desactivar_Modo_PC(BUsuarioEnModoLocal)
                     DesconectarCom()
                     Return False
                 End If
@@ -159,8 +160,8 @@ Partial Public Class frmMain
         Try
             ActivarBaliza_Lectura(True)
 
-            ' Kept False during the read, so filled values are not taken as user edits. Both exit
-            ' paths set it True again.
+            ' Kept False during the read, so filled values are not taken as user edits. Every exit
+            ' path sets it True again.
             mvarModificandoUsuario = False
 
             ConectarCom(38400, False)
@@ -172,21 +173,25 @@ Partial Public Class frmMain
                 Me.mvartmsTimeoutGPRS = New TimeSpan(0, CInt(Me.nudTimeoutConexionGPRS.Value), 0)
                 If Not mvarConectadoxGPRS Then
                     ActivarBaliza_Lectura(False)
+                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             ElseIf InStr(cmbPuertos.Text, "IP") <> 0 Then
                 If Not mvarConectadoxIP Then
                     ActivarBaliza_Lectura(False)
+                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             ElseIf InStr(cmbPuertos.Text, "MQTT") <> 0 Then
                 If Not mvarConectadoxMQTT Then
                     ActivarBaliza_Lectura(False)
+                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             Else
                 If Not comActivo.IsOpen Then
                     ActivarBaliza_Lectura(False)
+                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             End If
@@ -397,10 +402,12 @@ Partial Public Class frmMain
                             CalcularCRC16_ParaTablaRitmos(lTramaRespuesta, fRitmos.mvarChecksumTablaRitmos_Calculado)
                         End If
                         ' Actualizamos valor del Progress
-                        progBarMain.Value = progBarMain.Value + porcenProgress
+                        progBarMain.Value = Math.Min(100, progBarMain.Value + porcenProgress)
                         Me.progBarMain.Refresh()
                     Else
                         ' La trama recibida nos es problema no usable
+                        frmTelemandos.Desactivar_Modo_PC(BUsuarioEnModoLocal)
+                        DesconectarCom()
                         Return False
                     End If
                 Else

@@ -127,14 +127,19 @@ Public Class FotocelulaGpsTests
              End Sub)
     End Sub
 
+    ''' <summary>The night threshold typed too close to the day's is set back below it, also after a read pressed with the link down.</summary>
     <Fact>
     Public Sub UmbralDeNocheDemasiadoCercaDelDiaDaSuAviso()
-        Programa()
+        Dim main As frmMain = Programa()
         EnUI(Sub()
+                 RellenarComboComs_V2(main.cmbPuertos)
+                 main.cmbPuertos.SelectedIndex = CType(main.cmbPuertos.DataSource, List(Of String)).IndexOf("IP")
+                 main.btnLeerBaliza.PerformClick()
                  fFotocelula.nudFotoUmbralDia.Value = 60
                  fFotocelula.nudFotoUmbralNoche.Value = 20
                  Mensajes.Clear()
                  fFotocelula.nudFotoUmbralNoche.Value = 59
+                 Assert.Equal(60 - mvarSaltoUmbralesNocheDia, fFotocelula.nudFotoUmbralNoche.Value)
              End Sub)
         Assert.Contains(mvarCadenaTraduccion(410).Replace("5", mvarSaltoUmbralesNocheDia), Mensajes)
     End Sub
