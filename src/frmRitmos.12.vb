@@ -355,6 +355,7 @@ Partial Public Class frmRitmos
                             frmMain.Cursor = Cursors.WaitCursor
 
                             cmbRitmoVersionTabla.SelectedIndex = mPosicionKey
+                            frmMain.Cursor = Cursors.Default
                         End If
                     End If
                 End If
