@@ -35,7 +35,7 @@ Partial Public Class frmRitmos
                             If Mid(Me.dgvRitmos.Columns(t1).Name, 1, 2) = "cO" Then
                                 Me.dgvRitmosPersonalesEdicion(t1, t2).Style.BackColor = Color.FromArgb(217, 217, 217)
                             Else
-                                Me.dgvRitmos(t1, t2).Style.BackColor = Color.FromArgb(255, 255, 255)
+                                Me.dgvRitmosPersonalesEdicion(t1, t2).Style.BackColor = Color.FromArgb(255, 255, 255)
                             End If
                     End Select
 
@@ -228,7 +228,7 @@ Partial Public Class frmRitmos
                     End If
                 Next
 
-                vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
+                If vSumaFrecuencias <> 0 Then vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
 
                 ' Rewrites and marks the total red only when it differs from what is already
                 ' shown.
@@ -286,7 +286,7 @@ Partial Public Class frmRitmos
                     End If
                 Next
 
-                vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
+                If vSumaFrecuencias <> 0 Then vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
 
                 If Me.dgvRitmosPersonalesEdicion.Item(2, row).Value <> vSumaFrecuencias Then
                     Me.dgvRitmosPersonalesEdicion.Item(2, row).Value = FormatNumber(vSumaFrecuencias, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
