@@ -30,6 +30,7 @@ Partial Public Class frmRitmos
             Dim ieMaxCalculado_TemperaturaAmbiente As Double
             Dim pLedMax As Double
             Dim pMediaLed As Double
+            Dim IntensidadesEscaladas As Boolean = False
             mvarCancelarCalculos = False
             mAlcance = 0
             mAlcanceCandelas = 0
@@ -122,6 +123,7 @@ Partial Public Class frmRitmos
             If (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.Mixto And TipoAjuste = Tipo_Ajuste_Ritmo.Nocturno) Or (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.FncDiurno And mIeNecesario < mIeMinima) Then
                 mIeMaxima = CInt(mIeMaxima / CInt(mTablaIeMaxima))
                 mIeMinima = CInt(Math.Ceiling(mIeMinima / CInt(mTablaIeMaxima)))
+                IntensidadesEscaladas = True
             End If
 
             If ConAjuste = True Then
@@ -221,10 +223,10 @@ Partial Public Class frmRitmos
                 'Ahora se comprueba si el resultado es un .5 para redondearlo correctamente.
                 Dim ValSinRedondeo As Double = ((mIeNecesario * 100.0) / (CInt(mIeMaxima) * mfpWm))
                 ' Math.Round rounds an exact half to the even neighbour, so a quotient of 2.5
-                ' gives 2 above. This step adds one when the unrounded quotient sits within 1e-9
-                ' of a .5, which turns that 2 into 3.
+                ' gives 2 above. This step takes the integer part plus one when the unrounded quotient
+                ' sits within 1e-9 of a .5, which turns that 2 into 3.
                 If (System.Math.Abs(ValSinRedondeo - Math.Floor(ValSinRedondeo) - 0.5) < 0.000000001) Then
-                    mPwm = mPwm + 1
+                    mPwm = Math.Floor(ValSinRedondeo) + 1
                 End If
                 'si mPWM= 0, le cambiamos para ponerlo en 1
                 If mPwm = 0 Then mPwm = 1
@@ -235,7 +237,7 @@ Partial Public Class frmRitmos
 
                 ''Calculo de la potencia del LED
                 'Comprobamos si el modo Mixto tiene selecionado diurno, o que estemos en modo solo diurno.
-                If (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.Mixto And TipoAjuste = Tipo_Ajuste_Ritmo.Nocturno) Or (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.FncDiurno And mIeNecesario < mIeMinima) Then
+                If IntensidadesEscaladas Then
                     pM = pM / CInt(mTablaIeMaxima)
                 End If
                 ' Example: Pmax 20 with 40% gives a Pled of 8. The average is then Pled times the
@@ -425,6 +427,7 @@ Partial Public Class frmRitmos
                                             Return True
                                         Else
                                             MostrarControles_dePotenciaSolarMf20(True)
+                                            mvarErrorPorBalanceEnergetico = True
                                             Return False
                                         End If
                                     End If
