@@ -273,10 +273,10 @@ Partial Public Class frmRitmos
                 ' ACOTO LOS LIMITES PARA UNA SEGUNDA PASADA CON MAYOR PRECISIÓN
                 If Match And SaltoCandelas > 1 Then
 
-                    ' The next higher candidate already failed, so the finer pass only covers the
-                    ' values between this match and that candidate. Example: a match at 534 with
-                    ' step 100 rescans from 633 in steps of 10.
-                    CD_maximo = NuevasCandelas + (SaltoCandelas - 1)
+                    ' Any higher candidate already failed, so the finer pass only covers the
+                    ' values between this match and that candidate, never above AlcanceCandelasIn.
+                    ' Example: a match at 534 with step 100 rescans from 633 in steps of 10.
+                    CD_maximo = Math.Min(NuevasCandelas + (SaltoCandelas - 1), AlcanceCandelasIn)
 
                     ' SaltoCandelas is an Integer, and dividing 10000, 1000, 100 or 10 by ten
                     ' stays exact.
