@@ -107,6 +107,7 @@ Partial Public Class frmRitmos
             If (pMedia_Total_Sectores_Nocturno_minima > ILD_MIN) Then
                 If (EsLaVerificacionAntesDeGrabar) Then
                     mvarErrorPorLimiteTermico = True
+                    frmRitmosPanel.mvarErrorPorLimiteTermico2 = True
                     Return False
                 End If
                 AddLogRitmos(vbCrLf & vbCrLf & "    *******    CALCULOS MF20 + AJUSTE LIMITE TERMICO NOCTURNO    *********" & vbCrLf & vbCrLf, Color.Brown, True)
@@ -154,6 +155,8 @@ Partial Public Class frmRitmos
             If (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1) Then
                 If (pMedia_Total_Sectores_Diurno_minima > ILD_MIN) Then
                     If (EsLaVerificacionAntesDeGrabar) Then
+                        mvarErrorPorLimiteTermico = True
+                        frmRitmosPanel.mvarErrorPorLimiteTermico2 = True
                         Return False
                     End If
                     AddLogRitmos(vbCrLf & vbCrLf & "    *******    CALCULOS MF20 + AJUSTE LIMITE TERMICO DIURNO    *********" & vbCrLf & vbCrLf, Color.Brown, True)
@@ -232,6 +235,7 @@ Partial Public Class frmRitmos
 
             Else
                 MostrarControles_dePotenciaSolarMf20(True)
+                Return True
             End If
 
 
@@ -365,10 +369,10 @@ Partial Public Class frmRitmos
                             'Calculamos PWM%:
                             DUTY = Math.Round(Math.Round(Ioi * 100.0# / (IoMax * FO), 6))
                             Dim DUTY_FULL As Double = Ioi * 100.0# / (IoMax * FO)
-                            ' A fraction of exactly .5 adds one to the already rounded value.
-                            ' Example: 2.5 rounds to 2 and then becomes 3.
+                            ' A fraction of exactly .5 is rounded up to the next whole value.
+                            ' Example: 2.5 becomes 3.
                             If (Math.Abs(DUTY_FULL - Math.Floor(DUTY_FULL) - 0.5) < 0.000000001) Then
-                                DUTY = DUTY + 1.0#
+                                DUTY = Math.Floor(DUTY_FULL) + 1.0#
                             End If
                             ' A lit sector never gets 0% PWM. Anything that rounds to 0 is raised
                             ' to 1%.

@@ -188,7 +188,8 @@ Public Class RitmosTests
     ''' <summary>
     ''' An MF20 sector body (MBL400S, white sector 5 W, level 1, 5 degrees) checked night by night: the sector's 2300 cd
     ''' need 2760 cd of the 2400 its intensity-table row gives, frmRitmosPanel offers the adjustment (answered Next as a
-    ''' user does) and the sector gets 2400 * 0.5 / 0.6 = 2000 cd, which then verifies.
+    ''' user does) and the sector gets 2400 * 0.5 / 0.6 = 2000 cd, which then verifies. 70 cd need 84, a PWM of 3.5 %
+    ''' that goes up to 4 %. The write's own check refuses a night mean past the body's thermal limit (MAX_DC_W 8 W).
     ''' </summary>
     <Fact>
     Public Sub VerificarSectoresMF20PorElPanelDeRitmos()
@@ -197,6 +198,7 @@ Public Class RitmosTests
         Dim paneles As Integer = 0
         Dim t As Timer = Nothing
         Try
+            Dispositivo.Conectar("MF20", 17341)
             CargarVersion()
             EnModoPro(Sub()
                           EnUI(Sub()
@@ -224,6 +226,16 @@ Public Class RitmosTests
                                    Assert.Contains("IoMaxima = 2400 >= 2400 = IoNecesaria => OK!!", fRitmos.rtxtLogRitmos.Text)
                                    Assert.Equal(Color.Green, fRitmos.btnRitmosVerificar.Style.BackColor)
                                    Assert.Contains(mvarCadenaTraduccion(346), Mensajes)
+                                   fRitmos.nudSecCd1_Nocturno.Value = 70
+                                   fRitmos.btnRitmosVerificar.PerformClick()
+                                   Assert.Equal(4.0, stSectores.PWM_Blanco_Nocturno)
+                                   ' 20 W white in Oc 4s (75 %) at 2000 cd: the write stops at its rhythm check.
+                                   fConfiguracion.nudSecPotenciaLedBlanco.Value = 20
+                                   fRitmos.nudRitmoSeleccionado.Value = 16
+                                   fRitmos.nudSecCd1_Nocturno.Value = 2000
+                                   Mensajes.Clear()
+                                   Programa().btnEscribirBaliza.PerformClick()
+                                   Assert.Equal({mvarCadenaTraduccion(1037) & " (" & mvarCadenaTraduccion(952) & ")", mvarCadenaTraduccion(421)}, Mensajes)
                                    fRitmos.nudSecCd1_Nocturno.Value = 0
                                    fConfiguracion.nudSecPotenciaLedBlanco.Value = 0
                                    fConfiguracion.cmbConfProPanelesSolares.SelectedItem = "MBL160"
@@ -233,6 +245,7 @@ Public Class RitmosTests
                       End Sub)
         Finally
             EnUI(Sub() t?.Dispose())
+            Dispositivo.Desconectar()
             VolverA360()
         End Try
     End Sub
