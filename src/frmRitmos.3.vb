@@ -54,11 +54,11 @@ Partial Public Class frmRitmos
          End If
 
          ' Only set when every step above completes; any exception leaves the flag unchanged and
-         ' is swallowed.
+         ' is shown to the user.
          mvarSettingsRecargada = True
 
       Catch ex As Exception
-
+         MsgBoxOni(ex.Message, MsgBoxStyle.Critical, MsgBoxStyle.OkCancel, "", Nothing)
       End Try
 
 
@@ -196,9 +196,9 @@ Partial Public Class frmRitmos
          Me.KeyPreview = True
 
       Catch ex As System.Exception
-         ' Failures are only written to the console. The screen can stay half initialised with no
-         ' message to the user.
+         ' Failures are written to the console and shown to the user.
          System.Console.WriteLine("IniForm_Ritmos: " & ex.Message)
+         MsgBoxOni("IniForm_Ritmos: " & ex.Message, MsgBoxStyle.Critical, MsgBoxStyle.OkCancel, "", Nothing)
       End Try
 
    End Sub
