@@ -463,6 +463,7 @@ Partial Public Class frmRitmos
                 If Not mvarModoLecturaBaliza Then
                     MsgBoxOni(mvarCadenaTraduccion(450), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
                 End If
+                mvarModificacionUsuario = False
                 Exit Sub
             End If
 
@@ -514,6 +515,7 @@ Partial Public Class frmRitmos
                 If Not mvarModoLecturaBaliza Then
                     MsgBoxOni(mvarCadenaTraduccion(450), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
                 End If
+                mvarModificacionUsuario = False
                 Exit Sub
             End If
 
@@ -577,6 +579,7 @@ Partial Public Class frmRitmos
                 If Not mvarModoLecturaBaliza Then
                     MsgBoxOni(mvarCadenaTraduccion(450), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
                 End If
+                mvarModificacionUsuario = False
                 Exit Sub
             End If
 
