@@ -30,6 +30,7 @@ Partial Public Class frmRitmos
                 If mvarModoLecturaBaliza = False Then
                     MsgBoxOni(mvarCadenaTraduccion(450), MsgBoxStyle.Exclamation)
                 End If
+                mvarModificacionUsuario = False
                 Exit Sub
             End If
 
