@@ -269,7 +269,7 @@ Partial Public Class frmRitmos
 
             ' Text equal to the bare header means the grid had no columns. Such a text never
             ' overwrites the existing backup file.
-            If TextoParaFichero <> mvarCadenaCabeceraRitmos Then
+            If TextoParaFichero <> mvarCadenaCabeceraRitmos AndAlso TextoParaFichero <> "" Then
                 mvarModificacionEnRitmosPersonales = False
 
                 My.Computer.FileSystem.WriteAllText(mvarRutaRitmosPersonales, TextoParaFichero, False)
