@@ -80,7 +80,7 @@ Partial Public Class frmRitmos
                                 ' green, red. For example, "120;80;60" with SubSector 1 returns
                                 ' 80.
                                 Dim VectorAux() As String = Split(CorreccionDecimal(campos(colValueOut)), ";")
-                                If VectorAux.Length = 3 And (IsNumeric(VectorAux(0)) And IsNumeric(VectorAux(1)) And IsNumeric(VectorAux(2))) Then
+                                If VectorAux.Length = 3 AndAlso (IsNumeric(VectorAux(0)) And IsNumeric(VectorAux(1)) And IsNumeric(VectorAux(2))) Then
                                     fConfiguracion.lblSecIoMaxBlanco.Text = VectorAux(0)
                                     fConfiguracion.lblSecIoMaxVerde.Text = VectorAux(1)
                                     fConfiguracion.lblSecIoMaxRojo.Text = VectorAux(2)
@@ -110,7 +110,7 @@ Partial Public Class frmRitmos
                                 Exit For
                             ElseIf colValueOut = frmRitmosTablaColumnas.IMin Then
                                 Dim VectorAux() As String = Split(CorreccionDecimal(campos(colValueOut)), ";")
-                                If VectorAux.Length = 3 And (IsNumeric(VectorAux(0)) And IsNumeric(VectorAux(1)) And IsNumeric(VectorAux(2))) Then
+                                If VectorAux.Length = 3 AndAlso (IsNumeric(VectorAux(0)) And IsNumeric(VectorAux(1)) And IsNumeric(VectorAux(2))) Then
                                     ' Math.Round with no mode uses banker's rounding, so 12.5
                                     ' shows as 12 and 13.5 as 14.
                                     fConfiguracion.lblSecIoMinBlanco.Text = Math.Round(CDbl(VectorAux(0)), 0)
@@ -273,7 +273,7 @@ Partial Public Class frmRitmos
 
     ''' <summary>
     ''' Reads panel power (col 5), orientation (col 2) and Vmpp (col 4) from the body row of the
-    ''' model. A missing table still returns True with the ByRef outputs untouched.
+    ''' model. A missing table returns False with the ByRef outputs untouched.
     ''' </summary>
     Public Function GetValores_SegunCuerpo(PanelIn As Integer, ByRef PotenciaSolarOut As Double, ByRef OrientacionOut As Double, ByRef VmppOut As Double) As Boolean
         Try
@@ -288,7 +288,7 @@ Partial Public Class frmRitmos
                 If Not mvarModoLecturaBaliza Then
                     MsgBoxOni(mvarCadenaTraduccion(450), MsgBoxStyle.Exclamation)
                 End If
-                Return True
+                Return False
             End If
 
             Dim campos() As String
