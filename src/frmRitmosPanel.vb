@@ -143,7 +143,7 @@ Public Class frmRitmosPanel
                 fRitmos.pnlPopUp.BringToFront()
             Else
                 lblPopUpResultado.Text &= mensajeExtra
-                fRitmos.lblPopUpResultado.Text = lblPopUpResultado.Text & mensajeExtra
+                fRitmos.lblPopUpResultado.Text = lblPopUpResultado.Text
             End If
         Catch ex As Exception
             MsgBoxOni(ex.Message, MsgBoxStyle.Critical, MsgBoxStyle.OkCancel, "", Nothing)
