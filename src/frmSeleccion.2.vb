@@ -447,9 +447,9 @@ Partial Public Class frmSeleccion
 
                         End If
                     End If
-                    ' Any "Ok" reply ends the scan, even one matching no known model. In that case
-                    ' mvarTipoBaliza stays -1 and the later ports are never tried.
-                    Exit For
+                    ' An "Ok" reply matching no known model leaves mvarTipoBaliza at -1 and the
+                    ' scan goes on to the later ports.
+                    If mvarTipoBaliza <> -1 Then Exit For
 
                 Else
                     'otra opción'
