@@ -135,8 +135,8 @@ Partial Public Class frmSeleccion
             listaTramas_Array.Add({64, 77, 70, 57, 13, 0, 0, 0, 0, 0, 1, 22, 4}) 'Trama WHO 09
             Dim mvarTimeout As Integer = 3100
 
-            ' Two progress steps are counted per port.
-            pbarScan.Maximum = My.Computer.Ports.SerialPortNames.Count * 2
+            ' Four progress steps are counted per port.
+            pbarScan.Maximum = My.Computer.Ports.SerialPortNames.Count * 4
             pbarScan.Value = 0
             Me.btnCancelar.Focus()
 
@@ -245,7 +245,7 @@ Partial Public Class frmSeleccion
                     End If
 
                     'Mostramos el Progreso
-                    pbarScan.Value = 2 * q + (i + 1)
+                    pbarScan.Value = 4 * q + (i + 1)
                     pbarScan.Refresh()
 
                     'Para detener el proceso de busqueda
