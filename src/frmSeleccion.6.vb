@@ -24,7 +24,7 @@ Partial Public Class frmSeleccion
                     ' MACs are stored wrapped in ";" so the lookup matches a whole MAC, never part
                     ' of another, and a device already listed is not added again by later
                     ' responses.
-                    If InStr(mvarStrMacsSel, ";" & arrMacDisp(0) & ";") = 0 Then
+                    If arrMacDisp.Length >= 3 AndAlso InStr(mvarStrMacsSel, ";" & arrMacDisp(0) & ";") = 0 Then
                         ' The name match ignores case; a filter that is empty or only spaces lets
                         ' every name through.
                         If (UCase(arrMacDisp(2)).IndexOf(UCase(frmConBluetooth.txtBTFiltro.Text)) >= 0) Or frmConBluetooth.txtBTFiltro.Text.Replace(" ", "") = "" Then
