@@ -329,6 +329,7 @@ Partial Public Class frmTelemandos
                         "______________________________________________________" & vbCrLf & "______________________________________________________", MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Nothing)
                         mvarEnviadoTelemandoAutoposicion = True
                         Call ModComun.HabilitarBotones(True)
+                        Call ModComunicaciones.DesconectarCom()
                         Me.Cursor = Cursors.Default
                         Exit Sub
                     End If
@@ -389,6 +390,7 @@ Partial Public Class frmTelemandos
                         ' El modo de autoposición está activado.
                         If ModMsgBox.MsgBoxOni(mvarCadenaTraduccion(824), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.No Then
                             Call ModComun.HabilitarBotones(True)
+                            Call ModComunicaciones.DesconectarCom()
                             Me.Cursor = Cursors.Default
                             Exit Sub
                         End If
