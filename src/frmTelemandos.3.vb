@@ -26,8 +26,8 @@ Partial Public Class frmTelemandos
                 Else
                     If IsNumeric(fRitmos.txtLedPowerNocturno.Text) Then
                         ' The text is converted implicitly. A value that is numeric but does not
-                        ' fit a Byte throws when it is stored below. The empty Catch then swallows
-                        ' it, so nothing is sent and no message is shown.
+                        ' fit a Byte throws when it is stored below. The Catch then shows the
+                        ' error message, and nothing is sent.
                         valorPWM = fRitmos.txtLedPowerNocturno.Text
                     End If
 
@@ -67,6 +67,7 @@ Partial Public Class frmTelemandos
 
         Catch ex As Exception
 
+            MsgBoxOni(ex.Message, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         End Try
 
 
