@@ -784,7 +784,7 @@ Partial Class frmTelemandos
         ' dtpMf20ActualizarFecha
         ' 
         dtpMf20ActualizarFecha.Anchor = AnchorStyles.Top Or AnchorStyles.Right
-        dtpMf20ActualizarFecha.DateTimePattern = Syncfusion.WinForms.Input.Enums.DateTimePattern.ShortDateShortTime
+        dtpMf20ActualizarFecha.DateTimePattern = Syncfusion.WinForms.Input.Enums.DateTimePattern.CustomPattern
         dtpMf20ActualizarFecha.Enabled = False
         dtpMf20ActualizarFecha.Font = New Font("Roboto", 9F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
         dtpMf20ActualizarFecha.Format = "dd/MM/yyyy HH:mm:ss"
