@@ -77,6 +77,7 @@ Module modUpdateApps
                 If EsRevisionAutomaticaIn = False Then  'Si es revision automtica no mostramos avisos
                     MsgBoxOni(mvarCadenaTraduccion(590), MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Nothing)
                 End If
+                response.Close()
                 Return "ERROR_CHANGELOG"
             End If
 
@@ -242,6 +243,7 @@ Module modUpdateApps
             request.Credentials = CredentialCache.DefaultCredentials
             Try
                 response = request.GetResponse()
+                response.Close()
             Catch ex2 As System.Net.WebException
                 If frmSeleccion.Visible = True Then
                     If ex2.Status = WebExceptionStatus.NameResolutionFailure Then
