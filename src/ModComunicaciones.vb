@@ -809,7 +809,7 @@ ERROR_COM_OCUPADO:
 
     ''' <summary>
     ''' Opens the log in append mode, writes and closes on every call, so the file is not held open
-    ''' between calls. Any error is ignored and the text is lost.
+    ''' between calls. An error is written to the console and the text is lost.
     ''' </summary>
     Sub Filedebug(texto As String)
         Try
@@ -819,10 +819,17 @@ ERROR_COM_OCUPADO:
                 fDebug.AutoFlush = True
             End If
             fDebug.Write(texto)
-            fDebug.Close()
-            fDebug = Nothing
         Catch ex As Exception
-
+            Console.WriteLine(ex.Message)
+        Finally
+            If fDebug IsNot Nothing Then
+                Try
+                    fDebug.Close()
+                Catch exCerrar As Exception
+                    Console.WriteLine(exCerrar.Message)
+                End Try
+                fDebug = Nothing
+            End If
         End Try
 
     End Sub
