@@ -431,11 +431,11 @@ Partial Public Class frmSeleccion
                     Dim cadenaRecibida As String = Encoding.ASCII.GetString(recibido_Array)
                     ' These module status strings are searched only within the current chunk.
                     If InStr(cadenaRecibida, "+DISCONNECT") <> 0 Then
-                        MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                        Me.BeginInvoke(New MethodInvoker(Sub() MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                     ElseIf InStr(cadenaRecibida, "+JDY-25M-START") > 0 Then
                         ' A reset started by code suppresses this message once, then the flag is
                         ' cleared.
-                        If Not mvarResetRealizadoPorCodigo Then MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                        If Not mvarResetRealizadoPorCodigo Then Me.BeginInvoke(New MethodInvoker(Sub() MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                         mvarResetRealizadoPorCodigo = False
                     End If
                 End If
