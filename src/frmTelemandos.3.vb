@@ -101,6 +101,7 @@ Partial Public Class frmTelemandos
 
         Catch ex As Exception
 
+            MsgBoxOni(ex.Message, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         End Try
 
     End Sub
@@ -133,6 +134,7 @@ Partial Public Class frmTelemandos
 
         Catch ex As Exception
 
+            MsgBoxOni(ex.Message, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
         End Try
 
 
