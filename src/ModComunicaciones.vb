@@ -84,9 +84,9 @@ Module ModComunicaciones
             combcoms.DropDownListView.ItemHeight = 23
             combcoms.DataSource = list
             combcoms.Refresh()
-            ' When the previous text is found past the first entry it is selected again; otherwise
+            ' When the previous text is found in the list it is selected again; otherwise
             ' the box shows text 142 with nothing selected.
-            If list.IndexOf(PuertoSeleccionado) > 0 Then
+            If list.IndexOf(PuertoSeleccionado) >= 0 Then
                 combcoms.SelectedIndex = list.IndexOf(PuertoSeleccionado)
             Else
                 combcoms.Text = mvarCadenaTraduccion(142)
@@ -226,7 +226,7 @@ Module ModComunicaciones
                     End If
                 End With
             Else
-                Call frmSeleccion.ConectarCom_Seleccion(BaudrateIn, ModoRTS)
+                ConectarCom = frmSeleccion.ConectarCom_Seleccion(BaudrateIn, ModoRTS)
             End If
         Catch ex As Exception
             If frmSeleccion.Visible = False Then
@@ -627,7 +627,7 @@ ERROR_COM_OCUPADO:
                             VerficacionOk = True
                             Return tramaRespuesta_Filtrada
                         Else
-                            tramaRespuesta_Filtrada = New Byte(tramaRespuesta.Length - long_trama) {}
+                            tramaRespuesta_Filtrada = New Byte(tramaRespuesta.Length - long_trama - 1) {}
                             Array.Copy(tramaRespuesta, long_trama, tramaRespuesta_Filtrada, 0, tramaRespuesta.Length - long_trama)
                         End If
                     Else
@@ -809,7 +809,7 @@ ERROR_COM_OCUPADO:
 
     ''' <summary>
     ''' Opens the log in append mode, writes and closes on every call, so the file is not held open
-    ''' between calls. Any error is ignored and the text is lost.
+    ''' between calls. An error is written to the console and the text is lost.
     ''' </summary>
     Sub Filedebug(texto As String)
         Try
@@ -819,10 +819,17 @@ ERROR_COM_OCUPADO:
                 fDebug.AutoFlush = True
             End If
             fDebug.Write(texto)
-            fDebug.Close()
-            fDebug = Nothing
         Catch ex As Exception
-
+            Console.WriteLine(ex.Message)
+        Finally
+            If fDebug IsNot Nothing Then
+                Try
+                    fDebug.Close()
+                Catch exCerrar As Exception
+                    Console.WriteLine(exCerrar.Message)
+                End Try
+                fDebug = Nothing
+            End If
         End Try
 
     End Sub
@@ -902,6 +909,9 @@ ERROR_COM_OCUPADO:
                         Dim Respuesta_Otros_MF08_TipoWho As Boolean = EnviarTrama_OtrosDispositivos(TramaOtrosDispositivos_MF08_TipoWho, RespuestaOtros_MF08_TipoWho, 4000, 3)
                         DesconectarCom()
                         If Respuesta_Otros_MF08_TipoWho = True Then Return "DISPOSITIVO_MF08"
+
+                    Case Else
+                        DesconectarCom()
 
                 End Select
             End If

@@ -135,8 +135,8 @@ Partial Public Class frmSeleccion
             listaTramas_Array.Add({64, 77, 70, 57, 13, 0, 0, 0, 0, 0, 1, 22, 4}) 'Trama WHO 09
             Dim mvarTimeout As Integer = 3100
 
-            ' Two progress steps are counted per port.
-            pbarScan.Maximum = My.Computer.Ports.SerialPortNames.Count * 2
+            ' Four progress steps are counted per port.
+            pbarScan.Maximum = My.Computer.Ports.SerialPortNames.Count * 4
             pbarScan.Value = 0
             Me.btnCancelar.Focus()
 
@@ -245,7 +245,7 @@ Partial Public Class frmSeleccion
                     End If
 
                     'Mostramos el Progreso
-                    pbarScan.Value = 2 * q + (i + 1)
+                    pbarScan.Value = 4 * q + (i + 1)
                     pbarScan.Refresh()
 
                     'Para detener el proceso de busqueda
@@ -431,11 +431,11 @@ Partial Public Class frmSeleccion
                     Dim cadenaRecibida As String = Encoding.ASCII.GetString(recibido_Array)
                     ' These module status strings are searched only within the current chunk.
                     If InStr(cadenaRecibida, "+DISCONNECT") <> 0 Then
-                        MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                        Me.BeginInvoke(New MethodInvoker(Sub() MsgBoxOni(mvarCadenaTraduccion(849), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                     ElseIf InStr(cadenaRecibida, "+JDY-25M-START") > 0 Then
                         ' A reset started by code suppresses this message once, then the flag is
                         ' cleared.
-                        If Not mvarResetRealizadoPorCodigo Then MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
+                        If Not mvarResetRealizadoPorCodigo Then Me.BeginInvoke(New MethodInvoker(Sub() MsgBoxOni(mvarCadenaTraduccion(850), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)))
                         mvarResetRealizadoPorCodigo = False
                     End If
                 End If
