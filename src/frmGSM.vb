@@ -95,7 +95,7 @@ Partial Public Class frmGSM
                 nudGsmOFF.Location = New Point(480, 63)
             End If
 
-            ' La banda solo se envía en 4G (puerto 5) con la zona de pruebas activa (ModControles.10.vb)
+            ' La banda solo se envía en 4G (puerto 5) con la zona de pruebas activa (ModControles.EscrituraBasica.vb)
             Dim verBanda As Boolean = CTE_PRUEBAS_ZONA_BANDA_ACTIVA AndAlso Not IsNothing(fComunicacion) AndAlso
                 fComunicacion.cmbComPuertoTelemando.SelectedIndex = 5
             Label50.Visible = verBanda
