@@ -8,7 +8,7 @@ Public Class ConfiguracionTests
     Private Shared Sub EnPaginaPro(accion As Action(Of frmConfiguracion), Optional familia As Integer = 1)
         Dim main As frmMain = Programa()
         Dispositivo.Familia(familia)
-        ' A rhythm-table load queued by an earlier family switch or read (frmRitmos.5.vb
+        ' A rhythm-table load queued by an earlier family switch or read (frmRitmos.RellenarGridRitmos.vb
         ' RellenarGridRitmos_ConFormateo) gives the buttons back the state it found, which may be
         ' "off" while another action ran: let it end, then enable them as every finished action does.
         Threading.Thread.Sleep(300)

@@ -97,7 +97,7 @@ Public Class RitmosTests
                  Lampara360()
                  fRitmos.nudRitmoSeleccionado.Value = 9                       ' Fl 4s: flash 0.5 s
                  fRitmos.nudRitmoAlcanceMillas.Value = 3
-                 ' The designer leaves btnRitmoAjusteAlcance hidden (frmRitmos.2.Designer.vb:714) and nothing
+                 ' The designer leaves btnRitmoAjusteAlcance hidden (frmRitmos.TablaRitmosPopUp.Designer.vb:714) and nothing
                  ' shows it, so PerformClick does nothing: the handler it calls is called.
                  Llamar("BtnRitmoAjusteCandelas_Click")
                  ' IoMax 75 cd: 75 * 0.5 / (0.5 + 0.1) = 62.5, down to 62 cd, 4 miles
