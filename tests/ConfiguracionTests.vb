@@ -285,7 +285,7 @@ Public Class ConfiguracionTests
     ''' <summary>
     ''' The colours in the order Actualizar_ImagenColor gives their icons: each shows its own name and takes its Io from
     ''' its own rows of the intensity table (body S, 5 degrees), Io max and min. The main
-    ''' window's file keeps the colour by its name (frmMain.8.vb:73), so one saved with blue reopens with blue.
+    ''' window's file keeps the colour by its name (frmMain.FicheroConfiguracion.vb:73), so one saved with blue reopens with blue.
     ''' </summary>
     <Fact>
     Public Sub CadaColorMuestraSuNombreTomaSusFilasYVuelveDelFichero()

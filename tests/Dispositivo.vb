@@ -31,7 +31,7 @@ Public Module Dispositivo
     ''' Takes the program to the other beacon family as a user does: the start-up selector's model (MBL for the
     ''' MF20) and ABRIR SOFTWARE, then frmMain's model set-up again, which takes the type's paths and frame header.
     ''' The rhythm grid it reloads may leave the buttons off; the read it happens in ends by turning them on
-    ''' (frmMain.9.vb), and so does this.
+    ''' (frmMain.ProcesoConfiguracionBaliza.vb), and so does this.
     ''' </summary>
     Public Sub Familia(tipo As Integer)
         If EnUI(Function() mvarTipoBaliza) = tipo Then Return

@@ -107,7 +107,7 @@ Public Class RitmosTests
     End Sub
 
     ''' <summary>
-    ''' Runs a job behind the logo password as its check leaves things on success (frmMain.7.vb:229-233: the mode, the
+    ''' Runs a job behind the logo password as its check leaves things on success (frmMain.BotonesMenu.vb:229-233: the mode, the
     ''' saved user type, Habilitar_Configuracion_PRO), entered after any family switch: the selector a switch goes
     ''' through takes the mode back from the saved type. PRO mode is left again as the logo's double-click does, which
     ''' saves the plain user type back.

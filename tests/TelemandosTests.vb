@@ -17,7 +17,7 @@ Public Class TelemandosTests
 
     ''' <summary>
     ''' Runs the Click handler of a button in pnlBotonesTelemandos. Over the IP link (the only one the tests have)
-    ''' the program disables that whole panel on purpose (frmMain.Habilitar_TestLuminoso(False), frmMain.11.vb:48,
+    ''' the program disables that whole panel on purpose (frmMain.Habilitar_TestLuminoso(False), frmMain.ConexionIPMQTT.vb:48,
     ''' again on each status frame, ModControles.LecturaEstadoRitmos.vb:370-372), so PerformClick would not reach it. Buttons outside
     ''' it (btnTestLecturaParametros, the GPS page's) stay enabled and are clicked.
     ''' </summary>
