@@ -282,7 +282,7 @@ Partial Module ModConstantes
         L_LI_30
     End Enum
 
-    ' Orden de frmConfiguracion.3.vb
+    ' Orden de frmConfiguracion.Inicializacion.vb
     Public Enum MF20_MODELOS
         MBL160
         MBL400C

@@ -133,7 +133,7 @@ Public Class ConfiguracionTests
                             EnUI(Sub()
                                      ' Every body of the list, at the divergence and level its choice lands on (MBL160 keeps 12, which
                                      ' the list draws black), in yellow until a body turns it white: its own Io max, no 485. The sector
-                                     ' bodies show theirs per sector; their choice sets the colour before the divergence (frmConfiguracion.8.vb),
+                                     ' bodies show theirs per sector; their choice sets the colour before the divergence (frmConfiguracion.PanelesSolaresColor.vb),
                                      ' so MBL400S, chosen from MCL400P at 2 degrees, first looks 2 degrees up (485), then its own 5.
                                      f.cmbConfProPanelesSolares.SelectedItem = "MBL160"
                                      f.cmbConfProColor.SelectedIndex = 3

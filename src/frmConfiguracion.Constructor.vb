@@ -13,7 +13,7 @@ Partial Public Class frmConfiguracion
     Public mvarActualizarValores As Boolean = True
     Public mvarNumBytesMsgSbd_B360() As Integer = {28, 25, 42, 33, 24, 36, 88, 52, 15, 0, 33, 0, 0}
     ''' <summary>
-    ''' One entry per SBD group of the family's list (frmConfiguracion.3.vb): the MF20 has four
+    ''' One entry per SBD group of the family's list (frmConfiguracion.Inicializacion.vb): the MF20 has four
     ''' more groups (solar calculation, basic and PRO sectors, communication 2), 13 + data bytes each.
     ''' </summary>
     Public mvarNumBytesMsgSbd_MF20() As Integer = {28, 33, 27, 33, 37, 43, 93, 52, 15, 0, 33, 97, 71, 31, 43, 49, 20}
