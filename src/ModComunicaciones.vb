@@ -328,20 +328,20 @@ Module ModComunicaciones
         Try
             Dim chk As Integer = CheckSum(trama)
             Dim chk_trama As Integer = 0
-            Dim Busca As String = ""
+            Dim textoChecksum As String = ""
 
-            Dim PosFinTramaComa As Integer = InStrRev(trama, ":") + 1
+            Dim PosInicioChecksum As Integer = InStrRev(trama, ":") + 1
             Dim lon As Integer = trama.Length
-            Busca = Mid(trama, PosFinTramaComa, lon - PosFinTramaComa)
-            Busca = Busca.Trim
+            textoChecksum = Mid(trama, PosInicioChecksum, lon - PosInicioChecksum)
+            textoChecksum = textoChecksum.Trim
 
-            If Not IsNumeric(Busca) Then
+            If Not IsNumeric(textoChecksum) Then
                 Return False
             Else
-                If chk = CInt(Busca) Then
+                If chk = CInt(textoChecksum) Then
                     Return True
                 Else
-                    Console.WriteLine("===============>>> Error de checksum: " & chk & "<>" & Busca)
+                    Console.WriteLine("===============>>> Error de checksum: " & chk & "<>" & textoChecksum)
                     Return False
                 End If
 

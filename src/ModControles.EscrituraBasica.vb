@@ -25,9 +25,9 @@ Partial Module ModControles
             ' (12.3 becomes 123) and the impact sensor flag as 0 or 1.
             If mvarModoUsuario = MODO_USUARIO.TELSAREX Then
                 Dim bat As Integer = fComunicacion.nudProBateriaAIS.Value * 10
-                Dim impa As Integer = IIf(fComunicacion.chkComSensores_Impacto.Checked, 1, 0)
-                Dim bytala() As Byte = MontarTrama_EscrituraDispositivo_General(1, SUBCOMANDO_ESCRITURA.CONF_GSM_GENERAL, {bat, impa}, EPD_IR)
-                bytLista.Add(ArrayCopy(bytala))
+                Dim impacto As Integer = IIf(fComunicacion.chkComSensores_Impacto.Checked, 1, 0)
+                Dim bytTramaBateriaImpacto() As Byte = MontarTrama_EscrituraDispositivo_General(1, SUBCOMANDO_ESCRITURA.CONF_GSM_GENERAL, {bat, impacto}, EPD_IR)
+                bytLista.Add(ArrayCopy(bytTramaBateriaImpacto))
             End If
 
             bytAuxiliar = New Byte(4 - 1) {}
@@ -1301,37 +1301,37 @@ Partial Module ModControles
 
                     ' These are 19 bytes: 0 mode; 1-3 eMTC paging, IoT paging and DRX; 4-18 the
                     ' MQTT id as 15 ASCII bytes, zero-padded or cut.
-                    Dim bytal(18) As Byte
+                    Dim bytIotRed(18) As Byte
                     indiceTrama = -1
 
                     indiceTrama += 1
 
                     ' If neither button is checked the byte stays 0, the same value as Off.
-                    If (fIOT.rbtnIoT_Off.Checked) Then bytal(indiceTrama) = 0
-                    If (fIOT.rbtnIoT_Auto.Checked) Then bytal(indiceTrama) = 1
+                    If (fIOT.rbtnIoT_Off.Checked) Then bytIotRed(indiceTrama) = 0
+                    If (fIOT.rbtnIoT_Auto.Checked) Then bytIotRed(indiceTrama) = 1
                     indiceTrama += 1
                     ' Combo index 0 is sent as 255, and any other index is sent minus one, so
                     ' index 3 goes out as 2.
-                    bytal(indiceTrama) = IIf(fIOT.cmbIOTtiempoPag_eMTC.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoPag_eMTC.SelectedIndex - 1)
+                    bytIotRed(indiceTrama) = IIf(fIOT.cmbIOTtiempoPag_eMTC.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoPag_eMTC.SelectedIndex - 1)
                     indiceTrama += 1
-                    bytal(indiceTrama) = IIf(fIOT.cmbIOTtiempoPag_IOT.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoPag_IOT.SelectedIndex - 1)
+                    bytIotRed(indiceTrama) = IIf(fIOT.cmbIOTtiempoPag_IOT.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoPag_IOT.SelectedIndex - 1)
                     indiceTrama += 1
-                    bytal(indiceTrama) = IIf(fIOT.cmbIOTtiempoDRX.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoDRX.SelectedIndex - 1)
+                    bytIotRed(indiceTrama) = IIf(fIOT.cmbIOTtiempoDRX.SelectedIndex = 0, 255, fIOT.cmbIOTtiempoDRX.SelectedIndex - 1)
 
                     bytAuxiliarString = System.Text.Encoding.ASCII.GetBytes(fIOT.txtIdMQTT.Text)
                     ReDim Preserve bytAuxiliarString(14)
                     If Not IsNothing(bytAuxiliarString) Then
                         For i = 0 To 14
                             indiceTrama += 1
-                            bytal(indiceTrama) = bytAuxiliarString(i)
+                            bytIotRed(indiceTrama) = bytAuxiliarString(i)
                         Next
                     Else
                         bytLista = Nothing
                         Exit Try
                     End If
 
-                    Revision_Size_Trama(bytal, indiceTrama, 90)
-                    bytSubConjunto = MontarTrama_EscrituraDispositivo_General(1, SUBCOMANDO_ESCRITURA.CONF_IOT_RED, bytal, 20904)
+                    Revision_Size_Trama(bytIotRed, indiceTrama, 90)
+                    bytSubConjunto = MontarTrama_EscrituraDispositivo_General(1, SUBCOMANDO_ESCRITURA.CONF_IOT_RED, bytIotRed, 20904)
                     bytLista.Add(ArrayCopy(bytSubConjunto))
 
                 End If

@@ -49,20 +49,20 @@ Module ModMsgBox
                 End If
 
                 Dim sizeTexto As Size = TextRenderer.MeasureText(Cuerpo, frmMSGB.lblCuerpo.Font)
-                Dim Scri As Integer = sizeTexto.Width
-                Dim Scrh As Integer = sizeTexto.Height
+                Dim anchoTexto As Integer = sizeTexto.Width
+                Dim altoTexto As Integer = sizeTexto.Height
                 Dim cont As Integer = 0
-                If Scri > 900 Then
+                If anchoTexto > 900 Then
                     ' Trades width for lines until the halved width is at most 1.3 times the doubled
                     ' height. For example, 2400×20 px becomes 300×160, so the form is 385×260.
-                    Do While (Scri / 2) / (Scrh * 2) > 1.3
-                        Scri = CInt(Scri / 2)
-                        Scrh = Scrh * 2
+                    Do While (anchoTexto / 2) / (altoTexto * 2) > 1.3
+                        anchoTexto = CInt(anchoTexto / 2)
+                        altoTexto = altoTexto * 2
                         cont += 1
 
                     Loop
-                    frmMSGB.Width = Scri + 85
-                    frmMSGB.Height = Scrh + 100
+                    frmMSGB.Width = anchoTexto + 85
+                    frmMSGB.Height = altoTexto + 100
                 Else
                     frmMSGB.Width = CInt(sizeTexto.Width / 3) + 85
                 End If

@@ -324,7 +324,7 @@ Partial Public Class frmConfiguracion
         End Try
     End Sub
 
-    Private Sub TxtInfoNumRefSMS_TextChanged(sender As Object, e As EventArgs) Handles txtProNsBaliza.TextChanged
+    Private Sub TxtProNsBaliza_TextChanged(sender As Object, e As EventArgs) Handles txtProNsBaliza.TextChanged
         Try
             ' Handlers can fire while forms are still being built. They exit until all three form
             ' instances exist.

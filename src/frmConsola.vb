@@ -9,7 +9,7 @@ Public Class frmConsola
         ' lets the system move loop started by WM_SYSCOMMAND take over the drag.
         Call SendMessage(Handle, &H112&, &HF012&, 0)
     End Sub
-    Private Sub frmPrincipal_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub frmConsola_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         Me.Refresh()
     End Sub
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar2.Click

@@ -188,7 +188,7 @@ Partial Public Class frmGSM
         End Try
     End Sub
 
-    Private Sub txtComBluetoothPass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtGsmPIN.KeyPress, txtGsmPUK.KeyPress
+    Private Sub txtGsmPinPuk_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtGsmPIN.KeyPress, txtGsmPUK.KeyPress
         Try
             If IsNothing(fComunicacion) Then Exit Sub
             ' Solo dígitos o backspace en PIN y PUK

@@ -57,7 +57,7 @@ Partial Public Class frmGSMSb
 
     End Sub
 
-    Private Sub txtComBluetoothPass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles _
+    Private Sub txtGsmPinPuk_KeyPress(sender As Object, e As KeyPressEventArgs) Handles _
        txtGsmPIN_sBank.KeyPress, txtGsmPUK_sBank.KeyPress
 
         Try

@@ -93,7 +93,7 @@ Partial Public Class frmGSMSb
 
     End Sub
 
-    Private Sub frmMFTel_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmGSMSb_Load(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub
 
     Private Sub BtnCerrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

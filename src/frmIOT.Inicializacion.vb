@@ -204,7 +204,7 @@ Partial Public Class frmIOT
 #End Region
 
 #Region "FUNCIONES LOCALES"
-    Private Sub frmMFTel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmIOT_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
     Private Sub BtnCerrar_Click(sender As Object, e As EventArgs)
@@ -212,7 +212,7 @@ Partial Public Class frmIOT
         Me.Close()
     End Sub
 
-    Private Sub txtComBluetoothPass_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtGsmPUK.KeyPress, txtGsmPIN.KeyPress
+    Private Sub txtGsmPinPuk_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtGsmPUK.KeyPress, txtGsmPIN.KeyPress
         Try
             ' With no communication form open, every key is accepted unchanged.
             If IsNothing(fComunicacion) Then Exit Sub

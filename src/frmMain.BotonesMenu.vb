@@ -96,7 +96,7 @@ Partial Class frmMain
     ''' <summary>
     ''' Sets no code, so the Test panel is never restored by VolverAlUltimo_FormularioSeleccionado.
     ''' </summary>
-    Public Sub btnSensores_Click(sender As Object, e As EventArgs) Handles btnTest.Click
+    Public Sub btnTest_Click(sender As Object, e As EventArgs) Handles btnTest.Click
         Try
             ActivateButton(sender)
             OpenChildForm(Opciones_Controles.Test)

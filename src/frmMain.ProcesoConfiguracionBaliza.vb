@@ -535,9 +535,9 @@ Partial Public Class frmMain
             ' Strips "COM". A numeric remainder, such as "3" from "COM3", means a serial port. Any
             ' other text is one of the network channels.
             Dim strPuertoCom As String = sender.text.replace("COM", "")
-            Dim blnPuertoIdeal As Boolean = IsNumeric(strPuertoCom)
+            Dim esPuertoSerie As Boolean = IsNumeric(strPuertoCom)
 
-            If blnPuertoIdeal Then
+            If esPuertoSerie Then
                 ' A serial port is saved to settings only when mvarActualizarPuertoEnSettings is
                 ' set. Network channels are always saved.
                 If mvarActualizarPuertoEnSettings Then

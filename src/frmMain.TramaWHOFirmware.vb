@@ -116,12 +116,12 @@ Partial Public Class frmMain
             Dim Hardware As String = ""
             Dim Letrafirmware As String = ""
             Dim definesFw As Integer = 0
-            Dim versionSw As String = ""
-            Dim versionSwLora As String = ""
+            Dim versionFwLeida As String = ""
+            Dim versionHwLeida As String = ""
             Dim msgAdicional As String = ""
-            Dim msgRele As Boolean
-            Dim errorVersionFw As Boolean
-            Dim errorVersionHw As Boolean
+            Dim resultado As Boolean
+            Dim versionesValidas As Boolean
+            Dim tipoHwCoincide As Boolean
             Dim passOK As Boolean
             If IsNothing(TramaIn) = False Then
                 TramaOut = TramaIn
@@ -136,7 +136,7 @@ Partial Public Class frmMain
                 End If
                 ' Conexiones bt
                 If VerificarConexionBluetooth() = False Then Return False
-                msgRele = False
+                resultado = False
                 Dim RespuestaProcesoDatosRecibidos As String = ""
 
                 ' Cambio FW520
@@ -148,11 +148,11 @@ Partial Public Class frmMain
                 ' Cambio FW520
 
                 If mvarEsFwSinWho Then Return True
-                errorVersionFw = False
+                versionesValidas = False
                 ' This flag starts True and means the device type matched. A type mismatch in the
                 ' WHO reply sets it False, and the decision below then returns True without any
                 ' firmware check.
-                errorVersionHw = True
+                tipoHwCoincide = True
                 Cursor = Cursors.WaitCursor
                 HabilitarBotones(False)
 
@@ -181,10 +181,10 @@ Partial Public Class frmMain
                             ' Both versions are taken as 6 bytes each, at offsets 53 and 59. A
                             ' reply shorter than 65 bytes throws here and is swallowed, leaving
                             ' both strings empty.
-                            versionSw = ModComun.BytesToString(TramaRecibidaFirmware, 53, 6)
-                            versionSwLora = ModComun.BytesToString(TramaRecibidaFirmware, 59, 6)
-                            Firmware = ModComun.CorreccionDecimal(versionSw)
-                            Hardware = ModComun.CorreccionDecimal(versionSwLora)
+                            versionFwLeida = ModComun.BytesToString(TramaRecibidaFirmware, 53, 6)
+                            versionHwLeida = ModComun.BytesToString(TramaRecibidaFirmware, 59, 6)
+                            Firmware = ModComun.CorreccionDecimal(versionFwLeida)
+                            Hardware = ModComun.CorreccionDecimal(versionHwLeida)
                         Catch ex As Exception
                         End Try
                     End If
@@ -192,7 +192,7 @@ Partial Public Class frmMain
                     RespuestaProcesoDatosRecibidos = msgFirmware
                 End If
 
-                ' On failure this jumps to Final, where msgRele is still False. A numeric firmware
+                ' On failure this jumps to Final, where resultado is still False. A numeric firmware
                 ' recovered by the fallback read is still stored.
                 If Not ProcesadoComun_RespuestaValorada(RespuestaProcesoDatosRecibidos) Then GoTo Final
 
@@ -234,14 +234,14 @@ Partial Public Class frmMain
                         (mvarTipoBaliza = Enumerados.TipoBaliza.IoT_Mf3 And TiposDeDispositivos <> "MF20") Then
                         ' Alerta
                         mvarTipoDispositivoSegunTramaWho = TiposDeDispositivos
-                        errorVersionHw = False
+                        tipoHwCoincide = False
                     End If
 
                     Dim versionSwValida As Boolean = VersionValidaSoftware(versionSoftware)
                     Dim versionFwValida As Boolean = VersionValidaFirmware(versionFirmware)
                     ' Both the minimum software and the firmware must pass validation; True here
                     ' means the versions are acceptable.
-                    errorVersionFw = versionSwValida And versionFwValida
+                    versionesValidas = versionSwValida And versionFwValida
 
                     ' Texto adicional para el mensaje de validación de versión.
                     msgAdicional = IIf(versionFirmware = "", "", " [Fw=" & versionFirmware & ", Hw=" & versionHw & ",minSw=" & versionSoftware & "]")
@@ -269,29 +269,29 @@ Partial Public Class frmMain
                 End If
             Else
                 ' Este proceso es para contemplar Fw 2.04, que si no pasa el WHO, hay que revisar el firmware recuperado por lectura.
-                Dim fwInterno As String = ModComun.RevisarFw_Numeric(versionSw)
+                Dim fwInterno As String = ModComun.RevisarFw_Numeric(versionFwLeida)
                 If fwInterno <> "" AndAlso VersionValidaFirmware(fwInterno) Then
-                    errorVersionFw = True
+                    versionesValidas = True
                     ' Marcamos que es Fw 2.04
                     mvarEsFwSinWho = True
                 End If
-                msgAdicional = IIf(versionSw = "", "", " [Fw=" & versionSw & ", Hw=" & versionSwLora & "]")
+                msgAdicional = IIf(versionFwLeida = "", "", " [Fw=" & versionFwLeida & ", Hw=" & versionHwLeida & "]")
 
             End If
             ' Outcome: a failed IP password check returns False. A device-type mismatch returns
             ' True, with mvarTipoDispositivoSegunTramaWho holding the reported type. Invalid
             ' versions show a message and return False. Anything else returns True.
             If passOK = True Then
-                If errorVersionHw = False Then
-                    msgRele = True
-                ElseIf errorVersionFw = False Then
+                If tipoHwCoincide = False Then
+                    resultado = True
+                ElseIf versionesValidas = False Then
                     MsgBoxOni(mvarCadenaTraduccion(Enumerados.CadenaTraduccion.ErrorVersionSwTraducir) & msgAdicional, MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Me)
-                    msgRele = False
+                    resultado = False
                 Else
-                    msgRele = True
+                    resultado = True
                 End If
             Else
-                msgRele = False
+                resultado = False
             End If
 Final:
             If IsNumeric(Firmware) Then
@@ -320,7 +320,7 @@ Final:
             HabilitarBotones(True)
             DesconectarCom()
             Cursor = Cursors.Default
-            Return msgRele
+            Return resultado
         Catch ex As Exception
             Cursor = Cursors.Default
             HabilitarBotones(True)

@@ -144,13 +144,13 @@ Partial Public Class frmRitmos
 
             btnPopUp_PasoSiguiente.Enabled = True
 
-            Dim ritmoOK As Boolean = False
+            Dim Fase2_OK As Boolean = False
 
             ' --> Realizar el cálculo del alcance más aproximado para verificar el ritmo
-            ritmoOK = ProcesoIterativo_AjusteAlcance_FASES(False, False)
+            Fase2_OK = ProcesoIterativo_AjusteAlcance_FASES(False, False)
 
             ' --> Ritmo verificado
-            If Not ritmoOK Then
+            If Not Fase2_OK Then
 
                 fRitmos.MostrarPanel_AvisoTablaRitmos_VIOLETA(False)
                 ' Log messages are off during Calculo_FASES and back on afterwards.
@@ -301,21 +301,21 @@ Partial Public Class frmRitmos
                         mvarFasesDuty = DutyOptimoBaliza
                         mvarFasesPWM = PWMOptimoBaliza
 
-                        Dim ritmoOK As Boolean
-                        Dim EnergiaBateriaAjustadaCalculada As Boolean
+                        Dim Fase2_OK As Boolean
+                        Dim Fase3_OK As Boolean
 
                         ' Both phases always run, FASE 3 even when FASE 2 failed, before either
                         ' result is checked.
-                        ritmoOK = Calculos_FASE_2(EnergiaGeneradaFase2)
-                        EnergiaBateriaAjustadaCalculada = Calculos_FASE_3(DutyOptimoBaliza, PWMOptimoBaliza, EnergiaNecesariaBaliza)
+                        Fase2_OK = Calculos_FASE_2(EnergiaGeneradaFase2)
+                        Fase3_OK = Calculos_FASE_3(DutyOptimoBaliza, PWMOptimoBaliza, EnergiaNecesariaBaliza)
 
                         ' --> Verificaciones optimización ritmo
-                        If Not ritmoOK Or Not EnergiaBateriaAjustadaCalculada Then
+                        If Not Fase2_OK Or Not Fase3_OK Then
                             mvarMostrarMsgBox = True
                             Return False
                         End If
 
-                        If ritmoOK = True And EnergiaBateriaAjustadaCalculada = True Then
+                        If Fase2_OK = True And Fase3_OK = True Then
 
                             ' Energy balance rule: the energy generated in FASE 2 must be at least
                             ' the beacon need from FASE 3. Example: 12.40 >= 11.85 passes; 11.80 <

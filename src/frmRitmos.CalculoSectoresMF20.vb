@@ -35,7 +35,7 @@ Partial Public Class frmRitmos
             Dim FO As Single = CSng(fConfiguracion.nudConfProFpwm.Value)
 
             'Procesar Candelas Sectores:
-            Dim Inoreq As Boolean
+            Dim AjusteCandelasRealizado As Boolean
             Dim TipoAjusteSector As Integer
 
             Dim pMedia_Total_Sectores_Nocturno_minima As Double
@@ -62,12 +62,12 @@ Partial Public Class frmRitmos
             ' because the new value must pass the range check again. The loop ends when a pass
             ' changes nothing, or when it returns False.
             Do
-                Inoreq = False
+                AjusteCandelasRealizado = False
                 For TipoAjusteSector = CTE_AJUSTE_RITMO.NOCTURNO To CTE_AJUSTE_RITMO.DIURNO
 
                     ' The daytime pass runs only when photocell mode index 1 is selected.
                     If TipoAjusteSector = CTE_AJUSTE_RITMO.NOCTURNO Or (TipoAjusteSector = CTE_AJUSTE_RITMO.DIURNO And fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1) Then
-                        If (Not Calculo_Ritmos_Mf20_Sectores_Revision_Candelas(TipoAjusteSector, EsLaVerificacionAntesDeGrabar, Inoreq)) Then
+                        If (Not Calculo_Ritmos_Mf20_Sectores_Revision_Candelas(TipoAjusteSector, EsLaVerificacionAntesDeGrabar, AjusteCandelasRealizado)) Then
                             Return False
                         End If
                     End If
@@ -76,7 +76,7 @@ Partial Public Class frmRitmos
                 If (mvarCancelarCalculos) Then
                     Return False
                 End If
-            Loop While (Inoreq)
+            Loop While (AjusteCandelasRealizado)
 
             AddLogRitmos("pMedia Nocturno Blanco= " & stSectores.pMedia_Blanco_Nocturno & vbCrLf & vbCrLf, True)
             AddLogRitmos("pMedia Nocturno Verde= " & stSectores.pMedia_Verde_Nocturno & vbCrLf & vbCrLf, True)

@@ -416,11 +416,11 @@ Partial Public Class frmRitmos
     ''' </summary>
     Private Function GetRitmo(NumRitmoIn As Integer, ByRef TdesMinOut As Single, ByRef DutyOut As Single, Optional MostrarInfo As Boolean = False) As Boolean
         Try
-            For FilaPbgr As Integer = 0 To dgvRitmos.RowCount - 1
-                If nudRitmoSeleccionado.Value = dgvRitmos("cInd", FilaPbgr).Value Then
-                    TdesMinOut = CorreccionDecimal(dgvRitmos("cTdest", FilaPbgr).Value)
+            For fila As Integer = 0 To dgvRitmos.RowCount - 1
+                If nudRitmoSeleccionado.Value = dgvRitmos("cInd", fila).Value Then
+                    TdesMinOut = CorreccionDecimal(dgvRitmos("cTdest", fila).Value)
                     ' A null duty cell throws on Replace and ends in False.
-                    DutyOut = CorreccionDecimal(dgvRitmos("cDuty", FilaPbgr).Value.replace("%", ""))
+                    DutyOut = CorreccionDecimal(dgvRitmos("cDuty", fila).Value.replace("%", ""))
                     ' Duty is a percentage after the '%' is removed. Anything above 100 rejects
                     ' the rhythm.
                     If DutyOut > 100 Then
@@ -428,20 +428,20 @@ Partial Public Class frmRitmos
                     End If
                     'Si algún led tiene más de 20 mA, no hago el ritmo porque me consumen mucho
                     For column As Integer = 5 To 27
-                        If IsNumeric(dgvRitmos(column, FilaPbgr).Value) Then
-                            If CorreccionDecimal(dgvRitmos(column, FilaPbgr).Value) > 20 Then
+                        If IsNumeric(dgvRitmos(column, fila).Value) Then
+                            If CorreccionDecimal(dgvRitmos(column, fila).Value) > 20 Then
                                 Return False
                             End If
                         End If
                     Next
                     'Si llega hasta esta línea, el ritmo es válido:
-                    AddLogRitmos(dgvRitmos("cNombre", FilaPbgr).Value & " = ", Color.Violet, MostrarInfo)
+                    AddLogRitmos(dgvRitmos("cNombre", fila).Value & " = ", Color.Violet, MostrarInfo)
                     ' Columns are logged in pairs, (5,6) through (27,28), so the grid needs at
                     ' least 29 columns.
                     For column As Integer = 5 To 27 Step 2
-                        If dgvRitmos(column, FilaPbgr).Value <> "" Then
-                            AddLogRitmos(dgvRitmos(column, FilaPbgr).Value, Color.Violet, MostrarInfo)
-                            AddLogRitmos(" (" & dgvRitmos(column + 1, FilaPbgr).Value & ") ", Color.Violet, MostrarInfo)
+                        If dgvRitmos(column, fila).Value <> "" Then
+                            AddLogRitmos(dgvRitmos(column, fila).Value, Color.Violet, MostrarInfo)
+                            AddLogRitmos(" (" & dgvRitmos(column + 1, fila).Value & ") ", Color.Violet, MostrarInfo)
                         End If
                     Next
                     AddLogRitmos(vbCrLf & "Duty = " & DutyOut & vbCrLf, Color.Violet, MostrarInfo)

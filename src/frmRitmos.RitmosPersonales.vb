@@ -206,47 +206,47 @@ Partial Public Class frmRitmos
 
                 ' Seeded from column 5, which is itself odd. After the loop this holds the
                 ' smallest odd-column value.
-                Dim vMaximoRitmo As Double = Me.dgvRitmosPersonalesEdicion.Item(5, e.RowIndex).Value
-                Dim vSumaFrecuencias As Double = 0
-                Dim vFrecuenciasTarde As Double = 0
-                Dim vPorcentajeConsumoTarde As Double = 0
+                Dim vTdestMin As Double = Me.dgvRitmosPersonalesEdicion.Item(5, e.RowIndex).Value
+                Dim vPeriodo As Double = 0
+                Dim vTiempoEncendido As Double = 0
+                Dim vDuty As Double = 0
 
                 ' Columns from 5 on are summed. Odd indexes (5, 7, 9...) also feed the afternoon
                 ' total and the minimum. Example: 2.00, 1.00, 0.50, 0.50 in columns 5 to 8 gives a
                 ' total of 4.00, an afternoon total of 2.5, a share of 62% and a minimum of 0.50.
                 For t1 As Integer = 5 To Me.dgvRitmosPersonalesEdicion.Columns.Count - 1
                     If IsNumeric(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value) Then
-                        vSumaFrecuencias = vSumaFrecuencias + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
+                        vPeriodo = vPeriodo + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
                         If (t1 Mod 2) = 1 Then
-                            vFrecuenciasTarde = vFrecuenciasTarde + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
+                            vTiempoEncendido = vTiempoEncendido + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
 
-                            If vMaximoRitmo >= CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value) Then
-                                vMaximoRitmo = CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
+                            If vTdestMin >= CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value) Then
+                                vTdestMin = CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, e.RowIndex).Value)
                             End If
                         End If
 
                     End If
                 Next
 
-                If vSumaFrecuencias <> 0 Then vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
+                If vPeriodo <> 0 Then vDuty = (vTiempoEncendido * 100 / vPeriodo)
 
                 ' Rewrites and marks the total red only when it differs from what is already
                 ' shown.
-                If Me.dgvRitmosPersonalesEdicion.Item(2, e.RowIndex).Value <> vSumaFrecuencias Then
-                    Me.dgvRitmosPersonalesEdicion.Item(2, e.RowIndex).Value = FormatNumber(vSumaFrecuencias, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
+                If Me.dgvRitmosPersonalesEdicion.Item(2, e.RowIndex).Value <> vPeriodo Then
+                    Me.dgvRitmosPersonalesEdicion.Item(2, e.RowIndex).Value = FormatNumber(vPeriodo, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
                     Me.dgvRitmosPersonalesEdicion.Item(2, e.RowIndex).Style.ForeColor = Color.Red
                 End If
 
                 ' Math.Round rounds halves to even, so 62.5 is shown as "62%". The value is stored
                 ' as text with a percent sign.
-                If Me.dgvRitmosPersonalesEdicion.Item(3, e.RowIndex).Value <> Math.Round(vPorcentajeConsumoTarde, 0) & "%" Then
-                    Me.dgvRitmosPersonalesEdicion.Item(3, e.RowIndex).Value = Math.Round(vPorcentajeConsumoTarde, 0) & "%"
+                If Me.dgvRitmosPersonalesEdicion.Item(3, e.RowIndex).Value <> Math.Round(vDuty, 0) & "%" Then
+                    Me.dgvRitmosPersonalesEdicion.Item(3, e.RowIndex).Value = Math.Round(vDuty, 0) & "%"
                     Me.dgvRitmosPersonalesEdicion.Item(3, e.RowIndex).Style.ForeColor = Color.Red
 
                 End If
 
-                If Me.dgvRitmosPersonalesEdicion.Item(4, e.RowIndex).Value <> vMaximoRitmo Then
-                    Me.dgvRitmosPersonalesEdicion.Item(4, e.RowIndex).Value = FormatNumber(vMaximoRitmo, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
+                If Me.dgvRitmosPersonalesEdicion.Item(4, e.RowIndex).Value <> vTdestMin Then
+                    Me.dgvRitmosPersonalesEdicion.Item(4, e.RowIndex).Value = FormatNumber(vTdestMin, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
                     Me.dgvRitmosPersonalesEdicion.Item(4, e.RowIndex).Style.ForeColor = Color.Red
                 End If
 
@@ -268,39 +268,39 @@ Partial Public Class frmRitmos
                     Me.dgvRitmosPersonalesEdicion.Item(5, row).Value = 1
                 End If
 
-                Dim vMaximoRitmo As Double = Me.dgvRitmosPersonalesEdicion.Item(5, row).Value
-                Dim vSumaFrecuencias As Double = 0
-                Dim vFrecuenciasTarde As Double = 0
-                Dim vPorcentajeConsumoTarde As Double = 0
+                Dim vTdestMin As Double = Me.dgvRitmosPersonalesEdicion.Item(5, row).Value
+                Dim vPeriodo As Double = 0
+                Dim vTiempoEncendido As Double = 0
+                Dim vDuty As Double = 0
 
                 For t1 As Integer = 5 To Me.dgvRitmosPersonalesEdicion.Columns.Count - 1
                     If IsNumeric(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value) Then
-                        vSumaFrecuencias = vSumaFrecuencias + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
+                        vPeriodo = vPeriodo + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
                         If (t1 Mod 2) = 1 Then
-                            vFrecuenciasTarde = vFrecuenciasTarde + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
+                            vTiempoEncendido = vTiempoEncendido + CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
 
-                            If vMaximoRitmo >= CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value) Then
-                                vMaximoRitmo = CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
+                            If vTdestMin >= CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value) Then
+                                vTdestMin = CorreccionDecimal(Me.dgvRitmosPersonalesEdicion.Item(t1, row).Value)
                             End If
                         End If
                     End If
                 Next
 
-                If vSumaFrecuencias <> 0 Then vPorcentajeConsumoTarde = (vFrecuenciasTarde * 100 / vSumaFrecuencias)
+                If vPeriodo <> 0 Then vDuty = (vTiempoEncendido * 100 / vPeriodo)
 
-                If Me.dgvRitmosPersonalesEdicion.Item(2, row).Value <> vSumaFrecuencias Then
-                    Me.dgvRitmosPersonalesEdicion.Item(2, row).Value = FormatNumber(vSumaFrecuencias, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
+                If Me.dgvRitmosPersonalesEdicion.Item(2, row).Value <> vPeriodo Then
+                    Me.dgvRitmosPersonalesEdicion.Item(2, row).Value = FormatNumber(vPeriodo, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
                     Me.dgvRitmosPersonalesEdicion.Item(2, row).Style.ForeColor = Color.Red
                 End If
 
-                If Me.dgvRitmosPersonalesEdicion.Item(3, row).Value <> Math.Round(vPorcentajeConsumoTarde, 0) & "%" Then
-                    Me.dgvRitmosPersonalesEdicion.Item(3, row).Value = Math.Round(vPorcentajeConsumoTarde, 0) & "%"
+                If Me.dgvRitmosPersonalesEdicion.Item(3, row).Value <> Math.Round(vDuty, 0) & "%" Then
+                    Me.dgvRitmosPersonalesEdicion.Item(3, row).Value = Math.Round(vDuty, 0) & "%"
                     Me.dgvRitmosPersonalesEdicion.Item(3, row).Style.ForeColor = Color.Red
 
                 End If
 
-                If Me.dgvRitmosPersonalesEdicion.Item(4, row).Value <> vMaximoRitmo Then
-                    Me.dgvRitmosPersonalesEdicion.Item(4, row).Value = FormatNumber(vMaximoRitmo, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
+                If Me.dgvRitmosPersonalesEdicion.Item(4, row).Value <> vTdestMin Then
+                    Me.dgvRitmosPersonalesEdicion.Item(4, row).Value = FormatNumber(vTdestMin, 2, Microsoft.VisualBasic.TriState.True, Microsoft.VisualBasic.TriState.False, Microsoft.VisualBasic.TriState.False).ToString.Replace(",", ".")
                     Me.dgvRitmosPersonalesEdicion.Item(4, row).Style.ForeColor = Color.Red
                 End If
 

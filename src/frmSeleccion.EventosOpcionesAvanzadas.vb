@@ -10,7 +10,7 @@ Partial Public Class frmSeleccion
 
 #Region "EVENTOS LOCALES FORMULARIO"
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox2.DoubleClick
+    Private Sub PictureBox2_DoubleClick(sender As Object, e As EventArgs) Handles PictureBox2.DoubleClick
         Try
             If MySettings.TipoUsuario = 1 Then
                 mvarModoUsuario = MODO_USUARIO.BASICO

@@ -11,27 +11,27 @@ Module modDDNS
         On Error Resume Next
         Dim myip As String = ""
 
-        Dim strRequest As HttpWebRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
-        strRequest.Timeout = 5000
-        Dim strResponse As HttpWebResponse
-        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
-        Dim srStreamR As New System.IO.StreamReader(strResponse.GetResponseStream)
+        Dim request As HttpWebRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
+        request.Timeout = 5000
+        Dim response As HttpWebResponse
+        response = DirectCast(request.GetResponse(), HttpWebResponse)
+        Dim srStreamR As New System.IO.StreamReader(response.GetResponseStream)
         myip = srStreamR.ReadToEnd
         If ValidarIP(myip) Then Return myip
 
 
-        strRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
-        strRequest.Timeout = 5000
-        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
-        srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)
+        request = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
+        request.Timeout = 5000
+        response = DirectCast(request.GetResponse(), HttpWebResponse)
+        srStreamR = New System.IO.StreamReader(response.GetResponseStream)
         myip = srStreamR.ReadToEnd
         If ValidarIP(myip) Then Return myip
 
 
-        strRequest = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
-        strRequest.Timeout = 5000
-        strResponse = DirectCast(strRequest.GetResponse(), HttpWebResponse)
-        srStreamR = New System.IO.StreamReader(strResponse.GetResponseStream)
+        request = DirectCast(WebRequest.Create(MySettings.DireccionIPPublica), HttpWebRequest)
+        request.Timeout = 5000
+        response = DirectCast(request.GetResponse(), HttpWebResponse)
+        srStreamR = New System.IO.StreamReader(response.GetResponseStream)
         myip = srStreamR.ReadToEnd
         If ValidarIP(myip) Then Return myip
 

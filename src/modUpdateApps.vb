@@ -99,7 +99,7 @@ Module modUpdateApps
             Dim linesversionslist() As String
             Dim verString As String = ""
             Dim partes_fwnumeric() As String = New String() {}
-            Dim versionnueva_String As String = ""
+            Dim ficheroNuevaVersion As String = ""
             For I_version = 0 To lineslist.Length - 1
                 If Trim(lineslist(I_version)) <> "" Then
                     linesversionslist = Split(lineslist(I_version), vbCrLf) 'separamos líneas de la version
@@ -119,26 +119,26 @@ Module modUpdateApps
                         'Primera subida: Main
                         If partes_fwnumeric(0) > vermainActual Then
                             frmDownload.VERSION_NUEVA = verString
-                            versionnueva_String = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
+                            ficheroNuevaVersion = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
                             Exit For
                         ElseIf partes_fwnumeric(0) = vermainActual And partes_fwnumeric(1) > vernumericActual Then 'subida Numeric
                             frmDownload.VERSION_NUEVA = verString
-                            versionnueva_String = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
+                            ficheroNuevaVersion = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
                             Exit For
                         ElseIf partes_fwnumeric(0) = vermainActual And partes_fwnumeric(1) = vernumericActual And partes_fwnumeric(2) > verstringMainActual Then  'Subida Main2
                             frmDownload.VERSION_NUEVA = verString
-                            versionnueva_String = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
+                            ficheroNuevaVersion = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
                             Exit For
                         ElseIf partes_fwnumeric(0) = vermainActual And partes_fwnumeric(1) = vernumericActual And partes_fwnumeric(2) = verstringMainActual And partes_fwnumeric(3) > verstringNumeroActual Then  'Subida Numero
                             frmDownload.VERSION_NUEVA = verString
-                            versionnueva_String = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
+                            ficheroNuevaVersion = Trim(linesversionslist(1).Replace("*", "").Replace("File:", ""))
                             Exit For
                         End If
                     End If
                 End If
             Next I_version
 
-            If versionnueva_String = "" Then
+            If ficheroNuevaVersion = "" Then
                 If EsRevisionAutomaticaIn = False Then
                     MsgBoxOni(mvarCadenaTraduccion(589), MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Nothing)
                 End If
@@ -147,7 +147,7 @@ Module modUpdateApps
 
             'Ha encontrado una nueva version superior a la actual.
             If EsRevisionAutomaticaIn = True Then
-                Return versionnueva_String
+                Return ficheroNuevaVersion
             End If
 
             'Volcamos en el RichTextBox todos los cambios de la nueva.
@@ -176,7 +176,7 @@ Module modUpdateApps
 
             MsgBoxOni(mvarCadenaTraduccion(585) & ": " & verString & vbCrLf, MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Nothing)
 
-            Return versionnueva_String
+            Return ficheroNuevaVersion
 
         Catch ex As Exception
             If EsRevisionAutomaticaIn = False Then  'Si es revision automtica no mostramos avisos
