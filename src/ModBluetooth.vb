@@ -179,7 +179,7 @@ Module ModBluetooth
 
                     ' The prompt appears only when the box is empty. An entered value stays there
                     ' and is reused by later connects.
-                    If CType(form.nudPINBT, TextBox).Text = "" Then
+                    If form.nudPINBT.Text = "" Then
 
                         Dim cadenaIngresada As String = ""
 
@@ -188,16 +188,16 @@ Module ModBluetooth
                         ElseIf InStr(Tramaresp, "PASSWORD") > 0 Then
                             cadenaIngresada = InputBox("PASSWORD [6]:", "Bluetooth", "A12b34")
                         End If
-                        CType(form.nudPINBT, TextBox).Text = cadenaIngresada
+                        form.nudPINBT.Text = cadenaIngresada
                     End If
 
                     ' The whole reply is passed as the type, so "PIN" is checked before
                     ' "PASSWORD". An empty entry passes validation and is sent as "PIN:".
-                    If Verificar_TipoCadena_Bluetooth(Tramaresp, CType(form.nudPINBT, TextBox).Text) Then
+                    If Verificar_TipoCadena_Bluetooth(Tramaresp, form.nudPINBT.Text) Then
                         TimeOut = 5000
                         ' The PIN reply ends with LF only, not CRLF. The sender also stops early
                         ' on "PIN:ERROR".
-                        Tramaresp = EnviarTrama_esperarRespuesta_Conexion_BT("PIN:" & CType(form.nudPINBT, TextBox).Text, 2, TimeOut, "PIN:OK", vbLf)
+                        Tramaresp = EnviarTrama_esperarRespuesta_Conexion_BT("PIN:" & form.nudPINBT.Text, 2, TimeOut, "PIN:OK", vbLf)
                         ' The model switch runs before the success handling below, so the saved
                         ' frmSeleccion_Modelo takes the new mvarTipoBaliza.
                         If InStr(Tramaresp, "PIN:OK 05") > 0 Then
@@ -834,7 +834,7 @@ error01:
                     If locTextoDispositivo.Length >= 3 AndAlso InStr(mvarStrMacs, ";" & locTextoDispositivo(0) & ";") = 0 Then
                         ' The name filter is a case-insensitive substring test. A filter of only
                         ' spaces accepts every device.
-                        If UCase(locTextoDispositivo(2)).IndexOf(UCase(CType(frmMain.txtMainBTFiltro, TextBox).Text)) >= 0 Or (CType(frmMain.txtMainBTFiltro, TextBox).Text.Replace(" ", "") = "") Then
+                        If UCase(locTextoDispositivo(2)).IndexOf(UCase(frmMain.txtMainBTFiltro.Text)) >= 0 Or (frmMain.txtMainBTFiltro.Text.Replace(" ", "") = "") Then
 
                             ' With "near only" checked, a numeric value of -88 or more is needed:
                             ' -70 is kept, -90 is dropped.

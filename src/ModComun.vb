@@ -920,9 +920,7 @@ Module ModComun
     ''' </summary>
     Public Function FloatToBytes(ByVal ValorIn As Single) As Byte()
         Try
-            Dim bytearray As Byte() = New Byte(3) {}
-            Dim rawData As Byte() = BitConverter.GetBytes(ValorIn) 'convertir float pais a4 byuts array
-            Return rawData
+            Return BitConverter.GetBytes(ValorIn) 'convertir float pais a4 byuts array
         Catch ex As Exception
             Return Nothing
         End Try
@@ -936,9 +934,7 @@ Module ModComun
         Try
             Dim tmpArray2() As Byte = New Byte(numBytes - 1) {}
             Array.Copy(vectorIn, posIni, tmpArray2, 0, numBytes)
-            Dim f As Single = BitConverter.ToSingle(tmpArray2, 0)
-
-            Return f
+            Return BitConverter.ToSingle(tmpArray2, 0)
         Catch ex As Exception
             Return 0.0
         End Try
@@ -952,9 +948,7 @@ Module ModComun
         Try
             Dim tmpArray2() As Byte = New Byte(numBytes - 1) {}
             Array.Copy(vectorIn, posIni, tmpArray2, 0, numBytes)
-            Dim s As String = System.Text.Encoding.ASCII.GetString(tmpArray2)
-
-            Return s.Replace(Chr(0), "")
+            Return System.Text.Encoding.ASCII.GetString(tmpArray2).Replace(Chr(0), "")
         Catch ex As Exception
             Return Nothing
         End Try

@@ -327,12 +327,10 @@ Module ModComunicaciones
     Function VerificarChecksumTramaJson(trama As String) As Boolean
         Try
             Dim chk As Integer = CheckSum(trama)
-            Dim chk_trama As Integer = 0
             Dim textoChecksum As String = ""
 
             Dim PosInicioChecksum As Integer = InStrRev(trama, ":") + 1
-            Dim lon As Integer = trama.Length
-            textoChecksum = Mid(trama, PosInicioChecksum, lon - PosInicioChecksum)
+            textoChecksum = Mid(trama, PosInicioChecksum, trama.Length - PosInicioChecksum)
             textoChecksum = textoChecksum.Trim
 
             If Not IsNumeric(textoChecksum) Then

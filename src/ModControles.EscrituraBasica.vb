@@ -266,7 +266,7 @@ Partial Module ModControles
             ' negative zones fit in a byte: "-05" becomes 7. Characters 9-10 are the minutes and
             ' carry no sign, so -05:30 and +05:30 both send 30. Every item text must keep this
             ' fixed layout, or Substring or CInt throws.
-            bytSubConjunto(indiceTrama) = CInt(fGPS.cmbGpsZonasHorarias.Text.ToString.Substring(5, 3)) + 12
+            bytSubConjunto(indiceTrama) = CInt(fGPS.cmbGpsZonasHorarias.Text.Substring(5, 3)) + 12
             indiceTrama += 1
             bytSubConjunto(indiceTrama) = CInt(fGPS.cmbGpsZonasHorarias.Text.Substring(9, 2))
             indiceTrama += 1

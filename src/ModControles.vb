@@ -1087,8 +1087,7 @@ Partial Module ModControles
                     ' The name is bytes 3-17; byte 18 is the solar balance flag.
                     fInformacion.txtInfoAton.Text = BytesToString(tramaDatos, 3, 15)
                     posicion = 18
-                    Dim balanceSolarLeido As Boolean = IIf(tramaDatos(posicion) = 1, True, False)
-                    mvarBalanceSolarHabilitado_PorUsuario = balanceSolarLeido
+                    mvarBalanceSolarHabilitado_PorUsuario = (tramaDatos(posicion) = 1)
                     ' The solar tab is shown only when the power supply index from the 198 frame
                     ' is 0 and the firmware allows it; otherwise the user flag is cleared.
                     If fRitmos.cmbMF20_TipoAlimentacion.SelectedIndex = 0 AndAlso mvarCalculoSolar_PermitidoSegunFirmware Then

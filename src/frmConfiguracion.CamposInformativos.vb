@@ -12,7 +12,7 @@ Partial Public Class frmConfiguracion
                 Exit Sub
             End If
 
-            fRitmos.txtRitmoInfoDivergencia.Text = cmbConfProDivergencia.Text.ToString() + "º"
+            fRitmos.txtRitmoInfoDivergencia.Text = cmbConfProDivergencia.Text + "º"
             frmMain.txtMainDivergencia.Text = cmbConfProDivergencia.Text + "º"
             fInformacion.txtInfoDivergencia.Text = cmbConfProDivergencia.SelectedItem & "º"
 
@@ -67,8 +67,7 @@ Partial Public Class frmConfiguracion
                 ' The handler is called directly with Nothing for sender and arguments, after the
                 ' battery type is set, so it must not rely on either argument.
                 fRitmos.cmbMF20_NominalDCinput_SelectedIndexChanged(Nothing, Nothing)
-                Dim strControlLED As String = fRitmos.GetTabla_MF20(13, -1)
-                fConfiguracion.txtProMF20ControlLED.Text = strControlLED
+                fConfiguracion.txtProMF20ControlLED.Text = fRitmos.GetTabla_MF20(13, -1)
                 fConfiguracion.txtProMF20_num_pwms.Text = fRitmos.GetTabla_MF20(14, -1)
                 fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_MF20(12, -1)
             End If

@@ -675,7 +675,7 @@ Partial Public Class frmMain
             ' The hours are taken from characters 5 to 7 of the time-zone text and shifted by +12
             ' so negative zones fit an unsigned byte. For example, "-05" becomes 7. Text shorter
             ' than these positions throws.
-            bRitmoParaIridium(i) = CInt(fGPS.cmbGpsZonasHorarias.Text.ToString.Substring(5, 3)) + 12
+            bRitmoParaIridium(i) = CInt(fGPS.cmbGpsZonasHorarias.Text.Substring(5, 3)) + 12
 
             'la hora se traslada a +12 para compararlo mejor
             i += 1

@@ -280,9 +280,7 @@ Partial Public Class frmMain
             Revision_Size_Trama(arrTramaOriginal, iPos, 20)
 
 
-            Dim arrSalida As Byte() = MontarTrama_EscrituraDispositivo_General(OrigenTrama.AInterfaz, 0, arrTramaOriginal, Protocolo.configuracion_pro)
-
-            Return arrSalida
+            Return MontarTrama_EscrituraDispositivo_General(OrigenTrama.AInterfaz, 0, arrTramaOriginal, Protocolo.configuracion_pro)
 
         Catch ex As Exception
             ' Any conversion or overflow error ends here, and the caller gets Nothing, as with the

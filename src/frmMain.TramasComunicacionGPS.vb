@@ -421,7 +421,7 @@ Partial Public Class frmMain
             ' Characters 5 to 7 of the zone text hold the signed hour offset, shifted by 12 so it
             ' fits a byte: -03 goes as 9. Text shorter than 11 characters throws, and the Catch
             ' returns Nothing.
-            Trama(cont) = CInt(fGPS.cmbGpsZonasHorarias.Text.ToString.Substring(5, 3)) + 12
+            Trama(cont) = CInt(fGPS.cmbGpsZonasHorarias.Text.Substring(5, 3)) + 12
 
             cont = cont + 1
             Trama(cont) = CInt(fGPS.cmbGpsZonasHorarias.Text.Substring(9, 2))

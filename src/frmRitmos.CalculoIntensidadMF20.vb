@@ -106,7 +106,7 @@ Partial Public Class frmRitmos
             ' Rounded to two decimals, for example 120.456 becomes 120.46.
             mIeNecesario = (System.Math.Round(mIeNecesario * 100)) / 100
             If ConAjuste = False Then
-                AddLogRitmos("TdestMin: " & CDbl(mnRittmo) & " ==> ", Color.Violet, True)
+                AddLogRitmos("TdestMin: " & mnRittmo & " ==> ", Color.Violet, True)
                 AddLogRitmos("IoNecesaria = Iefectiva * (0.1 + TdestMin) / TdestMin = " & mIeNecesario & ControlChars.NewLine & ControlChars.NewLine, True)
             End If
 
@@ -121,8 +121,8 @@ Partial Public Class frmRitmos
 
             '' Tabla IeMaxima y IeMinima cuando seleccionamos modo solo diurnoauto
             If (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.Mixto And TipoAjuste = Tipo_Ajuste_Ritmo.Nocturno) Or (fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Tipo_ModoFoto.FncDiurno And mIeNecesario < mIeMinima) Then
-                mIeMaxima = CInt(mIeMaxima / CInt(mTablaIeMaxima))
-                mIeMinima = CInt(Math.Ceiling(mIeMinima / CInt(mTablaIeMaxima)))
+                mIeMaxima = CInt(mIeMaxima / mTablaIeMaxima)
+                mIeMinima = CInt(Math.Ceiling(mIeMinima / mTablaIeMaxima))
                 IntensidadesEscaladas = True
             End If
 
@@ -219,9 +219,9 @@ Partial Public Class frmRitmos
                 '' Porcentaje del PWM
                 '' ****************************************
                 'Primer calculo
-                mPwm = System.Math.Round(System.Math.Round(((mIeNecesario * 100.0) / (CInt(mIeMaxima) * mfpWm)), 6))
+                mPwm = System.Math.Round(System.Math.Round(((mIeNecesario * 100.0) / (mIeMaxima * mfpWm)), 6))
                 'Ahora se comprueba si el resultado es un .5 para redondearlo correctamente.
-                Dim ValSinRedondeo As Double = ((mIeNecesario * 100.0) / (CInt(mIeMaxima) * mfpWm))
+                Dim ValSinRedondeo As Double = ((mIeNecesario * 100.0) / (mIeMaxima * mfpWm))
                 ' Math.Round rounds an exact half to the even neighbour, so a quotient of 2.5
                 ' gives 2 above. This step takes the integer part plus one when the unrounded quotient
                 ' sits within 1e-9 of a .5, which turns that 2 into 3.
@@ -238,13 +238,13 @@ Partial Public Class frmRitmos
                 ''Calculo de la potencia del LED
                 'Comprobamos si el modo Mixto tiene selecionado diurno, o que estemos en modo solo diurno.
                 If IntensidadesEscaladas Then
-                    pM = pM / CInt(mTablaIeMaxima)
+                    pM = pM / mTablaIeMaxima
                 End If
                 ' Example: Pmax 20 with 40% gives a Pled of 8. The average is then Pled times the
                 ' rhythm duty. For example, 8 at 25% duty gives 2, which is compared with the
                 ' thermal limit.
                 pLedMax = (CDbl(pM) * mPwm / 100)
-                AddLogRitmos("Pled = PWM(%) x Pmax = " & mPwm & "(%) x " & CStr(pM) & " = " & CDbl(pLedMax) & ControlChars.NewLine & ControlChars.NewLine, True)
+                AddLogRitmos("Pled = PWM(%) x Pmax = " & mPwm & "(%) x " & pM & " = " & pLedMax & ControlChars.NewLine & ControlChars.NewLine, True)
 
                 ''Calcula la potencia media y cogemos el limite termico de la tabla
                 Dim LimiteTermico As Integer
@@ -359,7 +359,7 @@ Partial Public Class frmRitmos
 
                         ' Rounded up, so the result can overshoot the limit. The loop below steps
                         ' it down. Example: ceil(180 * 100 / (300 * 1)) = 60.
-                        mPwm = System.Math.Ceiling(Ie_limitada_PorLimiteTermico * 100 / (CInt(mIeMaxima) * mfpWm))
+                        mPwm = System.Math.Ceiling(Ie_limitada_PorLimiteTermico * 100 / (mIeMaxima * mfpWm))
                         AddLogRitmos("PWM = IoAajustada * 100 / (IoMaxima * Fpwm) = " & mPwm & ControlChars.NewLine & ControlChars.NewLine, True)
 
                         'Bajamos el Pwm hasta que se cumpla el limite térmico

@@ -435,14 +435,13 @@ Partial Public Class frmRitmos
     Public Sub AcualizarProgressBarRitmos(Valor As Integer, ValorMaximo As Integer)
         Try
             Dim porcentaje As Single = 0
-            Dim mVal As Integer = CInt(Valor)
 
             ' Values of 0 or below leave the bar unchanged. With a ValorMaximo of 0 the percentage
             ' is infinite, and the swallowed exception leaves the bar as it was.
-            If mVal > 0 Then
-                If IsNumeric(mVal) Then
+            If Valor > 0 Then
+                If IsNumeric(Valor) Then
                     ' 45 of 60 gives 75.
-                    porcentaje = Math.Round((mVal * 100) / ValorMaximo, 0)
+                    porcentaje = Math.Round((Valor * 100) / ValorMaximo, 0)
                     fRitmos.progressBar.Value = porcentaje
                 End If
                 If porcentaje > 90 Then

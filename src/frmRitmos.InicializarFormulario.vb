@@ -102,7 +102,7 @@ Partial Public Class frmRitmos
          Me.btnRitmosVerificar.Style.HoverBorder.Color = COLOR_AZUL_TELSAREX
 
          ' ARGB(255,255,0,0) is opaque red, matching the red background set below.
-         Me.btnRitmosVerificar.Style.Border = New Pen(Color.FromArgb(CInt(255), CInt(255), CInt(0), CInt(0)), 1.0!)
+         Me.btnRitmosVerificar.Style.Border = New Pen(Color.FromArgb(255, 255, 0, 0), 1.0!)
          ' ARGB(255,0,74,108) replaces the hover pen whose colour was set just above.
          Me.btnRitmosVerificar.Style.HoverBorder = New System.Drawing.Pen(System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer)), 1.0!)
          Me.btnRitmosVerificar.BackColor = System.Drawing.Color.Red
@@ -112,7 +112,7 @@ Partial Public Class frmRitmos
          Me.btnRitmosVerificarSolar.Style.FocusedBorder.Color = Color.White
          Me.btnRitmosVerificarSolar.Style.HoverBorder.Color = COLOR_AZUL_TELSAREX
 
-         Me.btnRitmosVerificarSolar.Style.Border = New Pen(Color.FromArgb(CInt(255), CInt(255), CInt(0), CInt(0)), 1.0!)
+         Me.btnRitmosVerificarSolar.Style.Border = New Pen(Color.FromArgb(255, 255, 0, 0), 1.0!)
          Me.btnRitmosVerificarSolar.Style.HoverBorder = New System.Drawing.Pen(System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(74, Byte), Integer), CType(CType(108, Byte), Integer)), 1.0!)
          Me.btnRitmosVerificarSolar.BackColor = System.Drawing.Color.Red
          Me.btnRitmosVerificarSolar.Style.PressedBorder = New Pen(COLOR_TELSAREX_NARANJA, 1.0!)

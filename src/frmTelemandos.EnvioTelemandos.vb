@@ -119,15 +119,13 @@ Partial Public Class frmTelemandos
     End Sub
 
     Private Sub BtnTelemandoActivarEmergencia_Click(sender As Object, e As EventArgs) Handles btnTelemandoActivarEmergencia.Click
-        Dim i As Integer = 1
         ' A single payload byte: 1 activates emergency mode, 0 deactivates it. Status is refreshed
         ' afterwards.
-        EnviarTelemando(SUBCOMANDO_TELEMANDO.EMERGENCIA, True, New Byte(0) {i})
+        EnviarTelemando(SUBCOMANDO_TELEMANDO.EMERGENCIA, True, New Byte(0) {1})
     End Sub
 
     Private Sub BtnTelemandoDesactivarEmergencia_Click(sender As Object, e As EventArgs) Handles btnTelemandoDesactivarEmergencia.Click
-        Dim i As Integer = 0
-        EnviarTelemando(SUBCOMANDO_TELEMANDO.EMERGENCIA, True, New Byte(0) {i})
+        EnviarTelemando(SUBCOMANDO_TELEMANDO.EMERGENCIA, True, New Byte(0) {0})
     End Sub
 
     ''' <summary>

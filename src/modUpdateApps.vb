@@ -85,8 +85,7 @@ Module modUpdateApps
             'Leemos el contenido del fichero de actualizaciones online.
             Dim dataStream As Stream = response.GetResponseStream()
             Dim Lineas As String
-            Dim encode As System.Text.Encoding = System.Text.Encoding.UTF8
-            reader = New StreamReader(dataStream, encode, False)
+            reader = New StreamReader(dataStream, System.Text.Encoding.UTF8, False)
             Lineas = reader.ReadToEnd()
             Console.WriteLine(Lineas)
  
@@ -204,8 +203,7 @@ Module modUpdateApps
     Public Function DescargarFicheroWeb(ByVal URI As String, ByVal destino As String, ByVal overwrite As Boolean) As Boolean
 
         Try
-            Dim myuri2 = New Uri(URI)
-            My.Computer.Network.DownloadFile(myuri2, destino, CredentialCache.DefaultCredentials, True, 100000, overwrite)
+            My.Computer.Network.DownloadFile(New Uri(URI), destino, CredentialCache.DefaultCredentials, True, 100000, overwrite)
 
             Return True
         Catch ex2 As Exception

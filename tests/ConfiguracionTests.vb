@@ -64,7 +64,7 @@ Public Class ConfiguracionTests
                             EnUI(Sub()
                                      mvarTipoBateriaHw = -1
                                      f.btnTipoBateria.PerformClick()
-                                     Assert.Equal(0, CInt(mvarTipoBateriaHw))
+                                     Assert.Equal(0, mvarTipoBateriaHw)
                                      Assert.Equal("BATERIA: Indeterminada", f.lblTipoBateria.Text)
                                  End Sub)
                         Finally
