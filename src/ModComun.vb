@@ -60,7 +60,7 @@ Module ModComun
             If IsNothing(fConfiguracion.cmbConfProPanelesSolares.SelectedItem) Then
                 Return False
             End If
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If fRitmos.tabSolar.Tag = True Then
                     Return True
                 End If
@@ -429,7 +429,7 @@ Module ModComun
                     If senderIn.name = frmComunicacion.cmbComPuertoTelemando.Name Then fConfiguracion.cmbSbd_Check(12, True)
                 ElseIf nParent.Name = frmComunicacion.tabComExtra.Name Then
                     fConfiguracion.cmbSbd_Check(7, True)
-                ElseIf nParent.Name = frmComunicacion.tabMf20entradasysalidas.Name AndAlso mvarTipoBaliza = 4 Then
+                ElseIf nParent.Name = frmComunicacion.tabMf20entradasysalidas.Name AndAlso mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     fConfiguracion.cmbSbd_Check(11, True)
                 End If
 
@@ -549,7 +549,7 @@ Module ModComun
             PRIMER_INTENTO_DE_CONEXION = False
             If MsgBoxOni(mvarCadenaTraduccion(741) & " " & mvarCadenaTraduccion(742), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes Then
                 DesconectarCom()
-                mvarTipoBaliza = 1
+                mvarTipoBaliza = TIPO_BALIZA.B360
                 mvarCabeceraTramaRespuesta = "#360"
                 If File.Exists(Application.StartupPath & "\smartcom360.exe") Then
                     ' The port is only remembered when the selected item is "COM" followed by a
@@ -576,7 +576,7 @@ Module ModComun
             PRIMER_INTENTO_DE_CONEXION = False
             If MsgBoxOni(mvarCadenaTraduccion(741) & " " & mvarCadenaTraduccion(742), MsgBoxStyle.Question, MsgBoxStyle.YesNo, "", Nothing) = MsgBoxResult.Yes Then
                 DesconectarCom()
-                mvarTipoBaliza = 4
+                mvarTipoBaliza = TIPO_BALIZA.MF20
                 ' The MF20 answers frames with its own header (the "@MF2" probe in ModComunicaciones).
                 mvarCabeceraTramaRespuesta = "#MF2"
                 If File.Exists(Application.StartupPath & "\smartcom360.exe") Then
@@ -683,14 +683,14 @@ Module ModComun
                 fInformacion.picInfoGps.Height = fInformacion.picGuia.Height + 4
                 fInformacion.picInfoGps.Top = fInformacion.picGuia.Top - 2
                 ' For types other than 1 and 4 the GPS icon stays red.
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     'GPS
                     If fGPS.chkGpsActivarSincro.Checked Then
                         fInformacion.picInfoGps.Image = My.Resources.iGPS_Verde
                     Else
                         fInformacion.picInfoGps.Image = My.Resources.iGPS_Rojo
                     End If
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     If fConfiguracion.chkMF20_ActivadoGPS.Checked Then
                         fInformacion.picInfoGps.Image = My.Resources.iGPS_Verde
                     Else
@@ -702,13 +702,13 @@ Module ModComun
                 fInformacion.picInfoBluetooth.Height = fInformacion.picGuia.Height + 4
                 fInformacion.picInfoBluetooth.Top = fInformacion.picGuia.Top - 2
 
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     If fComunicacion.chkComBluetoothActivo.Checked Then
                         fInformacion.picInfoBluetooth.Image = My.Resources.iBT_Verde
                     Else
                         fInformacion.picInfoBluetooth.Image = My.Resources.iBT_Rojo
                     End If
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     If fConfiguracion.chkMF20_ActivadoBT.Checked Then
                         fInformacion.picInfoBluetooth.Image = My.Resources.iBT_Verde
                     Else
@@ -716,8 +716,8 @@ Module ModComun
                     End If
                 End If
 
-            ElseIf ValorIn = CTE_EQUIPAMIENTO.IRDA And mvarTipoBaliza <> 4 Then
-                If mvarTipoBaliza = 1 Then
+            ElseIf ValorIn = CTE_EQUIPAMIENTO.IRDA And mvarTipoBaliza <> TIPO_BALIZA.MF20 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     fComunicacion.pnlComIrda.Enabled = True
                     fInformacion.picInfoIrda.Height = fInformacion.picGuia.Height + 4
                     fInformacion.picInfoIrda.Top = fInformacion.picGuia.Top - 2
@@ -740,7 +740,7 @@ Module ModComun
                 End If
             Else
                 ' Resto de inicializaciones
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     fInformacion.picInfoIrda.Image = My.Resources.iIR_Gris
                     fInformacion.picInfoIrda.Height = fInformacion.picGuia.Height
                     fInformacion.picInfoIrda.Top = fInformacion.picGuia.Top
@@ -749,9 +749,9 @@ Module ModComun
                 fInformacion.picInfoGSM.Image = My.Resources.iGSM_Gris
                 fInformacion.picInfoRadio.Image = My.Resources.iUHF_Gris
                 fInformacion.picInfoIridium.Image = My.Resources.iSAT_Gris
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     fInformacion.picInfoModbus.Image = My.Resources.iBUS_Gris
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     fInformacion.picInfoModbus.Image = My.Resources.iLAN_Gris
                 End If
 
@@ -812,20 +812,20 @@ Module ModComun
                         fInformacion.picInfoModbus.Height = fInformacion.picGuia.Height + 4
                         fInformacion.picInfoModbus.Top = fInformacion.picGuia.Top - 2
                         If fComunicacion.cmbComPuertoTelemando.SelectedIndex = 7 Then
-                            If mvarTipoBaliza = 1 Then
+                            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                                 fInformacion.picInfoModbus.Image = My.Resources.iBUS_Verde
-                            ElseIf mvarTipoBaliza = 4 Then
+                            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                                 fInformacion.picInfoModbus.Image = My.Resources.iLAN_Verde
                             End If
                         Else
-                            If mvarTipoBaliza = 1 Then
+                            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                                 fInformacion.picInfoModbus.Image = My.Resources.iBUS_Rojo
-                            ElseIf mvarTipoBaliza = 4 Then
+                            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                                 fInformacion.picInfoModbus.Image = My.Resources.iLAN_Rojo
                             End If
                         End If
                     Case CTE_EQUIPAMIENTO.IRDA
-                        If mvarTipoBaliza = 4 Then
+                        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                             fComunicacion.pnlComIrda.Enabled = True
                             fInformacion.picInfoIrda.Height = fInformacion.picGuia.Height + 4
                             fInformacion.picInfoIrda.Top = fInformacion.picGuia.Top - 2
@@ -862,7 +862,7 @@ Module ModComun
             'Arriba derecha telemando
             fTelemandos.btnTestLecturaParametros.Enabled = Activar
             fTelemandos.pnlBotonesTelemandos.Enabled = Activar
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 Then
                     fTelemandos.btnTelemandoActivarEmergencia.Enabled = Activar
                     fTelemandos.btnTelemandoDesactivarEmergencia.Enabled = Activar
@@ -890,10 +890,10 @@ Module ModComun
             If Not Activar Then
                 fRitmos.btnRitmosVerificar.Enabled = False
                 fRitmos.btnRitmosVerificarSolar.Enabled = False
-            ElseIf mvarTipoBaliza = 1 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fRitmos.btnRitmosVerificar.Enabled = True
                 fRitmos.btnRitmosVerificarSolar.Enabled = True
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If fRitmos.btnRitmosVerificar.Tag = CTE_COLOR_ROJO Then
                     fRitmos.btnRitmosVerificar.Enabled = True
                 Else

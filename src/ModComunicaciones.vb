@@ -390,7 +390,7 @@ Module ModComunicaciones
                 frmMain.pnlMQTT_TimeOut.Visible = True
                 MAX_REINTENTOS = 1
             End If
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If frmMain.nudConMQTT_TimeOut.Value > 0 Then
                     MAX_REINTENTOS = 2
                 End If
@@ -937,7 +937,7 @@ ERROR_COM_OCUPADO:
             End If
 
             '@360
-            If mvarTipoBaliza = 4 Then 'VRKP
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then 'VRKP
                 ' B360 is probed here only for mvarTipoBaliza 4 and MF20 only for 1. The port is
                 ' not closed between the remaining probes, so they share one connection.
                 Call ConectarCom()
@@ -953,7 +953,7 @@ ERROR_COM_OCUPADO:
             If mvarDetenerManualmente_BusquedaOtrosDispositivos = True Then
                 Return "StopComunicacion"
             End If
-            If mvarTipoBaliza = 1 Then 'VRAD
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then 'VRAD
                 If frmMain.comActivo.IsOpen = False Then
                     Call ConectarCom()
                 End If

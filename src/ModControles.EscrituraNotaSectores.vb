@@ -51,7 +51,7 @@ Partial Module ModControles
     ''' </summary>
     Public Function MontarTramaEscrituraDispositivo_SECTORES_BASICA() As Byte()
         Try
-            If (mvarTipoBaliza = 4) Then
+            If (mvarTipoBaliza = TIPO_BALIZA.MF20) Then
                 If (fConfiguracion.cmbConfProColor.SelectedIndex = 4) Or (fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
                     ' Values are fetched in the order they are packed: sector index 0, then 1.
                     ' Within each sector the colour index goes 0, 1, 2, and True gives the Max
@@ -194,7 +194,7 @@ Partial Module ModControles
     ''' </summary>
     Public Function MontarTramaEscrituraDispositivo_SECTORES_PRO() As Byte()
         Try
-            If (mvarTipoBaliza = 4) Then
+            If (mvarTipoBaliza = TIPO_BALIZA.MF20) Then
                 If (fConfiguracion.cmbConfProColor.SelectedIndex = 4) Or (fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
                     ' The frame is 36 bytes: six four-byte intensity values (max and min for three
                     ' colours) followed by three four-byte LED power values.

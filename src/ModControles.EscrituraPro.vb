@@ -30,7 +30,7 @@ Partial Module ModControles
             Dim mvarTramaEscritura(3) As Byte
             Dim X As Integer = -1
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 '*********BLOQUE 44
                 Dim mvarRotarDisplay As Integer = IIf(fConfiguracion.chkRotarDisplay.Checked = True, 1, 0)
 
@@ -63,7 +63,7 @@ Partial Module ModControles
                 Dim mvarTramaEscritura_76 As Byte()
                 mvarTramaEscritura_76 = ModControles.MontarTrama_EscrituraDispositivo_General(1, 9, mvarTramaEscritura5, 76)
                 ListaTramas.Add(ArrayCopy(mvarTramaEscritura_76))
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 '44 - MF20 - Display
                 Dim mvarControlLED As Integer
                 ' Only the exact text "In" gives 0. Any other text, including empty, gives 1.
@@ -115,7 +115,7 @@ Partial Module ModControles
 
                 ' The sector frame is added only for colour indexes 4 and 5, and only when it
                 ' could be built.
-                If mvarTipoBaliza = 4 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
                     Dim mvarTramaSectores() As Byte = MontarTramaEscrituraDispositivo_SECTORES_PRO()
                     If Not IsNothing(mvarTramaSectores) Then
                         ListaTramas.Add(ArrayCopy(mvarTramaSectores))
@@ -143,7 +143,7 @@ Partial Module ModControles
             X += 1
             mvarTramaEscritura4(X) = CByte(fConfiguracion.cmbConfProColor.SelectedIndex)
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 '2
                 X += 1
                 mvarTramaEscritura4(X) = CByte(fConfiguracion.cmbConfProDivergencia.SelectedIndex)
@@ -186,7 +186,7 @@ Partial Module ModControles
             mvarTramaEscritura4(X) = Convert.ToByte(fConfiguracion.nudProTimeoutEfemerides.Value)
 
             '7
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 '7 MF20 NIVEL AGUA
                 X += 1
                 mvarTramaEscritura4(X) = Convert.ToByte(fConfiguracion.nudConfNivel.Value)
@@ -278,7 +278,7 @@ Partial Module ModControles
             End If
 
             '34 llena hasta 37
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 X += 1
                 mvarTramaEscritura4(X) = CType(fConfiguracion.nudProAlPanelSolar.Value, Int64) \ 256
                 X += 1
@@ -293,7 +293,7 @@ Partial Module ModControles
             End If
 
             '38 llena hasta 41
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 mvarTramaEscritura_Auxi = FloatToBytes(fConfiguracion.nudProPanelSolarActivado.Value)
                 If Not IsNothing(mvarTramaEscritura_Auxi) Then
                     X += 1
@@ -360,7 +360,7 @@ Partial Module ModControles
             ' These values are written to the screen before the reads below, so a type 4 beacon
             ' always sends orientation 1, Vmpp 0 and ageing factor 0.8. The fields the user sees
             ' change as a side effect.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fConfiguracion.lblProPotenciaSolar.Text = 0
                 fConfiguracion.lblProOrientacion.Text = 1
                 fConfiguracion.lblProVmpp.Text = 0
@@ -368,7 +368,7 @@ Partial Module ModControles
             End If
 
             '0 - 3 PANEL SOLAR (Pros) LEMA (Pico)
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 mvarTramaEscritura_Auxi = FloatToBytes(fConfiguracion.lblProPotenciaSolar.Text)
                 If Not IsNothing(mvarTramaEscritura_Auxi) Then
                     X += 1
@@ -386,7 +386,7 @@ Partial Module ModControles
             Else
                 ' For type 4 the first four bytes carry the minimum current as a 32-bit integer.
                 ' The solar power reset above is not sent.
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     mvarTramaEscritura_Auxi = Uint32ToBytes(fConfiguracion.lblIoMinima.Text)
                     If Not IsNothing(mvarTramaEscritura_Auxi) Then
                         X += 1
@@ -534,7 +534,7 @@ Partial Module ModControles
             '*********************************************************************************************************************************************
             '*********************************************************************************************************************************************
             'Montar Tipo Panel
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 Dim mvarTramaEscritura_360_ As Byte() = New Byte(19) {}
                 X = -1
 

@@ -85,7 +85,7 @@ Error_Rellenando_Controles:
             ' is 41 bytes except on model 4, where it is 35, and the same value moves c past that
             ' field below.
             Dim Tamaño_SimID As Integer = 41
-            If mvarTipoBaliza = 4 Then Tamaño_SimID = 35
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then Tamaño_SimID = 35
 
             c = c + 35
 
@@ -166,7 +166,7 @@ Error_Rellenando_Controles:
             End Try
 
             '----------Si es Falcon----------------------
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
 
                 '----------Ser serial: La leo de nuevo y la guardo en la ultima posicion de la SimID----------------------
@@ -240,7 +240,7 @@ Error_Rellenando_Controles:
 
         ' Flag order and meaning differ between models 1 and 4, one byte per flag. Only a value of
         ' exactly 1 adds an alarm line.
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
             If datos(c) = 1 Then Info = Info & "- " & mvarCadenaTraduccion(227) & vbCrLf
             c = c + 1
@@ -262,7 +262,7 @@ Error_Rellenando_Controles:
             c = c + 1
             If datos(c) = 1 Then Info = Info & "- " & mvarCadenaTraduccion(574) & vbCrLf
 
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
             If datos(c) = 1 Then Info = Info & "- " & mvarCadenaTraduccion(227) & vbCrLf
 

@@ -10,7 +10,7 @@ Partial Module ModControles
     Public Sub Actualizar_Alcance_Informacion()
         Try
 
-            If mvarTipoBaliza = 4 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
                 fInformacion.txtInfoAlcanceCd.Text = fRitmos.nudSecCd1_Nocturno.Value & " Cd"
                 fInformacion.txtInfoAlcanceMN.Text = fRitmos.nudSecMn1_Nocturno.Value & " MN"
                 fRitmos.nudRitmoAlcanceCandelas2.Value = fRitmos.nudSecCd1_Nocturno.Value
@@ -124,7 +124,7 @@ On Error GoTo Errores
 
 
         ' ************************************************* PARTE DE LAS ALARMAS
-        If mvarTipoBaliza = 1 Then ' aqui señal en el mf20
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then ' aqui señal en el mf20
             indice += 1
             '    0x01
             If datos(indice) = 1 Then ' modulo gps
@@ -168,7 +168,7 @@ On Error GoTo Errores
             If datos(indice) = 1 Then ' lampara 3 externa
                 mvarAlarmas &= "- " & mvarCadenaTraduccion(574) & vbCrLf
             End If
-        ElseIf mvarTipoBaliza = 4 Then ' aqui señal en la cdc20
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then ' aqui señal en la cdc20
             ' en las cdc20 la segunda alarma es cerramiento
 
             indice += 1
@@ -241,7 +241,7 @@ On Error GoTo Errores
 
         ' On type 4 this float slot holds the watchdog firmware version, not a panel current. It
         ' must be copied to the label before the next lines overwrite the text box.
-        If mvarTipoBaliza = 4 Then
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             If IsNumeric(fTelemandos.txtTestCorrientePanelSolar.Text) = True Then
                 fInformacion.lblInfoVersionFirmwareVigilante.Text = fTelemandos.txtTestCorrientePanelSolar.Text
             Else
@@ -250,7 +250,7 @@ On Error GoTo Errores
             ' On type 4 the panel current box repeats the LED current read just above.
             fTelemandos.txtTestCorrientePanelSolar.Text = fTelemandos.txtTestCorrienteActualLeds.Text
             If fComunicacion.cmbComPuertoTelemando.SelectedIndex = 7 Then ' m2m
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     If IsNumeric(mvarFirmwareBaliza) = True Then
                         If mvarFirmwareBaliza >= 2 Then ' si el fimware de cdc20 es = o superior a la 2
                             fTelemandos.txtTeleInfo.Text = mvarCadenaTraduccion(972) & ": " & fTelemandos.txtTestCorrienteActualLeds.Text & vbCrLf & vbCrLf
@@ -271,7 +271,7 @@ On Error GoTo Errores
         indice += 4
 
         Dim Valor As Double = BytesToFloat(datos, indice, 4)
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             ' Type 1 readings of 7999 or more are shown as "8000+". Type 4 values are first
             ' converted by DatoToLux and capped at "800+". Other types leave the lux box
             ' unchanged.
@@ -281,7 +281,7 @@ On Error GoTo Errores
                 fTelemandos.txtTestFotocelulaLux.Text = FormatNumber(Valor, 0, TriState.True, TriState.False, TriState.False)
             End If
         Else
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 Valor = DatoToLux(Valor)
                 If Valor >= 800 Then
                     fTelemandos.txtTestFotocelulaLux.Text = "800+"
@@ -325,7 +325,7 @@ On Error GoTo Errores
             End If
         End If
 
-        If mvarTipoBaliza = 4 Then ' capa
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then ' capa
             If datos.Length >= 112 Then
                 ' With colour 4 or 5 on type 4, the PWM box is replaced by the red, green and blue
                 ' test bytes. Each is shown as the first letter of its colour name plus the value,

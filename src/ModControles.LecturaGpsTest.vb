@@ -54,7 +54,7 @@ MalRecibido:
         On Error GoTo MalRecibido
         Dim alarmas As String = ""
         'Alarmas
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(227) & vbNewLine
             i = i + 1
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(228) & vbNewLine
@@ -74,7 +74,7 @@ MalRecibido:
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(573) & vbNewLine
             i = i + 1
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(574) & vbNewLine
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(227) & vbNewLine
             i = i + 1
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(228) & vbNewLine
@@ -112,13 +112,13 @@ MalRecibido:
         fTelemandos.txtTestCorrientePanelSolar.Text = BytesToFloat(datos, i, 4)
         fTelemandos.txtTestCorrientePanelSolar.Text = FormatNumber(fTelemandos.txtTestCorrientePanelSolar.Text, 2, TriState.True, TriState.False, TriState.False)
 
-        If mvarTipoBaliza = 4 Then
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             ' For type 4 the float in the solar slot is shown as the watchdog firmware version.
             ' The solar field then shows the LED value instead.
             If IsNumeric(fTelemandos.txtTestCorrientePanelSolar.Text) Then fInformacion.lblInfoVersionFirmwareVigilante.Text = fTelemandos.txtTestCorrientePanelSolar.Text Else fInformacion.lblInfoVersionFirmwareVigilante.Text = ""
             fTelemandos.txtTestCorrientePanelSolar.Text = fTelemandos.txtTestCorrienteActualLeds.Text ' El campo solar no está funcionando en las 4D
             If fComunicacion.cmbComPuertoTelemando.SelectedIndex = 7 Then 'Si es Wifi
-                If mvarTipoBaliza = 4 AndAlso IsNumeric(mvarFirmwareBaliza) Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso IsNumeric(mvarFirmwareBaliza) Then
                     If CDbl(mvarFirmwareBaliza) >= 2 Then fTelemandos.txtTeleInfo.Text = mvarCadenaTraduccion(972) & ": " & fTelemandos.txtTestCorrienteActualLeds.Text & vbNewLine & vbNewLine
                 End If
             End If
@@ -135,14 +135,14 @@ MalRecibido:
         'Fotocelula
         Dim dtestlux As Double = BytesToFloat(datos, i, 4)
 
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             ' Readings at or above 7999 are shown as "8000+" instead of a number.
             If dtestlux >= 7999 Then ' Fotocelula v5 Fe
                 fTelemandos.txtTestFotocelulaLux.Text = "8000+"
             Else
                 fTelemandos.txtTestFotocelulaLux.Text = FormatNumber(dtestlux, 0, TriState.True, TriState.False, TriState.False)
             End If
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             dtestlux = DatoToLux(dtestlux)
             If dtestlux >= 800 Then ' Véase el array MEDIDAS_FOTOCELULA_VIGILANTE_MILILUX
                 fTelemandos.txtTestFotocelulaLux.Text = "800+"
@@ -165,7 +165,7 @@ MalRecibido:
             If datos(i) = 1 Then alarmas = alarmas & "- " & mvarCadenaTraduccion(991) & vbNewLine
         End If
 
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             ' Reads offsets 51 to 55: power PWM, reserved, selected route, minimum, and photocell
             ' mode.
             If datos.Length >= 58 Then
@@ -194,7 +194,7 @@ MalRecibido:
                     AddNewToolTip(fConfiguracion.lblIoMinima, "En test luminoso.")
                 End If
             End If
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             If datos.Length >= 56 Then
                 If fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5 Then ' color Dual blanco
                     ' Offsets 51, 52 and 53 carry the R, G and B levels, read only in these two
@@ -273,7 +273,7 @@ MalRecibido:
         On Error GoTo MalRecibido
 
         'Nivel máximo de baliza V4 [27 datos]
-        If mvarTipoBaliza = 4 And datos.Length = 27 Then fConfiguracion.nudConfNivel.Value = Verificar_Limites_Control(datos(24), fConfiguracion.nudConfNivel, True)
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 And datos.Length = 27 Then fConfiguracion.nudConfNivel.Value = Verificar_Limites_Control(datos(24), fConfiguracion.nudConfNivel, True)
         'Panel Solar
         fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = Verificar_Limites_Control(datos(i), fConfiguracion.cmbConfProPanelesSolares, True)
 
@@ -282,12 +282,12 @@ MalRecibido:
         fConfiguracion.cmbConfProColor.SelectedIndex = Verificar_Limites_Control(datos(i), fConfiguracion.cmbConfProColor, True)
 
         'Disparo del destello en funcion de la divergencia [EL FIRMWARE V4 -CON ESTAS- YA DEJA DE SER COMPATIBLE]
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             ' Only types 1 and 4 consume a divergence byte. For other types every field below is
             ' read one byte earlier.
             i = i + 1
             fConfiguracion.cmbConfProDivergencia.SelectedIndex = Verificar_Limites_Control(datos(i), fConfiguracion.cmbConfProDivergencia, True)
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             i = i + 1
             Dim DatoConvertido As Integer = datos(i)
             If mvarFirmwareBaliza < 4 Then 'Acarreamos compatibilidad con los que inventaban letras para Tseq

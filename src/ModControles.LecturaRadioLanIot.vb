@@ -66,7 +66,7 @@ Partial Module ModControles
             fTelemandos.txtTeleInfo.Text = ""
             ' IsNumeric is checked before CDbl so a non-numeric firmware string skips the LED
             ' current line instead of throwing.
-            If mvarTipoBaliza = 4 AndAlso (IsNumeric(mvarFirmwareBaliza)) AndAlso (CDbl(mvarFirmwareBaliza) >= 2) Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso (IsNumeric(mvarFirmwareBaliza)) AndAlso (CDbl(mvarFirmwareBaliza) >= 2) Then
                 fTelemandos.txtTeleInfo.Text = mvarCadenaTraduccion(972) & ": " & fTelemandos.txtTestCorrienteActualLeds.Text & vbCrLf & vbCrLf
             End If
 

@@ -96,7 +96,7 @@ Partial Module ModControles
                     Lista_Expr.Add(fComunicacion.nudProBateriaAIS.Name, {"Límite batería AIS"})
                     ' The station number field is listed only when mvarTipoBaliza is 4. For every
                     ' other value this page has one entry fewer.
-                    If mvarTipoBaliza = 4 Then Lista_Expr.Add(fComunicacion.nudAisNumEstacion.Name, {mvarCadenaTraduccion(624)})
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then Lista_Expr.Add(fComunicacion.nudAisNumEstacion.Name, {mvarCadenaTraduccion(624)})
                 Case "IR"
                     Lista_Expr.Add(fComunicacion.txtComIrPassMF20.Name, {mvarCadenaTraduccion(8) + " (IR)"})
                     Lista_Expr.Add(fComunicacion.nudComIrWakeUpMF20.Name, {mvarCadenaTraduccion(54) + " (IR)"})
@@ -362,7 +362,7 @@ Partial Module ModControles
                     Lista_Expr.Add(fRitmos.cmbLatitud.Name, {mvarCadenaTraduccion(190) + ": N/S (" + mvarCadenaTraduccion(147) + ")"})
                     ' Daytime range, solar and per-sequence fields are added only when
                     ' mvarTipoBaliza is 4.
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         Lista_Expr.Add(fRitmos.nudRitmoAlcanceMillas_diurno.Name, {mvarCadenaTraduccion(195) + "-" + mvarCadenaTraduccion(915) + " (" + mvarCadenaTraduccion(147) + ")"})
                         Lista_Expr.Add(fRitmos.nudRitmoAlcanceCandelas_diurno.Name, {mvarCadenaTraduccion(192) + "-" + mvarCadenaTraduccion(915) + " (" + mvarCadenaTraduccion(147) + ")"})
                         Lista_Expr.Add(fRitmos.nudMF20Solar_HorasPico.Name, {mvarCadenaTraduccion(189) + " (" + mvarCadenaTraduccion(147) + ")"})
@@ -402,7 +402,7 @@ Partial Module ModControles
                     Lista_Expr.Add(fRitmos.nudPowerAlarmaTemperatura.Name, {mvarCadenaTraduccion(229) + ": " + mvarCadenaTraduccion(203) + " (" + mvarCadenaTraduccion(198) + ")"})
                     ' Battery, supply, secondary rhythm and alarm threshold fields are added only
                     ' when mvarTipoBaliza is 4.
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         Lista_Expr.Add(fRitmos.cmbMF20_TipoBateria.Name, {mvarCadenaTraduccion(921) + " (" + mvarCadenaTraduccion(198) + ")"})
                         Lista_Expr.Add(fRitmos.cmbMF20_TipoAlimentacion.Name, {mvarCadenaTraduccion(920) + " (" + mvarCadenaTraduccion(198) + ")"})
                         Lista_Expr.Add(fRitmos.cmbMF20_NominalDCinput.Name, {mvarCadenaTraduccion(945) + " (" + mvarCadenaTraduccion(198) + ")"})
@@ -430,7 +430,7 @@ Partial Module ModControles
                     Lista_Expr.Add(fGPS.cmbGpsPosicion.Name, {mvarCadenaTraduccion(96) + " (" + mvarCadenaTraduccion(289) + ")"})
                     Lista_Expr.Add(fGPS.nudGpsOffsetSincronismo.Name, {mvarCadenaTraduccion(86) + " (" + mvarCadenaTraduccion(289) + ")"})
                     ' The extra synchronisation fields are added only when mvarTipoBaliza is 4.
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         Lista_Expr.Add(fGPS.nudMF20OffsetSincronismo.Name, {mvarCadenaTraduccion(86) + " (" + mvarCadenaTraduccion(289) + ")"})
                         Lista_Expr.Add(fGPS.nudMF20SalidaSincronismo.Name, {mvarCadenaTraduccion(872) + " (" + mvarCadenaTraduccion(289) + ")"})
                         Lista_Expr.Add(fGPS.cmbMF20_SincroIn.Name, {mvarCadenaTraduccion(912) + " IN (" + mvarCadenaTraduccion(289) + ")"})
@@ -503,7 +503,7 @@ Partial Module ModControles
 
                     ' The model-specific fields are added only when mvarTipoBaliza is 4. The
                     ' colour-dependent fields inside need this check and the colour check as well.
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         Lista_Expr.Add(fConfiguracion.chkMF20_ActivadoBT.Name, {"BT enabled"})
                         Lista_Expr.Add(fConfiguracion.chkMF20_ActivadoGPS.Name, {"GPS enabled"})
                         Lista_Expr.Add(fConfiguracion.txtProMF20ControlLED.Name, {"Control LEDs"})

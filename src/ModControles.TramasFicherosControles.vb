@@ -367,10 +367,10 @@ Partial Module ModControles
         Dim Permite As Func(Of Boolean, Boolean) = Function(Define) Not mvarDefinePermite OrElse Define
         mTeleAis = True : mTeleIridium = True : mTeleGsm2G = True : mTeleRadio = True : mTeleGsm4G = True
         mTeleIot4G = True : mTeleModbus = True : mTeleLan = True : mTeleIr = True
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             mTeleAis = Firmware >= 8 : mTeleIridium = Firmware >= 9 : mTeleGsm2G = Firmware >= 10 : mTeleRadio = Firmware >= 11
             mTeleGsm4G = Firmware >= 14 : mTeleIot4G = Firmware >= 17.4 : mTeleModbus = Firmware >= 16.2 : mTeleLan = mTeleModbus
-        ElseIf mvarTipoBaliza = 4 Then
+        ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             mTeleAis = Firmware >= 6 AndAlso Permite(mvarDefinePermiteAIS)
             mTeleIridium = Firmware >= 3 AndAlso Permite(mvarDefinePermiteIRIDIUM)
             mTeleGsm2G = Firmware >= 1000

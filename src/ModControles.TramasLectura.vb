@@ -10,7 +10,7 @@ Partial Module ModControles
             Dim PosIni As Integer = 0
             If SubComando = ModConstantes.SUBCOMANDO_LECTURA.CONFIGURACION And Periferico_B360 = ModConstantes.CTE_TELEMANDO.NINGUNO Then
                 'Direccion de baliza
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     ' Beacon type 1 reads this value at &HFFFC, as TIPO_BATERIA does. Other types
                     ' read it at &H4B82.
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 0, &HFFFC, 1)
@@ -42,7 +42,7 @@ Partial Module ModControles
                 ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 16, 0, 0)
                 ListTramasBytes.Add(ArrayCopy(TramaBytes))
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 17, 0, 0)
                     ListTramasBytes.Add(ArrayCopy(TramaBytes))
 
@@ -57,7 +57,7 @@ Partial Module ModControles
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 0, &H52AD, 9)
                     ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 Else
-                    If mvarTipoBaliza = 1 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 0, &H51CF, 9)
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
                     End If
@@ -168,7 +168,7 @@ Partial Module ModControles
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 14, 0, 0)
                     ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 ElseIf Periferico_B360 = ModConstantes.CTE_TELEMANDO.MODBUS Then
-                    If mvarTipoBaliza = 1 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         'Numero de la estacion GPS
                         TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 0, &H8B, 3)
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
@@ -179,7 +179,7 @@ Partial Module ModControles
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
                         TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 40, &H4F45, 4)
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
-                    ElseIf mvarTipoBaliza = 4 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         ' Lectura de parametros MODBUS
                         TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 40, &H4BAC, 26)
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
@@ -196,7 +196,7 @@ Partial Module ModControles
                     End If
 
                 ElseIf Periferico_B360 = ModConstantes.CTE_TELEMANDO.IR Then
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 50, &H4BA1, 3)
                         ListTramasBytes.Add(ArrayCopy(TramaBytes))
                     End If
@@ -265,7 +265,7 @@ Partial Module ModControles
                 ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 0, &H6E, 1)
                 ListTramasBytes.Add(ArrayCopy(TramaBytes))
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 17, 0, 0)
                     ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 End If
@@ -275,7 +275,7 @@ Partial Module ModControles
             ElseIf SubComando = ModConstantes.SUBCOMANDO_LECTURA.ESTADO_EXTRAS Then
                 TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, SubComando, 0, 0)
                 ListTramasBytes.Add(ArrayCopy(TramaBytes))
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     TramaBytes = MontarTrama_SolicitudGeneral(ModConstantes.COMANDO.LECTURA, 17, 0, 0)
                     ListTramasBytes.Add(ArrayCopy(TramaBytes))
                 End If

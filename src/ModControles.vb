@@ -67,14 +67,14 @@ Partial Module ModControles
             fConfiguracion.cmbConfProColor.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.cmbConfProColor)
             ' Type 1: byte 2 is the divergence index and bytes 3-4 are the big-endian maximum Io.
             ' Type 4: byte 2 is a sector code and bytes 3-4 are the thermal limit.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 posicion += 1
                 '.Item(2)
                 fConfiguracion.cmbConfProDivergencia.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.cmbConfProDivergencia)
                 posicion += 1
                 '.Item(3,    4)
                 fConfiguracion.lblIoMaxima.Text = (tramaDatos(posicion) * 256 + tramaDatos(posicion + 1)).ToString
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 '.Item(2)
                 Dim valorSectorConfig As Integer = tramaDatos(posicion)
@@ -134,7 +134,7 @@ Partial Module ModControles
             End If
 
             '.Item(4)
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' Both branches jump from byte 3 to byte 5. Byte 4 is the low half of the pair
                 ' read above.
                 posicion += 2
@@ -148,7 +148,7 @@ Partial Module ModControles
             posicion += 1
             '.Item(6)
             fConfiguracion.nudProTimeoutEfemerides.Value = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.nudProTimeoutEfemerides)
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 '.Item(8)                    
                 fConfiguracion.nudConfNivel.Value = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.nudConfNivel)
@@ -157,7 +157,7 @@ Partial Module ModControles
                 '.Item(8)                    
                 fConfiguracion.nudProIrdaWakeUpMando.Value = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.nudProIrdaWakeUpMando)
             End If
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If mvarModoUsuario > 0 Then
                     ' mvarTipoBateriaHw is set by the 65532 frame. This check depends on that
                     ' frame having been processed before this one.
@@ -198,14 +198,14 @@ Partial Module ModControles
             posicion += 8
 
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' Type 1: solar alarm in bytes 32-33 and a float in bytes 34-37. Type 4: two flags
                 ' in bytes 32-33 and a 32-bit maximum Io in bytes 34-37. Both end at byte 38.
                 fConfiguracion.nudProAlPanelSolar.Value = Verificar_Limites_Control(tramaDatos(posicion) * 256 + tramaDatos(posicion + 1), fConfiguracion.nudProAlPanelSolar)
                 posicion += 2
                 '.Item(37,38,39,40)
                 fConfiguracion.nudProPanelSolarActivado.Value = Verificar_Limites_Control(BytesToFloat(tramaDatos, posicion, 4), fConfiguracion.nudProPanelSolarActivado)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fConfiguracion.chkMF20_ActivadoBT.Checked = IIf(tramaDatos(posicion) = 1, True, False)
                 posicion += 1
                 fConfiguracion.chkMF20_ActivadoGPS.Checked = IIf(tramaDatos(posicion) = 1, True, False)
@@ -224,7 +224,7 @@ Partial Module ModControles
             '.Item(46)
             fComunicacion.chkComSensores_Impacto.Checked = IIf(tramaDatos(posicion) = 1, True, False)
             fInformacion.lblInfoSensorImpacto.Text = IIf(tramaDatos(posicion) = 1, mvarCadenaTraduccion(111), mvarCadenaTraduccion(273))
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 posicion += 1
                 '.Item(47)
                 fConfiguracion.chkRotarDisplay.Checked = IIf(tramaDatos(posicion) = 1, True, False)
@@ -246,12 +246,12 @@ Partial Module ModControles
                 fConfiguracion.cmbVersionFotodiodo.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fConfiguracion.cmbVersionFotodiodo)
                 posicion += 1
             End If
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 posicion += 1
                 ' Bytes 48-51 hold a float solar power for type 1 and a 32-bit minimum Io for type
                 ' 4.
                 fConfiguracion.lblProPotenciaSolar.Text = CorreccionDecimal(BytesToFloat(tramaDatos, posicion, 4))
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 fConfiguracion.lblIoMinima.Text = BytesToUint32(tramaDatos, posicion, 4)
             End If
@@ -307,7 +307,7 @@ Partial Module ModControles
             '.Item(76)
             If CTE_PRUEBAS_ZONA_BANDA_ACTIVA Then fGSM.nudBanda.Value = Verificar_Limites_Control(tramaDatos(posicion), fGSM.nudBanda)
             posicion += 1
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 '.Item(77,  78,  79,  80)
                 Dim potenciaNominal As Double = CorreccionDecimal(BytesToFloat(tramaDatos, posicion, 4))
                 ' A NaN float is replaced with 6553.5 before the limit check.
@@ -315,7 +315,7 @@ Partial Module ModControles
                 ' The third argument is True only when mvarFirmwareBaliza is numeric and at least
                 ' 3.
                 fConfiguracion.nudProPotenciaNominal.Value = Verificar_Limites_Control(potenciaNominal, fConfiguracion.nudProPotenciaNominal, IIf(IsNumeric(mvarFirmwareBaliza) AndAlso mvarFirmwareBaliza >= 3, True, False))
-            ElseIf mvarTipoBaliza = 1 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fConfiguracion.txtProMF20_lim_termico.Text = (tramaDatos(posicion) * 256 + tramaDatos(posicion + 1)).ToString
             End If
 
@@ -332,7 +332,7 @@ Partial Module ModControles
             posicion += 1
             '.Item(81)
             fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fFotocelula.cmbFotoModoFuncionamiento)
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fFotocelula.mvarActualizandoSlider = True
                 posicion += 1
                 '.Item(82)                    
@@ -341,7 +341,7 @@ Partial Module ModControles
                 posicion += 1
                 '.Item(83)                    
                 fFotocelula.nudFotoUmbralDia.Value = Verificar_Limites_Control(tramaDatos(posicion), fFotocelula.nudFotoUmbralDia)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 '.Item(82)                    
                 fFotocelula.chkMF20_Standby.Checked = IIf(tramaDatos(posicion) = 1, True, False)
@@ -365,13 +365,13 @@ Partial Module ModControles
             posicion += 2
             '.Item(90)
             fFotocelula.chkFotoRelojAstronomico.Checked = IIf(tramaDatos(posicion) = 0, False, True)
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fFotocelula.cmbFotoMf20RelojAstronomico.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fFotocelula.cmbFotoMf20RelojAstronomico)
             End If
             posicion += 1
             '.Item(91)                    
             fFotocelula.nudFotoOffsetSeguridad.Value = Verificar_Limites_Control(tramaDatos(posicion), fFotocelula.nudFotoOffsetSeguridad)
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 fFotocelula.nudFotoAtenuacion.Value = Verificar_Limites_Control(tramaDatos(posicion), fFotocelula.nudFotoAtenuacion)
 
@@ -481,7 +481,7 @@ Partial Module ModControles
             fGPS.nudGpsOffsetSincronismo.Value = Verificar_Limites_Control(tramaDatos(posicion) / 10, fGPS.nudGpsOffsetSincronismo)
             ' The handler is called directly with Nothing for sender and arguments, so it must not
             ' use either.
-            If mvarTipoBaliza = 4 Then fConfiguracion.ChkMF20_ActivadoGPS_CheckedChanged(Nothing, Nothing)
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then fConfiguracion.ChkMF20_ActivadoGPS_CheckedChanged(Nothing, Nothing)
             posicion += 1
             '.Item(48)
             Dim sHoras As Integer = tramaDatos(posicion) - 12
@@ -517,7 +517,7 @@ Partial Module ModControles
             '.Item(63)
             fGPS.cmbGpsPosicion.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fGPS.cmbGpsPosicion)
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' Type 1 skips bytes 70-77. Other types read the daytime range from byte 73 and
                 ' the daytime candelas from bytes 74-77. Both end at byte 78.
                 posicion += 8
@@ -541,7 +541,7 @@ Partial Module ModControles
             posicion += 4
             '.Item(73,74)
             fRitmos.nudRitmoSeleccionado.Value = Verificar_Limites_Control(tramaDatos(posicion) * 256 + tramaDatos(posicion + 1), fRitmos.nudRitmoSeleccionado)
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 posicion += 2
                 '.Item(75)
                 fRitmos.nudRitmoHorasPico.Value = Verificar_Limites_Control(tramaDatos(posicion) / 10, fRitmos.nudRitmoHorasPico)
@@ -567,7 +567,7 @@ Partial Module ModControles
                 fRitmos.cmbMF20_Latitud.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fRitmos.cmbLatitud)
                 fRitmos.cmbLatitud.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fRitmos.cmbMF20_Latitud)
             End If
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 ' Type 4 only: sync in at byte 89, offset at bytes 90-91 in tenths, then sync out,
                 ' rest state and edge at bytes 92-94, and the sync output at bytes 95-96.
@@ -592,7 +592,7 @@ Partial Module ModControles
 
             ' This runs after the reads above, so for a non-solar type 4 it overrides whatever the
             ' frame held for peak hours and latitude.
-            If mvarTipoBaliza = 4 AndAlso Not EsBalizaTipoSolar() Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso Not EsBalizaTipoSolar() Then
                 fRitmos.nudRitmoHorasPico.Value = 0
                 fRitmos.nudRitmosLatitud.Value = 0
             End If
@@ -665,7 +665,7 @@ Partial Module ModControles
             fRitmos.chkPowerAlBat_Comunicaciones.Checked = IIf(tramaDatos(posicion) = 1, True, False)
 
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 fRitmos.cmbMF20_NominalDCinput.SelectedIndex = Verificar_Limites_Control(tramaDatos(posicion), fRitmos.cmbMF20_NominalDCinput)
                 posicion += 1
@@ -835,7 +835,7 @@ Partial Module ModControles
             '.Item(4)
             fComunicacion.chkComZonaBalizaje.Checked = IIf(tramaDatos(posicion) = 1, True, False)
             ' Only type 4 sends the station number, in bytes 4-5.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 posicion += 1
                 fComunicacion.nudAisNumEstacion.Value = Verificar_Limites_Control(tramaDatos(posicion) * 256 + tramaDatos(posicion + 1), fComunicacion.nudAisNumEstacion)
             End If
@@ -1071,7 +1071,7 @@ Partial Module ModControles
             fComunicacion.txtMF20Out2_Nombre.Text = BytesToString(tramaDatos, posicion, 16)
 
         ElseIf datoInt = 21013 Then
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If tramaDatos.Length >= 18 Then
                     ' The strings are padded to two digits and then compared with numbers, which
                     ' converts them back. The date shows as dd/mm/20yy only when the day is 1-31,
@@ -1156,7 +1156,7 @@ Partial Module ModControles
                 End If
             End If
         ElseIf datoInt = 21119 Then
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' Only colour indices 4 and 5 carry per-colour data in this frame.
                 If fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5 Then
                     posicion = -1
@@ -1200,7 +1200,7 @@ Partial Module ModControles
                 End If
             End If
         ElseIf datoInt = 21059 Then
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5 Then
                     Dim valor As Integer = 0
                     posicion = -1

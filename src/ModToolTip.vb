@@ -202,9 +202,9 @@ Module ModToolTip
 
             ' Types 1 and 4 add their own entry here and other types add an empty one, so the list
             ' always ends with 33 entries, one per control in Lista_Controles.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ListaCadenasIn.Add(mvarCadenaTraduccion(718) & mvarCadenaTraduccion(719))      'ASIGNACIÓN DE PERFILES DE INTENSIDAD
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ListaCadenasIn.Add(mvarCadenaTraduccion(962))                                  'NO ARRIBA BALIZA DE 7 ENTRADAS
             Else
                 ListaCadenasIn.Add("")
@@ -410,7 +410,7 @@ Module ModToolTip
             .Label7.Text = mvarCadenaTraduccion(60) ' BANDAS NAVEGACIÓN
             ' Only the exact substring " S, S+, M, L", with its leading space, is removed. A
             ' translation without it keeps its full text.
-            If mvarTipoBaliza = 4 Then .Label7.Text = mvarCadenaTraduccion(60).Replace(" S, S+, M, L", "") ' MF20 BALIZA 7 LEDS
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then .Label7.Text = mvarCadenaTraduccion(60).Replace(" S, S+, M, L", "") ' MF20 BALIZA 7 LEDS
             .chkConfConectorPowerBank.Text = mvarCadenaTraduccion(61) ' PowerBank
             .btnLeerFicheroPro.Text = mvarCadenaTraduccion(373) ' Leer de baliza
             .btnEscribirFicheroPro.Text = mvarCadenaTraduccion(374) ' Escribir en baliza

@@ -21,7 +21,7 @@ Partial Public Class frmComunicacion
             pnlComIR.Visible = False
             ' Channel validation applies only to beacon type 4. Other types show whichever panel
             ' is chosen.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If cmbComPuertoTelemando.SelectedIndex > 0 Then
                     ' Firmware from 1 up to but not including 2 accepts only index 8 (IR), and any
                     ' other channel is reset to 0. Firmware below 1, or non-numeric firmware,
@@ -149,19 +149,19 @@ Partial Public Class frmComunicacion
                 Case 7 'LAN/MODBUS
                     ' Type 1 shows the MODBUS panel and type 4 the LAN panel; both are reported as
                     ' MODBUS equipment. For other types, index 7 leaves all panels hidden.
-                    If mvarTipoBaliza = 1 Then 'LAN 8/16 SALIDAD
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then 'LAN 8/16 SALIDAD
                         tabComExtra.Text = "MODBUS"
                         tabControl.TabPages(1).TabVisible = True
                         PonerPanelAlfrente(pnlComMODBUS, 950, 560)
                         Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.MODBUS)
-                    ElseIf mvarTipoBaliza = 4 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         tabComExtra.Text = "LAN"
                         tabControl.TabPages(1).TabVisible = True
                         PonerPanelAlfrente(pnlComLAN, 950, 560)
                         Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.MODBUS)
                     End If
                 Case 8 'IR
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         tabComExtra.Text = "IR"
                         tabControl.TabPages(1).TabVisible = True
                         PonerPanelAlfrente(pnlComIR, 900, 460)
@@ -180,7 +180,7 @@ Partial Public Class frmComunicacion
                     Actualizar_Informacion_Equipamiento(0)
             End Select
             ' For beacon type 4, the MF20 section is hidden only while LAN is selected.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If cmbComPuertoTelemando.SelectedIndex = 7 Then
                     lblCOM_MF20_Title.Visible = False
                     pnlCOM_MF20.Visible = False
@@ -370,7 +370,7 @@ Partial Public Class frmComunicacion
             HabilitarBotones(False)
             Me.Cursor = Cursors.WaitCursor
             ' Message 446 is shown only when the request returns True.
-            If frmMain.SolicitarConfiguracion_Baliza(10, 2000, 2, 0) Then
+            If frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.ESTADO_AIS, 2000, 2, 0) Then
                 MsgBoxOni(mvarCadenaTraduccion(446), MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Nothing)
             End If
             ' Buttons are re-enabled and the port disconnected whether or not the request

@@ -54,7 +54,7 @@ Partial Public Class frmComunicacion
         Dim lsTipoMsg6s As New List(Of String)(New String() {mvarCadenaTraduccion(274), mvarCadenaTraduccion(275)})
         ' "SRB" is the third entry only for beacon type 1; for any other type index 2 does not
         ' exist in this list.
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             lsTipoMsg6s.Add("SRB")
         End If
         ' The row height is set before the data source is assigned.

@@ -47,11 +47,11 @@ Partial Public Class frmConfiguracion
 
                 ' Only types 4 and 1 set the minimum intensity, and only type 1 sets the thermal
                 ' limit. Other types keep the previous text.
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
 
-                ElseIf mvarTipoBaliza = 1 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
@@ -80,7 +80,7 @@ Partial Public Class frmConfiguracion
         Try
             ' True only for type 4 with colour index 4 or 5. An exception also counts as not
             ' sectorial.
-            If (mvarTipoBaliza = 4 AndAlso (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5)) Then Return True
+            If (mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5)) Then Return True
 
             Return False
 
@@ -103,11 +103,11 @@ Partial Public Class frmConfiguracion
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
 
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
 
-                ElseIf mvarTipoBaliza = 1 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
@@ -122,7 +122,7 @@ Partial Public Class frmConfiguracion
 
 
             ' The ageing factor is reset on every call: 0.8 for type 4 and 0.75 for all others.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 nudProFenvejecimiento.Text = CorreccionDecimal(0.8)
             Else
                 nudProFenvejecimiento.Text = CorreccionDecimal(0.75)
@@ -160,14 +160,14 @@ Partial Public Class frmConfiguracion
 
                 ' Sector beacons replace the looked-up LED power with the sum of the three sector
                 ' powers, so 1.5 + 2 + 2.5 gives 6.
-                If mvarTipoBaliza = 4 And (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5) Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 And (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5) Then
                     lblProPotenciaLed.Text = nudSecPotenciaLedBlanco.Value + nudSecPotenciaLedVerde.Value + nudSecPotenciaLedRojo.Value
                 End If
 
 
                 ' Type 1 voltage depends on the chosen solar panel. Every other type reads it from
                 ' MF20 table entry 11.
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     lblProTensionBaliza.Text = fRitmos.GetTensionBaliza(cmbConfProPanelesSolares.SelectedIndex)
                 Else
                     lblProTensionBaliza.Text = fRitmos.GetTabla_MF20(11, -1)
@@ -209,7 +209,7 @@ Partial Public Class frmConfiguracion
 
             ' Only type 4 beacons touch the supply selector and the solar tab. The Tag mirrors
             ' TabVisible in every branch.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 If Not IsNothing(fConfiguracion.cmbConfProPanelesSolares.SelectedItem) AndAlso fConfiguracion.cmbConfProPanelesSolares.SelectedItem.ToString.StartsWith("MCL") Then
 
@@ -346,7 +346,7 @@ Partial Public Class frmConfiguracion
 
             Dim vModo As String = ""
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ReDim vTrama_Bloques(59)
 
 
@@ -367,7 +367,7 @@ Partial Public Class frmConfiguracion
                 vArrayTramas.Add(ArrayCopy(vTrama))
 
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 vContador = -1
                 ReDim vTrama_Bloques(89)
@@ -484,7 +484,7 @@ Partial Public Class frmConfiguracion
                 ' There is a 100 ms pause before each frame, the first one included.
                 Mi_Sleep(100)
 
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                     If vCont = 0 Then
                         lblSubiendoArchivos.Visible = True
@@ -495,7 +495,7 @@ Partial Public Class frmConfiguracion
                         lblSubiendoArchivos.Text += "3/3 " & mvarCadenaTraduccion(292) & " ... "
                     End If
 
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                     If vCont = 0 Then
                         lblSubiendoArchivos.Visible = True
@@ -576,7 +576,7 @@ Partial Public Class frmConfiguracion
 
             End If
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If (IsNothing(vCandelasEfectivasDiurnaMax) OrElse vCandelasEfectivasDiurnaMax.Length = 0) Or (IsNothing(vCandelasEfectivasDiurnaMin) OrElse vCandelasEfectivasDiurnaMin.Length = 0) Then
 
                     vTxtTabla += "   - " & mvarCadenaTraduccion(363) & " (" & LCase(mvarCadenaTraduccion(915)) & ")" & vbCrLf
@@ -585,7 +585,7 @@ Partial Public Class frmConfiguracion
 
             End If
 
-            If mvarTipoBaliza = 1 OrElse mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 OrElse mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 If IsNothing(mvarTablaLatitudHorasNoche) OrElse mvarTablaLatitudHorasNoche.Length = 0 Then
 
@@ -630,7 +630,7 @@ Partial Public Class frmConfiguracion
 
             ' 8Feb23: Actualizar la nota interna previamente, en caso de que la baliza esté conectada:
             If mvarExisteNota = True Then
-                frmMain.SolicitarConfiguracion_Baliza(9, 2000, 2, 0)
+                frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.NOTA_PRO, 2000, 2, 0)
             End If
 
             pnlConfNotaInterna.Visible = True

@@ -25,7 +25,7 @@ Partial Public Class frmConfiguracion
             frmMain.txtMainPaneles.Text = cmbConfProPanelesSolares.SelectedItem
             fInformacion.txtInfoRefModSolar.Text = cmbConfProPanelesSolares.SelectedItem
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If cmbConfProPanelesSolares.SelectedIndex < 4 Then
                     fRitmos.txtPowerBateriaAh.Text = fRitmos.GetBateriaAh(cmbConfProPanelesSolares.SelectedIndex).ToString() + " Ah"
                     ' This copies the text built on the line above, so the two lines must stay in
@@ -48,9 +48,9 @@ Partial Public Class frmConfiguracion
                     frmMain.txtMainPaneles.Text = "MBL"
                 End If
             End If
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
-                fRitmos.txtPowerMF20_LimTermico.Text = fRitmos.GetTabla_MF20(12, -1)
+                fRitmos.txtPowerMF20_LimTermico.Text = fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MAX_DC, -1)
                 fRitmos.txtPowerInfo_TensionTabla.Text = fRitmos.GetTabla_MF20(11, -1)
 
                 ' InStr returns a position, and any nonzero position counts as True. "12" is
@@ -68,8 +68,8 @@ Partial Public Class frmConfiguracion
                 ' battery type is set, so it must not rely on either argument.
                 fRitmos.cmbMF20_NominalDCinput_SelectedIndexChanged(Nothing, Nothing)
                 fConfiguracion.txtProMF20ControlLED.Text = fRitmos.GetTabla_MF20(13, -1)
-                fConfiguracion.txtProMF20_num_pwms.Text = fRitmos.GetTabla_MF20(14, -1)
-                fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_MF20(12, -1)
+                fConfiguracion.txtProMF20_num_pwms.Text = fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._DIVISOR_LAMPARAS_SIMULTANEAS, -1)
+                fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MAX_DC, -1)
             End If
 
         Catch ex As Exception
@@ -86,7 +86,7 @@ Partial Public Class frmConfiguracion
     ''' </summary>
     Public Function Actualizar_ImagenColor(ByRef PicBoxIn As PictureBox, ByRef LabelIn As Control, Index As Integer)
         Try
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 Select Case Index
                     Case Is = 0
                         PicBoxIn.Image = My.Resources.icoLuzBlanca.GetThumbnailImage(40, 40, Nothing, IntPtr.Zero)
@@ -109,7 +109,7 @@ Partial Public Class frmConfiguracion
                 End Select
             End If
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 Select Case Index
                     Case Is = 0
                         PicBoxIn.Image = My.Resources.icoLuzBlanca.GetThumbnailImage(40, 40, Nothing, IntPtr.Zero)

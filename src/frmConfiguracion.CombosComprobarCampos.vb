@@ -305,7 +305,7 @@ Partial Public Class frmConfiguracion
                 ' Cleared before the request so a firmware value read earlier cannot pass the
                 ' checks below.
                 mvarFirmwareBaliza = ""
-                frmMain.SolicitarConfiguracion_Baliza(41, 2000, 2, 0)
+                frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.TIPO_BATERIA, 2000, 2, 0)
 
                 ' Runs after the configuration request and before the version checks. If it hits
                 ' an exception it returns False without showing a message.

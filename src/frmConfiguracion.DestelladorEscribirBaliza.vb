@@ -13,11 +13,11 @@ Partial Public Class frmConfiguracion
         Try
             ' Type 4 checks only the panel combo. Colour can still be -1 here, and then no colour
             ' Case matches.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If cmbConfProPanelesSolares.SelectedIndex = -1 Or cmbConfProColor.SelectedIndex = -1 Then
                     Exit Sub
                 End If
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If cmbConfProPanelesSolares.SelectedIndex = -1 Then
                     Exit Sub
                 End If
@@ -29,7 +29,7 @@ Partial Public Class frmConfiguracion
             ' The label colour is reset on every call because the -LI variants below switch it to
             ' another colour.
             fInformacion.lblInfoModelo.ForeColor = COLOR_AZUL_TELSAREX
-            If mvarTipoBaliza = 1 Then  'MCL360
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then  'MCL360
                 If cmbConfProPanelesSolares.SelectedIndex = 0 Then  ' MCL360-S
                     Select Case cmbConfProColor.SelectedIndex
                         Case 0, 4  'Blanco y blanco M2M ,H
@@ -94,7 +94,7 @@ Partial Public Class frmConfiguracion
                     fInformacion.picImagenBaliza.Image = My.Resources.MBL360
                     fInformacion.lblInfoModelo.Text = "MBL360"
                 End If
-            ElseIf mvarTipoBaliza = 4 Then  'MF20
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then  'MF20
                 If cmbConfProPanelesSolares.SelectedIndex = 0 Then ' MBL160
                     ' For this model the picture depends on the level count in nudConfNivel, not
                     ' on colour. Levels outside 1–4 leave it empty.
@@ -221,9 +221,9 @@ Partial Public Class frmConfiguracion
             If ComprobarCampos() Then 'si el HW define qué baliza es...
                 Dim bRitmosValidos As Boolean = False
 
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     bRitmosValidos = fRitmos.ProcesoIterativo_AjusteAlcance_FASES(False, True)
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     ' The night-rhythm flag is reset before recalculating, so an earlier
                     ' verification cannot make this check pass.
                     fRitmos.mvarRitmoVerificado_Nocturno = False
@@ -271,7 +271,7 @@ Partial Public Class frmConfiguracion
                 lblSubiendoArchivos.Text = ""
                 lblSubiendoArchivos.Visible = True
 
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     lblAvisoRevisionPuente.Size = New Point(250, 150)
                     ' The warning is placed 10 pixels below and to the right of the calculations
                     ' panel's bottom-left corner. It is only shown for type 4.
@@ -365,11 +365,11 @@ Partial Public Class frmConfiguracion
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
 
-                If mvarTipoBaliza = 4 Then  'MF20
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then  'MF20
                     ' The minimum is rounded down to a whole number for display. For example, 12.7
                     ' shows as 12.
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
-                ElseIf mvarTipoBaliza = 1 Then
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     ' The thermal-limit text is only updated for type 1. For type 4 it keeps its
                     ' previous value.

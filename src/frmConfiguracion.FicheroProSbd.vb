@@ -4,7 +4,7 @@ Partial Public Class frmConfiguracion
     Inherits System.Windows.Forms.Form
 
     Private Sub btnConfLeerNota_Click(sender As Object, e As EventArgs) Handles btnConfLeerNota.Click
-        frmMain.SolicitarConfiguracion_Baliza(9, 2000, 2, 0)
+        frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.NOTA_PRO, 2000, 2, 0)
     End Sub
 
     Private Sub BtnEscribirFichero_Click(sender As Object, e As EventArgs) Handles btnEscribirFicheroPro.Click
@@ -15,10 +15,10 @@ Partial Public Class frmConfiguracion
 
             ' Only beacon types 1 and 4 get a filter and extension; any other type opens the
             ' dialog without a filter.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 saveFileDialog1.Filter = "pro msm Files (*.msm_pro)|*.msm_pro"
                 saveFileDialog1.DefaultExt = ".msm_pro"
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 saveFileDialog1.Filter = "pro msm Files (*.mf20_pro)|*.mf20_pro"
                 saveFileDialog1.DefaultExt = ".mf20_pro"
 
@@ -28,9 +28,9 @@ Partial Public Class frmConfiguracion
 
             If saveFileDialog1.ShowDialog() = DialogResult.OK Then
                 fichero = saveFileDialog1.FileName
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     fichero = RevisarExtensiones_AlGuardar_Ficheros(fichero, ".msm_pro")
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     fichero = RevisarExtensiones_AlGuardar_Ficheros(fichero, ".mf20_pro")
                 End If
                 ' An empty name from the extension check means the save is abandoned without
@@ -61,10 +61,10 @@ Partial Public Class frmConfiguracion
             Dim cTextoFichero As String = ""
 
             openFileDialog1.InitialDirectory = "c:\\"
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 openFileDialog1.Filter = "msm files (*.msm_pro)|*.msm_pro"
                 openFileDialog1.DefaultExt = ".msm_pro"
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 openFileDialog1.Filter = "msm files (*.mf20_pro)|*.mf20_pro"
                 openFileDialog1.DefaultExt = ".mf20_pro"
             End If
@@ -216,7 +216,7 @@ Partial Public Class frmConfiguracion
     End Function
     Private Sub lblProRitmo23Activo_TextChanged(sender As Object, e As EventArgs) Handles lblProRitmo23Activo.TextChanged
         Try
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 ' The text is converted to compare it with 1. Non-numeric text throws, the empty
                 ' catch swallows it, and the warning keeps its current visibility.
@@ -359,14 +359,14 @@ Partial Public Class frmConfiguracion
     End Sub
     Private Sub BtnTipoBateria_Click(sender As Object, e As EventArgs) Handles btnTipoBateria.Click
         Try
-            frmMain.SolicitarConfiguracion_Baliza(41, 2000, 2, 0)
+            frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.TIPO_BATERIA, 2000, 2, 0)
         Catch ex As Exception
             MsgBoxOni("Error obteniendo tipo batería [1]", MsgBoxStyle.Critical, MsgBoxStyle.OkCancel, "", Nothing)
         End Try
     End Sub
 
     Private Sub ChkMF20_ActivadoBT_CheckedChanged(sender As Object, e As EventArgs) Handles chkMF20_ActivadoBT.CheckedChanged
-        If mvarTipoBaliza = 4 Then
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
             Try
                 If chkMF20_ActivadoBT.Checked Then
                     fComunicacion.gboxComBluetooth.Enabled = True
@@ -390,7 +390,7 @@ Partial Public Class frmConfiguracion
 
     Public Sub ChkMF20_ActivadoGPS_CheckedChanged(sender As Object, e As EventArgs) Handles chkMF20_ActivadoGPS.CheckedChanged
         Try
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If chkMF20_ActivadoGPS.Checked = False Then
                     fGPS.chkGpsActivarSincro.Checked = False
                     fGPS.chkGpsActivarMonitoreo.Checked = False
@@ -439,12 +439,12 @@ Partial Public Class frmConfiguracion
                         i = cmbConfProSbd.DataSource.indexof(item)
 
                         If j = i Then
-                            If mvarTipoBaliza = 1 Then
+                            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                                 BytesMsg += mvarNumBytesMsgSbd_B360(j)
                                 ' Leaves the inner loop once a checked item matches position j, so
                                 ' each position adds its bytes at most once.
                                 Exit For
-                            ElseIf mvarTipoBaliza = 4 Then
+                            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                                 BytesMsg += mvarNumBytesMsgSbd_MF20(j)
                                 Exit For
                             End If

@@ -36,7 +36,7 @@ Partial Public Class frmConfiguracion
             Inicializar_Textos_Formulario()
 
             ' Type 4 shows 0.8 and every other type shows 0.75.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 nudProFenvejecimiento.Text = CorreccionDecimal(CStr(0.8))
             Else
                 nudProFenvejecimiento.Text = CorreccionDecimal(CStr(0.75))
@@ -62,7 +62,7 @@ Partial Public Class frmConfiguracion
             Dim Lista As New List(Of String)
             ' Only types 1 and 4 fill the body list. Any other type gets an empty list and no
             ' MaxDropDownItems change.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 Lista.Add("S")
                 Lista.Add("S+")
                 Lista.Add("M")
@@ -79,7 +79,7 @@ Partial Public Class frmConfiguracion
                 mvarTiposBatPlomo = ";S;S+;M;L;"
                 mvarTiposBatLitioFerroso = ";S+ Li12;M-Li12;M-Li30;L-Li30;"
             Else
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     Lista.Add("MBL160")
                     Lista.Add("MBL400C")
                     Lista.Add("MBL400T")
@@ -109,7 +109,7 @@ Partial Public Class frmConfiguracion
             cmbConfProPanelesSolares.DataSource = Lista
 
             fConfiguracion.Label7.Text = mvarCadenaTraduccion(60)
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' Type 4 has no S, S+, M or L bodies, so those names are removed from the
                 ' translated label text.
                 fConfiguracion.Label7.Text = mvarCadenaTraduccion(60).Replace(" S, S+, M, L", "")
@@ -118,7 +118,7 @@ Partial Public Class frmConfiguracion
             ' The values are strings with a '.' decimal separator, and the selected Text is passed
             ' as is to GetIoMaxBaliza.
             Dim lista1 As New List(Of String)
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 lista1.Add("5")
                 lista1.Add("6")
                 lista1.Add("8")
@@ -126,7 +126,7 @@ Partial Public Class frmConfiguracion
                 lista1.Add("12")
                 cmbConfProDivergencia.MaxDropDownItems = 5
             Else
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     lista1.Add("1")
                     lista1.Add("1.5")
                     lista1.Add("2")
@@ -149,11 +149,11 @@ Partial Public Class frmConfiguracion
             ' the limit labels keep their previous text.
             If cmbConfProPanelesSolares.SelectedIndex <> -1 And cmbConfProColor.SelectedIndex <> -1 And fConfiguracion.cmbConfProDivergencia.Text <> "" Then
                 lblIoMaxima.Text = CStr(fRitmos.GetIoMaxBaliza(cmbConfProPanelesSolares.SelectedIndex, cmbConfProColor.SelectedIndex, fConfiguracion.cmbConfProDivergencia.Text, -1))
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     ' Math.Floor rounds down, so a table value of 12.7 shows as 12.
-                    lblIoMinima.Text = CStr(Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1))))
+                    lblIoMinima.Text = CStr(Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1))))
                 Else
-                    If mvarTipoBaliza = 1 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         lblIoMinima.Text = CStr(Math.Floor(CDbl(fRitmos.GetTabla_B360(9))))
                         fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                     End If
@@ -178,7 +178,7 @@ Partial Public Class frmConfiguracion
             Lista2.Add("PRO")
             Lista2.Add("IRIDIUM")
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 Lista2.Add("Nº Instalación")
                 Lista2.Add("ns Dest (Sólo lectura)")
                 Lista2.Add("Part number")
@@ -264,20 +264,20 @@ Partial Public Class frmConfiguracion
         Lista.Add(mvarCadenaTraduccion(286))
         ' The first four colours are shared by both types, and each type appends two of its own.
         ' The position of each colour is the index passed to GetIoMaxBaliza.
-        If mvarTipoBaliza = 1 Then Lista.Add(mvarCadenaTraduccion(287))
-        If mvarTipoBaliza = 1 Then Lista.Add(mvarCadenaTraduccion(1005))
-        If mvarTipoBaliza = 4 Then Lista.Add(UCase(mvarCadenaTraduccion(1035)))
-        If mvarTipoBaliza = 4 Then Lista.Add("PEL")
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then Lista.Add(mvarCadenaTraduccion(287))
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then Lista.Add(mvarCadenaTraduccion(1005))
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then Lista.Add(UCase(mvarCadenaTraduccion(1035)))
+        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then Lista.Add("PEL")
 
         cmbConfProColor.DropDownListView.ItemHeight = 23
         cmbConfProColor.DataSource = Lista
 
         ' Inicializar_Formulario calls this method first and then sets the divergence limit to 5
         ' or 10. This value of 6 only remains when this method is called on its own.
-        If mvarTipoBaliza = 1 Then
+        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
             cmbConfProDivergencia.MaxDropDownItems = 6
         Else
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 cmbConfProDivergencia.MaxDropDownItems = 6
             End If
         End If

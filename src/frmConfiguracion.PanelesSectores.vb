@@ -9,7 +9,7 @@ Partial Public Class frmConfiguracion
 
       ' The same beacon-type and colour test is repeated at the end to hide the GPS position
       ' field.
-      If mvarTipoBaliza = 4 And (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5) Then 'COLOR ROJO/RB ó BLANCO/VB
+      If mvarTipoBaliza = TIPO_BALIZA.MF20 And (cmbConfProColor.SelectedIndex = 4 Or cmbConfProColor.SelectedIndex = 5) Then 'COLOR ROJO/RB ó BLANCO/VB
         If cmbConfProPanelesSolares.SelectedIndex >= 10 And cmbConfProPanelesSolares.SelectedIndex <= 16 Then
           'SECTORES / SEG-PP2000
           fConfiguracion.pnlProSectores.Visible = True
@@ -265,7 +265,7 @@ Partial Public Class frmConfiguracion
       ' PROGRAMA TLC
       InicializarControles_pnlRitmoSectores()
 
-      If mvarTipoBaliza = 4 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
+      If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso (fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5) Then
         fGPS.cmbGpsPosicion.Visible = False
         fGPS.Label24.Visible = False
       Else

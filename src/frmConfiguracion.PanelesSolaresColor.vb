@@ -11,7 +11,7 @@ Partial Public Class frmConfiguracion
 
             ' The level range and divergence are set only for light type 4 with a model chosen;
             ' names, images and intensities below are refreshed for every type.
-            If mvarTipoBaliza = 4 And sender.selectedindex > -1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 And sender.selectedindex > -1 Then
                 ' Changing Minimum or Maximum can clamp nudConfNivel.Value and raise ValueChanged;
                 ' with this flag False that handler returns at once instead of recalculating
                 ' mid-change.
@@ -165,11 +165,11 @@ Partial Public Class frmConfiguracion
                 If Not (EsBalizaSectorial()) Then
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     ' Column 9 of the table is shown with its fraction cut off, e.g. 12.7 shows as
                     ' "12".
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
-                ElseIf mvarTipoBaliza = 1 Then
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     ' For type 1, column 8 fills the thermal-limit label; it is not floored.
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
@@ -184,7 +184,7 @@ Partial Public Class frmConfiguracion
 
             Actulizar_ValoresInformativos_Calculos()
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' For type 1, index 4 hides the peak-hours and latitude inputs and shows the LED
                 ' power panel; any other index shows those inputs and hides the panel.
                 If cmbConfProPanelesSolares.SelectedIndex = 4 Then
@@ -242,9 +242,9 @@ Partial Public Class frmConfiguracion
                 If Not (EsBalizaSectorial()) Then
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
-                If mvarTipoBaliza = 4 Then
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
-                ElseIf mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                 End If
@@ -268,7 +268,7 @@ Partial Public Class frmConfiguracion
     ''' </summary>
     Private Sub CambiarColorActual_aBlanco_SiNoEstaEnLaTablaMf20()
         Try
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If cmbConfProPanelesSolares.SelectedIndex <> -1 And cmbConfProColor.SelectedIndex <> -1 And fConfiguracion.cmbConfProDivergencia.Text <> "" Then
                     ' For model indices 3 to 7, colour index 3 is replaced by index 0.
                     If (cmbConfProPanelesSolares.SelectedIndex = 3 Or cmbConfProPanelesSolares.SelectedIndex = 4 Or cmbConfProPanelesSolares.SelectedIndex = 5 Or cmbConfProPanelesSolares.SelectedIndex = 6 Or cmbConfProPanelesSolares.SelectedIndex = 7) And cmbConfProColor.SelectedIndex = 3 Then
@@ -293,7 +293,7 @@ Partial Public Class frmConfiguracion
             Actualizar_ImagenColor(My.Forms.frmMain.picMainColor, My.Forms.frmMain.txtMainColor, cmbConfProColor.SelectedIndex)
             Actualizar_ImagenColor(fInformacion.picInfoColor, fInformacion.txtInfoColor, cmbConfProColor.SelectedIndex)
             If Not mvarModoLecturaBaliza Then
-                If mvarTipoBaliza = 4 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     ' Outside read mode, colour 4 forces model index 10 and colour 5 forces a
                     ' model in 11..16, defaulting to 11. Setting the model raises its handler,
                     ' which sets the colour again for those models, so these indices must match
@@ -319,9 +319,9 @@ Partial Public Class frmConfiguracion
                 If Not (EsBalizaSectorial()) Then
                     fRitmos.btnRitmosFiltrarDestellos.Visible = True
                 End If
-                If mvarTipoBaliza = 4 Then
-                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(9, -1)))
-                ElseIf mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
+                    lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, -1)))
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     lblIoMinima.Text = Math.Floor(CDbl(fRitmos.GetTabla_B360(9)))
                     fConfiguracion.txtProMF20_lim_termico.Text = fRitmos.GetTabla_B360(8)
                 End If

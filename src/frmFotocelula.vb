@@ -366,7 +366,7 @@ Public Class frmFotocelula
             ' so those forms must exist before the mode changes.
             If IsNothing(fFotocelula) = True Then Exit Sub
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If cmbFotoModoFuncionamiento.SelectedIndex = 1 Then
                     fTelemandos.btnTelemandoActivarEmergencia.Enabled = True
                     fTelemandos.btnTelemandoDesactivarEmergencia.Enabled = True
@@ -385,7 +385,7 @@ Public Class frmFotocelula
 
             fTelemandos.pnlBotonesTestOptico.Enabled = fTelemandos.nudTelePWMtest.Enabled
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If cmbFotoModoFuncionamiento.SelectedIndex = 1 Then 'Modo nocturno
                     fFotocelula.Label14.Visible = False 'Atenuación nocturna
                     fFotocelula.nudFotoAtenuacion.Visible = False 'Atenuación nocturna

@@ -171,7 +171,7 @@ Partial Public Class frmGPS
 
             ' For mvarTipoBaliza 1 the whole info and config groups follow the sync checkbox. For
             ' other types only pnlGpsInfo_parte2 does.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 gboxGpsInfoSincro.Enabled = chkGpsActivarSincro.Checked
                 gboxGpsConfig.Enabled = chkGpsActivarSincro.Checked
             Else

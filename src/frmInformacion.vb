@@ -53,10 +53,10 @@ Public Class frmInformacion
             picInfoPower.Image = My.Resources.iPWR_Gris
 
             ' Modbus
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' Only types 1 and 4 get a bus icon. Other types leave picInfoModbus empty.
                 picInfoModbus.Image = My.Resources.iBUS_Gris
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 picInfoModbus.Image = My.Resources.iLAN_Gris
             End If
 
@@ -118,7 +118,7 @@ Public Class frmInformacion
             End If
 
             ' Solo para el Vigilante
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' "-" is the designer's placeholder text, and "0.00" is also treated as having no
                 ' version.
                 If lblInfoVersionFirmwareVigilante.Text <> "-" And

@@ -303,7 +303,7 @@ Partial Class frmMain
                 fRadio.gboxRadioInfo.Size = New System.Drawing.Point(fRadio.gboxRadioConfig.Width, 119)
                 ' For beacon type 1, the communications box is stretched down to the top of
                 ' gboxDisplay. For example, Top 10 and gboxDisplay.Top 250 give a height of 240.
-                If mvarTipoBaliza = 1 Then fComunicacion.gboxComComunicaciones.Size = New System.Drawing.Point(fComunicacion.gboxComComunicaciones.Width, fComunicacion.gboxDisplay.Top - fComunicacion.gboxComComunicaciones.Top)
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then fComunicacion.gboxComComunicaciones.Size = New System.Drawing.Point(fComunicacion.gboxComComunicaciones.Width, fComunicacion.gboxDisplay.Top - fComunicacion.gboxComComunicaciones.Top)
                 fComunicacion.gboxComComunicaciones.ThemeStyle.CornerRadius = 12
                 fComunicacion.gboxSensores.Visible = False
                 fComunicacion.Label35.Visible = False
@@ -359,7 +359,7 @@ Partial Class frmMain
             fTelemandos.nudTelePWMtest.Visible = True
             ' The test button panel is enabled only when the PWM test value is.
             fTelemandos.pnlBotonesTestOptico.Enabled = fTelemandos.nudTelePWMtest.Enabled
-            If mvarTipoBaliza = 1 Then 'no hay BHS con tele opto con opto de 100% 
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then 'no hay BHS con tele opto con opto de 100% 
                 fTelemandos.pnlBotonesTestOptico.Visible = False
                 fTelemandos.btnTeleTestOpticoConfig.Visible = True
             Else
@@ -404,7 +404,7 @@ Partial Class frmMain
             fGSM.Actualizar_Formulario_GSM()
             fIOT.Actualizar_Formulario_GSM()
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fComunicacion.gboxComComunicaciones.Height = fComunicacion.pnlAutoPosicion.Height
                 fComunicacion.gboxComComunicaciones.ThemeStyle.CornerRadius = 12
                 fComunicacion.gboxSensores.Visible = True
@@ -413,13 +413,13 @@ Partial Class frmMain
 
             ' Type 4 gets both debug buttons, and type 1 only the Bluetooth one. Other types leave
             ' these controls as they were.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fTelemandos.lblTiempoHoras.Visible = True
                 fTelemandos.nudMf20TempHoras.Visible = True
                 fTelemandos.btnTelemandoMF20_ActivarModoDebug485.Visible = True
                 fTelemandos.btnTelemandoMF20_ActivarModoDebugBT.Visible = True
                 fTelemandos.lblMf20DebugInfo.Visible = True
-            ElseIf mvarTipoBaliza = 1 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fTelemandos.lblTiempoHoras.Visible = True
                 fTelemandos.nudMf20TempHoras.Visible = True
                 fTelemandos.btnTelemandoMF20_ActivarModoDebugBT.Visible = True
@@ -444,18 +444,18 @@ Partial Class frmMain
             Dim resul As String = ""
             ' Only types 1 and 4 get a filter and an extension check. For any other type the
             ' chosen name is used unchanged.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 saveFileDialog1.Filter = "telsarex Files (*.telsarex)|*.telsarex"
                 saveFileDialog1.DefaultExt = ".telsarex"
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 saveFileDialog1.Filter = "telsarex Files (*.mf20)|*.mf20"
                 saveFileDialog1.DefaultExt = ".mf20"
             End If
             If saveFileDialog1.ShowDialog() = DialogResult.OK Then
                 resul = saveFileDialog1.FileName
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     resul = RevisarExtensiones_AlGuardar_Ficheros(resul, ".telsarex")
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     resul = RevisarExtensiones_AlGuardar_Ficheros(resul, ".mf20")
                 End If
                 ' An empty result from the extension check aborts without writing.

@@ -78,7 +78,7 @@ Partial Public Class frmMain
         Try
             'Obtenemos la versión mínima de firmware requerida
             Dim ArrayVer As String
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ArrayVer = CTE_FIRMWARE_MINIMO_VALIDO_MF20
             Else
                 ArrayVer = CTE_FIRMWARE_MINIMO_VALIDO_B360

@@ -98,7 +98,7 @@ Partial Public Class frmMain
             Dim SalidaSBD As Byte() = Nothing
             Dim vAux As Byte() = New Byte() {} 'Array auxiliar donde se van acumulando las tramas hasta que hay hueco para una nueva trama. Cuando ya no cabe m s trama, se abre nueva posici n de la LISTA.
             ' A beacon type other than 1 or 4 produces an empty list, not Nothing.
-            If ModConstantes.mvarTipoBaliza = 1 Then 'Baliza 4.0 Basica      
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.B360 Then 'Baliza 4.0 Basica      
                 ' For type 1 every flagged index is tried. An index with no Case in
                 ' Generar_Trama_ParaIridium yields Nothing, which Concatenar_Trama skips.
                 For index As Integer = 0 To OpcionesIn.Length - 1
@@ -107,7 +107,7 @@ Partial Public Class frmMain
                         Concatenar_Trama(SalidaSBD, vAux, LstSalida)
                     End If
                 Next
-            ElseIf ModConstantes.mvarTipoBaliza = 4 Then 'Baliza 2.0 RTU
+            ElseIf ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then 'Baliza 2.0 RTU
                 ' For type 4 the frames are emitted in the order of these blocks, so 6, 11 and 12
                 ' are packed ahead of 0-5, 7-10 and 13-16. Reordering the blocks changes which
                 ' frames share a packet. Every index up to 16 is read, so OpcionesIn needs at
@@ -229,7 +229,7 @@ Partial Public Class frmMain
         Try
             Dim bufferTramaIn As Byte() = Nothing
 
-            If ModConstantes.mvarTipoBaliza = 1 Then 'Baliza Actualizada 4.0
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.B360 Then 'Baliza Actualizada 4.0
 
                 Select Case opcion
                     Case 0   'Ritmos  
@@ -255,7 +255,7 @@ Partial Public Class frmMain
                     Case 10 'Tabla nombres boyas
                         bufferTramaIn = MontarTrama_SolicitudGeneral(COMANDO.LECTURA, 0, 260, 20)
                 End Select
-            ElseIf ModConstantes.mvarTipoBaliza = 4 Then 'Baliza RTU (depende del campo "gps information byte" que trae la respuesta de la peticion fix => No esta claro. Se deja cerrada hasta nuevo modo de operacion)
+            ElseIf ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then 'Baliza RTU (depende del campo "gps information byte" que trae la respuesta de la peticion fix => No esta claro. Se deja cerrada hasta nuevo modo de operacion)
 
                 Select Case opcion
                     Case 0   'Ritmos   
@@ -288,9 +288,9 @@ Partial Public Class frmMain
                     Case 15 'Protocolo CGF PRO
                         bufferTramaIn = MontarTrama_SolicitudGeneral(COMANDO.LECTURA, 0, 21119, 36)
                     Case 16 'Balanceo Solar Argentina
-                        If ModConstantes.mvarTipoBaliza = 4 Then
+                        If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                             bufferTramaIn = MontarTrama_SolicitudGeneral(COMANDO.LECTURA, 0, 21165, 7)
-                        ElseIf ModConstantes.mvarTipoBaliza = 1 Then
+                        ElseIf ModConstantes.mvarTipoBaliza = TIPO_BALIZA.B360 Then
                             bufferTramaIn = MontarTrama_SolicitudGeneral(COMANDO.LECTURA, 0, 20943, 7)
                         End If
                     ' Options 12 and 13 both start at 21013; 13 reads 36 against 18 for 12. The

@@ -270,9 +270,9 @@ Partial Public Class frmMain
 
 
             'filtro para archivos a mostrar
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 dialog.Filter = "msm files (*.msm)|*.msm|All files (*.*)|*.*"
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 dialog.Filter = "msm files (*.mf20)|*.mf20|All files (*.*)|*.*"
             End If
 
@@ -281,9 +281,9 @@ Partial Public Class frmMain
 
             ' Only non-plain users get the sbd filter and multiple selection.
             If mvarModoUsuario <> CTE_MODO_USUARIO.USUARIO_LLANO Then
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                     dialog.Filter = "msm files (*.msm)|*.msm|sbd files (*.sbd)|*.sbd|All files (*.*)|*.*"
-                ElseIf mvarTipoBaliza = 4 Then
+                ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                     dialog.Filter = "msm files (*.mf20)|*.mf20|sbd files (*.sbd)|*.sbd|All files (*.*)|*.*"
                 End If
 
@@ -477,9 +477,9 @@ Partial Public Class frmMain
 
             ' Only beacon types 1 and 4 have a calculation; any other type keeps False and stops
             ' at the next check.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ResultadoAjuste = fRitmos.ProcesoIterativo_AjusteAlcance_FASES(False, True)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fRitmos.mvarRitmoVerificado_Nocturno = False
                 ResultadoAjuste = fRitmos.CALCULO_RITMOS_MF20(False, False, True)
             End If

@@ -28,7 +28,7 @@ Partial Public Class frmMain
             fComunicacion.tabComOcultar.TabVisible = False
 
             'RITMOS VERIFICAR: ACTIVAR BOTON ROJO
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 fRitmos.btnRitmosVerificar.Style.FocusedBackColor = Color.White
                 fRitmos.btnRitmosVerificar.Style.FocusedForeColor = Color.FromArgb(0, 74, 108)
                 fRitmos.btnRitmosVerificar.Style.DisabledBackColor = Color.FromArgb(242, 242, 242)
@@ -44,7 +44,7 @@ Partial Public Class frmMain
 
 
             'DESHABILITAR EL CODIGO DE BLUETOOTH, SEGUN LOS FIRMWARE
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' Thanks to AndAlso, the comparison runs only on a numeric firmware value; a
                 ' non-numeric value falls to the six-character rule.
                 If IsNumeric(mvarFirmwareBaliza) AndAlso mvarFirmwareBaliza < 8 Then
@@ -68,7 +68,7 @@ Partial Public Class frmMain
                     fComunicacion.txtComBluetoothPass.MaxLength = 6
 
                 End If
-            ElseIf mvarTipoBaliza = 1 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' For model types other than 1 or 4, neither branch runs, so the Bluetooth pattern
                 ' and MaxLength keep whatever they held before.
                 If IsNumeric(mvarFirmwareBaliza) AndAlso mvarFirmwareBaliza < 1000 Then 'Firmwares 10xx son para firmware que NO tiene password.
@@ -96,7 +96,7 @@ Partial Public Class frmMain
             Lista.Add(mvarCadenaTraduccion(275))
             ' SRB is added only for type 1, so the list holds three items for type 1 and two for
             ' the others.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 Lista.Add("SRB")
             End If
             fComunicacion.cmbComAisTipoMsg6s.DropDownListView.ItemHeight = 23
@@ -107,7 +107,7 @@ Partial Public Class frmMain
             fComunicacion.cmbComAisTipoMsg6s.SelectedIndex = 0
 
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' Setting a Maximum below the current Value makes NumericUpDown clamp the Value,
                 ' so switching from type 4 to type 1 can lower a stored threshold.
                 fFotocelula.nudFotoUmbralDia.Maximum = 100
@@ -121,7 +121,7 @@ Partial Public Class frmMain
                 fComunicacion.chkComZonaBalizaje.Visible = True 'zona de balizaje
                 fConfiguracion.Label39.Visible = False
                 fConfiguracion.nudConfProFreg.Visible = False
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fFotocelula.nudFotoUmbralDia.Maximum = 400
                 fFotocelula.nudFotoUmbralNoche.Maximum = 400
                 fInformacion.picInfoModbus.Image = My.Resources.iLAN_Gris
@@ -139,7 +139,7 @@ Partial Public Class frmMain
             MostrarControles_PotenciaNominal_SegunBaliza()
             ' Only type 1 takes this branch; every other value of mvarTipoBaliza, not just 4,
             ' falls into the Else below.
-            If mvarTipoBaliza = 1 Then '-----------------------------------------------------------NOT MF20 -----------------------------------------------
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then '-----------------------------------------------------------NOT MF20 -----------------------------------------------
                 mvarSaltoUmbralesNocheDia = 5
 
                 fInformacion.Label40.Visible = True 'fecha mantenimiento
@@ -384,9 +384,9 @@ Partial Public Class frmMain
                     fTelemandos.btnTelemandoMF20_ActivarModoDebugBT.Visible = True
                     fTelemandos.lblMf20DebugInfo.Visible = True
 
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         fTelemandos.btnTelemandoMF20_ActivarModoDebug485.Visible = True
-                    ElseIf mvarTipoBaliza = 1 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         fTelemandos.btnTelemandoMF20_ActivarModoDebug485.Visible = False
                     End If
                 Else

@@ -199,7 +199,7 @@ Partial Public Class frmMain
             Me.Cursor = Cursors.WaitCursor
             HabilitarBotones(False)
             Dim infoDispositivo As String = mvarCadenaTraduccion(313) & ": " & vbNewLine & vbNewLine
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.GPS)
                 Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.BLUETOOTH)
                 Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.IRDA)
@@ -208,7 +208,7 @@ Partial Public Class frmMain
 
             Inicializar_Controles(False)
             ' MOD20190827 Bug-FullSafe
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fConfiguracion.nudConfNivel.Value = fConfiguracion.nudConfNivel.Minimum
             End If
 
@@ -227,7 +227,7 @@ Partial Public Class frmMain
             mvarFirmwareBaliza = ""
             ' Subcommand 0 is the full configuration read, with a 2000 ms timeout and 2 tries, on
             ' no peripheral.
-            Dim blnSolicitarConfiguracion As Boolean = SolicitarConfiguracion_Baliza(0, 2000, 2, 0)
+            Dim blnSolicitarConfiguracion As Boolean = SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.CONFIGURACION, 2000, 2, 0)
 
             If blnSolicitarConfiguracion Then
                 ' Antes de leer los ritmos personales vamos a darle un poquito de aire al dispositivo
@@ -258,7 +258,7 @@ Partial Public Class frmMain
                     ' The combo index is cast straight to CTE_TELEMANDO. Index 0 means no remote
                     ' control, and the item order must match the enum values.
                     Dim telemandoLeer As ModConstantes.CTE_TELEMANDO = CType(fComunicacion.cmbComPuertoTelemando.SelectedIndex, CTE_TELEMANDO)
-                    Dim blnSolicitarConfiguracionTelemando As Boolean = SolicitarConfiguracion_Baliza(0, 3100, 2, telemandoLeer)
+                    Dim blnSolicitarConfiguracionTelemando As Boolean = SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.CONFIGURACION, 3100, 2, telemandoLeer)
                     If blnSolicitarConfiguracionTelemando Then
                         MsgBoxOni(mvarCadenaTraduccion(444), MsgBoxStyle.Information, MsgBoxStyle.OkCancel, "", Me)
                     End If
@@ -581,7 +581,7 @@ Partial Public Class frmMain
 
                     pnlIP.Visible = False
                     ' Device type 4 uses the second IP panel instead of the first.
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         pnlIPv2.Visible = True
                     Else
                         pnlIP.Visible = True

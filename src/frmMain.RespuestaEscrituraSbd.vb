@@ -64,7 +64,7 @@ Partial Public Class frmMain
             If TramaIn(10) = 1 Then mensajeOK = " OK"
 
             ' The rhythm block is at 174 for beacon type 4, otherwise 179.
-            Dim PNumItem = If(mvarTipoBaliza = 4, 174, 179)
+            Dim PNumItem = If(mvarTipoBaliza = TIPO_BALIZA.MF20, 174, 179)
 
             ' An unlisted address leaves the area name empty.
             Select Case posicionDelCampo

@@ -10,7 +10,7 @@ Partial Public Class frmMain
     Private Sub MostrarControles_RelojAstronomico_SegunBaliza()
         Try
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 'MF07
                 Try
@@ -30,7 +30,7 @@ Partial Public Class frmMain
                 fFotocelula.pnlFotoRelojAstronomico.Visible = True
                 fFotocelula.Label11.Visible = False
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 'MF20
                 Try
                     If fFotocelula.gboxRelojAstronomico.Primitives.Count > 0 Then fFotocelula.gboxRelojAstronomico.Primitives.Clear()
@@ -119,13 +119,13 @@ Partial Public Class frmMain
 
     Private Sub MostrarControles_Azimut_SegunBaliza()
         Try
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 fGPS.lblGpsAzimut.Visible = True
                 fGPS.txtGpsAzimut.Visible = True
                 fGPS.pnlGpsInfo_parte2.Top = fGPS.txtGpsFechaHoraLocal.Top + fGPS.txtGpsFechaHoraLocal.Height + 4
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 ' MF20 shows azimuth only from firmware 2.05. When it is hidden, the next panel
                 ' sits 10 px below instead of 4.
@@ -145,7 +145,7 @@ Partial Public Class frmMain
 
     Private Sub MostrarControles_PotenciaNominal_SegunBaliza()
         Try
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 fRitmos.Label10.Visible = True
                 fRitmos.Label11.Visible = True
@@ -156,7 +156,7 @@ Partial Public Class frmMain
                 'MF07
                 fConfiguracion.pnlProMf20_PotenciaNominal.Visible = False
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 ' MF20 uses the nominal power alarm panel only from firmware 3. Older MF20
                 ' firmware falls back to the MF07 min/max LED consumption controls.
@@ -217,11 +217,11 @@ Partial Public Class frmMain
             ' Items 0 to 6 are common. Item 7 is Modbus on MF07. Items 7 and 8 are LAN and IR on
             ' MF20. MaxDropDownItems matches the item count so the whole list shows without
             ' scrolling. Any other beacon type gets the seven common items.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 lstTelecontrol.Add("Modbus")
                 fComunicacion.cmbComPuertoTelemando.MaxDropDownItems = 8 'SOLO EN MF07
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 lstTelecontrol.Add("LAN")
                 lstTelecontrol.Add("IR")
@@ -251,10 +251,10 @@ Partial Public Class frmMain
             Dim lstTelecontrol As New List(Of String)
 
             ' A beacon type other than 1 or 4 leaves this list empty.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 lstTelecontrol.Add(mvarCadenaTraduccion(297)) 'Fotocelula
                 lstTelecontrol.Add(mvarCadenaTraduccion(298)) 'Reloj Astronomico
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 lstTelecontrol.Add(mvarCadenaTraduccion(297)) 'Fotocelula
                 lstTelecontrol.Add(mvarCadenaTraduccion(975)) 'Control Ext
             End If
@@ -269,7 +269,7 @@ Partial Public Class frmMain
     Private Sub Modificar_Rutas_Ficheros()
         Try
 
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 mvarRutaDatosContenedor = mvarRutaDatosContenedorAux
                 mvarRutaDatos = mvarRutaDatosAux
                 mvarRutaRitmos = mvarRutaRitmosAux
@@ -277,7 +277,7 @@ Partial Public Class frmMain
                 mvarRutaRitmosPersonales = mvarRutaRitmosPersonalesAux
                 mvarCabeceraTramaRespuesta = "#360"
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 'Mf20
                 mvarRutaDatosContenedor = mvarRutaDatosContenedorAux.Replace("\TablasDatos\", "\TablasDatos_MF20\")

@@ -16,7 +16,7 @@ Partial Public Class frmMain
             ' Type 1 is checked with the iterative range adjustment, and every other type with the
             ' MF20 rhythm calculation. On failure the verify button turns red and no frame is
             ' built.
-            If ModConstantes.mvarTipoBaliza = 1 Then
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 If Not ModConstantes.fRitmos.ProcesoIterativo_AjusteAlcance_FASES(False, True) Then
                     ModMsgBox.MsgBoxOni(ModConstantes.mvarCadenaTraduccion(421), MsgBoxStyle.Exclamation, MsgBoxStyle.OkCancel, "", Nothing)
                     ModConstantes.fRitmos.btnRitmosVerificar.BackColor = Color.Red
@@ -34,7 +34,7 @@ Partial Public Class frmMain
             ' 24 bytes, and the other types have 1+4+2+1+1+1+1 = 11. Adding a field without
             ' raising the size throws IndexOutOfRangeException, which ends in the Catch.
             Dim tamano As Integer = 11
-            If ModConstantes.mvarTipoBaliza = 4 Then
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 tamano = 24
             End If
             Dim indice As Integer = -1
@@ -42,7 +42,7 @@ Partial Public Class frmMain
             Dim datos(tamano - 1) As Byte
             Dim bytes4(3) As Byte
 
-            If ModConstantes.mvarTipoBaliza = 4 Then
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 indice += 1
                 datos(indice) = CByte(ModConstantes.fRitmos.nudRitmoAlcanceMillas_diurno.Value)
                 ' CUInt parses the text with the current culture. Empty, negative or non-numeric
@@ -147,7 +147,7 @@ Partial Public Class frmMain
 
             ' At this point indice is the last index written: 23 for type 4 and 10 otherwise.
             ModControles.Revision_Size_Trama(datos, indice, CStr(10))
-            If ModConstantes.mvarTipoBaliza = 4 Then
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' The last argument differs by beacon type: 174 for type 4, 179 otherwise. The
                 ' combined rhythm and power frame uses the same pair.
                 trama = ModControles.MontarTrama_EscrituraDispositivo_General(1, 0, datos, 174)
@@ -180,7 +180,7 @@ Partial Public Class frmMain
                     ' change with it.
                     datos = New Byte(tramaRitmos.Length - 13 - 1) {}
                     Array.Copy(tramaRitmos, 11, datos, 0, tramaRitmos.Length - 13)
-                    If ModConstantes.mvarTipoBaliza = 1 Then
+                    If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         ' For type 1, eight zero bytes pad the 11 rhythm bytes to 19, so the power
                         ' data starts at offset 19. Type 4 already has 24 rhythm bytes and gets no
                         ' padding.
@@ -194,7 +194,7 @@ Partial Public Class frmMain
                         datosPower = New Byte(tramaPower.Length - 13 - 1) {}
                         Array.Copy(tramaPower, 11, datosPower, 0, tramaPower.Length - 13)
                         datos = datos.Concat(datosPower).ToArray()
-                        If ModConstantes.mvarTipoBaliza = 4 Then
+                        If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                             trama = ModControles.MontarTrama_EscrituraDispositivo_General(1, 0, datos, 174)
                         Else
                             trama = ModControles.MontarTrama_EscrituraDispositivo_General(1, 0, datos, 179)
@@ -487,7 +487,7 @@ Partial Public Class frmMain
             datos(indice) = CByte(IIf(ModConstantes.fRitmos.chkPowerAlBat_Display.Checked, 1, 0))
             indice += 1
             datos(indice) = CByte(IIf(ModConstantes.fRitmos.chkPowerAlBat_Comunicaciones.Checked, 1, 0))
-            If ModConstantes.mvarTipoBaliza = 4 Then
+            If ModConstantes.mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' Type 4 appends 7 more bytes, for 30 in total. The ReDim must come before these
                 ' writes or they run past the array.
                 ReDim Preserve datos(tamano - 1 + 7)

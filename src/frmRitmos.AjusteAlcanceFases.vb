@@ -47,7 +47,7 @@ Partial Public Class frmRitmos
 
 
             ' --> MF20: cálculo parámetros solares
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 ' --> Siempre reseteamos esta variable para que el cálculo de sobrepasar E/S
                 ' vuelva a hacerse en la llamada a la función.
@@ -272,12 +272,12 @@ Partial Public Class frmRitmos
                 If Calculos_FASE_1(DutyOptimoBaliza, PWMOptimoBaliza) Then
 
                     ' --> MF-20
-                    If fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 4 Or mvarTipoBaliza = 4 Then
+                    If fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = 4 Or mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                         ' MF20 (mvarTipoBaliza 4) and panel index 4 finish after FASE 1 with no
                         ' energy balance. The log text only tells apart the case where
                         ' EsBalizaTipoSolar is false.
-                        If mvarTipoBaliza = 4 AndAlso Not EsBalizaTipoSolar() Then
+                        If mvarTipoBaliza = TIPO_BALIZA.MF20 AndAlso Not EsBalizaTipoSolar() Then
                             AddLogRitmos("FASE 1 OK + MF20  => HEMOS TERMINADO OK.", Color.DarkViolet, True)
                         Else
                             AddLogRitmos("FASE 1 OK + MBL360  => HEMOS TERMINADO OK.", Color.DarkViolet, True)
@@ -476,7 +476,7 @@ Partial Public Class frmRitmos
 
             ' --> Si FUNCIONAMIENTO = Solo DIA (1), no será necesario indicar ALCANCE = 0 (NO HAY LEDS)
             ' --> Sólo se controla en MF20
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                 ' Rejected only when both the miles and the candela range are 0; one non-zero
                 ' value is enough.
@@ -488,7 +488,7 @@ Partial Public Class frmRitmos
                     Return False
                 End If 
 
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 ' -------------------------------------
                 ' --> MF-20
@@ -527,7 +527,7 @@ Partial Public Class frmRitmos
             End If
 
             ' --> Condición 2
-            If mvarTipoBaliza = 4 And fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 And fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 Then
 
                 ' Same per-LED check with second argument 1 when the photocell mode index is 1;
                 ' for single colours the diurnal candela field must be non-zero. When
@@ -664,7 +664,7 @@ Partial Public Class frmRitmos
             ' -------------------------------------------------------------------------------------------------------
             ' --> MF-20 Validar tiempo OFS sincro = suma de los t OFF solo respecto del mayor ritmo OFF
             ' -------------------------------------------------------------------------------------------------------
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 Dim tROFF As Single = GetRitmo_MayorTiempoOscuridad()
                 ' Absolute value, so a negative offset is compared by size. Example: an offset of

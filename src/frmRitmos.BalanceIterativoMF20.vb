@@ -567,7 +567,7 @@ Partial Public Class frmRitmos
                 Exit Sub
             End If
 
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
 
                 If Not EsBalizaTipoSolar() Then
                     Exit Sub

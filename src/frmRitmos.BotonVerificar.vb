@@ -18,7 +18,7 @@ Partial Public Class frmRitmos
             End If
 
             'Si no es una baliza por Ritmos en que cambie el color del boton verificar para ésta.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ' When mvarTipoBaliza is 1, blue is treated as green, so the green branch handles
                 ' it.
                 If ColorIn = CTE_COLOR_AZUL Then ColorIn = CTE_COLOR_VERDE
@@ -54,7 +54,7 @@ Partial Public Class frmRitmos
                 ' For mvarTipoBaliza 1, both buttons stay enabled with neutral focus and disabled
                 ' colours, whatever the flags say. Both captions end as text 176, which replaces
                 ' text 1026 set above.
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                     fRitmos.btnRitmosVerificar.Style.FocusedBackColor = Color.White
                     fRitmos.btnRitmosVerificar.Style.FocusedForeColor = Color.FromArgb(0, 74, 108)
@@ -135,7 +135,7 @@ Partial Public Class frmRitmos
                     btnRitmosVerificarSolar.Tag = ColorIn
                 End If
 
-                If mvarTipoBaliza = 1 Then
+                If mvarTipoBaliza = TIPO_BALIZA.B360 Then
 
                     fRitmos.btnRitmosVerificar.Style.FocusedBackColor = Color.White
                     fRitmos.btnRitmosVerificar.Style.FocusedForeColor = Color.FromArgb(0, 74, 108)

@@ -284,7 +284,7 @@ Partial Public Class frmRitmos
                         ' el usuario ha dicho que quiere GRABAR la baliza
                         pnlPopUp.Visible = False
 
-                    ElseIf mvarTipoBaliza = 1 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         ' No hay ajustes de alcance
                         ' Seguimos con los calculos de FASES 2 y 3
                         Call BtnRitmoAjusteCandelas_Click(Nothing, Nothing)
@@ -322,7 +322,7 @@ Partial Public Class frmRitmos
 
                         Dim TestCalculos As Boolean
 
-                        If mvarTipoBaliza = 1 Then
+                        If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                             TestCalculos = ProcesoIterativo_AjusteAlcance_FASES(True, True)
                         Else
                             btnPopUp_PasoSiguiente.Enabled = False
@@ -391,7 +391,7 @@ Partial Public Class frmRitmos
 
             ' The solar simulator is refreshed only when the solar tab is flagged, visible and
             ' selected.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If tabSolar.Tag = True Then
                     If tabSolar.Visible Then
                         If tabControl.SelectedTab.Name = tabSolar.Name Then

@@ -92,7 +92,7 @@ Partial Public Class frmRitmos
 
             ' Thermal limit from the table, truncated to a whole number by CInt. Sector totals are
             ' compared against it.
-            ILD_MIN = CInt(GetTabla_MF20(12, -1))
+            ILD_MIN = CInt(GetTabla_MF20(Interfaz_Tabla_MF20._MAX_DC, -1))
 
             AddLogRitmos("Suma pMedia Nocturno = " & pMedia_Total_Sectores_Nocturno_minima & vbCrLf & vbCrLf, True)
             AddLogRitmos("Suma pMedia Diurno = " & pMedia_Total_Sectores_Diurno_minima & vbCrLf & vbCrLf, True)
@@ -355,8 +355,8 @@ Partial Public Class frmRitmos
                         AddLogRitmos("IoNecesaria = Iefectiva * (0.1 + TdestMin) / TdestMin = " & Ioi & vbCrLf & vbCrLf, True)
 
                         'Comprobar si con las candelas actuales es suficiente:
-                        Dim IoMax As Integer = CInt(GetTabla_MF20(7, i))
-                        Dim IoMin As Integer = Math.Floor(CDbl(GetTabla_MF20(9, i)))
+                        Dim IoMax As Integer = CInt(GetTabla_MF20(Interfaz_Tabla_MF20._MAX_VALOR_INTENSIDAD, i))
+                        Dim IoMin As Integer = Math.Floor(CDbl(GetTabla_MF20(Interfaz_Tabla_MF20._MIN_VALOR_INTENSIDAD, i)))
                         ' Both limits are inclusive. IoMin was floored to a whole number, so a
                         ' fractional table minimum is relaxed downward.
                         If (Ioi <= IoMax And IoMin <= Ioi) Then
@@ -383,7 +383,7 @@ Partial Public Class frmRitmos
                             AddLogRitmos(mvarCadenaTraduccion(314) & vbCrLf & vbCrLf & "IoMaxima = " & IoMax & " >= " & Ioi & " = IoNecesaria" & vbCrLf & vbCrLf, True)
                             AddLogRitmos("%PWM = " & DUTY & vbCrLf & vbCrLf, True)
 
-                            Dim Pled_ As String = GetTabla_MF20(6, i)
+                            Dim Pled_ As String = GetTabla_MF20(Interfaz_Tabla_MF20._POTENCIA_MAXIMA, i)
 
                             ' LED power is the table maximum power scaled by the PWM%. Example: 10
                             ' at 30% gives 3.

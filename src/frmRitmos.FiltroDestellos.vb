@@ -19,7 +19,7 @@ Partial Public Class frmRitmos
                 MsgBoxOni(mvarCadenaTraduccion(491), MsgBoxStyle.Information)
                 Exit Sub
             End If
-            If mvarTipoBaliza = 4 Then 'EQUIPOS MIX
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then 'EQUIPOS MIX
                 ' Mixed equipment (type 4) also needs a daytime range, in miles or candelas.
                 If nudRitmoAlcanceMillas_diurno.Value = 0 And nudRitmoAlcanceCandelas_diurno.Value = 0 Then
                     MsgBoxOni(mvarCadenaTraduccion(491) + " (" + UCase(mvarCadenaTraduccion(915)) + ")", MsgBoxStyle.Information)
@@ -85,7 +85,7 @@ Partial Public Class frmRitmos
             AddLogRitmos("IoMaxima = " & mIoMaxima & " Según tabla de Intensidades de balizas" & vbCrLf)
             AddLogRitmos("Iefectiva = " & mIeEfectiva & " Cd" & vbCrLf & vbCrLf)
 
-            If mvarTipoBaliza = 4 And fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 And nudRitmoAlcanceCandelas_diurno.Value > 0 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 And fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 And nudRitmoAlcanceCandelas_diurno.Value > 0 Then
                 ' Taking the larger ratio loosens the filter. A rhythm is allowed if it fits
                 ' either the night or the day intensity.
                 ParamColor = Math.Max(mIoMaxima / CDbl(nudRitmoAlcanceCandelas_diurno.Value), ParamColor)

@@ -13,7 +13,7 @@ Partial Public Class frmRitmos
 
 	Public Function ActualizarInfoPower_MF20(Optional ByVal ForzarCalculoRitmos As Boolean = False) As Boolean
 		Try
-			If ModConstantes.mvarTipoBaliza <> 4 Then
+			If ModConstantes.mvarTipoBaliza <> TIPO_BALIZA.MF20 Then
 				Return False
 			End If
 			' While this flag is set, it returns without touching any control.
@@ -62,7 +62,7 @@ Partial Public Class frmRitmos
 				txtPowerMF20_1.Text = CStr(ModConstantes.fConfiguracion.nudSecPotenciaLedBlanco.Value + ModConstantes.fConfiguracion.nudSecPotenciaLedVerde.Value + ModConstantes.fConfiguracion.nudSecPotenciaLedRojo.Value)
 				txtPowerMF20_2.Text = ""
 				txtPowerMF20_3.Text = CStr(dutyTotal)
-				txtPowerMF20_LimTermico.Text = ModConstantes.fRitmos.GetTabla_MF20(12, -1)
+				txtPowerMF20_LimTermico.Text = ModConstantes.fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MAX_DC, -1)
 
 				If btnRitmosNoche.Tag = 1 Then
 					txtPowerMF20_4.Text = CStr(ModConstantes.stSectores.pLed_Blanco_Nocturno + ModConstantes.stSectores.pLed_Verde_Nocturno + ModConstantes.stSectores.pLed_Rojo_Nocturno)
@@ -120,7 +120,7 @@ Partial Public Class frmRitmos
 				End If
 			End If
 
-			Dim potenciaMaxima As String = GetTabla_MF20(6, -1)
+			Dim potenciaMaxima As String = GetTabla_MF20(Interfaz_Tabla_MF20._POTENCIA_MAXIMA, -1)
 			txtPowerMF20_1.Text = potenciaMaxima
 
 			Dim potenciaLed As Single = 0
@@ -130,7 +130,7 @@ Partial Public Class frmRitmos
 				End If
 				potenciaLed = CSng(txtLedPowerNocturno.Text)
 				If ModConstantes.fFotocelula.cmbFotoModoFuncionamiento.SelectedIndex = 1 Then
-					Dim factorNocturno As String = GetTabla_MF20(14, -1)
+					Dim factorNocturno As String = GetTabla_MF20(Interfaz_Tabla_MF20._DIVISOR_LAMPARAS_SIMULTANEAS, -1)
 					' In photocell mode 1, the night maximum is divided by the table factor. Only
 					' the local value used for the mean changes; the displayed maximum does not.
 					potenciaMaxima = CStr(CDbl(potenciaMaxima) / CDbl(factorNocturno))
@@ -153,7 +153,7 @@ Partial Public Class frmRitmos
 
 			txtPowerMF20_2.Text = CStr(potenciaLed)
 			txtPowerMF20_3.Text = CStr(duty)
-			txtPowerMF20_LimTermico.Text = ModConstantes.fRitmos.GetTabla_MF20(12, -1)
+			txtPowerMF20_LimTermico.Text = ModConstantes.fRitmos.GetTabla_MF20(Interfaz_Tabla_MF20._MAX_DC, -1)
 
 			' Mean power is the table maximum scaled by the LED percentage and the duty
 			' percentage. For example, 10 W at 50 % LED and 20 % duty gives 10 × 0.5 × 0.2 = 1.0

@@ -40,7 +40,7 @@ Partial Public Class frmRitmos
                 ' header in front of it. The check below reads the first tab field of the second
                 ' CrLf-separated line.
                 mvarTablaRitmos_LeidaDeDispositivo = mvarCadenaCabeceraRitmos
-                Retorno = frmMain.SolicitarConfiguracion_Baliza(6, 1000, 10, 0)
+                Retorno = frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.RITMOS_PERSONALES, 1000, 10, 0)
 
                 'Analizamos su cabecera (Si es la tabla de ritmos personales)
                 Dim vtTemp() As String
@@ -67,7 +67,7 @@ Partial Public Class frmRitmos
                 ' them cannot pass as matching. The comparison below only runs when the version is
                 ' above 1.
                 fRitmos.mvarChecksumTablaRitmos_Calculado = &HFFFF '65535
-                Retorno = frmMain.SolicitarConfiguracion_Baliza(8, 3000, 10, 0)
+                Retorno = frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.VERSION_TABLA_RITMOS, 3000, 10, 0)
                 If Retorno Then
                     'Aunque la version esté mal cargada, si los datos se funden, la version y el checksum informado no sirven, por eso
                     'usamos
@@ -75,7 +75,7 @@ Partial Public Class frmRitmos
                     'para contrastar la lectura
                     If mvarTablaRitmos_LeidaDeDispositivo <> "255" & vbCrLf Then
                         mvarTablaRitmos_LeidaDeDispositivo = mvarTablaRitmos_LeidaDeDispositivo & mvarCadenaCabeceraRitmos
-                        Retorno = frmMain.SolicitarConfiguracion_Baliza(7, 1000, 10, 0)
+                        Retorno = frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.TABLA_RITMOS, 1000, 10, 0)
                     Else
                         MsgBoxOni(mvarCadenaTraduccion(467), vbInformation, vbOKCancel)
                         Retorno = False
@@ -319,9 +319,9 @@ Partial Public Class frmRitmos
 
             Dim ColorActual As String = ""
             ' A colour name is only set for baliza types 1 and 4. Any other type leaves it empty.
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR), ColorIn)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR_MF20), ColorIn)
             End If
 
@@ -329,7 +329,7 @@ Partial Public Class frmRitmos
             AddLogRitmos("Tamaño panel: " & Modelo & vbCrLf, Drawing.Color.Blue, True)
             AddLogRitmos("Divergencia: " & DivIn & vbCrLf, Drawing.Color.Blue, True)
             AddLogRitmos("Color: " & ColorActual & vbCrLf, Drawing.Color.Blue, True)
-            If mvarTipoBaliza = 4 Then AddLogRitmos("Nivel: " & fConfiguracion.nudConfNivel.Value & vbCrLf, Drawing.Color.Blue, True)
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then AddLogRitmos("Nivel: " & fConfiguracion.nudConfNivel.Value & vbCrLf, Drawing.Color.Blue, True)
         Catch ex As Exception
             If mvarMostrarMsgBox Then
                 MsgBoxOni(ex.Message, vbCritical, vbOKCancel)
@@ -353,9 +353,9 @@ Partial Public Class frmRitmos
             Modelo = CorreccionPanelName(Modelo)
 
             Dim ColorActual As String = ""
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR), ColorIn)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR_MF20), ColorIn)
             End If
             Dim Retorno As Boolean = False
@@ -365,7 +365,7 @@ Partial Public Class frmRitmos
                 If mvarTablaIntensidadesBaliza(i) <> "" Then
                     vtTemp = Split(mvarTablaIntensidadesBaliza(i), vbTab)
 
-                    If mvarTipoBaliza = 4 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         'En MF2020 este dato se encuentra en el campo 7
                         If vtTemp(5) = Modelo And vtTemp(0) = ColorActual And CorreccionDecimal(vtTemp(3)) = CorreccionDecimal(DivIn) And vtTemp(10) = fConfiguracion.nudConfNivel.Value Then
                             ' Colours 4 and 5 keep three ';'-separated values in field 7, shown as
@@ -415,7 +415,7 @@ Partial Public Class frmRitmos
                 AddLogRitmos("Divergencia: " & DivIn & vbCrLf, Drawing.Color.Blue, True)
                 AddLogRitmos("Color: " & ColorActual & vbCrLf, Drawing.Color.Blue, True)
                 AddLogRitmos("COMBINACIÓN NO ENCONTRADA EN TABLA" & vbCrLf & vbCrLf, Drawing.Color.Red, True)
-                If mvarTipoBaliza = 4 Then AddLogRitmos("Nivel: " & fConfiguracion.nudConfNivel.Value & vbCrLf, Drawing.Color.Blue, True)
+                If mvarTipoBaliza = TIPO_BALIZA.MF20 Then AddLogRitmos("Nivel: " & fConfiguracion.nudConfNivel.Value & vbCrLf, Drawing.Color.Blue, True)
                 If mvarMostrarMsgBox Then
                     MsgBoxOni(mvarCadenaTraduccion(485), vbExclamation, vbOKCancel)
                 End If
@@ -445,9 +445,9 @@ Partial Public Class frmRitmos
             Modelo = CorreccionPanelName(Modelo)
 
             Dim ColorActual As String = ""
-            If mvarTipoBaliza = 1 Then
+            If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR), ColorIn)
-            ElseIf mvarTipoBaliza = 4 Then
+            ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ColorActual = System.Enum.GetName(GetType(COLOR_DESTELLADOR_MF20), ColorIn)
             End If
             ' The level is read once, as an integer. The table field 10 is passed through
@@ -459,13 +459,13 @@ Partial Public Class frmRitmos
                 If mvarTablaIntensidadesBaliza(i) <> "" Then
                     vtTemp = Split(mvarTablaIntensidadesBaliza(i), vbTab)
 
-                    If mvarTipoBaliza = 1 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         If vtTemp(5) = Modelo And vtTemp(0) = ColorActual And CorreccionDecimal(vtTemp(3)) = CorreccionDecimal(DivIn) Then
                             RetornoIoMaxBaliza = CorreccionDecimal(vtTemp(6))
                             Retorno = True
                             Exit For
                         End If
-                    ElseIf mvarTipoBaliza = 4 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         If vtTemp(5) = Modelo And vtTemp(0) = ColorActual And CorreccionDecimal(vtTemp(3)) = CorreccionDecimal(DivIn) And CorreccionDecimal(vtTemp(10)) = NivelActual Then
                             If ColorIn = 4 Or ColorIn = 5 Then
                                 ' With selection index 10, the sector powers come from the three

@@ -148,9 +148,9 @@ Partial Public Class frmRitmos
 
                     ' Row 7 gives the per-colour values. Each is scaled by its final PWM percent:
                     ' vP by white, vB by green, vR by red.
-                    Dim vP As Double = CDbl(GetTabla_MF20(7, 0))
-                    Dim vB As Double = CDbl(GetTabla_MF20(7, 1))
-                    Dim vR As Double = CDbl(GetTabla_MF20(7, 2))
+                    Dim vP As Double = CDbl(GetTabla_MF20(Interfaz_Tabla_MF20._MAX_VALOR_INTENSIDAD, 0))
+                    Dim vB As Double = CDbl(GetTabla_MF20(Interfaz_Tabla_MF20._MAX_VALOR_INTENSIDAD, 1))
+                    Dim vR As Double = CDbl(GetTabla_MF20(Interfaz_Tabla_MF20._MAX_VALOR_INTENSIDAD, 2))
 
                     vP = vP * CW * 0.01
                     vB = vB * CV * 0.01

@@ -184,7 +184,7 @@ Public Class frmRitmosPanel
         Try
             ' The solar simulator is refreshed only for beacon type 4 when the solar tab is
             ' enabled, visible and selected.
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 If frmRitmos.tabSolar.Tag = True AndAlso frmRitmos.tabSolar.Visible = True Then
                     If frmRitmos.tabControl.SelectedTab.Name = frmRitmos.tabSolar.Name Then
                         fRitmos.Actualizar_Simulador_Solar_MF20(True)

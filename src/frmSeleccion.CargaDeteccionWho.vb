@@ -163,13 +163,13 @@ Partial Public Class frmSeleccion
                 ' The saved code is a model type, not a combo index. It maps 1→0, 2→2, 3→1, 4→4
                 ' and 5→1. Values outside 1 to the list count (6) are reset to -1.
                 If mvarTipoBaliza >= 1 And mvarTipoBaliza <= mvarLista2.Count Then
-                    If mvarTipoBaliza = 1 Then
+                    If mvarTipoBaliza = TIPO_BALIZA.B360 Then
                         cmbSelector_ProDispositivo.SelectedIndex = 0
                     ElseIf mvarTipoBaliza = 3 Then
                         cmbSelector_ProDispositivo.SelectedIndex = 1
                     ElseIf mvarTipoBaliza = 2 Then
                         cmbSelector_ProDispositivo.SelectedIndex = 2
-                    ElseIf mvarTipoBaliza = 4 Then
+                    ElseIf mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                         cmbSelector_ProDispositivo.SelectedIndex = 4
                     ElseIf mvarTipoBaliza = 5 Then
                         cmbSelector_ProDispositivo.SelectedIndex = 1
@@ -260,20 +260,20 @@ Partial Public Class frmSeleccion
                 Case TIPO_DE_COMUNICACION.GPRS 'Solo recogemos el puerto de comunicación (No cuela la baliza)
                     ' Non-serial channels skip detection, record type 1 and close the dialog
                     ' straight away.
-                    mvarTipoBaliza = 1
+                    mvarTipoBaliza = TIPO_BALIZA.B360
                     Me.Cursor = Cursors.Default
                     Me.Close()
                 Case TIPO_DE_COMUNICACION.IP 'Solo recogemos el puerto de comunicación (No cuela la baliza)
-                    mvarTipoBaliza = 1
+                    mvarTipoBaliza = TIPO_BALIZA.B360
                     Me.Cursor = Cursors.Default
                     Me.Close()
                 Case TIPO_DE_COMUNICACION.RADIO 'Solo recogemos el puerto de comunicación (No cuela la baliza)
-                    mvarTipoBaliza = 1
+                    mvarTipoBaliza = TIPO_BALIZA.B360
                     Me.Cursor = Cursors.Default
                     Me.Close()
 
                 Case TIPO_DE_COMUNICACION.MQTT  'Solo recogemos el puerto de comunicación (No cuela la baliza)
-                    mvarTipoBaliza = 1
+                    mvarTipoBaliza = TIPO_BALIZA.B360
                     Me.Cursor = Cursors.Default
                     Me.Close()
 

@@ -161,7 +161,7 @@ Sub ConexionBluetooth(parteProceso As Integer, Optional ModoDirecto As Boolean =
 
                         ' Type 1 is kept when the reply carries none of the codes below. The codes
                         ' do not map in order: 20 gives 4 and 09 gives 5.
-                        mvarTipoBaliza = 1
+                        mvarTipoBaliza = TIPO_BALIZA.B360
                         If InStr(strResConBT, "PIN:OK 05") > 0 Then
                             'Indicamos un modulo bluetooth del baliza Mini.
                             mvarTipoBaliza = 2
@@ -173,7 +173,7 @@ Sub ConexionBluetooth(parteProceso As Integer, Optional ModoDirecto As Boolean =
                             mvarTipoBaliza = 5
                         ElseIf InStr(strResConBT, "PIN:OK 20") > 0 Then
                             'Indicamos un modulo bluetooth del baliza Pocket.
-                            mvarTipoBaliza = 4
+                            mvarTipoBaliza = TIPO_BALIZA.MF20
                         End If
 
                         ' A bare "PIN:OK" with no code also counts as connected, leaving type 1.

@@ -76,7 +76,7 @@ Partial Public Class frmSeleccion
 
                     ' The name in the reply must match the stored model. Code 4 is accepted here
                     ' even though the scan never probes it.
-                    If (InStr(cadena, "B360") > 0 And mvarTipoBaliza = 1) Or (InStr(cadena, "MF07") > 0 And mvarTipoBaliza = 2) Or (InStr(cadena, "MF08") > 0 And mvarTipoBaliza = 3) Or (InStr(cadena, "MF09") > 0 And mvarTipoBaliza = 5) Or (InStr(cadena, "MF20") > 0 And mvarTipoBaliza = 4) Then
+                    If (InStr(cadena, "B360") > 0 And mvarTipoBaliza = TIPO_BALIZA.B360) Or (InStr(cadena, "MF07") > 0 And mvarTipoBaliza = 2) Or (InStr(cadena, "MF08") > 0 And mvarTipoBaliza = 3) Or (InStr(cadena, "MF09") > 0 And mvarTipoBaliza = 5) Or (InStr(cadena, "MF20") > 0 And mvarTipoBaliza = TIPO_BALIZA.MF20) Then
                         Me.Cursor = Cursors.Default
                         Me.Close()
 
@@ -488,7 +488,7 @@ Partial Public Class frmSeleccion
             ProductoSelec = dgvDispositivos.Item("cProducto", filaSelec).Value
 
             If ProductoSelec = TipoBalizaToStr(1) Then
-                mvarTipoBaliza = 1
+                mvarTipoBaliza = TIPO_BALIZA.B360
             ElseIf ProductoSelec = TipoBalizaToStr(2) Then
                 mvarTipoBaliza = 2
             ElseIf ProductoSelec = TipoBalizaToStr(3) Then

@@ -142,7 +142,7 @@ Partial Public Class frmSeleccion
 
             Select Case modeloSeleccionado
                 Case "SERIE - 360"
-                    mvarTipoBaliza = 1
+                    mvarTipoBaliza = TIPO_BALIZA.B360
                 Case "MCL100"
                     mvarTipoBaliza = 2
                 Case "MBL120"
@@ -150,9 +150,9 @@ Partial Public Class frmSeleccion
                 Case "MCL360XS"
                     mvarTipoBaliza = 3
                 Case "MBL"
-                    mvarTipoBaliza = 4
+                    mvarTipoBaliza = TIPO_BALIZA.MF20
                 Case "MRL"
-                    mvarTipoBaliza = 4
+                    mvarTipoBaliza = TIPO_BALIZA.MF20
                 Case ""
                     MsgBoxOni("Seleccione dispositivo.", MsgBoxStyle.Information, MsgBoxStyle.OkCancel)
                     Exit Sub

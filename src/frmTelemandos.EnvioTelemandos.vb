@@ -456,13 +456,13 @@ Partial Public Class frmTelemandos
                 ' index not listed send nothing extra.
                 Select Case fComunicacion.cmbComPuertoTelemando.SelectedIndex
                     Case 5, 6, 2, 3
-                        Call frmMain.SolicitarConfiguracion_Baliza(11, 2000, 2, 0)
+                        Call frmMain.SolicitarConfiguracion_Baliza(SUBCOMANDO_LECTURA.LECTURA_PERIFERICO, 2000, 2, 0)
                     Case 4
                         Call frmMain.SolicitarConfiguracion_Baliza(14, 2000, 2, 0)
                     Case 7
                         ' Only beacon type 4 with a numeric firmware value of at least 2.05 gets
                         ' request 18. For example, 2.05 passes and 2.04 does not.
-                        If mvarTipoBaliza = 4 Then
+                        If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                             If IsNumeric(mvarFirmwareBaliza) Then
                                 If mvarFirmwareBaliza >= 2.05 Then
                                     Call frmMain.SolicitarConfiguracion_Baliza(18, 2000, 2, 0)

@@ -14,7 +14,7 @@ Partial Public Class frmTelemandos
             Dim valoresPWM() As Byte = Nothing
 
             'PWN desde FRMRITMOS
-            If mvarTipoBaliza = 4 Then
+            If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 ' Colour indexes 4 and 5 send four bytes: the white, green and red night PWM, then
                 ' a trailing zero. Every other colour sends a single byte.
                 If fConfiguracion.cmbConfProColor.SelectedIndex = 4 Or fConfiguracion.cmbConfProColor.SelectedIndex = 5 Then

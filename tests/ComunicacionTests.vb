@@ -17,7 +17,7 @@ Public Class ComunicacionTests
         EnUI(Sub() Programa().btnRitmos.PerformClick())
         Dispositivo.ConfiguracionEscribible()
         EnUI(Sub()
-                 fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = If(mvarTipoBaliza = 4, 0, 4)
+                 fConfiguracion.cmbConfProPanelesSolares.SelectedIndex = If(mvarTipoBaliza = TIPO_BALIZA.MF20, 0, 4)
                  fConfiguracion.cmbConfProColor.SelectedIndex = 0
                  fConfiguracion.cmbConfProDivergencia.SelectedItem = "5"
                  fRitmos.btnRitmoAjusteAlcance.PerformClick()

@@ -66,7 +66,7 @@ Public Module Dispositivo
                  fRitmos.nudRitmoHorasPico.Value = 4
                  fFotocelula.nudFotoUmbralDia.Value = 30
                  fFotocelula.nudFotoUmbralNoche.Value = 10
-                 If mvarTipoBaliza = 4 Then fRitmos.cmbMF20Solar_TensionBateria.SelectedIndex = 1
+                 If mvarTipoBaliza = TIPO_BALIZA.MF20 Then fRitmos.cmbMF20Solar_TensionBateria.SelectedIndex = 1
              End Sub)
     End Sub
 

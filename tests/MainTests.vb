@@ -187,7 +187,7 @@ Public Class MainTests
         Try
             ' The v2 panel is the MF20's: the combo shows it for beacon type 4.
             EnUI(Sub()
-                     mvarTipoBaliza = 4
+                     mvarTipoBaliza = TIPO_BALIZA.MF20
                      Elegir(main, "IP")
                      Assert.True(main.pnlIPv2.Visible)
                      mvarTipoBaliza = tipo
