@@ -207,7 +207,7 @@ Partial Public Class frmMain
             progBarMain.ForeColor = COLOR_AZUL_TELSAREX
 
             Inicializar_Controles(False)
-            ' MOD20190827 Bug-FullSafe
+            ' The MF20's level starts at its minimum, for the read to set.
             If mvarTipoBaliza = TIPO_BALIZA.MF20 Then
                 fConfiguracion.nudConfNivel.Value = fConfiguracion.nudConfNivel.Minimum
             End If
@@ -269,7 +269,7 @@ Partial Public Class frmMain
             ' Informacion del telefonos
             Actualizar_Informacion_Equipamiento(CTE_EQUIPAMIENTO.CONSOLA)
 
-            ' MOD20230130_OC-4024_LOPD
+            ' The PRO page's icon shows whether the beacon holds a note.
             fConfiguracion.AvisoExistecia_NotaPro()
 
             progBarMain.ForeColor = COLOR_AZUL_TELSAREX
