@@ -160,10 +160,6 @@ Partial Public Class frmMain
         Try
             ActivarBaliza_Lectura(True)
 
-            ' Kept False during the read, so filled values are not taken as user edits. Every exit
-            ' path sets it True again.
-            mvarModificandoUsuario = False
-
             ConectarCom(38400, False)
             ' The channel is chosen by substring of the combo text. Any text without GPRS, IP or
             ' MQTT is treated as a serial port and needs comActivo open.
@@ -173,28 +169,28 @@ Partial Public Class frmMain
                 Me.mvartmsTimeoutGPRS = New TimeSpan(0, CInt(Me.nudTimeoutConexionGPRS.Value), 0)
                 If Not mvarConectadoxGPRS Then
                     ActivarBaliza_Lectura(False)
-                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             ElseIf InStr(cmbPuertos.Text, "IP") <> 0 Then
                 If Not mvarConectadoxIP Then
                     ActivarBaliza_Lectura(False)
-                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             ElseIf InStr(cmbPuertos.Text, "MQTT") <> 0 Then
                 If Not mvarConectadoxMQTT Then
                     ActivarBaliza_Lectura(False)
-                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             Else
                 If Not comActivo.IsOpen Then
                     ActivarBaliza_Lectura(False)
-                    mvarModificandoUsuario = True
                     Exit Sub
                 End If
             End If
+
+            ' Kept False during the read, so filled values are not taken as user edits. Both exit
+            ' paths below set it True again.
+            mvarModificandoUsuario = False
 
             Me.Cursor = Cursors.WaitCursor
             HabilitarBotones(False)
