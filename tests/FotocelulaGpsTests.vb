@@ -132,8 +132,7 @@ Public Class FotocelulaGpsTests
     Public Sub UmbralDeNocheDemasiadoCercaDelDiaDaSuAviso()
         Dim main As frmMain = Programa()
         EnUI(Sub()
-                 RellenarComboComs_V2(main.cmbPuertos)
-                 main.cmbPuertos.SelectedIndex = CType(main.cmbPuertos.DataSource, List(Of String)).IndexOf("IP")
+                 MainTests.Elegir(main, "IP")
                  main.btnLeerBaliza.PerformClick()
                  fFotocelula.nudFotoUmbralDia.Value = 60
                  fFotocelula.nudFotoUmbralNoche.Value = 20

@@ -34,7 +34,7 @@ Public Class MainTests
         Next
     End Sub
 
-    Private Shared Sub Elegir(main As frmMain, enlace As String)
+    Friend Shared Sub Elegir(main As frmMain, enlace As String)
         RellenarComboComs_V2(main.cmbPuertos)
         main.cmbPuertos.SelectedIndex = CType(main.cmbPuertos.DataSource, List(Of String)).IndexOf(enlace)
     End Sub
