@@ -165,12 +165,12 @@ Module ModComun
     ''' </summary>
     Public Sub Mi_Sleep(ByVal MiliSegundosIn As Integer)
         Try
-            ' Only day, hour, minute, second and millisecond go into the TimeSpan. The month and
-            ' year are not part of the comparison.
-            Dim Ini = New TimeSpan(Now.Day, Now.Hour, Now.Minute, Now.Second, Now.Millisecond)
-            Dim Fin = Ini.Add(New TimeSpan(0, 0, 0, 0, MiliSegundosIn))
+            ' The whole UTC date and time go into the comparison, so neither a new month nor a
+            ' change of summer time can put the clock back below Fin.
+            Dim Ini = Date.UtcNow
+            Dim Fin = Ini.AddMilliseconds(MiliSegundosIn)
 
-            While New TimeSpan(Now.Day, Now.Hour, Now.Minute, Now.Second, Now.Millisecond) < Fin
+            While Date.UtcNow < Fin
                 Try
                     Application.DoEvents()
                 Catch ex As Exception

@@ -1086,6 +1086,9 @@ Partial Module ModControles
                     End If
                     ' The name is bytes 3-17; byte 18 is the solar balance flag.
                     fInformacion.txtInfoAton.Text = BytesToString(tramaDatos, 3, 15)
+                    ' A read of 18 bytes (the SBD export's option 12) ends here; the solar part
+                    ' below needs all 36.
+                    If tramaDatos.Length < 36 Then Return True
                     posicion = 18
                     mvarBalanceSolarHabilitado_PorUsuario = (tramaDatos(posicion) = 1)
                     ' The solar tab is shown only when the power supply index from the 198 frame

@@ -43,7 +43,7 @@ Partial Public Class frmMain
             ModControles.RecopilarDatosForm_FILE("Comunicacion", FICH_Comunicacion)
             ModControles.RecopilarDatosForm_FILE("Fotocelula", FICH_Fotocelula)
             ModControles.RecopilarDatosForm_FILE("GPS", FICH_GPS)
-            ModControles.RecopilarDatosForm_FILE("EstGPSp3", FICH_GPS)
+            ModControles.RecopilarDatosForm_FILE("EstGPSp3", FICH_EstGPSp3)
             ModControles.RecopilarDatosForm_FILE("Ritmos", FICH_Ritmos)
             ModControles.RecopilarDatosForm_FILE("Power1", FICH_Power)
             ModControles.RecopilarDatosForm_FILE("Power2", FICH_Power2)

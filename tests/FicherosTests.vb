@@ -80,7 +80,10 @@ Public Class FicherosTests
         Dim fichero As String = IO.Path.Combine(carpeta, "perfil.telsarex")
         Assert.True(IO.File.Exists(fichero))
         Assert.Contains(mvarCadenaTraduccion(414), Mensajes)
-        Assert.Contains("txtInfoNombre;;FAROFICH", IO.File.ReadAllText(fichero))
+        Dim texto As String = IO.File.ReadAllText(fichero)
+        Assert.Contains("txtInfoNombre;;FAROFICH", texto)
+        ' The GPS origin (EstGPSp3) has its own place in the file, after the names.
+        Assert.InRange(texto.IndexOf("EstGPSp3}#{"), texto.IndexOf("NomBaliza}#{") + 1, texto.Length)
 
         EnUI(Sub()
                  fInformacion.txtInfoNombre.Text = "OTRO"
@@ -149,16 +152,17 @@ Public Class FicherosTests
     End Sub
 
     ''' <summary>
-    ''' An MF20 message of two "#MF2" replies, the name (IES 230) and the photocell block (address 81, night 10 lx
-    ''' and day 30 lx at bytes 16-19), opened in the MF20 family: the splitter finds each frame by its header.
+    ''' An MF20 message of three "#MF2" replies, the name (IES 230), the photocell block (address 81, night 10 lx
+    ''' and day 30 lx at bytes 16-19) and the 18 bytes of address 21013 (date and ATON) that the SBD export's
+    ''' option 12 reads, opened in the MF20 family: the splitter finds each frame by its header.
     ''' </summary>
     <Fact>
     Public Sub AbrirFicheroSbdMF20DeVariasTramas_DaElInformeDeCadaUna()
-        Dim trama = Function(direccion As Byte, datos As Byte()) As Byte()
+        Dim trama = Function(direccion As Integer, datos As Byte()) As Byte()
                         Dim t(12 + datos.Length) As Byte
                         Text.Encoding.ASCII.GetBytes("#MF2").CopyTo(t, 0)
                         t(4) = t.Length
-                        t(9) = direccion
+                        t(8) = direccion \ 256 : t(9) = direccion Mod 256
                         datos.CopyTo(t, 11)
                         ModComun.CalcularCRC16(t, t.Length - 3, True)
                         Return t
@@ -167,13 +171,16 @@ Public Class FicherosTests
         fotocelula(17) = ModControles.vLuxToDato(10) Mod 256 : fotocelula(16) = ModControles.vLuxToDato(10) \ 256
         fotocelula(19) = ModControles.vLuxToDato(30) Mod 256 : fotocelula(18) = ModControles.vLuxToDato(30) \ 256
         Dim fichero As String = IO.Path.Combine(carpeta, "mf20.sbd")
-        IO.File.WriteAllBytes(fichero, trama(230, Text.Encoding.ASCII.GetBytes("SBDMF20        ")).Concat(trama(81, fotocelula)).ToArray())
+        Dim aton As Byte() = New Byte() {15, 6, 26}.Concat(Text.Encoding.ASCII.GetBytes("ATONMF20       ")).ToArray()
+        IO.File.WriteAllBytes(fichero, trama(230, Text.Encoding.ASCII.GetBytes("SBDMF20        ")).Concat(trama(81, fotocelula)).Concat(trama(21013, aton)).ToArray())
         Dispositivo.Familia(4)
         Try
             Abrir(fichero, 1)
             Assert.Contains(Mensajes, Function(m) m.StartsWith("Resultado del procesado del fichero SBD") AndAlso m.Contains(mvarCadenaTraduccion(0) & ": OK") AndAlso m.Contains(mvarCadenaTraduccion(144) & ": OK"))
             Assert.Equal("SBDMF20", EnUI(Function() fInformacion.txtInfoNombre.Text.Trim()))
             Assert.Equal(10D, EnUI(Function() fFotocelula.nudFotoUmbralNoche.Value))
+            Assert.Contains(Mensajes, Function(m) m.Contains("PROTOCOLO CFG V6: OK"))
+            Assert.Equal("ATONMF20", EnUI(Function() fInformacion.txtInfoAton.Text.Trim()))
         Finally
             Dispositivo.Familia(1)
         End Try
